@@ -1,0 +1,510 @@
+Imports jp.pelrora.LabelPrintClient.Z01I01V01
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm420107M30P01V01_2
+    Inherits BaseTempForm
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblLogin_user_id = New System.Windows.Forms.Label()
+        Me.lblUserNM = New System.Windows.Forms.Label()
+        Me.TabControlEx1 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.TabControlEx()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.CollapsePanel1 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.CollapsePanel()
+        Me.Ucl420107M30P01V01_Value_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Value_01()
+        Me.Ucl420107M30P01V01_Value_02_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Value_02_01()
+        Me.Ucl420107M30P01V01_Value_031 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Value_03()
+        Me.Ucl420107M30P01V01_Value_04_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Value_04_01()
+        Me.Ucl420107M30P01V01_Value_05_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Value_05_01()
+        Me.Ucl420107M30P01V01_Value_07_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Value_07_01()
+        Me.Ucl420107M30P01V01_Value_08_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Value_08_01()
+        Me.Ucl420107M30P01V01_Value_09_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Value_09_01()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.CollapsePanel2 = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.CollapsePanel()
+        Me.Ucl420107M30P01V01_Keep_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Keep_01()
+        Me.Ucl420107M30P01V01_Keep_02_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Keep_02_01()
+        Me.Ucl420107M30P01V01_Keep_031 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Keep_03()
+        Me.Ucl420107M30P01V01_Keep_04_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Keep_04_01()
+        Me.Ucl420107M30P01V01_Keep_05_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Keep_05_01()
+        Me.Ucl420107M30P01V01_Keep_07_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Keep_07_01()
+        Me.Ucl420107M30P01V01_Keep_08_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Keep_08_01()
+        Me.Ucl420107M30P01V01_Keep_09_011 = New jp.pelrora.LabelPrintClient.M30P01V01.ucl420107M30P01V01_Keep_09_01()
+        Me.btnCancel = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.FunctionButton()
+        Me.btnSubmit = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.FunctionButton()
+        Me.btnClear = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.FunctionButton()
+        Me.btnDelete = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.FunctionButton()
+        Me.cmbTemplate = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.DropDown()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.btnNewTemplate = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.FunctionButton()
+        Me.TabControlEx1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.CollapsePanel1.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.CollapsePanel2.SuspendLayout()
+        CType(Me.btnCancel, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnSubmit, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnClear, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnDelete, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnNewTemplate, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'lblLogin_user_id
+        '
+        Me.lblLogin_user_id.AutoSize = True
+        Me.lblLogin_user_id.Location = New System.Drawing.Point(74, 6)
+        Me.lblLogin_user_id.Name = "lblLogin_user_id"
+        Me.lblLogin_user_id.Padding = New System.Windows.Forms.Padding(3, 3, 0, 0)
+        Me.lblLogin_user_id.Size = New System.Drawing.Size(74, 15)
+        Me.lblLogin_user_id.TabIndex = 20
+        Me.lblLogin_user_id.Text = "Login_user_id"
+        '
+        'lblUserNM
+        '
+        Me.lblUserNM.AutoSize = True
+        Me.lblUserNM.Location = New System.Drawing.Point(14, 6)
+        Me.lblUserNM.Name = "lblUserNM"
+        Me.lblUserNM.Padding = New System.Windows.Forms.Padding(3, 3, 0, 0)
+        Me.lblUserNM.Size = New System.Drawing.Size(54, 15)
+        Me.lblUserNM.TabIndex = 21
+        Me.lblUserNM.Text = "ユーザー："
+        '
+        'TabControlEx1
+        '
+        Me.TabControlEx1.Controls.Add(Me.TabPage1)
+        Me.TabControlEx1.Controls.Add(Me.TabPage2)
+        Me.TabControlEx1.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.TabControlEx1.Group = Nothing
+        Me.TabControlEx1.GuideText = Nothing
+        Me.TabControlEx1.Location = New System.Drawing.Point(2, 27)
+        Me.TabControlEx1.Name = "TabControlEx1"
+        Me.TabControlEx1.SelectedIndex = 0
+        Me.TabControlEx1.Size = New System.Drawing.Size(1015, 631)
+        Me.TabControlEx1.TabIndex = 2
+        Me.TabControlEx1.Value = ""
+        '
+        'TabPage1
+        '
+        Me.TabPage1.BackColor = System.Drawing.SystemColors.Control
+        Me.TabPage1.Controls.Add(Me.CollapsePanel1)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage1.Size = New System.Drawing.Size(1007, 605)
+        Me.TabPage1.TabIndex = 0
+        Me.TabPage1.Text = "初期表示値"
+        '
+        'CollapsePanel1
+        '
+        Me.CollapsePanel1.AutoScroll = True
+        Me.CollapsePanel1.Controls.Add(Me.Ucl420107M30P01V01_Value_011)
+        Me.CollapsePanel1.Controls.Add(Me.Ucl420107M30P01V01_Value_02_011)
+        Me.CollapsePanel1.Controls.Add(Me.Ucl420107M30P01V01_Value_031)
+        Me.CollapsePanel1.Controls.Add(Me.Ucl420107M30P01V01_Value_04_011)
+        Me.CollapsePanel1.Controls.Add(Me.Ucl420107M30P01V01_Value_05_011)
+        Me.CollapsePanel1.Controls.Add(Me.Ucl420107M30P01V01_Value_07_011)
+        Me.CollapsePanel1.Controls.Add(Me.Ucl420107M30P01V01_Value_08_011)
+        Me.CollapsePanel1.Controls.Add(Me.Ucl420107M30P01V01_Value_09_011)
+        Me.CollapsePanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CollapsePanel1.Location = New System.Drawing.Point(3, 3)
+        Me.CollapsePanel1.Name = "CollapsePanel1"
+        Me.CollapsePanel1.Size = New System.Drawing.Size(1001, 599)
+        Me.CollapsePanel1.TabIndex = 3
+        '
+        'Ucl420107M30P01V01_Value_011
+        '
+        Me.Ucl420107M30P01V01_Value_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Value_011.Location = New System.Drawing.Point(2, 3)
+        Me.Ucl420107M30P01V01_Value_011.Name = "Ucl420107M30P01V01_Value_011"
+        Me.Ucl420107M30P01V01_Value_011.Size = New System.Drawing.Size(982, 29)
+        Me.Ucl420107M30P01V01_Value_011.TabIndex = 1
+        Me.Ucl420107M30P01V01_Value_011.Tag = "grp_kanri"
+        '
+        'Ucl420107M30P01V01_Value_02_011
+        '
+        Me.Ucl420107M30P01V01_Value_02_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Value_02_011.Location = New System.Drawing.Point(2, 27)
+        Me.Ucl420107M30P01V01_Value_02_011.Name = "Ucl420107M30P01V01_Value_02_011"
+        Me.Ucl420107M30P01V01_Value_02_011.Size = New System.Drawing.Size(992, 55)
+        Me.Ucl420107M30P01V01_Value_02_011.TabIndex = 2
+        Me.Ucl420107M30P01V01_Value_02_011.Tag = "grp_yubin_sbt"
+        '
+        'Ucl420107M30P01V01_Value_031
+        '
+        Me.Ucl420107M30P01V01_Value_031.Caption = "代引情報"
+        Me.Ucl420107M30P01V01_Value_031.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Value_031.Location = New System.Drawing.Point(2, 85)
+        Me.Ucl420107M30P01V01_Value_031.Name = "Ucl420107M30P01V01_Value_031"
+        Me.Ucl420107M30P01V01_Value_031.Parallel_ID = 0
+        Me.Ucl420107M30P01V01_Value_031.Size = New System.Drawing.Size(992, 61)
+        Me.Ucl420107M30P01V01_Value_031.TabIndex = 3
+        Me.Ucl420107M30P01V01_Value_031.Tag = "grp_daibiki"
+        '
+        'Ucl420107M30P01V01_Value_04_011
+        '
+        Me.Ucl420107M30P01V01_Value_04_011.Caption = "お届け先"
+        Me.Ucl420107M30P01V01_Value_04_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Value_04_011.Location = New System.Drawing.Point(2, 151)
+        Me.Ucl420107M30P01V01_Value_04_011.Name = "Ucl420107M30P01V01_Value_04_011"
+        Me.Ucl420107M30P01V01_Value_04_011.Parallel_ID = 1
+        Me.Ucl420107M30P01V01_Value_04_011.Size = New System.Drawing.Size(493, 263)
+        Me.Ucl420107M30P01V01_Value_04_011.TabIndex = 4
+        Me.Ucl420107M30P01V01_Value_04_011.Tag = "grp_todoke"
+        '
+        'Ucl420107M30P01V01_Value_05_011
+        '
+        Me.Ucl420107M30P01V01_Value_05_011.Caption = "ご依頼主"
+        Me.Ucl420107M30P01V01_Value_05_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Value_05_011.Location = New System.Drawing.Point(511, 151)
+        Me.Ucl420107M30P01V01_Value_05_011.Name = "Ucl420107M30P01V01_Value_05_011"
+        Me.Ucl420107M30P01V01_Value_05_011.Parallel_ID = 1
+        Me.Ucl420107M30P01V01_Value_05_011.Size = New System.Drawing.Size(483, 263)
+        Me.Ucl420107M30P01V01_Value_05_011.TabIndex = 5
+        Me.Ucl420107M30P01V01_Value_05_011.Tag = "grp_goirai"
+        '
+        'Ucl420107M30P01V01_Value_07_011
+        '
+        Me.Ucl420107M30P01V01_Value_07_011.Caption = "商品情報"
+        Me.Ucl420107M30P01V01_Value_07_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Value_07_011.Location = New System.Drawing.Point(2, 421)
+        Me.Ucl420107M30P01V01_Value_07_011.Name = "Ucl420107M30P01V01_Value_07_011"
+        Me.Ucl420107M30P01V01_Value_07_011.Parallel_ID = 0
+        Me.Ucl420107M30P01V01_Value_07_011.Size = New System.Drawing.Size(992, 48)
+        Me.Ucl420107M30P01V01_Value_07_011.TabIndex = 6
+        Me.Ucl420107M30P01V01_Value_07_011.Tag = "grp_shohin"
+        '
+        'Ucl420107M30P01V01_Value_08_011
+        '
+        Me.Ucl420107M30P01V01_Value_08_011.Caption = "速達／配達指定"
+        Me.Ucl420107M30P01V01_Value_08_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Value_08_011.Location = New System.Drawing.Point(2, 479)
+        Me.Ucl420107M30P01V01_Value_08_011.Name = "Ucl420107M30P01V01_Value_08_011"
+        Me.Ucl420107M30P01V01_Value_08_011.Parallel_ID = 2
+        Me.Ucl420107M30P01V01_Value_08_011.Size = New System.Drawing.Size(496, 102)
+        Me.Ucl420107M30P01V01_Value_08_011.TabIndex = 7
+        Me.Ucl420107M30P01V01_Value_08_011.Tag = "grp_haitatsushitei"
+        '
+        'Ucl420107M30P01V01_Value_09_011
+        '
+        Me.Ucl420107M30P01V01_Value_09_011.Caption = "料金／運賃情報"
+        Me.Ucl420107M30P01V01_Value_09_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Value_09_011.Location = New System.Drawing.Point(511, 479)
+        Me.Ucl420107M30P01V01_Value_09_011.Name = "Ucl420107M30P01V01_Value_09_011"
+        Me.Ucl420107M30P01V01_Value_09_011.Parallel_ID = 2
+        Me.Ucl420107M30P01V01_Value_09_011.Size = New System.Drawing.Size(483, 102)
+        Me.Ucl420107M30P01V01_Value_09_011.TabIndex = 8
+        Me.Ucl420107M30P01V01_Value_09_011.TabStop = False
+        Me.Ucl420107M30P01V01_Value_09_011.Tag = "grp_unchin"
+        '
+        'TabPage2
+        '
+        Me.TabPage2.BackColor = System.Drawing.SystemColors.Control
+        Me.TabPage2.Controls.Add(Me.CollapsePanel2)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage2.Size = New System.Drawing.Size(1007, 605)
+        Me.TabPage2.TabIndex = 1
+        Me.TabPage2.Text = "連続登録の動作"
+        '
+        'CollapsePanel2
+        '
+        Me.CollapsePanel2.AutoScroll = True
+        Me.CollapsePanel2.Controls.Add(Me.Ucl420107M30P01V01_Keep_011)
+        Me.CollapsePanel2.Controls.Add(Me.Ucl420107M30P01V01_Keep_02_011)
+        Me.CollapsePanel2.Controls.Add(Me.Ucl420107M30P01V01_Keep_031)
+        Me.CollapsePanel2.Controls.Add(Me.Ucl420107M30P01V01_Keep_04_011)
+        Me.CollapsePanel2.Controls.Add(Me.Ucl420107M30P01V01_Keep_05_011)
+        Me.CollapsePanel2.Controls.Add(Me.Ucl420107M30P01V01_Keep_07_011)
+        Me.CollapsePanel2.Controls.Add(Me.Ucl420107M30P01V01_Keep_08_011)
+        Me.CollapsePanel2.Controls.Add(Me.Ucl420107M30P01V01_Keep_09_011)
+        Me.CollapsePanel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CollapsePanel2.Location = New System.Drawing.Point(3, 3)
+        Me.CollapsePanel2.Name = "CollapsePanel2"
+        Me.CollapsePanel2.Size = New System.Drawing.Size(1001, 599)
+        Me.CollapsePanel2.TabIndex = 4
+        '
+        'Ucl420107M30P01V01_Keep_011
+        '
+        Me.Ucl420107M30P01V01_Keep_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Keep_011.Location = New System.Drawing.Point(2, 3)
+        Me.Ucl420107M30P01V01_Keep_011.Name = "Ucl420107M30P01V01_Keep_011"
+        Me.Ucl420107M30P01V01_Keep_011.Size = New System.Drawing.Size(992, 33)
+        Me.Ucl420107M30P01V01_Keep_011.TabIndex = 1
+        '
+        'Ucl420107M30P01V01_Keep_02_011
+        '
+        Me.Ucl420107M30P01V01_Keep_02_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Keep_02_011.Location = New System.Drawing.Point(0, 40)
+        Me.Ucl420107M30P01V01_Keep_02_011.Name = "Ucl420107M30P01V01_Keep_02_011"
+        Me.Ucl420107M30P01V01_Keep_02_011.Size = New System.Drawing.Size(992, 55)
+        Me.Ucl420107M30P01V01_Keep_02_011.TabIndex = 2
+        '
+        'Ucl420107M30P01V01_Keep_031
+        '
+        Me.Ucl420107M30P01V01_Keep_031.Caption = "代引情報"
+        Me.Ucl420107M30P01V01_Keep_031.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Keep_031.Location = New System.Drawing.Point(0, 98)
+        Me.Ucl420107M30P01V01_Keep_031.Name = "Ucl420107M30P01V01_Keep_031"
+        Me.Ucl420107M30P01V01_Keep_031.Parallel_ID = 0
+        Me.Ucl420107M30P01V01_Keep_031.Size = New System.Drawing.Size(992, 47)
+        Me.Ucl420107M30P01V01_Keep_031.TabIndex = 3
+        '
+        'Ucl420107M30P01V01_Keep_04_011
+        '
+        Me.Ucl420107M30P01V01_Keep_04_011.Caption = "お届け先"
+        Me.Ucl420107M30P01V01_Keep_04_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Keep_04_011.Location = New System.Drawing.Point(0, 151)
+        Me.Ucl420107M30P01V01_Keep_04_011.Name = "Ucl420107M30P01V01_Keep_04_011"
+        Me.Ucl420107M30P01V01_Keep_04_011.Parallel_ID = 1
+        Me.Ucl420107M30P01V01_Keep_04_011.Size = New System.Drawing.Size(493, 277)
+        Me.Ucl420107M30P01V01_Keep_04_011.TabIndex = 4
+        '
+        'Ucl420107M30P01V01_Keep_05_011
+        '
+        Me.Ucl420107M30P01V01_Keep_05_011.Caption = "ご依頼主"
+        Me.Ucl420107M30P01V01_Keep_05_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Keep_05_011.Location = New System.Drawing.Point(511, 151)
+        Me.Ucl420107M30P01V01_Keep_05_011.Name = "Ucl420107M30P01V01_Keep_05_011"
+        Me.Ucl420107M30P01V01_Keep_05_011.Parallel_ID = 1
+        Me.Ucl420107M30P01V01_Keep_05_011.Size = New System.Drawing.Size(483, 277)
+        Me.Ucl420107M30P01V01_Keep_05_011.TabIndex = 5
+        '
+        'Ucl420107M30P01V01_Keep_07_011
+        '
+        Me.Ucl420107M30P01V01_Keep_07_011.Caption = "商品情報"
+        Me.Ucl420107M30P01V01_Keep_07_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Keep_07_011.Location = New System.Drawing.Point(0, 437)
+        Me.Ucl420107M30P01V01_Keep_07_011.Name = "Ucl420107M30P01V01_Keep_07_011"
+        Me.Ucl420107M30P01V01_Keep_07_011.Parallel_ID = 0
+        Me.Ucl420107M30P01V01_Keep_07_011.Size = New System.Drawing.Size(992, 48)
+        Me.Ucl420107M30P01V01_Keep_07_011.TabIndex = 6
+        '
+        'Ucl420107M30P01V01_Keep_08_011
+        '
+        Me.Ucl420107M30P01V01_Keep_08_011.Caption = "速達／配達指定"
+        Me.Ucl420107M30P01V01_Keep_08_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Keep_08_011.Location = New System.Drawing.Point(0, 495)
+        Me.Ucl420107M30P01V01_Keep_08_011.Name = "Ucl420107M30P01V01_Keep_08_011"
+        Me.Ucl420107M30P01V01_Keep_08_011.Parallel_ID = 2
+        Me.Ucl420107M30P01V01_Keep_08_011.Size = New System.Drawing.Size(514, 100)
+        Me.Ucl420107M30P01V01_Keep_08_011.TabIndex = 7
+        '
+        'Ucl420107M30P01V01_Keep_09_011
+        '
+        Me.Ucl420107M30P01V01_Keep_09_011.Caption = "料金／運賃情報"
+        Me.Ucl420107M30P01V01_Keep_09_011.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Ucl420107M30P01V01_Keep_09_011.Location = New System.Drawing.Point(516, 495)
+        Me.Ucl420107M30P01V01_Keep_09_011.Name = "Ucl420107M30P01V01_Keep_09_011"
+        Me.Ucl420107M30P01V01_Keep_09_011.Parallel_ID = 2
+        Me.Ucl420107M30P01V01_Keep_09_011.Size = New System.Drawing.Size(476, 100)
+        Me.Ucl420107M30P01V01_Keep_09_011.TabIndex = 8
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Assembly = ""
+        Me.btnCancel.CanCustomilze = True
+        Me.btnCancel.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnCancel.Group = Nothing
+        Me.btnCancel.GuideText = Nothing
+        Me.btnCancel.Location = New System.Drawing.Point(940, 658)
+        Me.btnCancel.Method = ""
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Parameter = ""
+        Me.btnCancel.Size = New System.Drawing.Size(62, 28)
+        Me.btnCancel.TabIndex = 6
+        Me.btnCancel.Text = "ｷｬﾝｾﾙ"
+        Me.btnCancel.UseVisualStyleBackColor = True
+        Me.btnCancel.Value = Nothing
+        '
+        'btnSubmit
+        '
+        Me.btnSubmit.Assembly = ""
+        Me.btnSubmit.CanCustomilze = True
+        Me.btnSubmit.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnSubmit.Group = Nothing
+        Me.btnSubmit.GuideText = Nothing
+        Me.btnSubmit.Location = New System.Drawing.Point(872, 658)
+        Me.btnSubmit.Method = ""
+        Me.btnSubmit.Name = "btnSubmit"
+        Me.btnSubmit.Parameter = ""
+        Me.btnSubmit.Size = New System.Drawing.Size(62, 28)
+        Me.btnSubmit.TabIndex = 5
+        Me.btnSubmit.Text = "登録"
+        Me.btnSubmit.UseVisualStyleBackColor = True
+        Me.btnSubmit.Value = Nothing
+        '
+        'btnClear
+        '
+        Me.btnClear.Assembly = ""
+        Me.btnClear.CanCustomilze = True
+        Me.btnClear.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnClear.Group = Nothing
+        Me.btnClear.GuideText = Nothing
+        Me.btnClear.Location = New System.Drawing.Point(7, 658)
+        Me.btnClear.Method = ""
+        Me.btnClear.Name = "btnClear"
+        Me.btnClear.Parameter = ""
+        Me.btnClear.Size = New System.Drawing.Size(62, 28)
+        Me.btnClear.TabIndex = 3
+        Me.btnClear.Text = "やり直し"
+        Me.btnClear.UseVisualStyleBackColor = True
+        Me.btnClear.Value = Nothing
+        '
+        'btnDelete
+        '
+        Me.btnDelete.Assembly = ""
+        Me.btnDelete.CanCustomilze = True
+        Me.btnDelete.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnDelete.Group = Nothing
+        Me.btnDelete.GuideText = Nothing
+        Me.btnDelete.Location = New System.Drawing.Point(75, 658)
+        Me.btnDelete.Method = ""
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Parameter = ""
+        Me.btnDelete.Size = New System.Drawing.Size(62, 28)
+        Me.btnDelete.TabIndex = 4
+        Me.btnDelete.Text = "削除"
+        Me.btnDelete.UseVisualStyleBackColor = True
+        Me.btnDelete.Value = Nothing
+        '
+        'cmbTemplate
+        '
+        Me.cmbTemplate.BackColor = System.Drawing.Color.White
+        Me.cmbTemplate.BgColor = System.Drawing.Color.White
+        Me.cmbTemplate.CanCustomilze = True
+        Me.cmbTemplate.FocusColor = System.Drawing.Color.LightBlue
+        Me.cmbTemplate.FormattingEnabled = True
+        Me.cmbTemplate.Group = Nothing
+        Me.cmbTemplate.GuideText = Nothing
+        Me.cmbTemplate.IsRequired = False
+        Me.cmbTemplate.KBN_NAME = Nothing
+        Me.cmbTemplate.Location = New System.Drawing.Point(608, 6)
+        Me.cmbTemplate.MaxLength = 100
+        Me.cmbTemplate.Name = "cmbTemplate"
+        Me.cmbTemplate.Size = New System.Drawing.Size(326, 20)
+        Me.cmbTemplate.TabIndex = 0
+        Me.cmbTemplate.Value = ""
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(540, 9)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Padding = New System.Windows.Forms.Padding(3, 3, 0, 0)
+        Me.Label2.Size = New System.Drawing.Size(62, 15)
+        Me.Label2.TabIndex = 39
+        Me.Label2.Text = "テンプレート"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(611, 28)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Padding = New System.Windows.Forms.Padding(3, 3, 0, 0)
+        Me.Label1.Size = New System.Drawing.Size(300, 15)
+        Me.Label1.TabIndex = 40
+        Me.Label1.Text = "テンプレート名を入力、または選択して[Enter]を押してください。"
+        Me.Label1.Visible = False
+        '
+        'btnNewTemplate
+        '
+        Me.btnNewTemplate.Assembly = ""
+        Me.btnNewTemplate.CanCustomilze = True
+        Me.btnNewTemplate.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnNewTemplate.Group = Nothing
+        Me.btnNewTemplate.GuideText = Nothing
+        Me.btnNewTemplate.Location = New System.Drawing.Point(936, 6)
+        Me.btnNewTemplate.Method = ""
+        Me.btnNewTemplate.Name = "btnNewTemplate"
+        Me.btnNewTemplate.Parameter = ""
+        Me.btnNewTemplate.Size = New System.Drawing.Size(62, 20)
+        Me.btnNewTemplate.TabIndex = 1
+        Me.btnNewTemplate.Text = "新規作成"
+        Me.btnNewTemplate.UseVisualStyleBackColor = True
+        Me.btnNewTemplate.Value = Nothing
+        '
+        'Frm420107M30P01V01_2
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1016, 689)
+        Me.Controls.Add(Me.btnNewTemplate)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.cmbTemplate)
+        Me.Controls.Add(Me.TabControlEx1)
+        Me.Controls.Add(Me.btnDelete)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnClear)
+        Me.Controls.Add(Me.btnSubmit)
+        Me.Controls.Add(Me.lblLogin_user_id)
+        Me.Controls.Add(Me.lblUserNM)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.MaximizeBox = False
+        Me.Name = "Frm420107M30P01V01_2"
+        Me.Text = "[かんたんモード]発送予定データテンプレート（郵便）"
+        Me.TabControlEx1.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.CollapsePanel1.ResumeLayout(False)
+        Me.TabPage2.ResumeLayout(False)
+        Me.CollapsePanel2.ResumeLayout(False)
+        CType(Me.btnCancel, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnSubmit, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnClear, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnDelete, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnNewTemplate, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lblLogin_user_id As System.Windows.Forms.Label
+    Friend WithEvents lblUserNM As System.Windows.Forms.Label
+    Friend WithEvents btnCancel As Controls.FunctionButton
+    Friend WithEvents btnSubmit As Controls.FunctionButton
+    Friend WithEvents TabControlEx1 As Controls.TabControlEx
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents CollapsePanel1 As Controls.CollapsePanel
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents CollapsePanel2 As Controls.CollapsePanel
+    Friend WithEvents Ucl420107M30P01V01_Value_031 As M30P01V01.ucl420107M30P01V01_Value_03
+    Friend WithEvents btnClear As Controls.FunctionButton
+    Friend WithEvents btnDelete As Controls.FunctionButton
+    Friend WithEvents cmbTemplate As Controls.DropDown
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Ucl420107M30P01V01_Value_011 As M30P01V01.ucl420107M30P01V01_Value_01
+    Friend WithEvents Ucl420107M30P01V01_Keep_011 As M30P01V01.ucl420107M30P01V01_Keep_01
+    Friend WithEvents Ucl420107M30P01V01_Keep_031 As M30P01V01.ucl420107M30P01V01_Keep_03
+    Friend WithEvents Ucl420107M30P01V01_Value_02_011 As M30P01V01.ucl420107M30P01V01_Value_02_01
+    Friend WithEvents Ucl420107M30P01V01_Value_07_011 As M30P01V01.ucl420107M30P01V01_Value_07_01
+    Friend WithEvents Ucl420107M30P01V01_Value_08_011 As M30P01V01.ucl420107M30P01V01_Value_08_01
+    Friend WithEvents Ucl420107M30P01V01_Value_09_011 As M30P01V01.ucl420107M30P01V01_Value_09_01
+    Friend WithEvents Ucl420107M30P01V01_Value_05_011 As M30P01V01.ucl420107M30P01V01_Value_05_01
+    Friend WithEvents Ucl420107M30P01V01_Value_04_011 As M30P01V01.ucl420107M30P01V01_Value_04_01
+    Friend WithEvents Ucl420107M30P01V01_Keep_05_011 As M30P01V01.ucl420107M30P01V01_Keep_05_01
+    Friend WithEvents Ucl420107M30P01V01_Keep_04_011 As M30P01V01.ucl420107M30P01V01_Keep_04_01
+    Friend WithEvents Ucl420107M30P01V01_Keep_02_011 As M30P01V01.ucl420107M30P01V01_Keep_02_01
+    Friend WithEvents Ucl420107M30P01V01_Keep_09_011 As M30P01V01.ucl420107M30P01V01_Keep_09_01
+    Friend WithEvents Ucl420107M30P01V01_Keep_08_011 As M30P01V01.ucl420107M30P01V01_Keep_08_01
+    Friend WithEvents Ucl420107M30P01V01_Keep_07_011 As M30P01V01.ucl420107M30P01V01_Keep_07_01
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents btnNewTemplate As Controls.FunctionButton
+End Class

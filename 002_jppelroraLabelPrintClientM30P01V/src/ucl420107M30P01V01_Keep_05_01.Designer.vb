@@ -1,0 +1,528 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ucl420107M30P01V01_Keep_05_01
+    Inherits uclKeepGroupBoxBase
+
+    'UserControl はコンポーネント一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
+    'Windows フォーム デザイナを使用して変更できます。  
+    'コード エディタを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnKeepAll = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.btnGoirai_kokyaku_zip = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.btnGoirai_kokyaku_nm = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.btnGoirai_mail2_adr = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.btnGoirai_kokyaku_adr = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.btnGoirai_mail1_adr = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.btnGoirai_riyo_doitsu_kbn = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.btnGoirai_kokyaku_tel = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.btnGoirai_todokemail_kbn = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.lblGoirai_riyo_doitsu_kbn = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
+        Me.btngoirai_keisho_kbn = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.btnGoirai_kokyaku_key_cd = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton()
+        Me.lblGoirai_kokyaku_key_cd = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
+        Me.lblGoirai_mail2_adr = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
+        Me.lblGoirai_mail1_adr = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
+        Me.lblGoirai_kokyaku_tel = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
+        Me.lblGoirai_kokyaku_nm = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
+        Me.lblGoirai_kokyaku_adr = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
+        Me.lblGoirai_todokemail_kbn = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
+        Me.lblGoirai_kokyaku_zip = New jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx()
+        CType(Me.btnKeepAll, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGoirai_kokyaku_zip, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGoirai_kokyaku_nm, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGoirai_mail2_adr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGoirai_kokyaku_adr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGoirai_mail1_adr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGoirai_riyo_doitsu_kbn, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGoirai_kokyaku_tel, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGoirai_todokemail_kbn, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblGoirai_riyo_doitsu_kbn, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btngoirai_keisho_kbn, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGoirai_kokyaku_key_cd, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblGoirai_kokyaku_key_cd, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblGoirai_mail2_adr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblGoirai_mail1_adr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblGoirai_kokyaku_tel, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblGoirai_kokyaku_nm, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblGoirai_kokyaku_adr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblGoirai_todokemail_kbn, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblGoirai_kokyaku_zip, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'collapseBox
+        '
+        Me.collapseBox.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        '
+        'btnKeepAll
+        '
+        Me.btnKeepAll.Assembly = ""
+        Me.btnKeepAll.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnKeepAll.Group = Nothing
+        Me.btnKeepAll.GuideText = Nothing
+        Me.btnKeepAll.Location = New System.Drawing.Point(349, 23)
+        Me.btnKeepAll.Method = ""
+        Me.btnKeepAll.Name = "btnKeepAll"
+        Me.btnKeepAll.Parameter = ""
+        Me.btnKeepAll.Size = New System.Drawing.Size(128, 22)
+        Me.btnKeepAll.TabIndex = 123
+        Me.btnKeepAll.Tag = "all"
+        Me.btnKeepAll.Text = "枠内を全て保持しない"
+        Me.btnKeepAll.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnKeepAll.ToggledOffText = "枠内を全て保持しない"
+        Me.btnKeepAll.ToggledOnText = "枠内を全て保持する"
+        Me.btnKeepAll.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btnKeepAll.UseVisualStyleBackColor = True
+        Me.btnKeepAll.Value = Nothing
+        '
+        'btnGoirai_kokyaku_zip
+        '
+        Me.btnGoirai_kokyaku_zip.Assembly = ""
+        Me.btnGoirai_kokyaku_zip.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnGoirai_kokyaku_zip.Group = Nothing
+        Me.btnGoirai_kokyaku_zip.GuideText = Nothing
+        Me.btnGoirai_kokyaku_zip.Location = New System.Drawing.Point(92, 73)
+        Me.btnGoirai_kokyaku_zip.Method = ""
+        Me.btnGoirai_kokyaku_zip.Name = "btnGoirai_kokyaku_zip"
+        Me.btnGoirai_kokyaku_zip.Parameter = ""
+        Me.btnGoirai_kokyaku_zip.Size = New System.Drawing.Size(99, 22)
+        Me.btnGoirai_kokyaku_zip.TabIndex = 121
+        Me.btnGoirai_kokyaku_zip.Tag = "goirai_kokyaku_zip"
+        Me.btnGoirai_kokyaku_zip.Text = "■保持する"
+        Me.btnGoirai_kokyaku_zip.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGoirai_kokyaku_zip.ToggledOffText = "■保持する"
+        Me.btnGoirai_kokyaku_zip.ToggledOnText = "□保持しない"
+        Me.btnGoirai_kokyaku_zip.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btnGoirai_kokyaku_zip.UseVisualStyleBackColor = True
+        Me.btnGoirai_kokyaku_zip.Value = Nothing
+        '
+        'btnGoirai_kokyaku_nm
+        '
+        Me.btnGoirai_kokyaku_nm.Assembly = ""
+        Me.btnGoirai_kokyaku_nm.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnGoirai_kokyaku_nm.Group = Nothing
+        Me.btnGoirai_kokyaku_nm.GuideText = Nothing
+        Me.btnGoirai_kokyaku_nm.Location = New System.Drawing.Point(92, 159)
+        Me.btnGoirai_kokyaku_nm.Method = ""
+        Me.btnGoirai_kokyaku_nm.Name = "btnGoirai_kokyaku_nm"
+        Me.btnGoirai_kokyaku_nm.Parameter = ""
+        Me.btnGoirai_kokyaku_nm.Size = New System.Drawing.Size(261, 41)
+        Me.btnGoirai_kokyaku_nm.TabIndex = 113
+        Me.btnGoirai_kokyaku_nm.Tag = "goirai_kokyaku1_nm"
+        Me.btnGoirai_kokyaku_nm.Text = "■保持する"
+        Me.btnGoirai_kokyaku_nm.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGoirai_kokyaku_nm.ToggledOffText = "■保持する"
+        Me.btnGoirai_kokyaku_nm.ToggledOnText = "□保持しない"
+        Me.btnGoirai_kokyaku_nm.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btnGoirai_kokyaku_nm.UseVisualStyleBackColor = True
+        Me.btnGoirai_kokyaku_nm.Value = Nothing
+        '
+        'btnGoirai_mail2_adr
+        '
+        Me.btnGoirai_mail2_adr.Assembly = ""
+        Me.btnGoirai_mail2_adr.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnGoirai_mail2_adr.Group = Nothing
+        Me.btnGoirai_mail2_adr.GuideText = Nothing
+        Me.btnGoirai_mail2_adr.Location = New System.Drawing.Point(92, 228)
+        Me.btnGoirai_mail2_adr.Method = ""
+        Me.btnGoirai_mail2_adr.Name = "btnGoirai_mail2_adr"
+        Me.btnGoirai_mail2_adr.Parameter = ""
+        Me.btnGoirai_mail2_adr.Size = New System.Drawing.Size(261, 22)
+        Me.btnGoirai_mail2_adr.TabIndex = 114
+        Me.btnGoirai_mail2_adr.Tag = "goirai_mail2_adr"
+        Me.btnGoirai_mail2_adr.Text = "■保持する"
+        Me.btnGoirai_mail2_adr.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGoirai_mail2_adr.ToggledOffText = "■保持する"
+        Me.btnGoirai_mail2_adr.ToggledOnText = "□保持しない"
+        Me.btnGoirai_mail2_adr.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btnGoirai_mail2_adr.UseVisualStyleBackColor = True
+        Me.btnGoirai_mail2_adr.Value = Nothing
+        Me.btnGoirai_mail2_adr.Visible = False
+        '
+        'btnGoirai_kokyaku_adr
+        '
+        Me.btnGoirai_kokyaku_adr.Assembly = ""
+        Me.btnGoirai_kokyaku_adr.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnGoirai_kokyaku_adr.Group = Nothing
+        Me.btnGoirai_kokyaku_adr.GuideText = Nothing
+        Me.btnGoirai_kokyaku_adr.Location = New System.Drawing.Point(92, 95)
+        Me.btnGoirai_kokyaku_adr.Method = ""
+        Me.btnGoirai_kokyaku_adr.Name = "btnGoirai_kokyaku_adr"
+        Me.btnGoirai_kokyaku_adr.Parameter = ""
+        Me.btnGoirai_kokyaku_adr.Size = New System.Drawing.Size(261, 60)
+        Me.btnGoirai_kokyaku_adr.TabIndex = 112
+        Me.btnGoirai_kokyaku_adr.Tag = "goirai_kokyaku_adr1"
+        Me.btnGoirai_kokyaku_adr.Text = "■保持する"
+        Me.btnGoirai_kokyaku_adr.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGoirai_kokyaku_adr.ToggledOffText = "■保持する"
+        Me.btnGoirai_kokyaku_adr.ToggledOnText = "□保持しない"
+        Me.btnGoirai_kokyaku_adr.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btnGoirai_kokyaku_adr.UseVisualStyleBackColor = True
+        Me.btnGoirai_kokyaku_adr.Value = Nothing
+        '
+        'btnGoirai_mail1_adr
+        '
+        Me.btnGoirai_mail1_adr.Assembly = ""
+        Me.btnGoirai_mail1_adr.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnGoirai_mail1_adr.Group = Nothing
+        Me.btnGoirai_mail1_adr.GuideText = Nothing
+        Me.btnGoirai_mail1_adr.Location = New System.Drawing.Point(92, 204)
+        Me.btnGoirai_mail1_adr.Method = ""
+        Me.btnGoirai_mail1_adr.Name = "btnGoirai_mail1_adr"
+        Me.btnGoirai_mail1_adr.Parameter = ""
+        Me.btnGoirai_mail1_adr.Size = New System.Drawing.Size(261, 22)
+        Me.btnGoirai_mail1_adr.TabIndex = 110
+        Me.btnGoirai_mail1_adr.Tag = "goirai_mail1_adr"
+        Me.btnGoirai_mail1_adr.Text = "■保持する"
+        Me.btnGoirai_mail1_adr.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGoirai_mail1_adr.ToggledOffText = "■保持する"
+        Me.btnGoirai_mail1_adr.ToggledOnText = "□保持しない"
+        Me.btnGoirai_mail1_adr.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btnGoirai_mail1_adr.UseVisualStyleBackColor = True
+        Me.btnGoirai_mail1_adr.Value = Nothing
+        '
+        'btnGoirai_riyo_doitsu_kbn
+        '
+        Me.btnGoirai_riyo_doitsu_kbn.Assembly = ""
+        Me.btnGoirai_riyo_doitsu_kbn.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnGoirai_riyo_doitsu_kbn.Group = Nothing
+        Me.btnGoirai_riyo_doitsu_kbn.GuideText = Nothing
+        Me.btnGoirai_riyo_doitsu_kbn.Location = New System.Drawing.Point(257, 23)
+        Me.btnGoirai_riyo_doitsu_kbn.Method = ""
+        Me.btnGoirai_riyo_doitsu_kbn.Name = "btnGoirai_riyo_doitsu_kbn"
+        Me.btnGoirai_riyo_doitsu_kbn.Parameter = ""
+        Me.btnGoirai_riyo_doitsu_kbn.Size = New System.Drawing.Size(90, 22)
+        Me.btnGoirai_riyo_doitsu_kbn.TabIndex = 122
+        Me.btnGoirai_riyo_doitsu_kbn.Tag = "goirai_riyo_doitsu_kbn"
+        Me.btnGoirai_riyo_doitsu_kbn.Text = "■保持する"
+        Me.btnGoirai_riyo_doitsu_kbn.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGoirai_riyo_doitsu_kbn.ToggledOffText = "■保持する"
+        Me.btnGoirai_riyo_doitsu_kbn.ToggledOnText = "□保持しない"
+        Me.btnGoirai_riyo_doitsu_kbn.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btnGoirai_riyo_doitsu_kbn.UseVisualStyleBackColor = True
+        Me.btnGoirai_riyo_doitsu_kbn.Value = Nothing
+        Me.btnGoirai_riyo_doitsu_kbn.Visible = False
+        '
+        'btnGoirai_kokyaku_tel
+        '
+        Me.btnGoirai_kokyaku_tel.Assembly = ""
+        Me.btnGoirai_kokyaku_tel.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnGoirai_kokyaku_tel.Group = Nothing
+        Me.btnGoirai_kokyaku_tel.GuideText = Nothing
+        Me.btnGoirai_kokyaku_tel.Location = New System.Drawing.Point(92, 50)
+        Me.btnGoirai_kokyaku_tel.Method = ""
+        Me.btnGoirai_kokyaku_tel.Name = "btnGoirai_kokyaku_tel"
+        Me.btnGoirai_kokyaku_tel.Parameter = ""
+        Me.btnGoirai_kokyaku_tel.Size = New System.Drawing.Size(136, 22)
+        Me.btnGoirai_kokyaku_tel.TabIndex = 115
+        Me.btnGoirai_kokyaku_tel.Tag = "goirai_kokyaku_tel"
+        Me.btnGoirai_kokyaku_tel.Text = "■保持する"
+        Me.btnGoirai_kokyaku_tel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGoirai_kokyaku_tel.ToggledOffText = "■保持する"
+        Me.btnGoirai_kokyaku_tel.ToggledOnText = "□保持しない"
+        Me.btnGoirai_kokyaku_tel.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btnGoirai_kokyaku_tel.UseVisualStyleBackColor = True
+        Me.btnGoirai_kokyaku_tel.Value = Nothing
+        '
+        'btnGoirai_todokemail_kbn
+        '
+        Me.btnGoirai_todokemail_kbn.Assembly = ""
+        Me.btnGoirai_todokemail_kbn.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnGoirai_todokemail_kbn.Group = Nothing
+        Me.btnGoirai_todokemail_kbn.GuideText = Nothing
+        Me.btnGoirai_todokemail_kbn.Location = New System.Drawing.Point(101, 252)
+        Me.btnGoirai_todokemail_kbn.Method = ""
+        Me.btnGoirai_todokemail_kbn.Name = "btnGoirai_todokemail_kbn"
+        Me.btnGoirai_todokemail_kbn.Parameter = ""
+        Me.btnGoirai_todokemail_kbn.Size = New System.Drawing.Size(127, 22)
+        Me.btnGoirai_todokemail_kbn.TabIndex = 118
+        Me.btnGoirai_todokemail_kbn.Tag = "goirai_todokemail_kbn"
+        Me.btnGoirai_todokemail_kbn.Text = "■保持する"
+        Me.btnGoirai_todokemail_kbn.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGoirai_todokemail_kbn.ToggledOffText = "■保持する"
+        Me.btnGoirai_todokemail_kbn.ToggledOnText = "□保持しない"
+        Me.btnGoirai_todokemail_kbn.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btnGoirai_todokemail_kbn.UseVisualStyleBackColor = True
+        Me.btnGoirai_todokemail_kbn.Value = Nothing
+        '
+        'lblGoirai_riyo_doitsu_kbn
+        '
+        Me.lblGoirai_riyo_doitsu_kbn.AutoSize = True
+        Me.lblGoirai_riyo_doitsu_kbn.BackColor = System.Drawing.SystemColors.Control
+        Me.lblGoirai_riyo_doitsu_kbn.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.lblGoirai_riyo_doitsu_kbn.Group = Nothing
+        Me.lblGoirai_riyo_doitsu_kbn.GuideText = Nothing
+        Me.lblGoirai_riyo_doitsu_kbn.Location = New System.Drawing.Point(183, 30)
+        Me.lblGoirai_riyo_doitsu_kbn.Name = "lblGoirai_riyo_doitsu_kbn"
+        Me.lblGoirai_riyo_doitsu_kbn.Size = New System.Drawing.Size(73, 12)
+        Me.lblGoirai_riyo_doitsu_kbn.TabIndex = 109
+        Me.lblGoirai_riyo_doitsu_kbn.Text = "利用者と同一"
+        Me.lblGoirai_riyo_doitsu_kbn.Value = "利用者と同一"
+        Me.lblGoirai_riyo_doitsu_kbn.Visible = False
+        '
+        'btngoirai_keisho_kbn
+        '
+        Me.btngoirai_keisho_kbn.Assembly = ""
+        Me.btngoirai_keisho_kbn.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btngoirai_keisho_kbn.Group = Nothing
+        Me.btngoirai_keisho_kbn.GuideText = Nothing
+        Me.btngoirai_keisho_kbn.Location = New System.Drawing.Point(363, 179)
+        Me.btngoirai_keisho_kbn.Method = ""
+        Me.btngoirai_keisho_kbn.Name = "btngoirai_keisho_kbn"
+        Me.btngoirai_keisho_kbn.Parameter = ""
+        Me.btngoirai_keisho_kbn.Size = New System.Drawing.Size(81, 22)
+        Me.btngoirai_keisho_kbn.TabIndex = 119
+        Me.btngoirai_keisho_kbn.Tag = "goirai_keisho_kbn"
+        Me.btngoirai_keisho_kbn.Text = "■保持する"
+        Me.btngoirai_keisho_kbn.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btngoirai_keisho_kbn.ToggledOffText = "■保持する"
+        Me.btngoirai_keisho_kbn.ToggledOnText = "□保持しない"
+        Me.btngoirai_keisho_kbn.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btngoirai_keisho_kbn.UseVisualStyleBackColor = True
+        Me.btngoirai_keisho_kbn.Value = Nothing
+        '
+        'btnGoirai_kokyaku_key_cd
+        '
+        Me.btnGoirai_kokyaku_key_cd.Assembly = ""
+        Me.btnGoirai_kokyaku_key_cd.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.btnGoirai_kokyaku_key_cd.Group = Nothing
+        Me.btnGoirai_kokyaku_key_cd.GuideText = Nothing
+        Me.btnGoirai_kokyaku_key_cd.Location = New System.Drawing.Point(92, 23)
+        Me.btnGoirai_kokyaku_key_cd.Method = ""
+        Me.btnGoirai_kokyaku_key_cd.Name = "btnGoirai_kokyaku_key_cd"
+        Me.btnGoirai_kokyaku_key_cd.Parameter = ""
+        Me.btnGoirai_kokyaku_key_cd.Size = New System.Drawing.Size(85, 22)
+        Me.btnGoirai_kokyaku_key_cd.TabIndex = 120
+        Me.btnGoirai_kokyaku_key_cd.Tag = "goirai_kokyaku_key_cd"
+        Me.btnGoirai_kokyaku_key_cd.Text = "■保持する"
+        Me.btnGoirai_kokyaku_key_cd.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGoirai_kokyaku_key_cd.ToggledOffText = "■保持する"
+        Me.btnGoirai_kokyaku_key_cd.ToggledOnText = "□保持しない"
+        Me.btnGoirai_kokyaku_key_cd.ToggleState = jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleState.ToggledOff
+        Me.btnGoirai_kokyaku_key_cd.UseVisualStyleBackColor = True
+        Me.btnGoirai_kokyaku_key_cd.Value = Nothing
+        '
+        'lblGoirai_kokyaku_key_cd
+        '
+        Me.lblGoirai_kokyaku_key_cd.AutoSize = True
+        Me.lblGoirai_kokyaku_key_cd.BackColor = System.Drawing.SystemColors.Control
+        Me.lblGoirai_kokyaku_key_cd.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.lblGoirai_kokyaku_key_cd.Group = Nothing
+        Me.lblGoirai_kokyaku_key_cd.GuideText = Nothing
+        Me.lblGoirai_kokyaku_key_cd.Location = New System.Drawing.Point(11, 28)
+        Me.lblGoirai_kokyaku_key_cd.Name = "lblGoirai_kokyaku_key_cd"
+        Me.lblGoirai_kokyaku_key_cd.Size = New System.Drawing.Size(77, 12)
+        Me.lblGoirai_kokyaku_key_cd.TabIndex = 106
+        Me.lblGoirai_kokyaku_key_cd.Text = "ご依頼主コード"
+        Me.lblGoirai_kokyaku_key_cd.Value = "ご依頼主コード"
+        '
+        'lblGoirai_mail2_adr
+        '
+        Me.lblGoirai_mail2_adr.AutoSize = True
+        Me.lblGoirai_mail2_adr.BackColor = System.Drawing.SystemColors.Control
+        Me.lblGoirai_mail2_adr.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.lblGoirai_mail2_adr.Group = Nothing
+        Me.lblGoirai_mail2_adr.GuideText = Nothing
+        Me.lblGoirai_mail2_adr.Location = New System.Drawing.Point(11, 231)
+        Me.lblGoirai_mail2_adr.Name = "lblGoirai_mail2_adr"
+        Me.lblGoirai_mail2_adr.Size = New System.Drawing.Size(77, 12)
+        Me.lblGoirai_mail2_adr.TabIndex = 105
+        Me.lblGoirai_mail2_adr.Text = "メールアドレス２"
+        Me.lblGoirai_mail2_adr.Value = "メールアドレス２"
+        Me.lblGoirai_mail2_adr.Visible = False
+        '
+        'lblGoirai_mail1_adr
+        '
+        Me.lblGoirai_mail1_adr.AutoSize = True
+        Me.lblGoirai_mail1_adr.BackColor = System.Drawing.SystemColors.Control
+        Me.lblGoirai_mail1_adr.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.lblGoirai_mail1_adr.Group = Nothing
+        Me.lblGoirai_mail1_adr.GuideText = Nothing
+        Me.lblGoirai_mail1_adr.Location = New System.Drawing.Point(11, 207)
+        Me.lblGoirai_mail1_adr.Name = "lblGoirai_mail1_adr"
+        Me.lblGoirai_mail1_adr.Size = New System.Drawing.Size(69, 12)
+        Me.lblGoirai_mail1_adr.TabIndex = 108
+        Me.lblGoirai_mail1_adr.Text = "メールアドレス"
+        Me.lblGoirai_mail1_adr.Value = "メールアドレス"
+        '
+        'lblGoirai_kokyaku_tel
+        '
+        Me.lblGoirai_kokyaku_tel.AutoSize = True
+        Me.lblGoirai_kokyaku_tel.BackColor = System.Drawing.SystemColors.Control
+        Me.lblGoirai_kokyaku_tel.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.lblGoirai_kokyaku_tel.Group = Nothing
+        Me.lblGoirai_kokyaku_tel.GuideText = Nothing
+        Me.lblGoirai_kokyaku_tel.Location = New System.Drawing.Point(11, 53)
+        Me.lblGoirai_kokyaku_tel.Name = "lblGoirai_kokyaku_tel"
+        Me.lblGoirai_kokyaku_tel.Size = New System.Drawing.Size(53, 12)
+        Me.lblGoirai_kokyaku_tel.TabIndex = 107
+        Me.lblGoirai_kokyaku_tel.Text = "電話番号"
+        Me.lblGoirai_kokyaku_tel.Value = "電話番号"
+        '
+        'lblGoirai_kokyaku_nm
+        '
+        Me.lblGoirai_kokyaku_nm.AutoSize = True
+        Me.lblGoirai_kokyaku_nm.BackColor = System.Drawing.SystemColors.Control
+        Me.lblGoirai_kokyaku_nm.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.lblGoirai_kokyaku_nm.Group = Nothing
+        Me.lblGoirai_kokyaku_nm.GuideText = Nothing
+        Me.lblGoirai_kokyaku_nm.Location = New System.Drawing.Point(11, 164)
+        Me.lblGoirai_kokyaku_nm.Name = "lblGoirai_kokyaku_nm"
+        Me.lblGoirai_kokyaku_nm.Size = New System.Drawing.Size(62, 12)
+        Me.lblGoirai_kokyaku_nm.TabIndex = 104
+        Me.lblGoirai_kokyaku_nm.Text = "ご依頼主名"
+        Me.lblGoirai_kokyaku_nm.Value = "ご依頼主名"
+        '
+        'lblGoirai_kokyaku_adr
+        '
+        Me.lblGoirai_kokyaku_adr.AutoSize = True
+        Me.lblGoirai_kokyaku_adr.BackColor = System.Drawing.SystemColors.Control
+        Me.lblGoirai_kokyaku_adr.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.lblGoirai_kokyaku_adr.Group = Nothing
+        Me.lblGoirai_kokyaku_adr.GuideText = Nothing
+        Me.lblGoirai_kokyaku_adr.Location = New System.Drawing.Point(11, 95)
+        Me.lblGoirai_kokyaku_adr.Name = "lblGoirai_kokyaku_adr"
+        Me.lblGoirai_kokyaku_adr.Size = New System.Drawing.Size(29, 12)
+        Me.lblGoirai_kokyaku_adr.TabIndex = 100
+        Me.lblGoirai_kokyaku_adr.Text = "住所"
+        Me.lblGoirai_kokyaku_adr.Value = "住所"
+        '
+        'lblGoirai_todokemail_kbn
+        '
+        Me.lblGoirai_todokemail_kbn.AutoSize = True
+        Me.lblGoirai_todokemail_kbn.BackColor = System.Drawing.SystemColors.Control
+        Me.lblGoirai_todokemail_kbn.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.lblGoirai_todokemail_kbn.Group = Nothing
+        Me.lblGoirai_todokemail_kbn.GuideText = Nothing
+        Me.lblGoirai_todokemail_kbn.Location = New System.Drawing.Point(11, 257)
+        Me.lblGoirai_todokemail_kbn.Name = "lblGoirai_todokemail_kbn"
+        Me.lblGoirai_todokemail_kbn.Size = New System.Drawing.Size(89, 12)
+        Me.lblGoirai_todokemail_kbn.TabIndex = 103
+        Me.lblGoirai_todokemail_kbn.Text = "お届け完了メール"
+        Me.lblGoirai_todokemail_kbn.Value = "お届け完了メール"
+        '
+        'lblGoirai_kokyaku_zip
+        '
+        Me.lblGoirai_kokyaku_zip.AutoSize = True
+        Me.lblGoirai_kokyaku_zip.BackColor = System.Drawing.SystemColors.Control
+        Me.lblGoirai_kokyaku_zip.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.lblGoirai_kokyaku_zip.Group = Nothing
+        Me.lblGoirai_kokyaku_zip.GuideText = Nothing
+        Me.lblGoirai_kokyaku_zip.Location = New System.Drawing.Point(11, 76)
+        Me.lblGoirai_kokyaku_zip.Name = "lblGoirai_kokyaku_zip"
+        Me.lblGoirai_kokyaku_zip.Size = New System.Drawing.Size(53, 12)
+        Me.lblGoirai_kokyaku_zip.TabIndex = 101
+        Me.lblGoirai_kokyaku_zip.Text = "郵便番号"
+        Me.lblGoirai_kokyaku_zip.Value = "郵便番号"
+        '
+        'ucl420107M30P01V01_Keep_05_01
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Caption = "ご依頼主"
+        Me.Controls.Add(Me.btnKeepAll)
+        Me.Controls.Add(Me.btnGoirai_kokyaku_zip)
+        Me.Controls.Add(Me.btnGoirai_kokyaku_nm)
+        Me.Controls.Add(Me.btnGoirai_mail2_adr)
+        Me.Controls.Add(Me.btnGoirai_kokyaku_adr)
+        Me.Controls.Add(Me.btnGoirai_mail1_adr)
+        Me.Controls.Add(Me.btnGoirai_riyo_doitsu_kbn)
+        Me.Controls.Add(Me.btnGoirai_kokyaku_tel)
+        Me.Controls.Add(Me.btnGoirai_todokemail_kbn)
+        Me.Controls.Add(Me.lblGoirai_riyo_doitsu_kbn)
+        Me.Controls.Add(Me.btngoirai_keisho_kbn)
+        Me.Controls.Add(Me.btnGoirai_kokyaku_key_cd)
+        Me.Controls.Add(Me.lblGoirai_kokyaku_key_cd)
+        Me.Controls.Add(Me.lblGoirai_mail2_adr)
+        Me.Controls.Add(Me.lblGoirai_mail1_adr)
+        Me.Controls.Add(Me.lblGoirai_kokyaku_tel)
+        Me.Controls.Add(Me.lblGoirai_kokyaku_nm)
+        Me.Controls.Add(Me.lblGoirai_kokyaku_adr)
+        Me.Controls.Add(Me.lblGoirai_todokemail_kbn)
+        Me.Controls.Add(Me.lblGoirai_kokyaku_zip)
+        Me.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Me.Name = "ucl420107M30P01V01_Keep_05_01"
+        Me.Parallel_ID = 1
+        Me.Size = New System.Drawing.Size(483, 277)
+        Me.Controls.SetChildIndex(Me.collapseBox, 0)
+        Me.Controls.SetChildIndex(Me.lblGoirai_kokyaku_zip, 0)
+        Me.Controls.SetChildIndex(Me.lblGoirai_todokemail_kbn, 0)
+        Me.Controls.SetChildIndex(Me.lblGoirai_kokyaku_adr, 0)
+        Me.Controls.SetChildIndex(Me.lblGoirai_kokyaku_nm, 0)
+        Me.Controls.SetChildIndex(Me.lblGoirai_kokyaku_tel, 0)
+        Me.Controls.SetChildIndex(Me.lblGoirai_mail1_adr, 0)
+        Me.Controls.SetChildIndex(Me.lblGoirai_mail2_adr, 0)
+        Me.Controls.SetChildIndex(Me.lblGoirai_kokyaku_key_cd, 0)
+        Me.Controls.SetChildIndex(Me.btnGoirai_kokyaku_key_cd, 0)
+        Me.Controls.SetChildIndex(Me.btngoirai_keisho_kbn, 0)
+        Me.Controls.SetChildIndex(Me.lblGoirai_riyo_doitsu_kbn, 0)
+        Me.Controls.SetChildIndex(Me.btnGoirai_todokemail_kbn, 0)
+        Me.Controls.SetChildIndex(Me.btnGoirai_kokyaku_tel, 0)
+        Me.Controls.SetChildIndex(Me.btnGoirai_riyo_doitsu_kbn, 0)
+        Me.Controls.SetChildIndex(Me.btnGoirai_mail1_adr, 0)
+        Me.Controls.SetChildIndex(Me.btnGoirai_kokyaku_adr, 0)
+        Me.Controls.SetChildIndex(Me.btnGoirai_mail2_adr, 0)
+        Me.Controls.SetChildIndex(Me.btnGoirai_kokyaku_nm, 0)
+        Me.Controls.SetChildIndex(Me.btnGoirai_kokyaku_zip, 0)
+        Me.Controls.SetChildIndex(Me.btnKeepAll, 0)
+        CType(Me.btnKeepAll, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGoirai_kokyaku_zip, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGoirai_kokyaku_nm, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGoirai_mail2_adr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGoirai_kokyaku_adr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGoirai_mail1_adr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGoirai_riyo_doitsu_kbn, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGoirai_kokyaku_tel, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGoirai_todokemail_kbn, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblGoirai_riyo_doitsu_kbn, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btngoirai_keisho_kbn, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGoirai_kokyaku_key_cd, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblGoirai_kokyaku_key_cd, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblGoirai_mail2_adr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblGoirai_mail1_adr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblGoirai_kokyaku_tel, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblGoirai_kokyaku_nm, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblGoirai_kokyaku_adr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblGoirai_todokemail_kbn, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblGoirai_kokyaku_zip, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents btnKeepAll As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents btnGoirai_kokyaku_zip As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents btnGoirai_kokyaku_nm As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents btnGoirai_mail2_adr As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents btnGoirai_kokyaku_adr As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents btnGoirai_mail1_adr As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents btnGoirai_riyo_doitsu_kbn As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents btnGoirai_kokyaku_tel As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents btnGoirai_todokemail_kbn As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents lblGoirai_riyo_doitsu_kbn As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents btngoirai_keisho_kbn As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents btnGoirai_kokyaku_key_cd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.ToggleButton
+    Friend WithEvents lblGoirai_kokyaku_key_cd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblGoirai_mail2_adr As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblGoirai_mail1_adr As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblGoirai_kokyaku_tel As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblGoirai_kokyaku_nm As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblGoirai_kokyaku_adr As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblGoirai_todokemail_kbn As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblGoirai_kokyaku_zip As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+
+End Class

@@ -1,0 +1,72 @@
+Imports jp.pelrora.LabelPrintClient.Z01I01V01
+
+Partial Public Class UC420107M05P01V01_HassoIn
+    Inherits jp.pelrora.LabelPrintClient.M05P01V01.UC420107M05P01V01_Base
+
+    Friend WithEvents txtShohinKingakuFix As Controls.EditText
+    Friend WithEvents txtShohinJyuryoFix As Controls.EditText
+    Friend WithEvents txtShohinTankaFix As Controls.EditText
+    Friend WithEvents txtShohinSuryoFix As Controls.EditText
+    Friend WithEvents txtShohinKingaku As Controls.EditText
+	Friend WithEvents txtShohinJyuryo As Controls.EditText
+	Friend WithEvents txtShohinTanka As Controls.EditText
+	Friend WithEvents txtShohinSuryo As Controls.EditText
+	Friend WithEvents lblShohinKingaku As Controls.LabelEx
+	Friend WithEvents lblShohinJyuryo As Controls.LabelEx
+	Friend WithEvents lblShohinTanka As Controls.LabelEx
+	Friend WithEvents lblShohinSuryo As Controls.LabelEx
+	Friend WithEvents LabelEx462 As Controls.LabelEx
+	Friend WithEvents LabelEx466 As Controls.LabelEx
+	Friend WithEvents LabelEx467 As Controls.LabelEx
+	Friend WithEvents LabelEx468 As Controls.LabelEx
+	Friend WithEvents Panel284 As System.Windows.Forms.Panel
+	Friend WithEvents Panel285 As System.Windows.Forms.Panel
+	Friend WithEvents Panel286 As System.Windows.Forms.Panel
+	Friend WithEvents Panel287 As System.Windows.Forms.Panel
+	Friend WithEvents Panel288 As System.Windows.Forms.Panel
+    Friend WithEvents txtShohinBiko08Fix As Controls.EditText
+    Friend WithEvents txtShohinBiko09Fix As Controls.EditText
+    Friend WithEvents txtShohinBiko06Fix As Controls.EditText
+    Friend WithEvents txtShohinBiko10Fix As Controls.EditText
+    Friend WithEvents txtShohinBiko05Fix As Controls.EditText
+    Friend WithEvents txtShohinBiko07Fix As Controls.EditText
+    Friend WithEvents txtShohinBiko08 As Controls.EditText
+    Friend WithEvents txtShohinBiko09 As Controls.EditText
+    Friend WithEvents txtShohinBiko06 As Controls.EditText
+	Friend WithEvents lblShohinBiko08 As Controls.LabelEx
+	Friend WithEvents lblShohinBiko09 As Controls.LabelEx
+	Friend WithEvents lblShohinBiko06 As Controls.LabelEx
+    Friend WithEvents txtShohinBiko10 As Controls.EditText
+    Friend WithEvents txtShohinBiko07 As Controls.EditText
+    Friend WithEvents txtShohinBiko05 As Controls.EditText
+	Friend WithEvents lblShohinBiko10 As Controls.LabelEx
+	Friend WithEvents lblShohinBiko07 As Controls.LabelEx
+	Friend WithEvents lblShohinBiko05 As Controls.LabelEx
+	Friend WithEvents LabelEx482 As Controls.LabelEx
+	Friend WithEvents LabelEx481 As Controls.LabelEx
+	Friend WithEvents LabelEx480 As Controls.LabelEx
+	Friend WithEvents LabelEx479 As Controls.LabelEx
+	Friend WithEvents LabelEx478 As Controls.LabelEx
+	Friend WithEvents LabelEx476 As Controls.LabelEx
+	Friend WithEvents Panel289 As System.Windows.Forms.Panel
+	Friend WithEvents Panel290 As System.Windows.Forms.Panel
+	Friend WithEvents Panel291 As System.Windows.Forms.Panel
+	Friend WithEvents Panel292 As System.Windows.Forms.Panel
+	Friend WithEvents Panel293 As System.Windows.Forms.Panel
+	Friend WithEvents Panel294 As System.Windows.Forms.Panel
+	Friend WithEvents Panel1 As System.Windows.Forms.Panel
+	Friend WithEvents Panel2 As System.Windows.Forms.Panel
+	Friend WithEvents Panel4 As System.Windows.Forms.Panel
+	Friend WithEvents Panel5 As System.Windows.Forms.Panel
+	Friend WithEvents drpHaitatsuZonShiteiyubinSbt As Controls.DropDown
+	Friend WithEvents txtHaitatsuZonShiteiyubinSbt As Controls.EditText
+	Friend WithEvents lblHaitatsuZonShiteiyubinSbt As Controls.LabelEx
+	Friend WithEvents LabelEx2 As Controls.LabelEx
+    Friend WithEvents lblTodokeKyokudomeShitenNm As Controls.LabelEx
+	Friend WithEvents LabelEx3 As Controls.LabelEx
+	Friend WithEvents Panel6 As System.Windows.Forms.Panel
+	Friend WithEvents drpTodokeKyokudomemailKbn As Controls.DropDown
+	Friend WithEvents lblTodokeKyokudomemailKbn As Controls.LabelEx
+	Friend WithEvents LabelEx7 As Controls.LabelEx
+	Friend WithEvents Panel7 As System.Windows.Forms.Panel
+End Class

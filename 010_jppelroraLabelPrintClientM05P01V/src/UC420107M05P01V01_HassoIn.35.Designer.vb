@@ -1,0 +1,51 @@
+Public Partial Class UC420107M05P01V01_HassoIn
+    Inherits jp.pelrora.LabelPrintClient.M05P01V01.UC420107M05P01V01_Base
+
+    Friend WithEvents txtSyukkaKigenYmd_2 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtSyukkaKigenYmd_3 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents LabelEx16 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx17 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtTochakuKigenYmd_2 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtTochakuKigenYmd_3 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents LabelEx19 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx21 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtHaitatsushiteiYmd_2 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtHaitatsushiteiYmd_3 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents LabelEx25 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx26 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtPlayYmd_2 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtPlayYmd_3 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents LabelEx23 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx24 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtFukurosyukaYmd_2 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtFukurosyukaYmd_3 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents LabelEx27 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx28 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtSyukaYmd_2 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtSyukaYmd_3 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents LabelEx29 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx31 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtOkuriPrintYmd_2 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtOkuriPrintYmd_3 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents Panel51 As System.Windows.Forms.Panel
+    Friend WithEvents lblTeikeigaiKikakugaiFlg As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtTeikeigaiKikakugaiFlg As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents LabelEx35 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents drpTeikeigaiKikakugaiFlg As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.DropDown
+    Friend WithEvents DrpTaxRateKbn As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.DropDown
+    Friend WithEvents TxtTaxRateKbn As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents LblTaxRateKbn As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx37 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents Panel52 As System.Windows.Forms.Panel
+    Friend WithEvents Panel53 As System.Windows.Forms.Panel
+    Friend WithEvents Panel55 As System.Windows.Forms.Panel
+    Friend WithEvents Panel61 As System.Windows.Forms.Panel
+    Friend WithEvents TxtOrderYMDFix As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditDate
+    Friend WithEvents BtnOrderYMDFix As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.FunctionButton
+    Friend WithEvents TxtOrderYMD_3 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents TxtOrderYMD_2 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents TxtOrderYMD As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents LblOrderYMD As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx39 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx41 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+End Class

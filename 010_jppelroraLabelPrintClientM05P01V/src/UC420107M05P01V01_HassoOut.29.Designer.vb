@@ -1,0 +1,67 @@
+Partial Class UC420107M05P01V01_HassoOut
+    Inherits M05P01V01.UC420107M05P01V01_Base
+
+    Friend WithEvents txtHassouYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtHaisoyoteiddYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtHaisoyoteitimeKbn As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtSyukkaKigenYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtUketsukeYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtTsuisekiNo As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents lblSyoriNo As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblHassouYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblHaisoyoteiddYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblHaisoyoteitimeKbn As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblSyukkaKigenYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblDaihyoTsuisekiNo As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblUketsukeYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblTsuisekiNo As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtOkyakusamaKanriNo As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents lblOkyakusamaKanriNo As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx47 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx33 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx44 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx46 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx50 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx40 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx42 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx32 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx30 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents txtTochakuKigenYmdFix As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditDate
+    Friend WithEvents drpHoreiSbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.DropDown
+    Friend WithEvents drpKakitomeSecuritySbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.DropDown
+    Friend WithEvents drpMotochakuSbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.DropDown
+    Friend WithEvents drpYubinSbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.DropDown
+    Friend WithEvents btnTochakuKigenYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.FunctionButton
+    Friend WithEvents txtTochakuKigenYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtHoreiSbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtKakitomeSecuritySbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtMotochakuSbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents txtYubinSbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.EditText
+    Friend WithEvents lblTochakuKigenYmd As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblKakitomeSecuritySbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblHoreiSbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblMotochakuSbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblYubinSbt As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx51 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx62 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx56 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx58 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx54 As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.LabelEx
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents drpPrintNo As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.DropDown
+
+End Class

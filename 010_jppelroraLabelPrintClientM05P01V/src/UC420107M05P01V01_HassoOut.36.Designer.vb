@@ -1,0 +1,60 @@
+Partial Public Class UC420107M05P01V01_HassoOut
+    Inherits UC420107M05P01V01_Base
+
+    Friend WithEvents lblSakiLoginUserNm As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx291 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents Panel185 As System.Windows.Forms.Panel
+    Friend WithEvents txtSyukaYmdFix As Z01I01V01.Controls.EditDate
+    Friend WithEvents txtDaibikiShinadaiKingakuFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtDaibikiShinashohizeiKingakuFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtDaibikiShinainshizeiKingakuFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtDaibikiShinadaiKingaku As Z01I01V01.Controls.EditText
+    Friend WithEvents lblDaibikiShinadaiKingaku As Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtDaibikiShinashohizeiKingaku As Z01I01V01.Controls.EditText
+    Friend WithEvents lblDaibikiShinashohizeiKingaku As Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtDaibikiShinainshizeiKingaku As Z01I01V01.Controls.EditText
+    Friend WithEvents lblDaibikiShinainshizeiKingaku As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx325 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx326 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx327 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents Panel197 As System.Windows.Forms.Panel
+    Friend WithEvents Panel198 As System.Windows.Forms.Panel
+    Friend WithEvents btnSyukaYmd As Z01I01V01.Controls.FunctionButton
+    Friend WithEvents drpSyukaZonKbn As Z01I01V01.Controls.DropDown
+    Friend WithEvents txtSyukaYmd As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSyukaZonKbn As Z01I01V01.Controls.EditText
+    Friend WithEvents lblSyukaZonKbn As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblSyukaYmd As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx312 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents Panel201 As System.Windows.Forms.Panel
+    Friend WithEvents LabelEx310 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents Panel203 As System.Windows.Forms.Panel
+    Friend WithEvents Panel204 As System.Windows.Forms.Panel
+    Friend WithEvents txtKihonryokinAmnFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtHoreiAmnFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtDaibikiShinasokinKingakuFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSokutatsushiteiAmnFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtDaibikiShinasokinAmnFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtWaribikiAmnFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtUnchinAmnFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtYuubinsyokeiAmnFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtFukurounchinAmnFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtWarimashiAmnFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtKihonryokinAmn As Z01I01V01.Controls.EditText
+    Friend WithEvents txtHoreiAmn As Z01I01V01.Controls.EditText
+    Friend WithEvents txtDaibikiShinasokinKingaku As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSokutatsushiteiAmn As Z01I01V01.Controls.EditText
+    Friend WithEvents txtDaibikiShinasokinAmn As Z01I01V01.Controls.EditText
+    Friend WithEvents txtWaribikiAmn As Z01I01V01.Controls.EditText
+    Friend WithEvents txtUnchinAmn As Z01I01V01.Controls.EditText
+    Friend WithEvents lblKihonryokinAmn As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblHoreiAmn As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblSokutatsushiteiAmn As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblWaribikiAmn As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblDaibikiShinasokinKingaku As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblUnchinAmn As Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtYuubinsyokeiAmn As Z01I01V01.Controls.EditText
+    Friend WithEvents lblDaibikiShinasokinAmn As Z01I01V01.Controls.LabelEx
+    Friend WithEvents txtFukurounchinAmn As Z01I01V01.Controls.EditText
+
+End Class

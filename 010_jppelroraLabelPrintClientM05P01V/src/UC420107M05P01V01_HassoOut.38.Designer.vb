@@ -1,0 +1,63 @@
+Partial Public Class UC420107M05P01V01_HassoOut
+    Inherits jp.pelrora.LabelPrintClient.M05P01V01.UC420107M05P01V01_Base
+
+    Friend WithEvents txtShiwakeNo As Z01I01V01.Controls.EditText
+    Friend WithEvents lblShiwakeNo As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx371 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx370 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents Panel243 As System.Windows.Forms.Panel
+    Friend WithEvents Panel244 As System.Windows.Forms.Panel
+    Friend WithEvents Panel245 As System.Windows.Forms.Panel
+    Friend WithEvents txtSashidashiZipFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSogoAccountFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtMatomeSokinAmnFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtFurikaeAccountFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtKanyusyaNmFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSashidashiShikuJisFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSashidashiKenJisFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSashidashiZip As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSogoAccount_1 As Z01I01V01.Controls.EditText
+    Friend WithEvents txtMatomeSokinAmn As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSogoAccount_3 As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSogoAccount_2 As Z01I01V01.Controls.EditText
+    Friend WithEvents txtFurikaeAccount_3 As Z01I01V01.Controls.EditText
+    Friend WithEvents txtFurikaeAccount_2 As Z01I01V01.Controls.EditText
+    Friend WithEvents txtFurikaeAccount_1 As Z01I01V01.Controls.EditText
+    Friend WithEvents txtKanyusyaNm As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSashidashiShikuJis As Z01I01V01.Controls.EditText
+    Friend WithEvents txtSashidashiKenJis As Z01I01V01.Controls.EditText
+    Friend WithEvents lblSogoAccount As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblMatomeSokinAmn As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblFurikaeAccount As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblKanyusyaNm As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblSashidashiShikuJis As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblSashidashiZip As Z01I01V01.Controls.LabelEx
+    Friend WithEvents lblSashidashiKenJis As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx417 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx408 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx415 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx416 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx410 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx414 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx406 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx404 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx398 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx394 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents LabelEx396 As Z01I01V01.Controls.LabelEx
+    Friend WithEvents Panel249 As System.Windows.Forms.Panel
+    Friend WithEvents Panel251 As System.Windows.Forms.Panel
+    Friend WithEvents Panel252 As System.Windows.Forms.Panel
+    Friend WithEvents Panel254 As System.Windows.Forms.Panel
+    Friend WithEvents Panel255 As System.Windows.Forms.Panel
+    Friend WithEvents txtMatomeKeiriYmdFix As Z01I01V01.Controls.EditDate
+    Friend WithEvents txtMatomeNyukinYmdFix As Z01I01V01.Controls.EditDate
+    Friend WithEvents txtMatomeKakikomiYmdFix As Z01I01V01.Controls.EditDate
+    Friend WithEvents drpMatomeKessaiSbt As Z01I01V01.Controls.DropDown
+    Friend WithEvents btnMatomeNyukinYmd As Z01I01V01.Controls.FunctionButton
+    Friend WithEvents btnMatomeKeiriYmd As Z01I01V01.Controls.FunctionButton
+    Friend WithEvents btnMatomeKakikomiYmd As Z01I01V01.Controls.FunctionButton
+    Friend WithEvents txtHaiStatusmeisaiCdFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtMatomeSokinKingakuFix As Z01I01V01.Controls.EditText
+    Friend WithEvents txtHaiStatussyuyakuCdFix As Z01I01V01.Controls.EditText
+
+End Class
