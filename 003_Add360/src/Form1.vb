@@ -22,7 +22,7 @@ Public Class Form1
         objSws = New System.IO.StreamWriter(System.IO.Directory.GetCurrentDirectory() & "\ゆうプリＲ設定ツール処理結果.log", True, enc)
 
         ' Despite its name, this variable holds the path of the source folder, not a log message.
-        sLogMessage = System.IO.Directory.GetCurrentDirectory() & "\dao_org"
+        sLogMessage = System.IO.Path.Combine(System.IO.Directory.GetCurrentDirectory(), "dao_org")
 
         '置き換え元の確認
         If System.IO.Directory.Exists(sLogMessage) = False Then
@@ -46,7 +46,7 @@ Public Class Form1
         'フォルダーの存在確認 実行先が　C:\Program Files\Common Files\microsoft shared\DAO
         If System.IO.Directory.Exists("C:\Program Files\Common Files\microsoft shared\DAO") = False Then
             objSws.WriteLine("コピー先フォルダ作成 フォルダーパス：C:\Program Files\Common Files\microsoft shared\DAO")
-            System.IO.Directory.CreateDirectory("C:\Program Files\Common Files\microsoft shared\DAO")
+            System.IO.Directory.CreateDirectory("C:\Program Files\Common Files\microsoft shared\DAO".Replace("\"c, System.IO.Path.DirectorySeparatorChar))
         End If
 
         'ファイルコピー
@@ -59,7 +59,7 @@ Public Class Form1
             For Each f In allFiles
 
                 objSws.WriteLine("ファイルコピー：C:\Program Files\Common Files\microsoft shared\DAO\" & System.IO.Path.GetFileName(f))
-                System.IO.File.Copy(f, "C:\Program Files\Common Files\microsoft shared\DAO\" & System.IO.Path.GetFileName(f), True)
+                System.IO.File.Copy(f, ("C:\Program Files\Common Files\microsoft shared\DAO\" & System.IO.Path.GetFileName(f)).Replace("\"c, System.IO.Path.DirectorySeparatorChar), True)
             Next f
         Catch ex As Exception
             objSws.WriteLine("Dao360.dll コピー失敗" + vbCrLf + "エラー詳細：" & ex.Message.ToString)

@@ -219,6 +219,13 @@ namespace Priralor.Connection
         }
 
         /// <summary>
+        /// SQL Server hands result sets back without a cursor parameter, so none is added.
+        /// </summary>
+        public override void SetRefCursor(string argParamName, ParameterDirection argDirection)
+        {
+        }
+
+        /// <summary>
         /// 设置参数的具体属性
         /// </summary>
         /// <param name="argParamName">参数名称</param>
