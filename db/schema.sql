@@ -1,0 +1,3 @@
+-- Schema of the client's database, with the rows a start needs. The database file is made from
+-- this file when it is missing (see stubs/Database). Tables are written in the SQLite dialect the
+-- database stand-in runs; names and columns are those the code's SQL names.
