@@ -58,8 +58,14 @@ Public Class C1FlexGrid
     Private m_SelectionMode As SelectionModeEnum
     Private m_ShowButtons As ShowButtonsEnum = ShowButtonsEnum.WithFocus
     Private m_Editor As Control
+    ''' <summary>The list opened to pick a value of a DataMap column, and the keys of its items.</summary>
+    Private WithEvents m_MapList As ComboBox
+    Private ReadOnly m_MapKeys As New List(Of Object)
+    Private m_MapCell As Point
     Private m_Range As New CellRange(-1, -1, -1, -1)
     Private m_Syncing As Boolean
+    ''' <summary>Set while the cursor is being moved in several steps, so the selection events come once.</summary>
+    Private m_Moving As Boolean
 
     Public Event AfterEdit As RowColEventHandler
     Public Event BeforeEdit As RowColEventHandler
@@ -82,6 +88,7 @@ Public Class C1FlexGrid
         m_Rows = New RowCollection(Me)
         m_Cols = New ColumnCollection(Me)
         m_Styles = New CellStyleCollection(Me)
+        SelectionMode = SelectionModeEnum.Default
         Bind(m_Unbound.DefaultView)
     End Sub
 
@@ -131,6 +138,8 @@ Public Class C1FlexGrid
         End Get
         Set(ByVal value As Object)
             If IsCurrentCellInEditMode Then EndEdit()
+            ' Setting the same table again keeps the cursor where it was.
+            Dim keep As Point = If(value IsNot Nothing AndAlso value Is m_DataSource, New Point(Col, Row), New Point(-1, -1))
             m_DataSource = value
             Dim view As DataView = TryCast(value, DataView)
             If view Is Nothing AndAlso TypeOf value Is DataTable Then view = DirectCast(value, DataTable).DefaultView
@@ -142,6 +151,7 @@ Public Class C1FlexGrid
             End If
             Bind(view)
             SyncColumns()
+            If keep.Y >= 0 Then MoveTo(keep.Y, keep.X)
         End Set
     End Property
 
@@ -301,8 +311,8 @@ Public Class C1FlexGrid
         Dim value As Object = GetData(e.RowIndex + m_Rows.Fixed, col)
         If TypeOf Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
             e.Value = ToBoolean(value)
-        ElseIf m_Cols(col).DataMap IsNot Nothing Then
-            e.Value = m_Cols(col).MapToValue(value)
+        ElseIf m_Cols(col).IsMapped Then
+            e.Value = If(m_Cols(col).MapToValue(value), value)
         Else
             e.Value = value
         End If
@@ -310,11 +320,14 @@ Public Class C1FlexGrid
 
     Protected Overrides Sub OnCellValuePushed(ByVal e As DataGridViewCellValueEventArgs)
         MyBase.OnCellValuePushed(e)
-        Dim row As Integer = e.RowIndex + m_Rows.Fixed
-        Dim col As Integer = e.ColumnIndex + m_Cols.Fixed
-        Dim value As Object = If(e.Value Is DBNull.Value, "", e.Value)
-        If m_Cols(col).DataMap IsNot Nothing AndAlso TypeOf Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then value = m_Cols(col).MapToKey(value)
-        If e.RowIndex >= m_View.Count Then
+        StoreEdit(e.RowIndex, e.ColumnIndex, If(e.Value Is DBNull.Value, "", e.Value))
+    End Sub
+
+    ''' <summary>Stores an edited value; an edit on the new-row line first adds a row (AfterAddRow).</summary>
+    Private Sub StoreEdit(ByVal rowIndex As Integer, ByVal columnIndex As Integer, ByVal value As Object)
+        Dim row As Integer = rowIndex + m_Rows.Fixed
+        Dim col As Integer = columnIndex + m_Cols.Fixed
+        If rowIndex >= m_View.Count Then
             m_View.AddNew().EndEdit()
             RaiseEvent AfterAddRow(Me, New RowColEventArgs(row, col))
         End If
@@ -333,6 +346,11 @@ Public Class C1FlexGrid
             Return False
         End Try
     End Function
+
+    ''' <summary>The grid binds nothing through the DataGridView; its rebind on a new binding context
+    ''' (Mono runs one when a list control first asks the form for one) would move the cursor.</summary>
+    Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+    End Sub
 
     Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
         e.ThrowException = False
@@ -378,7 +396,7 @@ Public Class C1FlexGrid
         End Get
         Set(ByVal value As ShowButtonsEnum)
             m_ShowButtons = value
-            SyncColumns()
+            Invalidate()
         End Set
     End Property
 
@@ -445,8 +463,14 @@ Public Class C1FlexGrid
     ''' <summary>Moves the cursor to (row, col); a negative row or col leaves no cell selected.</summary>
     Public Overloads Sub [Select](ByVal row As Integer, ByVal col As Integer, ByVal rowSel As Integer, ByVal colSel As Integer)
         If row < 0 OrElse col < 0 Then
-            CurrentCell = Nothing
-            ClearSelection()
+            m_Moving = True
+            Try
+                CurrentCell = Nothing
+                ClearSelection()
+            Finally
+                m_Moving = False
+            End Try
+            OnSelectionChanged(EventArgs.Empty)
         Else
             MoveTo(row, col)
         End If
@@ -457,18 +481,29 @@ Public Class C1FlexGrid
         Dim r As Integer = row - m_Rows.Fixed
         Dim c As Integer = col - m_Cols.Fixed
         If r < 0 OrElse r >= RowCount Then Return
-        If c < 0 OrElse c >= ColumnCount OrElse Not Columns(c).Visible Then
-            Dim first As DataGridViewColumn = Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-            If first Is Nothing Then Return
-            c = first.Index
-        End If
-        If CurrentCell Is Nothing OrElse CurrentCell.RowIndex <> r OrElse CurrentCell.ColumnIndex <> c Then
-            CurrentCell = MyBase.Rows(r).Cells(c)
-        End If
-        ClearSelection()
-        MyBase.Rows(r).Cells(c).Selected = True
-        If MyBase.SelectionMode = DataGridViewSelectionMode.FullRowSelect Then MyBase.Rows(r).Selected = True
+        If c < 0 OrElse c >= ColumnCount OrElse Not Columns(c).Visible Then c = NextShownColumn(-1)
+        If c < 0 Then Return
+        m_Moving = True
+        Try
+            If CurrentCell Is Nothing OrElse CurrentCell.RowIndex <> r OrElse CurrentCell.ColumnIndex <> c Then
+                CurrentCell = MyBase.Rows(r).Cells(c)
+            End If
+            ClearSelection()
+            MyBase.Rows(r).Cells(c).Selected = True
+            If MyBase.SelectionMode = DataGridViewSelectionMode.FullRowSelect Then MyBase.Rows(r).Selected = True
+        Finally
+            m_Moving = False
+        End Try
+        OnSelectionChanged(EventArgs.Empty)
     End Sub
+
+    ''' <summary>Index of the first shown DataGridView column after <paramref name="index"/>, -1 when none.</summary>
+    Private Function NextShownColumn(ByVal index As Integer) As Integer
+        For i As Integer = index + 1 To ColumnCount - 1
+            If Columns(i).Visible Then Return i
+        Next
+        Return -1
+    End Function
 
     Public Shadows Function HitTest(ByVal x As Integer, ByVal y As Integer) As Global.C1.Win.C1FlexGrid.HitTestInfo
         Dim hit As DataGridView.HitTestInfo = MyBase.HitTest(x, y)
@@ -493,7 +528,7 @@ Public Class C1FlexGrid
 
     Protected Overrides Sub OnSelectionChanged(ByVal e As EventArgs)
         MyBase.OnSelectionChanged(e)
-        If m_Syncing OrElse m_View Is Nothing Then Return
+        If m_Syncing OrElse m_Moving OrElse m_View Is Nothing Then Return
         Dim old As CellRange = m_Range
         m_Range = Selection
         RaiseEvent SelChange(Me, EventArgs.Empty)
@@ -515,6 +550,7 @@ Public Class C1FlexGrid
     ''' <summary>The control editing the current cell, Nothing when no cell is being edited.</summary>
     Public ReadOnly Property Editor As Control
         Get
+            If m_MapList IsNot Nothing AndAlso m_MapList.Visible Then Return m_MapList
             Return EditingControl
         End Get
     End Property
@@ -531,8 +567,57 @@ Public Class C1FlexGrid
             Dim args As New RowColEventArgs(e.RowIndex + m_Rows.Fixed, e.ColumnIndex + m_Cols.Fixed)
             RaiseEvent BeforeEdit(Me, args)
             e.Cancel = args.Cancel
+            If Not e.Cancel AndAlso c.IsMapped Then
+                e.Cancel = True
+                OpenMapList(e.RowIndex, e.ColumnIndex)
+            End If
         End If
         MyBase.OnCellBeginEdit(e)
+    End Sub
+
+    ''' <summary>Opens the list of a DataMap column's values over the cell.</summary>
+    Private Sub OpenMapList(ByVal rowIndex As Integer, ByVal columnIndex As Integer)
+        If m_MapList Is Nothing Then
+            m_MapList = New ComboBox()
+            m_MapList.DropDownStyle = ComboBoxStyle.DropDownList
+            Controls.Add(m_MapList)
+        End If
+        Dim c As Column = m_Cols(columnIndex + m_Cols.Fixed)
+        Dim current As String = Convert.ToString(c.MapToValue(GetData(rowIndex + m_Rows.Fixed, columnIndex + m_Cols.Fixed)))
+        m_MapList.Items.Clear()
+        m_MapKeys.Clear()
+        Dim en As IDictionaryEnumerator = c.DataMap.GetEnumerator()
+        While en.MoveNext()
+            m_MapKeys.Add(en.Key)
+            m_MapList.Items.Add(Convert.ToString(en.Value))
+        End While
+        m_MapList.SelectedIndex = m_MapList.Items.IndexOf(current)
+        m_MapCell = New Point(columnIndex, rowIndex)
+        m_MapList.Bounds = GetCellDisplayRectangle(columnIndex, rowIndex, False)
+        m_MapList.Visible = True
+        m_MapList.Focus()
+        m_MapList.DroppedDown = True
+    End Sub
+
+    ''' <summary>Closes the list, storing the picked value's key unless cancelled, and raises AfterEdit.</summary>
+    Private Sub CloseMapList(ByVal store As Boolean)
+        If Not m_MapList.Visible Then Return
+        m_MapList.Visible = False
+        If store AndAlso m_MapList.SelectedIndex >= 0 Then StoreEdit(m_MapCell.Y, m_MapCell.X, m_MapKeys(m_MapList.SelectedIndex))
+        Focus()
+        RaiseEvent AfterEdit(Me, New RowColEventArgs(m_MapCell.Y + m_Rows.Fixed, m_MapCell.X + m_Cols.Fixed))
+    End Sub
+
+    Private Sub m_MapList_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles m_MapList.DropDownClosed
+        CloseMapList(True)
+    End Sub
+
+    Private Sub m_MapList_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles m_MapList.Leave
+        CloseMapList(True)
+    End Sub
+
+    Private Sub m_MapList_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles m_MapList.KeyDown
+        If e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Escape Then CloseMapList(e.KeyCode = Keys.Enter)
     End Sub
 
     Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
@@ -541,17 +626,14 @@ Public Class C1FlexGrid
     End Sub
 
     ''' <summary>A check box takes its new state at once, as the grid's do.</summary>
-    Protected Overrides Sub OnCurrentCellDirtyStateChanged(ByVal e As EventArgs)
-        MyBase.OnCurrentCellDirtyStateChanged(e)
-        If IsCurrentCellDirty AndAlso TypeOf CurrentCell Is DataGridViewCheckBoxCell Then
-            CommitEdit(DataGridViewDataErrorContexts.Commit)
-            EndEdit()
-        End If
+    Protected Overrides Sub OnCellContentClick(ByVal e As DataGridViewCellEventArgs)
+        MyBase.OnCellContentClick(e)
+        If IsCurrentCellInEditMode AndAlso TypeOf CurrentCell Is DataGridViewCheckBoxCell Then EndEdit()
     End Sub
 
     Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
         MyBase.OnEditingControlShowing(e)
-        If e.Control Is m_Editor Then Return
+        If e.Control Is Nothing OrElse e.Control Is m_Editor Then Return
         If m_Editor IsNot Nothing Then RemoveHandler m_Editor.TextChanged, AddressOf Editor_TextChanged
         m_Editor = e.Control
         AddHandler m_Editor.TextChanged, AddressOf Editor_TextChanged
@@ -576,13 +658,13 @@ Public Class C1FlexGrid
         EndEdit()
         Dim cell As DataGridViewCell = CurrentCell
         If cell IsNot Nothing Then
-            Dim nextCol As DataGridViewColumn = Columns.GetNextColumn(Columns(cell.ColumnIndex), DataGridViewElementStates.Visible, DataGridViewElementStates.None)
-            If nextCol IsNot Nothing Then
-                CurrentCell = MyBase.Rows(cell.RowIndex).Cells(nextCol.Index)
+            Dim c As Integer = NextShownColumn(cell.ColumnIndex)
+            If c >= 0 Then
+                CurrentCell = MyBase.Rows(cell.RowIndex).Cells(c)
                 Return True
             End If
             If cell.RowIndex + 1 < RowCount Then
-                CurrentCell = MyBase.Rows(cell.RowIndex + 1).Cells(Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index)
+                CurrentCell = MyBase.Rows(cell.RowIndex + 1).Cells(NextShownColumn(-1))
                 Return True
             End If
         End If
@@ -592,12 +674,12 @@ Public Class C1FlexGrid
 
 #End Region
 
-#Region "Cell buttons (ComboList ""..."")"
+#Region "Cell buttons (ComboList ""..."", DataMap drop-down)"
 
     Private Function ShowsButton(ByVal rowIndex As Integer, ByVal columnIndex As Integer) As Boolean
         If rowIndex < 0 OrElse columnIndex < 0 Then Return False
         Dim c As Column = m_Cols(columnIndex + m_Cols.Fixed)
-        If Not c.HasButton OrElse Not CanEdit(c) Then Return False
+        If Not (c.HasButton OrElse c.IsMapped) OrElse Not CanEdit(c) Then Return False
         Return m_ShowButtons = ShowButtonsEnum.Always OrElse (CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = rowIndex AndAlso CurrentCell.ColumnIndex = columnIndex)
     End Function
 
@@ -610,15 +692,23 @@ Public Class C1FlexGrid
         If e.Handled OrElse Not ShowsButton(e.RowIndex, e.ColumnIndex) Then Return
         e.Paint(e.ClipBounds, DataGridViewPaintParts.All)
         Dim r As Rectangle = ButtonBounds(e.CellBounds)
-        ControlPaint.DrawButton(e.Graphics, r, ButtonState.Normal)
-        TextRenderer.DrawText(e.Graphics, "...", Font, r, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        If m_Cols(e.ColumnIndex + m_Cols.Fixed).IsMapped Then
+            ControlPaint.DrawComboButton(e.Graphics, r, ButtonState.Normal)
+        Else
+            ControlPaint.DrawButton(e.Graphics, r, ButtonState.Normal)
+            TextRenderer.DrawText(e.Graphics, "...", Font, r, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End If
         e.Handled = True
     End Sub
 
     Protected Overrides Sub OnCellMouseClick(ByVal e As DataGridViewCellMouseEventArgs)
         MyBase.OnCellMouseClick(e)
         If Not ShowsButton(e.RowIndex, e.ColumnIndex) OrElse e.X < Columns(e.ColumnIndex).Width - 18 Then Return
-        RaiseEvent CellButtonClick(Me, New RowColEventArgs(e.RowIndex + m_Rows.Fixed, e.ColumnIndex + m_Cols.Fixed))
+        If m_Cols(e.ColumnIndex + m_Cols.Fixed).IsMapped Then
+            BeginEdit(False)
+        Else
+            RaiseEvent CellButtonClick(Me, New RowColEventArgs(e.RowIndex + m_Rows.Fixed, e.ColumnIndex + m_Cols.Fixed))
+        End If
     End Sub
 
 #End Region

@@ -169,6 +169,12 @@ Public Class Column
         End Get
     End Property
 
+    Friend ReadOnly Property IsMapped As Boolean
+        Get
+            Return DataMap IsNot Nothing AndAlso Not TypeOf View Is DataGridViewCheckBoxColumn
+        End Get
+    End Property
+
     ''' <summary>The shown text of a stored code, or Nothing when the map lacks it.</summary>
     Friend Function MapToValue(ByVal key As Object) As Object
         Dim en As IDictionaryEnumerator = DataMap.GetEnumerator()
@@ -178,31 +184,11 @@ Public Class Column
         Return Nothing
     End Function
 
-    ''' <summary>The code stored for a picked text.</summary>
-    Friend Function MapToKey(ByVal value As Object) As Object
-        Dim en As IDictionaryEnumerator = DataMap.GetEnumerator()
-        While en.MoveNext()
-            If Convert.ToString(en.Value) = Convert.ToString(value) Then Return en.Key
-        End While
-        Return value
-    End Function
-
     ''' <summary>A new DataGridView column showing this one.</summary>
     Friend Function MakeView(ByVal check As Boolean) As DataGridViewColumn
         If View IsNot Nothing Then m_Width = View.Width
-        If check Then
-            View = New DataGridViewCheckBoxColumn()
-        ElseIf DataMap IsNot Nothing Then
-            Dim combo As New DataGridViewComboBoxColumn()
-            Dim en As IDictionaryEnumerator = DataMap.GetEnumerator()
-            While en.MoveNext()
-                combo.Items.Add(Convert.ToString(en.Value))
-            End While
-            combo.DisplayStyleForCurrentCellOnly = m_Grid.ShowButtons <> ShowButtonsEnum.Always
-            View = combo
-        Else
-            View = New DataGridViewTextBoxColumn()
-        End If
+        ' A DataMap column is a text column showing the values; the grid opens its own list to pick one.
+        View = If(check, DirectCast(New DataGridViewCheckBoxColumn(), DataGridViewColumn), New DataGridViewTextBoxColumn())
         View.SortMode = DataGridViewColumnSortMode.NotSortable
         View.HeaderText = m_Caption
         View.Width = Math.Max(View.MinimumWidth, m_Width)
