@@ -602,9 +602,10 @@ Public Class C1FlexGrid
     ''' <summary>Closes the list, storing the picked value's key unless cancelled, and raises AfterEdit.</summary>
     Private Sub CloseMapList(ByVal store As Boolean)
         If Not m_MapList.Visible Then Return
+        Dim hadFocus As Boolean = m_MapList.Focused
         m_MapList.Visible = False
         If store AndAlso m_MapList.SelectedIndex >= 0 Then StoreEdit(m_MapCell.Y, m_MapCell.X, m_MapKeys(m_MapList.SelectedIndex))
-        Focus()
+        If hadFocus Then Focus()
         RaiseEvent AfterEdit(Me, New RowColEventArgs(m_MapCell.Y + m_Rows.Fixed, m_MapCell.X + m_Cols.Fixed))
     End Sub
 
