@@ -314,7 +314,7 @@ Public Class ColumnCollection
             End If
             Dim col As New Column(m_Grid, If(f(2).Trim() = "", DefaultSize, CInt(f(2))))
             col.Name = f(0).Trim()
-            col.Caption = If(f(1) = "", col.Name, f(1))
+            col.Caption = If(f(1).Trim() = "", col.Name, f(1).Trim())
             Dim flags() As String = f(3).ToLowerInvariant().Split({" "c, ","c}, StringSplitOptions.RemoveEmptyEntries)
             col.Visible = Not flags.Contains("hidden")
             col.AllowEditing = Not flags.Contains("readonly")
