@@ -85,8 +85,8 @@ Public Class DatabaseTests
         Dim da As DataAccess = DataAccess.GetInstance()
         da.BeginTransaction()
         Dim insert As PreparedQuery = da.CreatePreparedQuery( _
-            "INSERT INTO T070AtcMst (com_member_id, com_pc_id, login_group_id, login_user_id, kiji_cd, kiji_nm, del_kbn, toroku_ymd)" & _
-            " VALUES (:m, :p, ' ', :u, :cd, :nm, '0', " & SqlHelper.ConvertSqlDate() & ")")
+            "INSERT INTO T070AtcMst (com_member_id, com_pc_id, login_group_id, login_user_id, kiji_cd, kiji_nm, del_kbn, toroku_ymd, koshin_ymd)" & _
+            " VALUES (:m, :p, ' ', :u, :cd, :nm, '0', " & SqlHelper.ConvertSqlDate() & ", " & SqlHelper.GetSqlCharForDate(New DateTime(2024, 1, 15, 10, 20, 30), True) & ")")
         insert.SetString("m", SystemContext.ComMemberID)
         insert.SetString("p", SystemContext.ComPcID)
         insert.SetString("u", SystemContext.LoginUserID)
@@ -94,9 +94,10 @@ Public Class DatabaseTests
         insert.SetString("nm", "割れ物注意")
         Assert.Equal(1, insert.ExecuteNoQuery())
         Dim inside As New DataTable()
-        da.CreatePreparedQuery("SELECT kiji_nm, toroku_ymd FROM T070AtcMst WHERE kiji_cd = N'K01'").Fill(inside)
+        da.CreatePreparedQuery("SELECT kiji_nm, toroku_ymd, koshin_ymd FROM T070AtcMst WHERE kiji_cd = N'K01'").Fill(inside)
         Assert.Equal("割れ物注意", inside.Rows(0)("kiji_nm"))
         Assert.Equal(Date.Today, CDate(inside.Rows(0)("toroku_ymd")).Date)
+        Assert.Equal(New DateTime(2024, 1, 15, 10, 20, 30), inside.Rows(0)("koshin_ymd"))
         da.Rollback()
         Assert.Equal(0, TestDb.Query("SELECT * FROM T070AtcMst").Rows.Count)
     End Sub

@@ -2,24 +2,15 @@ Imports Priralor.Connection
 
 Namespace Entity
 
-    ''' <summary>The shared way the common entities run their parameterised SELECTs.</summary>
+    ''' <summary>The shared way the framework runs its parameterised statements.</summary>
     Friend Class EntityQuery
 
         ''' <summary>Runs sql with the values bound to its :name marks (names and values in pairs).</summary>
         Friend Shared Function Fill(ByVal sql As String, ByVal ParamArray nameValues() As String) As DataTable
             Dim dt As New DataTable()
-            Dim query As PreparedQuery = Nothing
-            Try
-                query = DataAccess.GetInstance().CreatePreparedQuery(sql)
-                For i As Integer = 0 To nameValues.Length - 1 Step 2
-                    query.SetString(nameValues(i), nameValues(i + 1))
-                Next
+            Using query As PreparedQuery = Prepare(sql, nameValues)
                 query.Fill(dt)
-            Finally
-                If query IsNot Nothing Then
-                    query.Dispose()
-                End If
-            End Try
+            End Using
             Return dt
         End Function
 
@@ -30,6 +21,21 @@ Namespace Entity
                 Return Nothing
             End If
             Return dt.Rows(0)
+        End Function
+
+        ''' <summary>Runs a statement with the values bound to its :name marks; the rows it changed.</summary>
+        Friend Shared Function Execute(ByVal sql As String, ByVal ParamArray nameValues() As String) As Integer
+            Using query As PreparedQuery = Prepare(sql, nameValues)
+                Return query.ExecuteNoQuery()
+            End Using
+        End Function
+
+        Private Shared Function Prepare(ByVal sql As String, ByVal nameValues() As String) As PreparedQuery
+            Dim query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(sql)
+            For i As Integer = 0 To nameValues.Length - 1 Step 2
+                query.SetString(nameValues(i), nameValues(i + 1))
+            Next
+            Return query
         End Function
 
     End Class

@@ -87,15 +87,7 @@ Namespace Utility
 
         ''' <summary>データベースの現在日時</summary>
         Public Shared Function GetNowDate() As DateTime
-            Dim query As PreparedQuery = Nothing
-            Try
-                query = DataAccess.GetInstance().CreatePreparedQuery("SELECT " & ConvertSqlDate() & " AS now_date")
-                Return DBHelper.GetDateTime(query.GetFirstRow()("now_date"))
-            Finally
-                If query IsNot Nothing Then
-                    query.Dispose()
-                End If
-            End Try
+            Return DBHelper.GetDateTime(Entity.EntityQuery.FirstRow("SELECT " & ConvertSqlDate() & " AS now_date")("now_date"))
         End Function
 
         ''' <summary>' を二重にします。</summary>
