@@ -15,8 +15,8 @@ namespace Priralor.Connection
     /// #2024/01/15# become ISO text ('2024-01-15'), the Jet one compared as a date (COLLATE JETDATE);
     /// ISNULL( becomes IFNULL(; the type of CONVERT(type, x) becomes text; "+" next to text is "||";
     /// DELETE t FROM ... and Jet DELETE t.* FROM ... become DELETE FROM t WHERE rowid IN (SELECT ...);
-    /// table hints WITH (TABLOCKX ...) are dropped; BACKUP DATABASE ... TO DISK = 'f' becomes
-    /// VACUUM INTO 'f', DBCC SHRINKFILE becomes VACUUM and ALTER DATABASE does nothing.
+    /// the table hint WITH (TABLOCKX) of SqlHelper.LockTable is dropped; BACKUP DATABASE ... TO
+    /// DISK = 'f' becomes VACUUM INTO 'f', DBCC SHRINKFILE becomes VACUUM and ALTER DATABASE does nothing.
     /// </summary>
     public static class SqlTranslator
     {
@@ -39,10 +39,10 @@ namespace Priralor.Connection
             @"^(\d{4}/\d{1,2}/\d{1,2}|\d{1,2}/\d{1,2}/\d{4})( \d{1,2}:\d{1,2}(:\d{1,2})?( [AP]M)?)?$");
 
         private static readonly HashSet<string> TextFunctions = new HashSet<string>(
-            StringComparer.OrdinalIgnoreCase) { "RTRIM", "LTRIM", "TRIM", "UPPER", "LOWER", "SUBSTRING", "REPLACE" };
+            StringComparer.OrdinalIgnoreCase) { "RTRIM", "LTRIM", "TRIM" };
 
         private static readonly HashSet<string> TableHints = new HashSet<string>(
-            StringComparer.OrdinalIgnoreCase) { "NOLOCK", "TABLOCK", "TABLOCKX", "HOLDLOCK", "UPDLOCK", "ROWLOCK", "XLOCK" };
+            StringComparer.OrdinalIgnoreCase) { "TABLOCKX" };
 
         /// <summary>Parses the date forms the client writes; null when the value is no date.</summary>
         public static DateTime? ParseDate(object value)
