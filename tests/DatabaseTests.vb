@@ -93,8 +93,11 @@ Public Class DatabaseTests
         insert.SetString("cd", "K01")
         insert.SetString("nm", "割れ物注意")
         Assert.Equal(1, insert.ExecuteNoQuery())
+        insert.Dispose()
         Dim inside As New DataTable()
-        da.CreatePreparedQuery("SELECT kiji_nm, toroku_ymd, koshin_ymd FROM T070AtcMst WHERE kiji_cd = N'K01'").Fill(inside)
+        Using select1 As PreparedQuery = da.CreatePreparedQuery("SELECT kiji_nm, toroku_ymd, koshin_ymd FROM T070AtcMst WHERE kiji_cd = N'K01'")
+            select1.Fill(inside)
+        End Using
         Assert.Equal("割れ物注意", inside.Rows(0)("kiji_nm"))
         Assert.Equal(Date.Today, CDate(inside.Rows(0)("toroku_ymd")).Date)
         Assert.Equal(New DateTime(2024, 1, 15, 10, 20, 30), inside.Rows(0)("koshin_ymd"))
@@ -118,8 +121,7 @@ Public Class DatabaseTests
             " AND T070AtcMst.login_group_id = " & SqlHelper.GetSqlCharForString(Space(1)) & _
             " AND T070AtcMst.login_user_id = " & SqlHelper.GetSqlCharForString(SystemContext.LoginUserID) & _
             " ORDER BY  T070AtcMst.toroku_ymd , T070AtcMst.kiji_cd"
-        Dim dt As New DataTable()
-        DataAccess.GetInstance.CreatePreparedQuery(sql).Fill(dt)
+        Dim dt As DataTable = TestDb.Query(sql)
         Assert.Equal(New Object() {"K01", "K02"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("kiji_cd")).ToArray())
         Assert.Equal("", dt.Rows(1)("bunrui_kbn"))
 
@@ -139,8 +141,7 @@ Public Class DatabaseTests
             "LEFT OUTER JOIN T070CodMst AS COD1 ON (COD1.syscode1 = '追跡番号種別' AND COD1.CODE_NO = T.tsuisekino_sbt))" & vbCrLf & _
             "LEFT OUTER JOIN T070CodMst AS COD2 ON (COD2.syscode1 = 'ループ区分' AND COD2.CODE_NO = T.loop_kbn)" & vbCrLf & _
             "WHERE T.com_member_id = " & SqlHelper.GetSqlCharForString(SystemContext.ComMemberID) & " AND T.canter_delete_flg = '0'"
-        Dim dt As New DataTable()
-        DataAccess.GetInstance.CreatePreparedQuery(sql).Fill(dt)
+        Dim dt As DataTable = TestDb.Query(sql)
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal("ゆうパック", dt.Rows(0)("kamotsushohinNM"))
         Assert.Equal("ゆうパック", dt.Rows(0)("tsuisekino_sbt"))

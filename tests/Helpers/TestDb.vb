@@ -15,6 +15,9 @@ Public NotInheritable Class TestDb
 
     Public Shared Sub Reset()
         DataAccess.CloseAll()
+        ' Connections the code never closes (DataAccess "new") are finalized before their file goes.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         For Each name As String In New String() {"labelprint.db", "labelprint.accdb"}
             File.Delete(Path.Combine(Folder, name))
             File.Delete(Path.Combine(Folder, name & "-journal"))
