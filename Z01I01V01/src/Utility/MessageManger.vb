@@ -1,0 +1,24 @@
+Imports System.Text.RegularExpressions
+Imports Priralor.Connection
+
+Namespace Utility
+
+    ''' <summary>画面に出すメッセージ（T070MsgMst）</summary>
+    Public Class MessageManger
+
+        ''' <summary>
+        ''' メッセージIDの文を返します。{0}、{1} ... には args を順に入れ、渡されなかった番号は空にします。
+        ''' 登録の無いIDはIDそのもの。
+        ''' </summary>
+        Public Shared Function GetMessage(ByVal messageId As String, ByVal ParamArray args() As Object) As String
+            Dim row As DataRow = Entity.EntityQuery.FirstRow("SELECT message_nm FROM T070MsgMst WHERE message_id = :message_id", "message_id", messageId)
+            If row Is Nothing Then
+                Return messageId
+            End If
+            Return Regex.Replace(DBHelper.GetString(row("message_nm")), "\{(\d+)\}", _
+                                 Function(m As Match) If(CInt(m.Groups(1).Value) < args.Length, Convert.ToString(args(CInt(m.Groups(1).Value))), String.Empty))
+        End Function
+
+    End Class
+
+End Namespace
