@@ -101,3 +101,10 @@ INSERT INTO T070MsgMst (message_id, message_nm, message_kbn) VALUES
   ('I0742010211', '{0}を選択してください。', 'I'),
   ('I0742010215', '単位を変更したため、重量を換算しました。', 'I'),
   ('I0742010216', '入力済みの記事を記事マスタの内容で置き換えます。よろしいですか？', 'I');
+
+-- ==== 018 updater ====
+-- バージョン情報: per kind (ver_sbt, '06' = the client) the version downloaded and the one applied.
+CREATE TABLE T070VerInf (
+  com_member_id NVARCHAR(20), ver_sbt NVARCHAR(2), download_ver NVARCHAR(20), update_ver NVARCHAR(20),
+  PRIMARY KEY (com_member_id, ver_sbt));
+INSERT INTO T070VerInf (com_member_id, ver_sbt, download_ver, update_ver) VALUES ('0000000001', '06', '1.0.0', '1.0.0');

@@ -23,7 +23,7 @@ Public Class UpdaterTests
         For Each f In {UpdaterExe, "ADODB.dll", "Priralor.Connection.dll", "Priralor.Connection.SQLite.dll", "log4net.dll", "Configuration/Settings.xml", "db/schema.sql"}
             File.Copy(f, Path.Combine(_dir, f))
         Next
-        File.WriteAllText(InDir("420107K01P01V01.exe"), "#!/bin/sh" & vbLf & "echo ""$@"" > started.txt" & vbLf)
+        File.WriteAllText(InDir("420107K01P01V01.exe"), "#!/bin/sh" & vbLf & "echo ""$@"" > started.tmp && mv started.tmp started.txt" & vbLf)
         Process.Start("chmod", "+x " & InDir("420107K01P01V01.exe")).WaitForExit()
         File.WriteAllText(InDir("readme.txt"), "old")
     End Sub
@@ -56,17 +56,16 @@ Public Class UpdaterTests
             .WorkingDirectory = _dir, .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Encoding.UTF8}
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
         Using p As Process = Process.Start(psi)
-            Dim box = Task.Run(Function()
-                                   Dim line As String = p.StandardOutput.ReadLine()
-                                   Do Until line Is Nothing OrElse line.Contains("MessageBox:Show")
-                                       line = p.StandardOutput.ReadLine()
-                                   Loop
-                                   Return line
-                               End Function)
-            Dim ended As Boolean = box.Wait(120000)
-            If Not p.HasExited Then p.Kill()
-            Assert.True(ended, "the updater did not end")
-            Return box.Result
+            Dim line As String = Nothing
+            Dim reading As Task = Task.Run(Sub()
+                                               Do
+                                                   line = p.StandardOutput.ReadLine()
+                                               Loop Until line Is Nothing OrElse line.Contains("MessageBox:Show")
+                                           End Sub)
+            Assert.True(reading.Wait(120000), "the updater did not end")
+            If line IsNot Nothing Then p.Kill()
+            p.WaitForExit()
+            Return line
         End Using
     End Function
 
@@ -76,8 +75,26 @@ Public Class UpdaterTests
         Return doc.GetElementsByTagName("ClientVersion")(0).InnerText
     End Function
 
+    ''' <summary>Runs SQL on a database file of the install folder (made from the schema when missing).</summary>
+    Private Function Query(db As String, sql As String) As DataTable
+        Using cn = New Priralor.Connection.SQLiteProvider().CreateConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & InDir(db))
+            cn.Open()
+            Using cmd = cn.CreateCommand()
+                cmd.CommandText = sql
+                Dim t As New DataTable()
+                t.Load(cmd.ExecuteReader())
+                Return t
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>The fields the client was started with; it runs on after the updater has ended.</summary>
     Private Function Started() As String
-        Return If(File.Exists(InDir("started.txt")), File.ReadAllText(InDir("started.txt")).TrimEnd(), Nothing)
+        For i As Integer = 1 To 100
+            If File.Exists(InDir("started.txt")) Then Return File.ReadAllText(InDir("started.txt")).TrimEnd()
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
     End Function
 
     <Fact>
@@ -106,6 +123,44 @@ Public Class UpdaterTests
         Assert.Equal("0,1,2,3,4,5,6,,0000,", Started())
     End Sub
 
+    <Theory>
+    <InlineData("1", "labelprint.db")>
+    <InlineData("0", "labelprint.accdb")>
+    <InlineData("0", "labelprint03.accdb")>
+    Public Sub FirstInstallRunsTheScriptsThroughAdodbIntoTheDatabase(sqlType As String, db As String)
+        File.WriteAllText(InDir("Configuration/Settings.xml"), File.ReadAllText(InDir("Configuration/Settings.xml")).Replace("<SQLType>1</SQLType>", "<SQLType>" & sqlType & "</SQLType>"))
+        Dim script As String = String.Join(vbCrLf, {
+            "ALTER TABLE T070VerInf ADD before_check_date NVARCHAR(8) NULL", "GO",
+            "INSERT INTO T070MsgMst (message_id, message_nm, message_kbn)", "VALUES (N'I0742010301', N'初回のメッセージ', N'I')", "GO",
+            "UPDATE T070VerInf SET before_check_date = '20240101' WHERE ver_sbt = '06'", "  go ",
+            "QUIT", "DELETE FROM T070MsgMst", "GO"})
+        Stage("1.0.0", "mscript.sql", script, "mscript01.sql", script, "mscript02.sql", script, "mscript03.sql", script, "sscript.sql", script)
+
+        Run("0,1,2,3,4,5,6,1.0.0,0.0.0")
+
+        Assert.Equal("初回のメッセージ", Query(db, "SELECT message_nm FROM T070MsgMst WHERE message_id = 'I0742010301'").Rows(0)(0))
+        Assert.Equal("20240101", Query(db, "SELECT before_check_date FROM T070VerInf WHERE ver_sbt = '06'").Rows(0)(0))
+        Assert.Empty(Query(db, "SELECT * FROM T070MsgMst WHERE message_id = 'Z9999999999'").Rows)
+        Assert.False(File.Exists(InDir("mscript.sql")) OrElse File.Exists(InDir("sscript.sql")))
+        Assert.Equal("0,1,2,3,4,5,6,1.0.0,0000,", Started())
+    End Sub
+
+    <Fact>
+    Public Sub MissingListedFileStopsTheUpdateAndRollsBackTheVersionInfo()
+        Query("labelprint.db", "UPDATE T070VerInf SET download_ver = '1.0.1' WHERE ver_sbt = '06'")
+        Stage("1.0.1", "readme.txt", "new", "bin/missing.dll", Nothing)
+
+        Run("0,1,2,3,4,5,6,1.0.1,1.0.0COPY")
+
+        Assert.True(File.Exists(InDir("YPRVERUPNG")))
+        Dim row As DataRow = Query("labelprint.db", "SELECT download_ver, update_ver FROM T070VerInf WHERE ver_sbt = '06'").Rows(0)
+        Assert.Equal({"1.0.0", "1.0.0"}, {row(0), row(1)})
+        Assert.Equal("old", File.ReadAllText(InDir("readme.txt")))
+        Assert.Empty(Directory.GetFileSystemEntries(InDir("verapp")))
+        Assert.Equal("1.0.0", ClientVersion())
+        Assert.StartsWith("0,1,2,3,4,5,6,,-1,バージョンアップのファイルが一部削除されているため", Started())
+    End Sub
+
     <Fact>
     Public Sub OlderRequestedVersionIsRefusedWithItsMessage()
         Stage("1.0.0", "readme.txt", "new")
@@ -118,7 +173,7 @@ Public Class UpdaterTests
         Assert.Equal("old", File.ReadAllText(InDir("readme.txt")))
         Assert.True(Directory.Exists(InDir("verapp/1.0.0")))
         Assert.Equal(version, ClientVersion())
-        Assert.Null(Started())
+        Assert.False(File.Exists(InDir("started.txt")))
     End Sub
 
     <Fact>

@@ -167,12 +167,20 @@ Public Class MainClass
             Do
                 Dim bRet As Boolean = True
                 For Each prc As Process In Process.GetProcesses()
-                    WriteTraceLog("GetProcesses", prc.ProcessName.ToUpper())
+                    Dim prcName As String
+                    Try
+                        prcName = prc.ProcessName.ToUpper()
+                    Catch ex As InvalidOperationException
+                        ' Under Mono the name is read when asked for: a process that ended after
+                        ' the list was taken has none and is passed over.
+                        Continue For
+                    End Try
+                    WriteTraceLog("GetProcesses", prcName)
 
                     Application.DoEvents()
                     Thread.Sleep(0)
 
-                    If prc.ProcessName.ToUpper.Equals("420107K01P01V01") Then
+                    If prcName.Equals("420107K01P01V01") Then
                         WriteTraceLog("GetProcesses", "プロセス残")
                         bRet = False
                     End If
