@@ -62,9 +62,10 @@ Public Class UpdaterTests
                                                    line = p.StandardOutput.ReadLine()
                                                Loop Until line Is Nothing OrElse line.Contains("MessageBox:Show")
                                            End Sub)
-            Assert.True(reading.Wait(120000), "the updater did not end")
-            If line IsNot Nothing Then p.Kill()
+            Dim ended As Boolean = reading.Wait(120000)
+            If line IsNot Nothing OrElse Not ended Then p.Kill()
             p.WaitForExit()
+            Assert.True(ended, "the updater did not end")
             Return line
         End Using
     End Function
@@ -125,9 +126,8 @@ Public Class UpdaterTests
 
     <Theory>
     <InlineData("1", "labelprint.db")>
-    <InlineData("0", "labelprint.accdb")>
-    <InlineData("0", "labelprint03.accdb")>
-    Public Sub FirstInstallRunsTheScriptsThroughAdodbIntoTheDatabase(sqlType As String, db As String)
+    <InlineData("0", "labelprint.accdb,labelprint01.accdb,labelprint02.accdb,labelprint03.accdb")>
+    Public Sub FirstInstallRunsTheScriptsThroughAdodbIntoTheDatabase(sqlType As String, dbs As String)
         File.WriteAllText(InDir("Configuration/Settings.xml"), File.ReadAllText(InDir("Configuration/Settings.xml")).Replace("<SQLType>1</SQLType>", "<SQLType>" & sqlType & "</SQLType>"))
         Dim script As String = String.Join(vbCrLf, {
             "ALTER TABLE T070VerInf ADD before_check_date NVARCHAR(8) NULL", "GO",
@@ -138,9 +138,11 @@ Public Class UpdaterTests
 
         Run("0,1,2,3,4,5,6,1.0.0,0.0.0")
 
-        Assert.Equal("初回のメッセージ", Query(db, "SELECT message_nm FROM T070MsgMst WHERE message_id = 'I0742010301'").Rows(0)(0))
-        Assert.Equal("20240101", Query(db, "SELECT before_check_date FROM T070VerInf WHERE ver_sbt = '06'").Rows(0)(0))
-        Assert.Empty(Query(db, "SELECT * FROM T070MsgMst WHERE message_id = 'Z9999999999'").Rows)
+        For Each db In dbs.Split(","c)
+            Assert.Equal("初回のメッセージ", Query(db, "SELECT message_nm FROM T070MsgMst WHERE message_id = 'I0742010301'").Rows(0)(0))
+            Assert.Equal("20240101", Query(db, "SELECT before_check_date FROM T070VerInf WHERE ver_sbt = '06'").Rows(0)(0))
+            Assert.Empty(Query(db, "SELECT * FROM T070MsgMst WHERE message_id = 'Z9999999999'").Rows)
+        Next
         Assert.False(File.Exists(InDir("mscript.sql")) OrElse File.Exists(InDir("sscript.sql")))
         Assert.Equal("0,1,2,3,4,5,6,1.0.0,0000,", Started())
     End Sub
