@@ -130,9 +130,9 @@ Public Class UpdaterTests
     Public Sub FirstInstallRunsTheScriptsThroughAdodbIntoTheDatabase(sqlType As String, dbs As String)
         File.WriteAllText(InDir("Configuration/Settings.xml"), File.ReadAllText(InDir("Configuration/Settings.xml")).Replace("<SQLType>1</SQLType>", "<SQLType>" & sqlType & "</SQLType>"))
         Dim script As String = String.Join(vbCrLf, {
-            "ALTER TABLE T070VerInf ADD before_check_date NVARCHAR(8) NULL", "GO",
+            "ALTER TABLE T070VerInf ADD renkei_ver NVARCHAR(20) NULL", "GO",
             "INSERT INTO T070MsgMst (message_id, message_nm, message_kbn)", "VALUES (N'I0742010301', N'初回のメッセージ', N'I')", "GO",
-            "UPDATE T070VerInf SET before_check_date = '20240101' WHERE ver_sbt = '06'", "  go ",
+            "UPDATE T070VerInf SET renkei_ver = '1.0.0' WHERE ver_sbt = '06'", "  go ",
             "QUIT", "DELETE FROM T070MsgMst", "GO"})
         Stage("1.0.0", "mscript.sql", script, "mscript01.sql", script, "mscript02.sql", script, "mscript03.sql", script, "sscript.sql", script)
 
@@ -140,7 +140,7 @@ Public Class UpdaterTests
 
         For Each db In dbs.Split(","c)
             Assert.Equal("初回のメッセージ", Query(db, "SELECT message_nm FROM T070MsgMst WHERE message_id = 'I0742010301'").Rows(0)(0))
-            Assert.Equal("20240101", Query(db, "SELECT before_check_date FROM T070VerInf WHERE ver_sbt = '06'").Rows(0)(0))
+            Assert.Equal("1.0.0", Query(db, "SELECT renkei_ver FROM T070VerInf WHERE ver_sbt = '06'").Rows(0)(0))
             Assert.Empty(Query(db, "SELECT * FROM T070MsgMst WHERE message_id = 'Z9999999999'").Rows)
         Next
         Assert.False(File.Exists(InDir("mscript.sql")) OrElse File.Exists(InDir("sscript.sql")))
