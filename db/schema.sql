@@ -725,8 +725,9 @@ CREATE TABLE T070MstCndCaptur (
 
 -- ==== 012, 015, 018 versions and repair; 016 tracking numbers; 017 import lists ====
 CREATE TABLE T070VerInf (
-  ver_sbt TEXT PRIMARY KEY, download_ver TEXT, update_ver TEXT, before_check_date TEXT);
-INSERT INTO T070VerInf VALUES ('01', '19700101090000', '19700101090000', '19700101090000');
+  ver_sbt TEXT PRIMARY KEY, download_ver TEXT, update_ver TEXT, before_check_date TEXT, com_member_id TEXT);
+INSERT INTO T070VerInf VALUES ('01', '19700101090000', '19700101090000', '19700101090000', '0000000001'),
+  ('06', '1.0.0', '1.0.0', NULL, '0000000001');
 CREATE TABLE T070MemberFarPdtDic (
   com_member_id TEXT, com_pc_id TEXT, kamotsushohin_cd TEXT, far_ptn_num TEXT, toroku_ymd DATETIME,
   koshin_ymd DATETIME, koshin_login_user_id CHAR(30));
