@@ -1,6 +1,5 @@
 Option Explicit On
 
-Imports Priralor.Connection
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Utility
 
 ''' <summary>
