@@ -99,7 +99,7 @@ Public Class FeeTests
     <Fact>
     Public Sub ParcelChargeAddsSurchargesTakesDiscountAndCodFeeAndTax()
         Dim pak As New cPAKSUM()
-        ' Chilled-frozen (30: 220, tax inside), security registered (31: 100 on the fare), carry-in
+        ' Frozen (30: 220, tax inside), security registered (31: 100 on the fare), carry-in
         ' discount code 1000000 (120, tax inside), COD of 12000 in cash: the bracket at or above it.
         Dim r = Parcel(pak, "s_horei_sbt=1", "s_kakitome_security_sbt=2", "s_sashidashi_kbn=1", "s_daibiki_sbt=1", "i_daibiki_shinadai_kingaku=12000")
         pak.close()
