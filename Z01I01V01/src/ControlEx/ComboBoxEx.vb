@@ -1,0 +1,9 @@
+' Home of the name Priralor.Connection.ControlEx.ComboBoxEx, which 002 and 010 cast the
+' framework's DropDown to. Controls.DropDown derives from it.
+Namespace Global.Priralor.Connection.ControlEx
+
+    Public Class ComboBoxEx
+        Inherits System.Windows.Forms.ComboBox
+    End Class
+
+End Namespace
