@@ -101,3 +101,10 @@ INSERT INTO T070MsgMst (message_id, message_nm, message_kbn) VALUES
   ('I0742010211', '{0}を選択してください。', 'I'),
   ('I0742010215', '単位を変更したため、重量を換算しました。', 'I'),
   ('I0742010216', '入力済みの記事を記事マスタの内容で置き換えます。よろしいですか？', 'I');
+
+-- ==== framework forms and controls (Z01I01V01 Forms/Controls) ====
+-- グリッド表示列設定: the user's column layout per form and grid, applied by FlexGridEx.SortByTable.
+CREATE TABLE T070WrkGridSort (
+  com_member_id TEXT, com_pc_id TEXT, login_user_id TEXT, form_id TEXT, grid_nm TEXT, col_nm TEXT,
+  sort_seq INT DEFAULT 0, disp_flg TEXT DEFAULT '1', col_width INT DEFAULT 0,
+  PRIMARY KEY (com_member_id, com_pc_id, login_user_id, form_id, grid_nm, col_nm));

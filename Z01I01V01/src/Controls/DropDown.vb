@@ -4,10 +4,11 @@ Namespace Controls
 
     ''' <summary>
     ''' Drop-down list of the screens. SetItems fills it with given DropDownItems, or with the codes of
-    ''' T070CodMst whose syscode1 is KBN_NAME (code_no as value, code_nm as text), optionally with a
-    ''' blank first entry and an SQL condition appended to the WHERE clause ("AND code_no &lt;&gt; '2'",
-    ''' "OR syscode1 = '...'"). SetItems orders the codes by code_no, SetItems_SysCodSort by the
-    ''' master's sort order. Value is the selected value (the text when nothing is bound).
+    ''' T070CodMst whose syscode1 is KBN_NAME and that are not deleted (code_no as value, code_nm as
+    ''' text), optionally with a blank first entry and an SQL condition joined to the syscode1 test
+    ''' ("AND code_no &lt;&gt; '2'", "OR syscode1 = '...'"). SetItems orders the codes by code_no,
+    ''' SetItems_SysCodSort by the master's sort order. Value is the selected value (the text when
+    ''' nothing is bound).
     ''' </summary>
     Public Class DropDown
         Inherits Global.Priralor.Connection.ControlEx.ComboBoxEx
@@ -73,12 +74,9 @@ Namespace Controls
             Dim items As New DropDownItems
             If hasEmpty Then items.Add(String.Empty, String.Empty)
 
-            Dim table As New DataTable
-            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(
-                    "SELECT code_no, code_nm FROM T070CodMst WHERE syscode1 = :kbn_name " & condition & " ORDER BY " & orderBy)
-                query.SetString("kbn_name", KBN_NAME)
-                query.Fill(table)
-            End Using
+            Dim table As DataTable = Entity.EntityQuery.Fill(
+                "SELECT code_no, code_nm FROM T070CodMst WHERE (RTRIM(syscode1) = RTRIM(:kbn_name) " & condition & ")" &
+                " AND del_kbn = '0' ORDER BY " & orderBy, "kbn_name", KBN_NAME)
             For Each row As DataRow In table.Rows
                 items.Add(DBHelper.GetString(row("code_no")).Trim(), DBHelper.GetString(row("code_nm")))
             Next

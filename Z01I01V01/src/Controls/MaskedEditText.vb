@@ -1,11 +1,9 @@
-Imports System.ComponentModel
-
 Namespace Controls
 
     ''' <summary>Masked input (postal codes); Value is the text with prompts and literals as TextMaskFormat gives it.</summary>
     Public Class MaskedEditText
         Inherits Controls.MaskedTextBox
-        Implements IControlEx, ISupportInitialize
+        Implements IControlEx
 
         Public ReadOnly Property Id As String = Guid.NewGuid().ToString() Implements IControlEx.Id
         Public Property Group As GroupKey Implements IControlEx.Group
@@ -38,12 +36,6 @@ Namespace Controls
         Protected Overrides Sub OnLeave(e As EventArgs)
             If Not BgColor.IsEmpty Then Me.BackColor = BgColor
             MyBase.OnLeave(e)
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
     End Class

@@ -5,13 +5,13 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 Namespace Forms
 
     ''' <summary>
-    ''' Base of the list screens: a header with the program name, member, group and user above a
-    ''' function-key bar. The bar's buttons come from Configuration/FunctionKeys.xml, the entry of the
-    ''' form's FormID (set in Initialize), in rows of FncCount buttons. A button, or its function key,
-    ''' runs the Public Sub of the form its entry names. SetButtonEnable finds a button by the caption
-    ''' of its entry, also while ChangeGomiButton(True) shows the trash-mode captions. The toggle
-    ''' state of the screen is restored after load (SetToggleStatus) and saved on closing
-    ''' (SaveToggleStatus).
+    ''' Base of the list screens: a header with the program name, member, group and user (as
+    ''' Initialize sets them) above a function-key bar. The bar's buttons come from
+    ''' Configuration/FunctionKeys.xml, the entry of the form's FormID (set in Initialize), in rows of
+    ''' FncCount buttons. A button, or its function key, runs the Public Sub of the form its entry
+    ''' names. SetButtonEnable finds a button by the caption of its entry, also while
+    ''' ChangeGomiButton(True) shows the trash-mode captions. The toggle state of the screen is
+    ''' restored after load (SetToggleStatus) and saved on closing (SaveToggleStatus).
     ''' </summary>
     Public Class BaseForm
         Inherits BaseSubForm
@@ -24,9 +24,6 @@ Namespace Forms
         Private ReadOnly lblGroup As New Label With {.AutoSize = True, .Location = New Point(28, 79)}
         Private ReadOnly lblUser As New Label With {.AutoSize = True, .Location = New Point(28, 103)}
         Private ReadOnly m_FunctionButtons As New List(Of FunctionButton)
-        Private _member As String
-        Private _groupID As String
-        Private _userID As String
 
         Public Sub New()
             Me.KeyPreview = True
@@ -41,46 +38,16 @@ Namespace Forms
         Public Property FncCount As Integer = 12
 
         Public Property ProgramName As String
-            Get
-                Return lblProgramName.Text
-            End Get
-            Set(value As String)
-                lblProgramName.Text = value
-            End Set
-        End Property
-
         Public Property Member As String
-            Get
-                Return _member
-            End Get
-            Set(value As String)
-                _member = value
-                lblMember.Text = "会員ID：" & value
-            End Set
-        End Property
-
         Public Property GroupID As String
-            Get
-                Return _groupID
-            End Get
-            Set(value As String)
-                _groupID = value
-                lblGroup.Text = "グループ：" & value
-            End Set
-        End Property
-
         Public Property UserID As String
-            Get
-                Return _userID
-            End Get
-            Set(value As String)
-                _userID = value
-                lblUser.Text = "ユーザー：" & value
-            End Set
-        End Property
 
         Protected Overrides Sub InitializeForm()
             MyBase.InitializeForm()
+            lblProgramName.Text = ProgramName
+            lblMember.Text = "会員ID：" & Member
+            lblGroup.Text = "グループ：" & GroupID
+            lblUser.Text = "ユーザー：" & UserID
             CreateFunctionButtons()
         End Sub
 
