@@ -741,6 +741,7 @@ CREATE TABLE T070ImpListHeader (
   com_member_id TEXT, com_pc_id TEXT, imp_no TEXT, data_nm TEXT, file_path TEXT, imp_cnt INT, err_cnt INT, imp_ymd DATETIME);
 CREATE TABLE T070ImpListBody (
   imp_no TEXT, row_no INT, kanri_no TEXT, err_msg TEXT);
+
 -- ==== framework forms and controls (Z01I01V01 Forms/Controls) ====
 -- グリッド表示列設定: the user's column layout per form and grid, applied by FlexGridEx.SortByTable.
 CREATE TABLE T070WrkGridSort (
