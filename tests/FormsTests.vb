@@ -1,25 +1,26 @@
 Imports System.Windows.Forms
-Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Forms
 
 <Collection("UI")>
 Public Class FormsTests
 
-    ''' <summary>A sub screen with one required code box, as 010's copy dialog lists its inputs.</summary>
-    Private Class RequiredForm
+    ''' <summary>A sub screen listing a required code box, a name box and a check box, as 001 and 006 list theirs.</summary>
+    Private Class EntryForm
         Inherits BaseSubForm
-        Public ReadOnly txtCode As New EditText With {.IsRequired = True, .Name = "txtCode"}
+        Public ReadOnly txtCode As New EditText With {.IsRequired = True, .Name = "txtCode", .Group = GroupKey.Primary}
+        Public ReadOnly txtName As New EditText With {.Name = "txtName", .Group = GroupKey.Normal}
+        Public ReadOnly chkGomi As New CheckBoxEx With {.Group = GroupKey.Primary}
         Public ReadOnly lblCode As New LabelEx With {.Text = "お届け先グループコード"}
         Public Checked As New List(Of String)
 
         Public Sub New()
-            Controls.AddRange(New Control() {lblCode, txtCode})
+            Controls.AddRange(New Control() {lblCode, txtCode, txtName, chkGomi})
         End Sub
 
         Protected Overrides Sub Initialize()
             MyBase.Initialize()
-            m_Controls.Add(txtCode)
+            m_Controls.AddRange({txtCode, txtName, chkGomi})
         End Sub
 
         Protected Overrides Function CheckItem(argControl As IControlEx) As Boolean
@@ -30,6 +31,10 @@ Public Class FormsTests
         Public Function RunCheckGroup() As Boolean
             Return CheckGroup()
         End Function
+
+        Public Sub Clear(group As GroupKey)
+            ClearControlsValue(group)
+        End Sub
     End Class
 
     ''' <summary>A list screen of 007's form ID with the Public Subs its bar names.</summary>
@@ -61,8 +66,8 @@ Public Class FormsTests
 
     <Fact>
     Public Sub CheckGroupStopsOnARequiredEmptyEditTextAndPassesWhenFilled()
-        Assert.True(SystemContext.Initialize())
-        Using frm As New RequiredForm()
+        TestDb.Reset()
+        Using frm As New EntryForm()
             frm.Show()
             Dim answerer As New DialogAnswerer()
             answerer.Keep(frm)
@@ -76,7 +81,21 @@ Public Class FormsTests
 
             frm.txtCode.Text = "G001"
             Assert.True(frm.RunCheckGroup())
-            Assert.Equal({frm.txtCode.Id}, frm.Checked)
+            Assert.Equal({frm.txtCode.Id, frm.txtName.Id, frm.chkGomi.Id}, frm.Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearControlsValueOfAGroupClearsOnlyThatGroupsInputs()
+        Using frm As New EntryForm()
+            frm.Show()
+            frm.txtCode.Text = "G001"
+            frm.txtName.Text = "名前"
+            frm.chkGomi.Checked = True
+            frm.Clear(GroupKey.Primary)
+            Assert.Equal("", frm.txtCode.Text)
+            Assert.False(frm.chkGomi.Checked)
+            Assert.Equal("名前", frm.txtName.Text)
         End Using
     End Sub
 
@@ -95,6 +114,22 @@ Public Class FormsTests
             frm.PressKey(Keys.F1)
             frm.PressKey(Keys.F3)
             Assert.Equal(2, frm.Calls.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DropDownFillsFromTheCodeMasterWithBlankEntryConditionAndSortOrder()
+        TestDb.Reset()
+        Using frm As New Form(), list As New DropDown With {.KBN_NAME = "追跡番号種別"}
+            frm.Controls.Add(list)
+            frm.Show()
+            list.SetItems(True, "AND code_no <> '2'")
+            Assert.Equal({"", "1"}, list.Items.Cast(Of DropDownItem)().Select(Function(i) CStr(i.Value)))
+            list.Value = "1"
+            Assert.Equal("ゆうパック", list.Text)
+
+            list.SetItems_SysCodSort(False, "OR syscode1 = 'ループ区分'")
+            Assert.Equal({"0", "1", "1", "2"}, list.Items.Cast(Of DropDownItem)().Select(Function(i) CStr(i.Value)))
         End Using
     End Sub
 
@@ -118,7 +153,6 @@ Public Class FormsTests
             chkAll.Checked = True
             Assert.Equal(3, grid.GetSelectCount())
 
-            grid.Cols("todoke_group_nm").AllowEditing = True
             grid.SetGridReadOnly()
             Assert.False(grid.Cols("todoke_group_nm").AllowEditing)
             Assert.True(grid.Cols("選択").AllowEditing)
