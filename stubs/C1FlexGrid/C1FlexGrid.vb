@@ -21,7 +21,9 @@
 '                          anyway); stored True/False, read back as whatever the DataColumn holds
 '   An optional line "Fixed|<count>|<width>" sets the fixed column: count 1 (default) or 0 (no
 '   fixed column, grid column 0 is then the first data column) and its width (default 20).
-'   Blank lines are skipped. Example (009: kiji_cd is grid column 6):
+'   Blank lines are skipped. Drop-down lists (DataMap) and ellipsis buttons (ComboList "...") are
+'   set by the code, not here; a column carrying either must not be readonly, or the list or
+'   button is not offered. Example (009: kiji_cd is grid column 6):
 '     Fixed|1|20
 '     選択|選択|40|check
 '     com_member_id|||hidden readonly
@@ -602,9 +604,10 @@ Public Class C1FlexGrid
     ''' <summary>Closes the list, storing the picked value's key unless cancelled, and raises AfterEdit.</summary>
     Private Sub CloseMapList(ByVal store As Boolean)
         If Not m_MapList.Visible Then Return
+        Dim hadFocus As Boolean = m_MapList.Focused
         m_MapList.Visible = False
         If store AndAlso m_MapList.SelectedIndex >= 0 Then StoreEdit(m_MapCell.Y, m_MapCell.X, m_MapKeys(m_MapList.SelectedIndex))
-        Focus()
+        If hadFocus Then Focus()
         RaiseEvent AfterEdit(Me, New RowColEventArgs(m_MapCell.Y + m_Rows.Fixed, m_MapCell.X + m_Cols.Fixed))
     End Sub
 
