@@ -790,3 +790,9 @@ CREATE TABLE T999ZIPSUM (
   yubin_kbn TEXT, haiten_area TEXT, jyuryo INTEGER, RcdAplSttYmd TEXT, RcdAplTmtYmd TEXT,
   kihon_kin INTEGER, kihon_gaku INTEGER, kihon_warimasi INTEGER, option_gaku INTEGER,
   option_warimasi INTEGER, jyogen_gaku INTEGER, option_waribiki INTEGER, Delete_kbn TEXT DEFAULT '0');
+-- ==== framework forms and controls (Z01I01V01 Forms/Controls) ====
+-- グリッド表示列設定: the user's column layout per form and grid, applied by FlexGridEx.SortByTable.
+CREATE TABLE T070WrkGridSort (
+  com_member_id TEXT, com_pc_id TEXT, login_user_id TEXT, form_id TEXT, grid_nm TEXT, col_nm TEXT,
+  sort_seq INT DEFAULT 0, disp_flg TEXT DEFAULT '1', col_width INT DEFAULT 0,
+  PRIMARY KEY (com_member_id, com_pc_id, login_user_id, form_id, grid_nm, col_nm));
