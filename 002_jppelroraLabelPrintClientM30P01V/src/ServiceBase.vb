@@ -30,6 +30,11 @@ Public Class ServiceBase
     Public Const YUPACK_SYUKASAKI_SYOSEI As String = "05"
     Public Const YUBIAN_SYUKASAKI_SYOSEI As String = "06"
     Public Const YUPACK_SHITEN_SYOSEI As String = "07"
+
+    ''' <summary>SetCursor の位置（1 以外は末尾）</summary>
+    Public Enum eCursorPosition
+        Eol = 2
+    End Enum
 #End Region
 
 

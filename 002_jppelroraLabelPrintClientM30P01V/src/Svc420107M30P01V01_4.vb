@@ -291,7 +291,7 @@ Public Class Svc420107M30P01V01_4 '※変更
         End With
     End Sub
     ''' <summary>機能: クリア</summary>
-    Public Sub ClearView()
+    Public Overloads Sub ClearView()
         ClearView(m_form.TabPage1.Controls)
         ClearTemplateView(m_form.TabPage2.Controls)
         m_form.Ucl420107M30P01V01_Value_07_031.ClearView()
@@ -1095,7 +1095,7 @@ Public Class Svc420107M30P01V01_4 '※変更
 
     ''' <summary>機能: テンプレート登録</summary>
     ''' <returns>True:正常終了 False:異常終了</returns>
-    Public Function InsertData() As Boolean
+    Public Overloads Function InsertData() As Boolean
         '画面データ設定(明細クラス作成)
         Dim objData As T070DTplpcPlnTrxHer.HeadRow = GetData() '※変更
         ' The form data is gathered before the settings, and both go into one insert call.
@@ -1109,7 +1109,7 @@ Public Class Svc420107M30P01V01_4 '※変更
     ''' <summary> 更新データ処理 </summary>
     ''' <returns> </returns>
     ''' <remarks> </remarks>
-    Public Function UpdateData() As Boolean
+    Public Overloads Function UpdateData() As Boolean
         '画面データ設定(明細クラス作成)
         Dim objData As T070DTplpcPlnTrxHer.HeadRow = GetData() '※変更
         Dim objSetting As T070TplDpcPlnTrxCnf.SettingRow = GetFormSetting() '※変更
@@ -1123,7 +1123,7 @@ Public Class Svc420107M30P01V01_4 '※変更
     ''' <summary> 削除データ処理 </summary>
     ''' <returns> </returns>
     ''' <remarks> </remarks>
-    Public Function DeleteData() As Boolean
+    Public Overloads Function DeleteData() As Boolean
         Dim strTemplate As String = DBHelper.GetString(m_form.cmbTemplate.SelectedValue)
         Dim blnRet As Boolean = DeleteData(strTemplate)
         Return blnRet
