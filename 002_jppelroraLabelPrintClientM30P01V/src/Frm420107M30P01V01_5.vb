@@ -5,7 +5,7 @@ Imports jp.pelrora.LabelPrintClient.M08P01V01
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Frm420107M30P01V01_5
-    Inherits jp.pelrora.LabelPrintClient.Z01I01V01.Forms.BaseTempForm
+    Inherits BaseTempForm
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _

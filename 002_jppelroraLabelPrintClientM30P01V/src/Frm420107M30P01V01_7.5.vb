@@ -7,7 +7,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 Imports Priralor.Connection
 
 Partial Public Class Frm420107M30P01V01_7
-    Inherits Z01I01V01.BaseTempForm
+    Inherits BaseTempForm
 
 #Region " Original Code "
 

@@ -1,5 +1,5 @@
 Partial Public Class Frm420107M30P01V01_7
-    Inherits jp.pelrora.LabelPrintClient.Z01I01V01.BaseTempForm
+    Inherits BaseTempForm
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  

@@ -75,34 +75,17 @@ Namespace Entity
         ''' argKbn "1": ログイン中の会員・PC のテンプレート（呼び出しはこの値だけ）。argEntryType: 画面の種別 "01".."07"。
         ''' </summary>
         Public Shared Function GetTemplateList(ByVal argKbn As String, ByVal argEntryType As String) As DataTable
-            Dim sql As New StringBuilder
-            sql.AppendLine("SELECT tpl_nm AS DISPLAY_MEMBER, tpl_id AS VALUE_MEMBER")
-            sql.AppendLine("FROM T070DTplpcPlnTrxHer_1")
-            sql.AppendLine("WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id")
-            sql.AppendLine("AND entry_type = :entry_type")
-            sql.AppendLine("ORDER BY tpl_id")
-            Dim dt As New DataTable
-            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(sql.ToString())
-                query.SetString("com_member_id", SystemContext.ComMemberID)
-                query.SetString("com_pc_id", SystemContext.ComPcID)
-                query.SetString("entry_type", argEntryType)
-                query.Fill(dt)
-            End Using
-            Return dt
+            Return EntityQuery.Fill( _
+                "SELECT tpl_nm AS DISPLAY_MEMBER, tpl_id AS VALUE_MEMBER FROM T070DTplpcPlnTrxHer_1" & _
+                " WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND entry_type = :entry_type ORDER BY tpl_id", _
+                "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID, "entry_type", argEntryType)
         End Function
 
         ''' <summary>テンプレートヘッダー（_1）の 1 行。無ければ Nothing。</summary>
         Public Shared Function FindByPrimaryKey(ByVal argComMemberId As String, ByVal argComPcId As String, ByVal argTplId As String) As DataRow
-            Dim dt As New DataTable
-            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery( _
-                "SELECT * FROM T070DTplpcPlnTrxHer_1 WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND tpl_id = :tpl_id")
-                query.SetString("com_member_id", argComMemberId)
-                query.SetString("com_pc_id", argComPcId)
-                query.SetString("tpl_id", argTplId)
-                query.Fill(dt)
-            End Using
-            If dt.Rows.Count = 0 Then Return Nothing
-            Return dt.Rows(0)
+            Return EntityQuery.FirstRow( _
+                "SELECT * FROM T070DTplpcPlnTrxHer_1 WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND tpl_id = :tpl_id", _
+                "com_member_id", argComMemberId, "com_pc_id", argComPcId, "tpl_id", argTplId)
         End Function
 
         ''' <summary>

@@ -1,4 +1,3 @@
-Imports Priralor.Connection
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 
 Namespace Entity
@@ -13,14 +12,9 @@ Namespace Entity
 
         ''' <summary>ログイン中の会員・PC の連携の行</summary>
         Public Shared Function GetT070MemberBchShpLnkageDicData() As DataTable
-            Dim dt As New DataTable
-            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery( _
-                "SELECT * FROM T070MemberBchShpLnkageDic WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id ORDER BY lin_shop_cop_cd, lin_shop_cd")
-                query.SetString("com_member_id", SystemContext.ComMemberID)
-                query.SetString("com_pc_id", SystemContext.ComPcID)
-                query.Fill(dt)
-            End Using
-            Return dt
+            Return EntityQuery.Fill( _
+                "SELECT * FROM T070MemberBchShpLnkageDic WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id ORDER BY lin_shop_cop_cd, lin_shop_cd", _
+                "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID)
         End Function
 
     End Class

@@ -1,4 +1,3 @@
-Imports System.Text
 Imports Priralor.Connection
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 
@@ -26,19 +25,15 @@ Namespace Entity
         End Function
 
         Private Shared Function SelectList(ByVal argMotoSakiKbn As String, ByVal argBlank As Boolean) As DataTable
-            Dim sql As New StringBuilder
-            sql.AppendLine("SELECT lnk_com_member_id, lnk_com_pc_id, lnk_login_user_id, lnk_member_nm AS DISPLAY_MEMBER")
-            sql.AppendLine("FROM T070MemberHndlngPlcLnkageDic")
-            sql.AppendLine("WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id")
-            If argMotoSakiKbn IsNot Nothing Then sql.AppendLine(" AND moto_saki_kbn = :moto_saki_kbn")
-            sql.AppendLine("ORDER BY lnk_com_member_id, lnk_com_pc_id, lnk_login_user_id")
-            Dim dt As New DataTable
-            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(sql.ToString())
-                query.SetString("com_member_id", SystemContext.ComMemberID)
-                query.SetString("com_pc_id", SystemContext.ComPcID)
-                If argMotoSakiKbn IsNot Nothing Then query.SetString("moto_saki_kbn", argMotoSakiKbn)
-                query.Fill(dt)
-            End Using
+            Dim sql As String = "SELECT lnk_com_member_id, lnk_com_pc_id, lnk_login_user_id, lnk_member_nm AS DISPLAY_MEMBER" & _
+                " FROM T070MemberHndlngPlcLnkageDic WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id"
+            Dim dt As DataTable
+            If argMotoSakiKbn Is Nothing Then
+                dt = EntityQuery.Fill(sql, "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID)
+            Else
+                dt = EntityQuery.Fill(sql & " AND moto_saki_kbn = :moto_saki_kbn ORDER BY lnk_com_member_id, lnk_com_pc_id, lnk_login_user_id", _
+                                      "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID, "moto_saki_kbn", argMotoSakiKbn)
+            End If
             Dim list As New DataTable
             list.Columns.Add("VALUE_MEMBER", GetType(String))
             list.Columns.Add("DISPLAY_MEMBER", GetType(String))

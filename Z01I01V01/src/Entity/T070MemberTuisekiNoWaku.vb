@@ -1,4 +1,3 @@
-Imports Priralor.Connection
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 
 Namespace Entity
@@ -8,17 +7,11 @@ Namespace Entity
 
         ''' <summary>ログイン中の会員・PC の、ID区分 argShikibetsuCd・商品コード argShohinCd の枠（列 tsuiseki_no_kosu）</summary>
         Public Shared Function SelectRecord(ByVal argShikibetsuCd As String, ByVal argShohinCd As String) As DataTable
-            Dim dt As New DataTable
-            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery( _
+            Return EntityQuery.Fill( _
                 "SELECT * FROM T070MemberTuisekiNoWaku WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id" & _
-                " AND shikibetsu_cd = :shikibetsu_cd AND shohin_cd = :shohin_cd")
-                query.SetString("com_member_id", SystemContext.ComMemberID)
-                query.SetString("com_pc_id", SystemContext.ComPcID)
-                query.SetString("shikibetsu_cd", argShikibetsuCd)
-                query.SetString("shohin_cd", argShohinCd)
-                query.Fill(dt)
-            End Using
-            Return dt
+                " AND shikibetsu_cd = :shikibetsu_cd AND shohin_cd = :shohin_cd", _
+                "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID, _
+                "shikibetsu_cd", argShikibetsuCd, "shohin_cd", argShohinCd)
         End Function
 
     End Class

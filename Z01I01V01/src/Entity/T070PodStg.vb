@@ -1,4 +1,3 @@
-Imports Priralor.Connection
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 
 Namespace Entity
@@ -8,14 +7,8 @@ Namespace Entity
 
         ''' <summary>ログイン中の会員・PC の設定行</summary>
         Public Shared Function GetPodStgList() As DataTable
-            Dim dt As New DataTable
-            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery( _
-                "SELECT * FROM T070PodStg WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id")
-                query.SetString("com_member_id", SystemContext.ComMemberID)
-                query.SetString("com_pc_id", SystemContext.ComPcID)
-                query.Fill(dt)
-            End Using
-            Return dt
+            Return EntityQuery.Fill("SELECT * FROM T070PodStg WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id", _
+                                    "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID)
         End Function
 
     End Class

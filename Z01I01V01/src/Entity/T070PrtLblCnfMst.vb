@@ -1,4 +1,3 @@
-Imports System.Text
 Imports Priralor.Connection
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 
@@ -25,23 +24,17 @@ Namespace Entity
         ''' </summary>
         Public Shared Function SelectPrintNoDropDownItems(Optional ByVal argData As T070DpcPlnTrxHer.T070DpcPlnTrxData = Nothing) As DataTable
             If m_PrintNoData Is Nothing Then
-                Dim sql As New StringBuilder
-                sql.AppendLine("SELECT RH.comprint_no, stg.constant01 AS report_type_nm")
-                sql.AppendLine(" ,RH.convenience_uketori_kbn, RH.ittai_picking_kbn, RH.ittai_paid_kbn, RH.yobi5_kbn, RH.yobi9_kbn")
-                sql.AppendLine("FROM T070PrtLblCnfMst AS RH")
-                sql.AppendLine("LEFT JOIN T070SigStgMst AS stg ON (stg.sys_code_id = '46' AND stg.code_no = RH.yobi1_kbn)")
-                sql.AppendLine("WHERE RH.com_member_id = :com_member_id AND RH.com_pc_id = :com_pc_id")
-                sql.AppendLine(" AND RH.login_group_id = :login_group_id AND RH.login_user_id = :login_user_id")
-                sql.AppendLine(" AND RH.comprint_eda_no = 0 AND RH.use_kbn = '1'")
-                sql.AppendLine("ORDER BY RH.comprint_no")
-                Dim dt As New DataTable
-                Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(sql.ToString())
-                    query.SetString("com_member_id", SystemContext.ComMemberID)
-                    query.SetString("com_pc_id", SystemContext.ComPcID)
-                    query.SetString("login_group_id", SystemContext.LoginGroupID)
-                    query.SetString("login_user_id", SystemContext.LoginUserID)
-                    query.Fill(dt)
-                End Using
+                Dim dt As DataTable = EntityQuery.Fill( _
+                    "SELECT RH.comprint_no, stg.constant01 AS report_type_nm" & _
+                    " ,RH.convenience_uketori_kbn, RH.ittai_picking_kbn, RH.ittai_paid_kbn, RH.yobi5_kbn, RH.yobi9_kbn" & _
+                    " FROM T070PrtLblCnfMst AS RH" & _
+                    " LEFT JOIN T070SigStgMst AS stg ON (stg.sys_code_id = '46' AND stg.code_no = RH.yobi1_kbn)" & _
+                    " WHERE RH.com_member_id = :com_member_id AND RH.com_pc_id = :com_pc_id" & _
+                    " AND RH.login_group_id = :login_group_id AND RH.login_user_id = :login_user_id" & _
+                    " AND RH.comprint_eda_no = 0 AND RH.use_kbn = '1'" & _
+                    " ORDER BY RH.comprint_no", _
+                    "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID, _
+                    "login_group_id", SystemContext.LoginGroupID, "login_user_id", SystemContext.LoginUserID)
                 m_PrintNoData = dt
             End If
             Return m_PrintNoData.Copy()
