@@ -358,6 +358,7 @@ CREATE TABLE T070DTplpcPlnTrxHer_1 (
   todoke_mail1_adr TEXT, todoke_mail1_sbt TEXT, todoke_mail2_adr TEXT, todoke_mail2_sbt TEXT,
   todoke_saihaitatsumail_kbn TEXT, tsuiseki_no TEXT, uketsuke_ymd TEXT, yubin_sbt TEXT,
   PRIMARY KEY (com_member_id, com_pc_id, tpl_id));
+INSERT INTO T070DTplpcPlnTrxHer_1 (com_member_id, com_pc_id, tpl_id, tpl_nm, entry_type) VALUES ('0000000001', '001', 1, '標準テンプレート（詳細 郵便）', '04'), ('0000000001', '001', 2, '標準テンプレート（出荷先発行 郵便）', '06');
 CREATE TABLE T070DTplpcPlnTrxHer_2 (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, binrui_kbn TEXT, club_honsu INT, free_biko01 TEXT,
   free_biko02 TEXT, free_biko03 TEXT, free_biko04 TEXT, free_biko05 TEXT, free_biko06 TEXT, free_biko07 TEXT,
@@ -378,6 +379,7 @@ CREATE TABLE T070DTplpcPlnTrxHer_2 (
   syuka_kokyakukana2_kn TEXT, syuka_renkei_kbn TEXT, waremono_kbn TEXT, yupack_doitsuwari_kbn TEXT,
   yupack_fukusuwari_kbn TEXT, yupack_oufukuwari_kbn TEXT, yupack_seisakuwari_kbn TEXT,
   yupack_suryowari_kbn TEXT, yuso_kosu INT, PRIMARY KEY (com_member_id, com_pc_id, tpl_id));
+INSERT INTO T070DTplpcPlnTrxHer_2 (com_member_id, com_pc_id, tpl_id) VALUES ('0000000001', '001', 1), ('0000000001', '001', 2);
 CREATE TABLE T070DTplpcPlnTrxHer_3 (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, chakuunchin_cd TEXT, chitai_kbn TEXT, chosei_amn DECIMAL,
   comgyoshu_kbn TEXT, cvs_cvs_cd TEXT, cvs_gyosya_cd TEXT, cvs_hanbetsu_cd TEXT, cvs_tenpo_cd TEXT,
@@ -408,6 +410,7 @@ CREATE TABLE T070DTplpcPlnTrxHer_3 (
   unchin_siyo_kbn TEXT, unchincalc_ymd DATETIME, unchinshohizei_amn DECIMAL, waribiki_amn DECIMAL,
   warimashi_amn DECIMAL, yoyakumake_ymd DATETIME, yumail_spsiyo_kbn TEXT, yuubinsyokei_amn DECIMAL,
   zip_error_kbn TEXT, PRIMARY KEY (com_member_id, com_pc_id, tpl_id));
+INSERT INTO T070DTplpcPlnTrxHer_3 (com_member_id, com_pc_id, tpl_id) VALUES ('0000000001', '001', 1), ('0000000001', '001', 2);
 CREATE TABLE T070TplDpcPlnTrxBDw (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, meisai_no INT, entry_type TEXT, koshin_login_group_id TEXT,
   koshin_login_user_id TEXT, koshin_ymd DATETIME, shohin_biko01 TEXT, shohin_biko02 TEXT, shohin_biko03 TEXT,
@@ -469,6 +472,7 @@ CREATE TABLE T070TplDpcPlnTrxCnf_1 (
   yupack_doitsuwari_kbn TEXT, yupack_fukusuwari_kbn TEXT, yupack_oufukuwari_kbn TEXT,
   yupack_seisakuwari_kbn TEXT, yupack_suryowari_kbn TEXT, yuso_kosu INT, yuubinsyokei_amn DECIMAL,
   zip_error_kbn TEXT, PRIMARY KEY (com_member_id, com_pc_id, tpl_id));
+INSERT INTO T070TplDpcPlnTrxCnf_1 (com_member_id, com_pc_id, tpl_id, tpl_nm, entry_type) VALUES ('0000000001', '001', 1, '標準テンプレート（詳細 郵便）', '04'), ('0000000001', '001', 2, '標準テンプレート（出荷先発行 郵便）', '06');
 CREATE TABLE T070TplDpcPlnTrxCnf_2 (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, cvs_cvs_cd TEXT, cvs_gyosya_cd TEXT, cvs_hanbetsu_cd TEXT,
   cvs_tenpo_cd TEXT, daibikisokin_sagyo_ymd DATETIME, del_kbn TEXT, field_yobi01 TEXT, field_yobi02 TEXT,
@@ -492,8 +496,11 @@ CREATE TABLE T070TplDpcPlnTrxCnf_2 (
   trans_shohin_jyuryo DECIMAL, trans_sokosu_suryo DECIMAL, trans_songaiyosyo_amn DECIMAL,
   unchin_siyo_kbn TEXT, unchincalc_ymd DATETIME, yoyakumake_ymd DATETIME, yumail_spsiyo_kbn TEXT,
   PRIMARY KEY (com_member_id, com_pc_id, tpl_id));
+INSERT INTO T070TplDpcPlnTrxCnf_2 (com_member_id, com_pc_id, tpl_id) VALUES ('0000000001', '001', 1), ('0000000001', '001', 2);
 CREATE TABLE T070DTplCnf (
   template_no TEXT, template_nm TEXT, PRIMARY KEY (template_no));
+-- 標準テンプレート (template_no = tpl_id of a standard template; 削除できない)
+INSERT INTO T070DTplCnf VALUES ('1', '標準テンプレート（詳細 郵便）'), ('2', '標準テンプレート（出荷先発行 郵便）');
 
 -- ==== shipments (T070DpcPlnTrxHer_1/_2/_3 and details T070DpcPlnTrxBDw; 002, 008, 015, 017) ====
 CREATE TABLE T070DpcPlnTrxHer_1 (

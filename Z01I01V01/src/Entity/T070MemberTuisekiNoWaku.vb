@@ -9,7 +9,7 @@ Namespace Entity
         Public Shared Function SelectRecord(ByVal argShikibetsuCd As String, ByVal argShohinCd As String) As DataTable
             Return EntityQuery.Fill( _
                 "SELECT * FROM T070MemberTuisekiNoWaku WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id" & _
-                " AND shikibetsu_cd = :shikibetsu_cd AND shohin_cd = :shohin_cd", _
+                " AND tsuisekinoshikibetsucd = :shikibetsu_cd AND kamotsushohincd = :shohin_cd", _
                 "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID, _
                 "shikibetsu_cd", argShikibetsuCd, "shohin_cd", argShohinCd)
         End Function
