@@ -418,6 +418,7 @@ CREATE TABLE T070TplDpcPlnTrxBDw (
   shohin_biko09 TEXT, shohin_biko10 TEXT, shohin_cd TEXT, shohin_jyuryo DECIMAL, shohin_kingaku DECIMAL,
   shohin_nm TEXT, shohin_suryo DECIMAL, shohin_tanka DECIMAL, tax_rate_kbn TEXT, torikomi_syori_kbn TEXT,
   toroku_ymd DATETIME, tpl_nm TEXT, PRIMARY KEY (com_member_id, com_pc_id, tpl_id, meisai_no));
+INSERT INTO T070TplDpcPlnTrxBDw (com_member_id, com_pc_id, tpl_id, meisai_no, entry_type, tpl_nm) VALUES ('0000000001', '001', 1, 0, '04', '標準テンプレート（詳細 郵便）'), ('0000000001', '001', 2, 0, '06', '標準テンプレート（出荷先発行 郵便）');
 CREATE TABLE T070TplDpcPlnTrxCnf_1 (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, tpl_nm TEXT, entry_type TEXT, binrui_kbn TEXT,
   chakuunchin_cd TEXT, chitai_kbn TEXT, chosei_amn DECIMAL, club_honsu INT, comgyoshu_kbn TEXT,

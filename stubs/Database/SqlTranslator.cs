@@ -13,7 +13,8 @@ namespace Priralor.Connection
     /// Rewrites one command text, token by token:
     /// N'..' becomes '..'; a quoted date ('2024/01/15', '1/15/2024 10:00:00') and a Jet date
     /// #2024/01/15# become ISO text ('2024-01-15'), the Jet one compared as a date (COLLATE JETDATE);
-    /// ISNULL( becomes IFNULL(; the type of CONVERT(type, x) becomes text; "+" next to text is "||";
+    /// ISNULL( becomes IFNULL(; the type of CONVERT(type, x) becomes text; "+" next to text is "||" and
+    /// a number compared with "=" to text is written as text;
     /// DELETE t FROM ... and Jet DELETE t.* FROM ... become DELETE FROM t WHERE rowid IN (SELECT ...);
     /// table hints WITH (TABLOCKX ...) are dropped; BACKUP DATABASE ... TO DISK = 'f' becomes
     /// VACUUM INTO 'f', DBCC SHRINKFILE becomes VACUUM and ALTER DATABASE does nothing.
@@ -97,6 +98,12 @@ namespace Priralor.Connection
                 else if (k.Kind == Kind.Punct && k.Value == "+" && IsTextOperand(t, i))
                 {
                     k.Value = "||";
+                }
+                else if (k.Kind == Kind.Number && Prev(t, i) >= 0 && t[Prev(t, i)].Value == "=" && IsTextOperand(t, Prev(t, i)))
+                {
+                    // RTRIM(int column) = 3: SQL Server compares the text as a number; SQLite never
+                    // finds text equal to a number, so the number is compared as text.
+                    k.Value = "'" + k.Value + "'";
                 }
             }
             StringBuilder sb = new StringBuilder();

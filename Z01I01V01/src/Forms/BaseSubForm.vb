@@ -154,7 +154,9 @@ Namespace Forms
                     DirectCast(target, CheckBoxEx).Checked = False
                 ElseIf TypeOf target Is DropDown Then
                     Dim list As DropDown = DirectCast(target, DropDown)
-                    list.SelectedIndex = If(list.Items.Count > 0, 0, -1)
+                    ' A list of records (bound to a DataTable, e.g. 002's template list) clears to no
+                    ' choice; a code list clears to its first entry.
+                    list.SelectedIndex = If(list.Items.Count > 0 AndAlso Not TypeOf list.DataSource Is DataTable, 0, -1)
                 End If
             Next
         End Sub
