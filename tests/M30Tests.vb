@@ -235,6 +235,25 @@ Public Class M30Tests
     End Sub
 
     <Fact>
+    Public Sub Editor4SaveThatFailsHalfwayLeavesNoPartOfTheTemplate()
+        TestDb.Reset()
+        ' The last table of the save is gone, so the head rows written before it must be rolled back.
+        TestDb.Execute("DROP TABLE T070TplDpcPlnTrxCnf_2")
+        Using frm As New Frm420107M30P01V01_4()
+            frm.Show()
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                CreateOn4(frm, "失敗")
+                Assert.Contains("入力テンプレートデータの登録に失敗しました。", answerer.Seen(1))
+            End Using
+            Assert.True(Ctl(Of FunctionButton)(frm, "btnSubmit").Enabled)
+        End Using
+        For Each table As String In {"T070DTplpcPlnTrxHer_1", "T070DTplpcPlnTrxHer_2", "T070DTplpcPlnTrxHer_3", "T070TplDpcPlnTrxBDw", "T070TplDpcPlnTrxCnf_1"}
+            Assert.Equal(0, TestDb.Query("SELECT * FROM " & table & " WHERE tpl_id = 3").Rows.Count)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Editor4ClearGoesBackToTheTemplateChoiceAndCancelCloses()
         TestDb.Reset()
         Dim frm As New Frm420107M30P01V01_4()
@@ -262,6 +281,9 @@ Public Class M30Tests
             frm.Show()
             Using answerer As New DialogAnswerer()
                 answerer.Keep(frm)
+                Choose(frm, "標準テンプレート（出荷先発行 郵便）")
+                Assert.False(Ctl(Of FunctionButton)(frm, "btnDelete").Enabled)
+                Click(frm, "btnClear")
                 TypeName(frm, "出荷先")
                 Click(frm, "btnNewTemplate")
                 Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ6"
