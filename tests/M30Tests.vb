@@ -7,7 +7,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 ''' as a user does. The schema seeds one standard template per editor (tpl_id 1 for "04", 2 for "06").
 ''' </summary>
 <Collection("UI")>
-Public Class M30Tests
+Partial Public Class M30Tests
 
     Private Const STANDARD_4 As String = "標準テンプレート（詳細 郵便）"
 

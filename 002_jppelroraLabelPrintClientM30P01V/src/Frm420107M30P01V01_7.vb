@@ -97,16 +97,6 @@ Partial Public Class Frm420107M30P01V01_7
     Private fnc As Fnc420107M30P01V01_7
 
     ''' <summary>
-    '''  自画面の処理モード
-    ''' </summary>
-    Private ProcessMode As Integer
-
-    ''' <summary>
-    ''' グループID
-    ''' </summary>
-    Private GroupID As Integer
-
-    ''' <summary>
     ''' Enterキー処理フラグ
     ''' </summary>
     Private IsEnterAction As Boolean

@@ -1,14 +1,11 @@
 ''' <summary>
-''' Frm420107M30P01V01_3 のサービス。ここは画面の宣言がコンパイルできるだけの宣言で、中身は issue 14 で書く
-''' （Svc420107M30P01V01_4 と同じ形）。
+''' Frm420107M30P01V01_3（詳細 ゆうパック）のサービス。テンプレートの読み書きは SvcYupackBase が画面の欄に合わせて行う。
 ''' </summary>
 Public Class Svc420107M30P01V01_3
-    Inherits ServiceBase
-
-    Private m_form As Frm420107M30P01V01_3
+    Inherits SvcYupackBase
 
     Public Sub New(ByVal argForm As Frm420107M30P01V01_3)
-        m_form = argForm
+        MyBase.New(argForm, YUPACK_SYOSEI)
     End Sub
 
 End Class

@@ -1,14 +1,11 @@
 ''' <summary>
-''' Frm420107M30P01V01_5 のサービス。ここは画面の宣言がコンパイルできるだけの宣言で、中身は issue 14 で書く
-''' （Svc420107M30P01V01_4 と同じ形）。
+''' Frm420107M30P01V01_5（出荷先発行 ゆうパック）のサービス。テンプレートの読み書きは SvcYupackBase が画面の欄に合わせて行う。
 ''' </summary>
 Public Class Svc420107M30P01V01_5
-    Inherits ServiceBase
-
-    Private m_form As Frm420107M30P01V01_5
+    Inherits SvcYupackBase
 
     Public Sub New(ByVal argForm As Frm420107M30P01V01_5)
-        m_form = argForm
+        MyBase.New(argForm, YUPACK_SYUKASAKI_SYOSEI)
     End Sub
 
 End Class

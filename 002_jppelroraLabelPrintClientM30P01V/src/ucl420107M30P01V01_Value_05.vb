@@ -183,18 +183,18 @@ Public Class ucl420107M30P01V01_Value_05
                 ' adr2, adr1.
                 If txtGoirai_kokyaku1_nm.Text <> "" Or txtGoirai_kokyaku2_nm.Text <> "" Then
                     If txtGoirai_kokyaku2_nm.Text <> "" Then
-                        SetCursor(txtGoirai_kokyaku2_nm, 2)
+                        ServiceBase.SetCursor(txtGoirai_kokyaku2_nm, 2)
                     Else
-                        SetCursor(txtGoirai_kokyaku1_nm, 2)
+                        ServiceBase.SetCursor(txtGoirai_kokyaku1_nm, 2)
                     End If
                 Else
                     'カーソル移動
                     If txtGoirai_kokyaku_adr3.Text <> "" Then
-                        SetCursor(txtGoirai_kokyaku_adr3, 2)
+                        ServiceBase.SetCursor(txtGoirai_kokyaku_adr3, 2)
                     ElseIf txtGoirai_kokyaku_adr2.Text <> "" Then
-                        SetCursor(txtGoirai_kokyaku_adr2, 2)
+                        ServiceBase.SetCursor(txtGoirai_kokyaku_adr2, 2)
                     Else
-                        SetCursor(txtGoirai_kokyaku_adr1, 2)
+                        ServiceBase.SetCursor(txtGoirai_kokyaku_adr1, 2)
                     End If
                 End If
             End If
@@ -233,18 +233,18 @@ Public Class ucl420107M30P01V01_Value_05
 
             If txtGoirai_kokyaku1_nm.Text <> "" Or txtGoirai_kokyaku2_nm.Text <> "" Then
                 If txtGoirai_kokyaku2_nm.Text <> "" Then
-                    SetCursor(txtGoirai_kokyaku2_nm, 2)
+                    ServiceBase.SetCursor(txtGoirai_kokyaku2_nm, 2)
                 Else
-                    SetCursor(txtGoirai_kokyaku1_nm, 2)
+                    ServiceBase.SetCursor(txtGoirai_kokyaku1_nm, 2)
                 End If
             Else
                 'カーソル移動
                 If txtGoirai_kokyaku_adr3.Text <> "" Then
-                    SetCursor(txtGoirai_kokyaku_adr3, 2)
+                    ServiceBase.SetCursor(txtGoirai_kokyaku_adr3, 2)
                 ElseIf txtGoirai_kokyaku_adr2.Text <> "" Then
-                    SetCursor(txtGoirai_kokyaku_adr2, 2)
+                    ServiceBase.SetCursor(txtGoirai_kokyaku_adr2, 2)
                 Else
-                    SetCursor(txtGoirai_kokyaku_adr1, 2)
+                    ServiceBase.SetCursor(txtGoirai_kokyaku_adr1, 2)
                 End If
             End If
 

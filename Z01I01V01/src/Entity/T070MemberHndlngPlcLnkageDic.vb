@@ -17,7 +17,7 @@ Namespace Entity
             Return SelectRows().Rows.Count > 0
         End Function
 
-        ''' <summary>出荷先の一覧（VALUE_MEMBER = "会員ID,PCID,ユーザーID", DISPLAY_MEMBER = ユーザー名）。argBlank True で先頭に空行。</summary>
+        ''' <summary>出荷先の一覧（VALUE_MEMBER = "会員ID,PCID,ユーザーID", DISPLAY_MEMBER = ユーザー名）。argBlank True で先頭に空行（値は ",,"）。</summary>
         Public Shared Function GetMemberUserList(ByVal argBlank As Boolean) As DataTable
             Return ToList(SelectRows(), "saki_com_member_id", "saki_com_pc_id", "saki_login_user_id", "saki_login_user_nm", argBlank)
         End Function
@@ -37,7 +37,8 @@ Namespace Entity
             Dim list As New DataTable
             list.Columns.Add("VALUE_MEMBER", GetType(String))
             list.Columns.Add("DISPLAY_MEMBER", GetType(String))
-            If argBlank Then list.Rows.Add(String.Empty, String.Empty)
+            ' 空行の値も 3 つの ID の形（画面は値を "," で分けて読む）
+            If argBlank Then list.Rows.Add(",,", String.Empty)
             For Each row As DataRow In dt.Rows
                 Dim value As String = DBHelper.GetString(row(memberCol)).Trim() & "," & DBHelper.GetString(row(pcCol)).Trim() _
                                       & "," & DBHelper.GetString(row(userCol)).Trim()

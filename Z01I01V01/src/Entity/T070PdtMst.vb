@@ -7,6 +7,7 @@ Namespace Entity
         ''' <summary>商品 1 件の値</summary>
         Public Structure ProductRow
             Public shohin_cd, shohin_nm, shohin_suryo, shohin_jyuryo, shohin_tanka, size_kbn, kakitome_security_sbt As String
+            Public tax_rate_kbn As String
         End Structure
 
         ''' <summary>セット商品でない商品コード argCode の行（issue 15 まで Nothing）</summary>

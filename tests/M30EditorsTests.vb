@@ -1,0 +1,254 @@
+Imports System.Windows.Forms
+Imports jp.pelrora.LabelPrintClient.M30P01V01
+Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
+
+''' <summary>
+''' Part 002, the editors 1 (かんたん ゆうパック), 2 (かんたん 郵便), 3 (詳細 ゆうパック), 5 (出荷先発行 ゆうパック)
+''' and 7 (R-PS連携): a template is created with some fields and keep flags, registered, chosen again
+''' and found as it was saved. The helpers are those of M30Tests.vb.
+''' </summary>
+Partial Public Class M30Tests
+
+    ''' <summary>Types a name and presses 新規作成; the editor opens the body for the new template.</summary>
+    Private Shared Sub NewTemplate(frm As Form, name As String)
+        TypeName(frm, name)
+        Click(frm, "btnNewTemplate")
+    End Sub
+
+    ''' <summary>記事１ (shown, not kept) and 記事２ as every editor has them.</summary>
+    Private Shared Sub FillKiji(frm As Form)
+        Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji1_nm").Text = "記事1"
+        Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji2_nm").Text = "記事2"
+        Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_061", "lblKiji1_nm").IsTemplateEnable = True
+        Ctl(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
+        SetKeep(Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji1_nm"), ToggleState.Off)
+        SetKeep(Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji2_nm"), ToggleState.On)
+        Ctl(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 0
+    End Sub
+
+    ''' <summary>Clicks the keep button if it is not in that state (the editors start them differently).</summary>
+    Private Shared Sub SetKeep(btn As ToggleButton, state As ToggleState)
+        If btn.ToggleState <> state Then btn.PerformClick()
+    End Sub
+
+    Private Shared Sub AssertKijiReloaded(frm As Form)
+        Assert.Equal("記事1", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji1_nm").Text)
+        Assert.Equal("記事2", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji2_nm").Text)
+        Assert.True(Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_061", "lblKiji1_nm").IsTemplateEnable)
+        Assert.Equal(ToggleState.Off, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji1_nm").ToggleState)
+        Assert.Equal(ToggleState.On, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji2_nm").ToggleState)
+    End Sub
+
+    ''' <summary>The head row as saved, and the flags of 記事 (記事１ shown, not kept; 記事２ not shown, kept).</summary>
+    Private Shared Function SavedHead(name As String, entryType As String) As DataRow
+        Dim head As DataRow = TestDb.Query("SELECT * FROM T070DTplpcPlnTrxHer_1 JOIN T070DTplpcPlnTrxHer_2 USING (com_member_id, com_pc_id, tpl_id)" &
+                                           " JOIN T070DTplpcPlnTrxHer_3 USING (com_member_id, com_pc_id, tpl_id) WHERE tpl_nm = :p0", name).Rows.Cast(Of DataRow).Single()
+        Assert.Equal(entryType, head("entry_type"))
+        Dim setting As DataRow = TemplateRows("T070TplDpcPlnTrxCnf_1", name).Rows(0)
+        Assert.Equal("01", setting("kiji1_nm"))
+        Assert.Equal("10", setting("kiji2_nm"))
+        Return head
+    End Function
+
+    Private Shared Function Grid(frm As Form) As FlexGridEx
+        Return Ctl(Of FlexGridEx)(frm, "Ucl420107M30P01V01_Value_171", "frgGrid")
+    End Function
+
+    ''' <summary>Two product rows typed into the detail grid (each edit on the new-row line adds a row).</summary>
+    Private Shared Sub FillDetail(frm As Form)
+        Dim rows As DataTable = DirectCast(Grid(frm).DataSource, DataTable)
+        For Each item In {({"A01", "りんご", "2"}), ({"B02", "みかん", "3"})}
+            Dim row As DataRow = rows.NewRow()
+            row("Sel") = 0
+            row("shohin_cd") = item(0)
+            row("shohin_nm") = item(1)
+            row("shohin_suryo") = item(2)
+            row("tax_rate_kbn") = "8"
+            rows.Rows.Add(row)
+        Next
+    End Sub
+
+    Private Shared Sub AssertDetailSaved(name As String)
+        Dim details As DataTable = TestDb.Query("SELECT d.* FROM T070TplDpcPlnTrxBDw d JOIN T070DTplpcPlnTrxHer_1 h ON h.com_member_id = d.com_member_id" &
+                                                " AND h.com_pc_id = d.com_pc_id AND h.tpl_id = d.tpl_id WHERE h.tpl_nm = :p0 ORDER BY d.meisai_no", name)
+        Assert.Equal({"A01", "B02"}, details.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("shohin_cd"))).ToArray())
+        Assert.Equal({1L, 2L}, details.Rows.Cast(Of DataRow).Select(Function(r) CLng(r("meisai_no"))).ToArray())
+        Assert.Equal("みかん", details.Rows(1)("shohin_nm"))
+        Assert.Equal("8", details.Rows(0)("tax_rate_kbn"))
+    End Sub
+
+    Private Shared Sub AssertDetailReloaded(frm As Form)
+        Dim g As FlexGridEx = Grid(frm)
+        Assert.Equal("A01", g(1, "shohin_cd"))
+        Assert.Equal("みかん", g(2, "shohin_nm"))
+        Assert.Equal(3D, Convert.ToDecimal(g(2, "shohin_suryo")))
+    End Sub
+
+    <Fact>
+    Public Sub Editor1RegistersAndReloadsATemplate()
+        TestDb.Reset()
+        Using frm As New Frm420107M30P01V01_1()
+            frm.Show()
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                NewTemplate(frm, "かんたん")
+                Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_021", "rdoChaku_sbt").Checked = True
+                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text = "山田"
+                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_071", "txtShohin_nm").Text = "品物"
+                Ctl(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_071", "chkWaremono_Kbn").Checked = True
+                FillKiji(frm)
+                Click(frm, "btnSubmit")
+                Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
+
+                Choose(frm, "かんたん")
+                AssertKijiReloaded(frm)
+                Assert.True(Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_021", "rdoChaku_sbt").Checked)
+                Assert.Equal("山田", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text)
+                Assert.Equal("品物", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_071", "txtShohin_nm").Text)
+                Assert.True(Ctl(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_071", "chkWaremono_Kbn").Checked)
+                Assert.True(Ctl(Of FunctionButton)(frm, "btnDelete").Enabled)
+            End Using
+        End Using
+        Dim head As DataRow = SavedHead("かんたん", "01")
+        Assert.Equal("1", head("motochaku_sbt"))
+        Assert.Equal("山田", head("todoke_kokyaku1_nm"))
+        Assert.Equal("1", head("waremono_kbn"))
+        Assert.Equal("品物", TemplateRows("T070TplDpcPlnTrxBDw", "かんたん").Rows(0)("shohin_nm"))
+    End Sub
+
+    <Fact>
+    Public Sub Editor2RegistersAndReloadsATemplate()
+        TestDb.Reset()
+        Using frm As New Frm420107M30P01V01_2()
+            frm.Show()
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                NewTemplate(frm, "かんたん郵便")
+                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_04_011", "txtTodoke_kokyaku1_nm").Text = "佐藤"
+                Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_04_011", "lblTodoke_kokyaku_nm").IsTemplateEnable = True
+                Ctl(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
+                SetKeep(Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_04_011", "btnTodoke_kokyaku_nm"), ToggleState.Off)
+                Click(frm, "btnSubmit")
+                Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
+
+                Choose(frm, "かんたん郵便")
+                Assert.Equal("佐藤", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_04_011", "txtTodoke_kokyaku1_nm").Text)
+                Assert.True(Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_04_011", "lblTodoke_kokyaku_nm").IsTemplateEnable)
+                Assert.Equal(ToggleState.Off, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_04_011", "btnTodoke_kokyaku_nm").ToggleState)
+            End Using
+        End Using
+        Dim head As DataRow = TemplateRows("T070DTplpcPlnTrxHer_1", "かんたん郵便").Rows.Cast(Of DataRow).Single()
+        Assert.Equal("02", head("entry_type"))
+        Assert.Equal("佐藤", head("todoke_kokyaku1_nm"))
+        Assert.Equal("01", TemplateRows("T070TplDpcPlnTrxCnf_1", "かんたん郵便").Rows(0)("todoke_kokyaku1_nm"))
+    End Sub
+
+    <Fact>
+    Public Sub Editor3RegistersAndReloadsATemplateWithItsProductRows()
+        TestDb.Reset()
+        Using frm As New Frm420107M30P01V01_3()
+            frm.Show()
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                NewTemplate(frm, "詳細")
+                Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_02_021", "rdoDaibiki_sbt").Checked = True
+                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_011", "txtOkyakusama_kanri_no").Text = "K-3"
+                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ3"
+                FillDetail(frm)
+                FillKiji(frm)
+                Click(frm, "btnSubmit")
+                Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
+
+                Choose(frm, "詳細")
+                AssertKijiReloaded(frm)
+                AssertDetailReloaded(frm)
+                Assert.True(Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_02_021", "rdoDaibiki_sbt").Checked)
+                Assert.Equal("K-3", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_011", "txtOkyakusama_kanri_no").Text)
+                Assert.Equal("メモ3", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
+            End Using
+        End Using
+        Dim head As DataRow = SavedHead("詳細", "03")
+        Assert.Equal("1", head("daibiki_sbt"))
+        Assert.Equal("K-3", head("okyakusama_kanri_no"))
+        AssertDetailSaved("詳細")
+    End Sub
+
+    <Fact>
+    Public Sub Editor5LocksTheSourceMemberAndRegistersAndReloadsATemplate()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T070MemberHndlngPlcLnkageDic (com_member_id, com_pc_id, login_user_id, login_user_nm, saki_com_member_id, saki_com_pc_id, saki_login_user_id, saki_login_user_nm)" &
+                       " VALUES ('0000000001', '001', 'user01', '本社', '0000000002', '001', 'user02', '倉庫')")
+        Using frm As New Frm420107M30P01V01_5()
+            frm.Show()
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                NewTemplate(frm, "出荷先ゆうパック")
+                Assert.False(Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_101", "cmbMoto_commember_id").Enabled)
+                Assert.Equal(ToggleState.Pressed, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_101", "btnMoto_commember_id").ToggleState)
+                Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_11_011", "cmbSaki_com_member_id").SelectedValue = "0000000002,001,user02"
+                FillDetail(frm)
+                FillKiji(frm)
+                Click(frm, "btnSubmit")
+                Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
+
+                Choose(frm, "出荷先ゆうパック")
+                AssertKijiReloaded(frm)
+                AssertDetailReloaded(frm)
+                Assert.Equal("0000000002,001,user02", Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_11_011", "cmbSaki_com_member_id").SelectedValue)
+                Assert.False(Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_101", "cmbMoto_commember_id").Enabled)
+            End Using
+        End Using
+        Dim saki As DataRow = SavedHead("出荷先ゆうパック", "05")
+        Assert.Equal("0000000002", saki("saki_com_member_id"))
+        Assert.Equal("user02", saki("saki_login_user_id"))
+        AssertDetailSaved("出荷先ゆうパック")
+    End Sub
+
+    <Fact>
+    Public Sub Editor7RegistersAndReloadsATemplate()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T070MemberBchShpLnkageDic (com_member_id, com_pc_id, login_user_id, lin_shop_cop_cd, lin_shop_cd, lin_shop_nm)" &
+                       " VALUES ('0000000001', '001', 'user01', '01', '001', '本店')")
+        Using frm As New Frm420107M30P01V01_7()
+            frm.Show()
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                NewTemplate(frm, "R-PS")
+                FillDetail(frm)
+                FillKiji(frm)
+                Click(frm, "btnSubmit")
+                Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
+
+                Choose(frm, "R-PS")
+                AssertKijiReloaded(frm)
+                AssertDetailReloaded(frm)
+            End Using
+        End Using
+        SavedHead("R-PS", "07")
+        AssertDetailSaved("R-PS")
+    End Sub
+
+    <Fact>
+    Public Sub KeepTabOpensOnlyOnceATemplateIsAcceptedAndAltASelectsAllProductRows()
+        TestDb.Reset()
+        Using frm As New Frm420107M30P01V01_3()
+            frm.Show()
+            Dim tabs As TabControl = Ctl(Of TabControl)(frm, "TabControlEx1")
+            tabs.SelectedIndex = 1
+            Assert.Equal(0, tabs.SelectedIndex)
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                NewTemplate(frm, "タブ")
+            End Using
+            tabs.SelectedIndex = 1
+            Assert.Equal(1, tabs.SelectedIndex)
+            tabs.SelectedIndex = 0
+
+            FillDetail(frm)
+            frm.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(Keys.A Or Keys.Alt)})
+            Assert.True(Ctl(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_171", "chkSelectAll").Checked)
+            Assert.All(DirectCast(Grid(frm).DataSource, DataTable).Rows.Cast(Of DataRow), Sub(r) Assert.Equal(1L, Convert.ToInt64(r("Sel"))))
+        End Using
+    End Sub
+
+End Class
