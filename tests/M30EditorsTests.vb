@@ -84,30 +84,45 @@ Partial Public Class M30Tests
         Assert.Equal(3D, Convert.ToDecimal(g(2, "shohin_suryo")))
     End Sub
 
+    ''' <summary>
+    ''' 新規作成, the fields <paramref name="fill"/> sets, 記事 and the product rows where the editor has
+    ''' them, 登録; then the template is chosen again and 記事 and the rows are checked.
+    ''' </summary>
+    Private Shared Sub RegisterAndChoose(frm As Form, name As String, fill As Action)
+        Dim hasKiji As Boolean = frm.Controls.Find("Ucl420107M30P01V01_Value_061", True).Any()
+        Dim hasDetail As Boolean = frm.Controls.Find("Ucl420107M30P01V01_Value_171", True).Any()
+        Using answerer As New DialogAnswerer()
+            answerer.Keep(frm)
+            NewTemplate(frm, name)
+            fill()
+            If hasDetail Then FillDetail(frm)
+            If hasKiji Then FillKiji(frm)
+            Click(frm, "btnSubmit")
+            Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
+
+            Choose(frm, name)
+            If hasKiji Then AssertKijiReloaded(frm)
+            If hasDetail Then AssertDetailReloaded(frm)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Editor1RegistersAndReloadsATemplate()
         TestDb.Reset()
         Using frm As New Frm420107M30P01V01_1()
             frm.Show()
-            Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
-                NewTemplate(frm, "かんたん")
-                Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_021", "rdoChaku_sbt").Checked = True
-                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text = "山田"
-                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_071", "txtShohin_nm").Text = "品物"
-                Ctl(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_071", "chkWaremono_Kbn").Checked = True
-                FillKiji(frm)
-                Click(frm, "btnSubmit")
-                Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
-
-                Choose(frm, "かんたん")
-                AssertKijiReloaded(frm)
-                Assert.True(Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_021", "rdoChaku_sbt").Checked)
-                Assert.Equal("山田", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text)
-                Assert.Equal("品物", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_071", "txtShohin_nm").Text)
-                Assert.True(Ctl(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_071", "chkWaremono_Kbn").Checked)
-                Assert.True(Ctl(Of FunctionButton)(frm, "btnDelete").Enabled)
-            End Using
+            RegisterAndChoose(frm, "かんたん",
+                Sub()
+                    Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_021", "rdoChaku_sbt").Checked = True
+                    Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text = "山田"
+                    Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_071", "txtShohin_nm").Text = "品物"
+                    Ctl(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_071", "chkWaremono_Kbn").Checked = True
+                End Sub)
+            Assert.True(Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_021", "rdoChaku_sbt").Checked)
+            Assert.Equal("山田", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text)
+            Assert.Equal("品物", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_071", "txtShohin_nm").Text)
+            Assert.True(Ctl(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_071", "chkWaremono_Kbn").Checked)
+            Assert.True(Ctl(Of FunctionButton)(frm, "btnDelete").Enabled)
         End Using
         Dim head As DataRow = SavedHead("かんたん", "01")
         Assert.Equal("1", head("motochaku_sbt"))
@@ -121,21 +136,17 @@ Partial Public Class M30Tests
         TestDb.Reset()
         Using frm As New Frm420107M30P01V01_2()
             frm.Show()
-            Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
-                NewTemplate(frm, "かんたん郵便")
-                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_04_011", "txtTodoke_kokyaku1_nm").Text = "佐藤"
-                Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_04_011", "lblTodoke_kokyaku_nm").IsTemplateEnable = True
-                Ctl(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
-                SetKeep(Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_04_011", "btnTodoke_kokyaku_nm"), ToggleState.Off)
-                Click(frm, "btnSubmit")
-                Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
-
-                Choose(frm, "かんたん郵便")
-                Assert.Equal("佐藤", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_04_011", "txtTodoke_kokyaku1_nm").Text)
-                Assert.True(Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_04_011", "lblTodoke_kokyaku_nm").IsTemplateEnable)
-                Assert.Equal(ToggleState.Off, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_04_011", "btnTodoke_kokyaku_nm").ToggleState)
-            End Using
+            ' This editor has no 記事: お届け先の名前 is shown and not kept instead.
+            RegisterAndChoose(frm, "かんたん郵便",
+                Sub()
+                    Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_04_011", "txtTodoke_kokyaku1_nm").Text = "佐藤"
+                    Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_04_011", "lblTodoke_kokyaku_nm").IsTemplateEnable = True
+                    Ctl(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
+                    SetKeep(Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_04_011", "btnTodoke_kokyaku_nm"), ToggleState.Off)
+                End Sub)
+            Assert.Equal("佐藤", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_04_011", "txtTodoke_kokyaku1_nm").Text)
+            Assert.True(Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_04_011", "lblTodoke_kokyaku_nm").IsTemplateEnable)
+            Assert.Equal(ToggleState.Off, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_04_011", "btnTodoke_kokyaku_nm").ToggleState)
         End Using
         Dim head As DataRow = TemplateRows("T070DTplpcPlnTrxHer_1", "かんたん郵便").Rows.Cast(Of DataRow).Single()
         Assert.Equal("02", head("entry_type"))
@@ -148,24 +159,15 @@ Partial Public Class M30Tests
         TestDb.Reset()
         Using frm As New Frm420107M30P01V01_3()
             frm.Show()
-            Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
-                NewTemplate(frm, "詳細")
-                Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_02_021", "rdoDaibiki_sbt").Checked = True
-                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_011", "txtOkyakusama_kanri_no").Text = "K-3"
-                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ3"
-                FillDetail(frm)
-                FillKiji(frm)
-                Click(frm, "btnSubmit")
-                Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
-
-                Choose(frm, "詳細")
-                AssertKijiReloaded(frm)
-                AssertDetailReloaded(frm)
-                Assert.True(Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_02_021", "rdoDaibiki_sbt").Checked)
-                Assert.Equal("K-3", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_011", "txtOkyakusama_kanri_no").Text)
-                Assert.Equal("メモ3", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
-            End Using
+            RegisterAndChoose(frm, "詳細",
+                Sub()
+                    Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_02_021", "rdoDaibiki_sbt").Checked = True
+                    Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_011", "txtOkyakusama_kanri_no").Text = "K-3"
+                    Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ3"
+                End Sub)
+            Assert.True(Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_02_021", "rdoDaibiki_sbt").Checked)
+            Assert.Equal("K-3", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_011", "txtOkyakusama_kanri_no").Text)
+            Assert.Equal("メモ3", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
         End Using
         Dim head As DataRow = SavedHead("詳細", "03")
         Assert.Equal("1", head("daibiki_sbt"))
@@ -180,27 +182,20 @@ Partial Public Class M30Tests
                        " VALUES ('0000000001', '001', 'user01', '本社', '0000000002', '001', 'user02', '倉庫')")
         Using frm As New Frm420107M30P01V01_5()
             frm.Show()
-            Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
-                NewTemplate(frm, "出荷先ゆうパック")
-                Assert.False(Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_101", "cmbMoto_commember_id").Enabled)
-                Assert.Equal(ToggleState.Pressed, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_101", "btnMoto_commember_id").ToggleState)
-                Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_11_011", "cmbSaki_com_member_id").SelectedValue = "0000000002,001,user02"
-                FillDetail(frm)
-                FillKiji(frm)
-                Click(frm, "btnSubmit")
-                Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
-
-                Choose(frm, "出荷先ゆうパック")
-                AssertKijiReloaded(frm)
-                AssertDetailReloaded(frm)
-                Assert.Equal("0000000002,001,user02", Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_11_011", "cmbSaki_com_member_id").SelectedValue)
-                Assert.False(Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_101", "cmbMoto_commember_id").Enabled)
-            End Using
+            Dim moto As DropDown = Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_101", "cmbMoto_commember_id")
+            Dim saki As DropDown = Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_11_011", "cmbSaki_com_member_id")
+            RegisterAndChoose(frm, "出荷先ゆうパック",
+                Sub()
+                    Assert.False(moto.Enabled)
+                    Assert.Equal(ToggleState.Pressed, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_101", "btnMoto_commember_id").ToggleState)
+                    saki.SelectedValue = "0000000002,001,user02"
+                End Sub)
+            Assert.Equal("0000000002,001,user02", saki.SelectedValue)
+            Assert.False(moto.Enabled)
         End Using
-        Dim saki As DataRow = SavedHead("出荷先ゆうパック", "05")
-        Assert.Equal("0000000002", saki("saki_com_member_id"))
-        Assert.Equal("user02", saki("saki_login_user_id"))
+        Dim head As DataRow = SavedHead("出荷先ゆうパック", "05")
+        Assert.Equal("0000000002", head("saki_com_member_id"))
+        Assert.Equal("user02", head("saki_login_user_id"))
         AssertDetailSaved("出荷先ゆうパック")
     End Sub
 
@@ -211,18 +206,8 @@ Partial Public Class M30Tests
                        " VALUES ('0000000001', '001', 'user01', '01', '001', '本店')")
         Using frm As New Frm420107M30P01V01_7()
             frm.Show()
-            Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
-                NewTemplate(frm, "R-PS")
-                FillDetail(frm)
-                FillKiji(frm)
-                Click(frm, "btnSubmit")
-                Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
-
-                Choose(frm, "R-PS")
-                AssertKijiReloaded(frm)
-                AssertDetailReloaded(frm)
-            End Using
+            RegisterAndChoose(frm, "R-PS", Sub() Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ7")
+            Assert.Equal("メモ7", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
         End Using
         SavedHead("R-PS", "07")
         AssertDetailSaved("R-PS")

@@ -41,19 +41,21 @@ Partial Public Class Frm420107M30P01V01_3
         If cmbTemplate.SelectedIndex = -1 Then
             Return
         End If
-        ProcessMode1 = 2
-        IsEnterAction = False
-        If Not CheckItem(cmbTemplate) Then
-            cmbTemplate.SetFocus()
-        End If
-        ProcessMode1 = 0
+        CheckTemplate(2)
     End Sub
 
     ''' <summary>
     ''' 新規テンプレート作成
     ''' </summary>
     Private Sub btnNewTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewTemplate.Click
-        ProcessMode1 = 1
+        CheckTemplate(1)
+    End Sub
+
+    ''' <summary>
+    ''' テンプレート名を確かめて読込み・新規作成する。ProcessMode1 は CheckItem のあいだだけ argMode。
+    ''' </summary>
+    Private Sub CheckTemplate(ByVal argMode As Integer)
+        ProcessMode1 = argMode
         IsEnterAction = False
         If Not CheckItem(cmbTemplate) Then
             cmbTemplate.SetFocus()

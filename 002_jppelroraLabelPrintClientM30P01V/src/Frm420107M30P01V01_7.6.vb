@@ -53,19 +53,21 @@ Partial Public Class Frm420107M30P01V01_7
         If cmbTemplate.SelectedIndex = -1 Then
             Return
         End If
-        ProcessMode1 = ProcessKbn.MODE_USER_TEMPLATE
-        IsEnterAction = False
-        If Not CheckItem(cmbTemplate) Then
-            cmbTemplate.SetFocus()
-        End If
-        ProcessMode1 = ProcessKbn.MODE_MAIN_TEMPLATE
+        CheckTemplate(ProcessKbn.MODE_USER_TEMPLATE)
     End Sub
 
     ''' <summary>
     ''' 新規テンプレート作成
     ''' </summary>
     Private Sub btnNewTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewTemplate.Click
-        ProcessMode1 = ProcessKbn.MODE_FREE_ADD
+        CheckTemplate(ProcessKbn.MODE_FREE_ADD)
+    End Sub
+
+    ''' <summary>
+    ''' テンプレート名を確かめて読込み・新規作成する。ProcessMode1 は CheckItem のあいだだけ argMode。
+    ''' </summary>
+    Private Sub CheckTemplate(ByVal argMode As Integer)
+        ProcessMode1 = argMode
         IsEnterAction = False
         If Not CheckItem(cmbTemplate) Then
             cmbTemplate.SetFocus()
