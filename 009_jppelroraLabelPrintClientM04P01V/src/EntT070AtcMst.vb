@@ -27,7 +27,7 @@ Public Class EntT070AtcMst
 
         ' With no rows, dataCondition1 stays Nothing and the filter lookups below cannot be read.
         If condition.Rows.Count > 0 Then
-            dataCondition1 = condition(0)
+            dataCondition1 = condition.Rows(0)
         End If
 
         strSQL.AppendLine(" SELECT                                                  ")
@@ -122,7 +122,7 @@ Public Class EntT070AtcMst
         Dim strSQL As New StringBuilder
 
         If condition.Rows.Count > 0 Then
-            dataCondition1 = condition(0)
+            dataCondition1 = condition.Rows(0)
         End If
 
         strSQL.AppendLine(" SELECT                                                  ")

@@ -23,6 +23,21 @@ Namespace Controls
             Me.Focus()
         End Sub
 
+        Private m_LastState As CheckState = CheckState.Unchecked
+
+        ''' <summary>A change of Checked raises CheckStateChanged, as .NET's does (Mono raises it only when CheckState is set).</summary>
+        Protected Overrides Sub OnCheckedChanged(e As EventArgs)
+            MyBase.OnCheckedChanged(e)
+            OnCheckStateChanged(e)
+        End Sub
+
+        ''' <summary>Raised once per change of state.</summary>
+        Protected Overrides Sub OnCheckStateChanged(e As EventArgs)
+            If Me.CheckState = m_LastState Then Return
+            m_LastState = Me.CheckState
+            MyBase.OnCheckStateChanged(e)
+        End Sub
+
     End Class
 
 End Namespace
