@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.M04P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
-''' <summary>Part 009, 記事データ一覧 (ArticleListForm, 420107M04P01V01): the jobs of its function-key bar.</summary>
+''' <summary>Part 009, 記事データ一覧 (ArticleListForm, 420107M04P01V01), opened as the client start opens it: the jobs of its function-key bar.</summary>
 <Collection("UI")>
 Public Class M04Tests
 
@@ -19,6 +19,11 @@ Public Class M04Tests
         TestDb.Execute(INSERT_ARTICLE, user, "K03", "お中元", "01", "1", New Date(2024, 1, 12, 9, 0, 0))
         TestDb.Execute(INSERT_ARTICLE, "other", "K09", "他の人の記事", "01", "0", New Date(2024, 1, 9, 9, 0, 0))
     End Sub
+
+    ''' <summary>The screen as the client start makes it for the form ID.</summary>
+    Private Shared Function Open() As ArticleListForm
+        Return DirectCast(jp.pelrora.LabelPrintClient.Client.ScreenList.Find(ArticleListForm.FORM_ID).Create(), ArticleListForm)
+    End Function
 
     Private Shared Function Find(Of T As Control)(frm As Control, name As String) As T
         Return DirectCast(frm.Controls.Find(name, True).Single(), T)
@@ -75,7 +80,7 @@ Public Class M04Tests
     <Fact>
     Public Sub SearchListsTheUsersArticlesByConditionAndTheTrashView()
         Seed()
-        Using frm As New ArticleListForm()
+        Using frm = Open()
             frm.Show()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             Assert.Equal({"K01", "K02"}, GridCodes(grid))
@@ -121,7 +126,7 @@ Public Class M04Tests
     <Fact>
     Public Sub NewAndEditedRowsAreRegistered()
         Seed()
-        Using frm As New ArticleListForm()
+        Using frm = Open()
             frm.Show()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             Press(frm, "Insert")
@@ -146,7 +151,7 @@ Public Class M04Tests
     <Fact>
     Public Sub ACodeAndNameAlreadyRegisteredOrTwiceInTheGridIsRefused()
         Seed()
-        Using frm As New ArticleListForm()
+        Using frm = Open()
             frm.Show()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             ' K03 お中元 lies in the trash: still taken.
@@ -170,7 +175,7 @@ Public Class M04Tests
     <Fact>
     Public Sub TickedArticlesGoToTheTrash()
         Seed()
-        Using frm As New ArticleListForm()
+        Using frm = Open()
             frm.Show()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             Tick(grid, "K02")
@@ -185,7 +190,7 @@ Public Class M04Tests
     <Fact>
     Public Sub TickedArticlesInTheTrashAreRestored()
         Seed()
-        Using frm As New ArticleListForm()
+        Using frm = Open()
             Dim grid = ShowTrash(frm)
             Tick(grid, "K03")
             PressAnswered(frm, "Recover")
@@ -197,7 +202,7 @@ Public Class M04Tests
     <Fact>
     Public Sub TickedArticlesInTheTrashArePurgedAndACancelKeepsThem()
         Seed()
-        Using frm As New ArticleListForm()
+        Using frm = Open()
             Dim grid = ShowTrash(frm)
             Tick(grid, "K03")
             Assert.Contains("選択したデータを完全に削除します。よろしいですか？", PressAnswered(frm, "Delete", DialogResult.Cancel).Single())
