@@ -34,7 +34,7 @@ Public Module ClientMain
     Private Function Pick() As ScreenEntry
         Using frm As New Form With {.Text = "420107K01P01V01", .StartPosition = FormStartPosition.CenterScreen, .Size = New Drawing.Size(420, 320)}
             Dim list As New ListBox With {.Dock = DockStyle.Fill}
-            list.Items.AddRange(ScreenList.Screens)
+            list.Items.AddRange(ScreenList.Screens.ToArray())
             Dim ok As New Button With {.Text = "OK", .Dock = DockStyle.Bottom, .DialogResult = DialogResult.OK}
             AddHandler list.DoubleClick, Sub() frm.DialogResult = DialogResult.OK
             frm.Controls.Add(list)

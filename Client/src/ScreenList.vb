@@ -3,10 +3,13 @@
 ''' </summary>
 Public Module ScreenList
 
-    Public ReadOnly Screens As ScreenEntry() = {
-        New ScreenEntry("420107M26P01V01", M26P01V01.Frm420107M26P01V01.FORM_NM, Function() New M26P01V01.Frm420107M26P01V01()),
-        New ScreenEntry("420107M30P01V01", "入力テンプレート選択", Function() New M30P01V01.MainForm())
-    }
+    Public ReadOnly Screens As New List(Of ScreenEntry)
+
+    Sub New()
+        Screens.Add(New ScreenEntry("420107M26P01V01", M26P01V01.Frm420107M26P01V01.FORM_NM, Function() New M26P01V01.Frm420107M26P01V01()))
+        Screens.Add(New ScreenEntry("420107M30P01V01", "入力テンプレート選択", Function() New M30P01V01.MainForm()))
+        Screens.Add(New ScreenEntry("420107M04P01V01", M04P01V01.ArticleListForm.FORM_NM, Function() New M04P01V01.ArticleListForm()))
+    End Sub
 
     ''' <summary>The screen of the form ID, or Nothing when the client has none of that ID.</summary>
     Public Function Find(ByVal formID As String) As ScreenEntry
