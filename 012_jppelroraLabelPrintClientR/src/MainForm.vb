@@ -123,7 +123,7 @@ Public Class MainForm
 
         ' Only the file name is kept, because the bitness check compares file names, not full
         ' paths.
-        Dim proName As String = Application.ExecutablePath
+        Dim proName As String = Path.GetFileName(Application.ExecutablePath)
 
 
         If (proName.LastIndexOf("\") > 0) Then
