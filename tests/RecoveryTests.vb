@@ -91,7 +91,7 @@ Public Class RecoveryTests
             "ALTER TABLE T070DTplpcPlnTrxHer_2 RENAME COLUMN kuko_delvrydaynumpslnum TO [kuko_delvrydaynumpslnum   ]",
             "ALTER TABLE T070DTplpcPlnTrxHer_2 RENAME COLUMN kuko_delvrydaynumobscod TO [kuko_delvrydaynumobscod   ]",
             "INSERT INTO T070MemberFarPdtDic (com_member_id, com_pc_id, kamotsushohin_cd, [koshin_login_user_id ]) VALUES ('0000000001', '001', '01', 'user01')",
-            "INSERT INTO T070DTplpcPlnTrxHer_2 (com_member_id, com_pc_id, tpl_id, [kuko_delvrydaynumpslnum   ], [kuko_delvrydaynumobscod   ]) VALUES ('0000000001', '001', 1, '123456', '12345')"}
+            "INSERT INTO T070DTplpcPlnTrxHer_2 (com_member_id, com_pc_id, tpl_id, [kuko_delvrydaynumpslnum   ], [kuko_delvrydaynumobscod   ]) VALUES ('0000000001', '001', 99, '123456', '12345')"}
             OnAccess("labelprint.accdb", stmt)
         Next
     End Sub
@@ -128,7 +128,7 @@ Public Class RecoveryTests
         Assert.Contains("koshin_login_user_id", Columns("labelprint.accdb", "T070MemberFarPdtDic"))
         Assert.DoesNotContain(Columns("labelprint.accdb", "T070DTplpcPlnTrxHer_2"), Function(c) c.EndsWith(" ") OrElse c.EndsWith("_wk"))
         Assert.Equal("user01", OnAccess("labelprint.accdb", "SELECT koshin_login_user_id FROM T070MemberFarPdtDic").Rows(0)(0))
-        Dim tpl = OnAccess("labelprint.accdb", "SELECT kuko_delvrydaynumpslnum, kuko_delvrydaynumobscod FROM T070DTplpcPlnTrxHer_2").Rows(0)
+        Dim tpl = OnAccess("labelprint.accdb", "SELECT kuko_delvrydaynumpslnum, kuko_delvrydaynumobscod FROM T070DTplpcPlnTrxHer_2 WHERE tpl_id = 99").Rows(0)
         Assert.Equal({"123456", "12345"}, tpl.ItemArray)
         Assert.Equal("1", OnAccess("labelprint.accdb", "SELECT acd_status_lbk_xst FROM T070MemberDic").Rows(0)(0))
     End Sub
