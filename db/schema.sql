@@ -724,12 +724,18 @@ CREATE TABLE T070MstCndCaptur (
   upd_ymd DATETIME);
 
 -- ==== 012, 015, 018 versions and repair; 016 tracking numbers; 017 import lists ====
+-- ver_sbt '01'/'02' masters (one row per table_name), '06' the client, 'AA' tracking status (015),
+-- 'AB' collection/settlement (015); table_name ' ' for kinds without a table.
 CREATE TABLE T070VerInf (
-  ver_sbt TEXT PRIMARY KEY, download_ver TEXT, update_ver TEXT, before_check_date TEXT, com_member_id TEXT);
-INSERT INTO T070VerInf VALUES ('01', '19700101090000', '19700101090000', '19700101090000', '0000000001'),
-  ('06', '1.0.0', '1.0.0', NULL, '0000000001');
+  ver_sbt TEXT, download_ver TEXT, update_ver TEXT, before_check_date TEXT, com_member_id TEXT,
+  table_name TEXT DEFAULT ' ', PRIMARY KEY (ver_sbt, table_name));
+INSERT INTO T070VerInf (ver_sbt, download_ver, update_ver, before_check_date, com_member_id, table_name)
+  VALUES ('01', '19700101090000', '19700101090000', '19700101090000', '0000000001', ' '),
+  ('06', '1.0.0', '1.0.0', NULL, '0000000001', ' '),
+  ('AA', '19700101090000', '19700101090000', NULL, '0000000001', ' '),
+  ('AB', '19700101090000', '19700101090000', NULL, '0000000001', ' ');
 CREATE TABLE T070MemberFarPdtDic (
-  com_member_id TEXT, com_pc_id TEXT, kamotsushohin_cd TEXT, far_ptn_num TEXT, toroku_ymd DATETIME,
+  com_member_id TEXT, com_pc_id TEXT, kamotsushohin_cd TEXT, motochaku_sbt TEXT DEFAULT '0', far_ptn_num TEXT, toroku_ymd DATETIME,
   koshin_ymd DATETIME, koshin_login_user_id CHAR(30));
 -- 排他テーブル
 CREATE TABLE T070XclCtl (

@@ -4,7 +4,8 @@
 Public Module ScreenList
 
     Public ReadOnly Screens As ScreenEntry() = {
-        New ScreenEntry("420107M26P01V01", M26P01V01.Frm420107M26P01V01.FORM_NM, Function() New M26P01V01.Frm420107M26P01V01())
+        New ScreenEntry("420107M26P01V01", M26P01V01.Frm420107M26P01V01.FORM_NM, Function() New M26P01V01.Frm420107M26P01V01()),
+        New ScreenEntry("420107C07P01V01", "媒体データ取込", Function() New C07P01V01.FrmUSB())
     }
 
     ''' <summary>The screen of the form ID, or Nothing when the client has none of that ID.</summary>

@@ -137,7 +137,9 @@ namespace Priralor.Connection
         public void Close() { _inner.Close(); }
         public void Dispose() { _inner.Dispose(); }
         public void ChangeDatabase(string databaseName) { _inner.ChangeDatabase(databaseName); }
-        public IDbTransaction BeginTransaction() { return _inner.BeginTransaction(); }
+        // Deferred (SQLite takes its lock at the first write), as SQL Server lets other connections write
+        // while a transaction that has not touched their rows is open (015 stores tracking-number frames so).
+        public IDbTransaction BeginTransaction() { return _inner.BeginTransaction(IsolationLevel.ReadCommitted); }
         public IDbTransaction BeginTransaction(IsolationLevel il) { return _inner.BeginTransaction(il); }
 
         public IDbCommand CreateCommand()

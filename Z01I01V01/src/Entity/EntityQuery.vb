@@ -25,13 +25,22 @@ Namespace Entity
 
         ''' <summary>Runs a statement with the values bound to its :name marks; the rows it changed.</summary>
         Friend Shared Function Execute(ByVal sql As String, ByVal ParamArray nameValues() As String) As Integer
-            Using query As PreparedQuery = Prepare(sql, nameValues)
+            Return Execute(DataAccess.GetInstance(), sql, nameValues)
+        End Function
+
+        ''' <summary>Execute on the connection (and open transaction) of db.</summary>
+        Friend Shared Function Execute(ByVal db As DataAccess, ByVal sql As String, ByVal ParamArray nameValues() As String) As Integer
+            Using query As PreparedQuery = Prepare(db, sql, nameValues)
                 Return query.ExecuteNoQuery()
             End Using
         End Function
 
         Private Shared Function Prepare(ByVal sql As String, ByVal nameValues() As String) As PreparedQuery
-            Dim query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(sql)
+            Return Prepare(DataAccess.GetInstance(), sql, nameValues)
+        End Function
+
+        Private Shared Function Prepare(ByVal db As DataAccess, ByVal sql As String, ByVal nameValues() As String) As PreparedQuery
+            Dim query As PreparedQuery = db.CreatePreparedQuery(sql)
             For i As Integer = 0 To nameValues.Length - 1 Step 2
                 query.SetString(nameValues(i), nameValues(i + 1))
             Next

@@ -1,0 +1,12 @@
+''' <summary>
+''' バージョン情報取得 (VR01): one row per version (VersionInfoCategory, VersionKanriTekiyoTaishoID,
+''' NewMasterUpdate, NewVersionClientNo).
+''' </summary>
+Public Class VersionInfoNewReq
+    Inherits CenterRequest
+
+    Public Function Request(ByVal versionTable As DataTable, ByVal requestData As Object, ByRef nextNo As String, ByVal errData As Hashtable) As Boolean
+        Return ReadResponse(versionTable, nextNo, errData)
+    End Function
+
+End Class
