@@ -5,6 +5,7 @@ Public Module ScreenList
 
     Public ReadOnly Screens As ScreenEntry() = {
         New ScreenEntry("420107M26P01V01", M26P01V01.Frm420107M26P01V01.FORM_NM, Function() New M26P01V01.Frm420107M26P01V01()),
+        New ScreenEntry("420107M30P01V01", "入力テンプレート選択", Function() New M30P01V01.MainForm()),
         New ScreenEntry("420107C07P01V01", "媒体データ取込", Function() New C07P01V01.FrmUSB())
     }
 
