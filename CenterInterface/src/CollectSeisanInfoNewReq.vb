@@ -1,3 +1,5 @@
+' Stand-in: the center server is not rebuilt; this request reads its response from the medium, a folder
+' (file format at the top of CenterRequest.vb).
 ''' <summary>
 ''' 回収精算内容詳細取得 (Tr05): one row per cash-on-delivery item (TsuisekiNo, NyukinStatus "1" when
 ''' the money came in, SokinSagyoYmd the remittance date, SokinAmn its fee, SokinKingaku the amount).

@@ -1,3 +1,5 @@
+' Stand-in: the center server is not rebuilt; this request reads its response from the medium, a folder
+' (file format at the top of CenterRequest.vb).
 ''' <summary>共通／個別マスタダウンロード.</summary>
 Public Class MasterReq
     Inherits CenterRequest

@@ -1,3 +1,5 @@
+' Stand-in: the center server is not rebuilt; this request reads its response from the medium, a folder
+' (file format at the top of CenterRequest.vb).
 ''' <summary>PC判別コード新規取得 (R01A).</summary>
 Public Class PCHanbetsuCDNewReq
     Inherits CenterRequest

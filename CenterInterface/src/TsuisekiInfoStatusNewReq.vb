@@ -1,3 +1,5 @@
+' Stand-in: the center server is not rebuilt; this request reads its response from the medium, a folder
+' (file format at the top of CenterRequest.vb).
 ''' <summary>
 ''' 追跡情報(ステータス)取得 (Tr01): one row per tracking number (TsuisekiNo, ShukkaStatusKbn "1"
 ''' shipped / "2" cancelled, JikoKbn, HikiukeSagyoYmd the date it was accepted).

@@ -1,3 +1,5 @@
+' Stand-in: the center server is not rebuilt; the medium it takes in is a folder
+' (file format at the top of CenterRequest.vb).
 ''' <summary>
 ''' 媒体取込: takes in the medium whose folder SystemContext.USBDrive names (a stand-in: see
 ''' CenterRequest.vb). The requests then read their responses from it.

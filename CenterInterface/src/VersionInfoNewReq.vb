@@ -1,3 +1,5 @@
+' Stand-in: the center server is not rebuilt; this request reads its response from the medium, a folder
+' (file format at the top of CenterRequest.vb).
 ''' <summary>
 ''' バージョン情報取得 (VR01): one row per version (VersionInfoCategory, VersionKanriTekiyoTaishoID,
 ''' NewMasterUpdate, NewVersionClientNo).
