@@ -48,6 +48,13 @@ Namespace Entity
             Return list
         End Function
 
+        ''' <summary>
+        ''' Makes the next use read the table afresh. The rows are read from the database at every
+        ''' use, so there is nothing held to drop.
+        ''' </summary>
+        Public Shared Sub TableInit()
+        End Sub
+
     End Class
 
 End Namespace
