@@ -123,9 +123,9 @@ Public Class Frm420107M05P01V01_F02
                 Me.cmbOutputMeisai.Visible = False
             End If
         End If
-        ' GetTypeFromProgID returns Nothing when the Excel ProgID is not registered. Excel actions
-        ' are then refused before they start.
-        If Type.GetTypeFromProgID("Excel.Application") Is Nothing Then
+        ' The Excel type is Nothing when Excel's interop assembly is not there (Mono has no
+        ' GetTypeFromProgID). Excel actions are then refused before they start.
+        If Type.GetType("Microsoft.Office.Interop.Excel.ApplicationClass, Microsoft.Office.Interop.Excel") Is Nothing Then
             Me.IsExcelInstall = False
         End If
 

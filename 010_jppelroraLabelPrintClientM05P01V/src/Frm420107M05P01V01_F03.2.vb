@@ -52,9 +52,9 @@ Partial Public Class Frm420107M05P01V01_F03
         _mode = argFormMode
         _ioKbn = argioKbn
 
-        ' GetTypeFromProgID returns Nothing when the Excel ProgID is not registered, which marks
-        ' Excel as not installed.
-        If Type.GetTypeFromProgID("Excel.Application") Is Nothing Then
+        ' The Excel type is Nothing when Excel's interop assembly is not there (Mono has no
+        ' GetTypeFromProgID), which marks Excel as not installed.
+        If Type.GetType("Microsoft.Office.Interop.Excel.ApplicationClass, Microsoft.Office.Interop.Excel") Is Nothing Then
             IsExcelInstall = False
         End If
 

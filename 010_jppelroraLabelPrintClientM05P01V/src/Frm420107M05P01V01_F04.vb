@@ -68,8 +68,8 @@ Public Class Frm420107M05P01V01_F04
             Return
         End If
         '2014/01/14 add start
-        Dim tProg As Type = Type.GetTypeFromProgID("Excel.Application")
-        ' Excel counts as installed only when its ProgID is registered. Only the flag is set here.
+        Dim tProg As Type = Type.GetType("Microsoft.Office.Interop.Excel.ApplicationClass, Microsoft.Office.Interop.Excel")
+        ' Excel counts as installed only when its interop assembly is there (Mono has no GetTypeFromProgID).
         If Nothing Is tProg Then
             IsExcelInstall = False
         End If

@@ -80,8 +80,8 @@ Public Class Frm420107M05P01V01_F06
         Me.InitializeComponent()
 
         'Excleインストールチェック
-        If System.Type.GetTypeFromProgID("Excel.Application") Is Nothing Then
-            ' A missing Excel.Application ProgID means Excel is not registered on this machine.
+        If System.Type.GetType("Microsoft.Office.Interop.Excel.ApplicationClass, Microsoft.Office.Interop.Excel") Is Nothing Then
+            ' A missing Excel interop assembly means Excel is not there (Mono has no GetTypeFromProgID).
             Me.IsExcelInstall = False
         End If
 

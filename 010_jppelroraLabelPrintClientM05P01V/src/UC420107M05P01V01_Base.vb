@@ -84,6 +84,36 @@ Partial Public Class UC420107M05P01V01_Base
 
     End Sub
 
+    '''<summary>
+    ''' 画面の設定内容を明細データ（"AuxBDw"：補助、"BDw"：明細）に変換する。
+    ''' The saved rows of the filter are read for their columns and creation times, then cleared and
+    ''' rebuilt from the position and fixed-value controls of every key of dataControlMap.
+    '''</summary>
+    Public Function GetFromData(ByVal filterName As String, ByVal ioKbn As String) As Hashtable
+        Dim hojotable As DataTable = T070MstStgAuxInpOupBDw.GetDataByFilter(filterName, ioKbn)
+        Dim detailtable As DataTable = T070MstStgInpOupBDw.GetDataByFilter(filterName, ioKbn)
+        Dim hojoInsertTime As DateTime = If(hojotable.Rows.Count > 0, GetDateTime(hojotable.Rows(0)("ins_ymd")), DateTime.Now)
+        Dim detailInsertTime As DateTime = If(detailtable.Rows.Count > 0, GetDateTime(detailtable.Rows(0)("ins_ymd")), DateTime.Now)
+        hojotable.Rows.Clear()
+        detailtable.Rows.Clear()
+
+        For Each fieldName As String In dataControlMap.Keys
+            Dim fixvalue As String = Nothing
+            If dataControlFixMap.ContainsKey(fieldName) Then fixvalue = GetString(dataControlFixMap(fieldName).Value)
+            Dim itemvalues As String() = dataControlMap(fieldName).Select(Function(c) GetString(c.Value)).ToArray()
+            If ExceptionControlMap.Contains(fieldName) Then
+                SetExceptionFormData(filterName, ioKbn, fieldName, detailInsertTime, hojoInsertTime, detailtable, hojotable, fixvalue, itemvalues)
+            Else
+                SetFormDataToHashtable(filterName, ioKbn, fieldName, detailInsertTime, hojoInsertTime, detailtable, hojotable, fixvalue, itemvalues)
+            End If
+        Next
+
+        Dim result As New Hashtable
+        result.Add(DT_AUXBDW, hojotable)
+        result.Add(DT_BDW, detailtable)
+        Return result
+    End Function
+
     ''' <summary>
     ''' メーカーファイルのuc018023m01.xmlに定義された特別な隠れカラムの例外処理
     ''' </summary>

@@ -4,7 +4,7 @@ Partial Public Class UC420107M05P01V01_HassoOut
     ''' <summary>
     ''' 初期化処理
     ''' </summary>
-    Private Sub UC420107M05P01V01_Hasso_Load(sender As Object, e As System.EventArgs)
+    Private Sub UC420107M05P01V01_Hasso_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         '-----------------------------
         'フィールド制御で使用するリスト
         '-----------------------------

@@ -11,7 +11,7 @@ Partial Public Class UC420107M05P01V01_Kokyaku
     ''' field has a column box for the input column to read and a fixed-value control used in its
     ''' place, so the three maps must be kept in step when a field is added or removed.
     ''' </summary>
-    Private Sub UC420107M05P01V01_Kokyaku_Load(sender As Object, e As EventArgs)
+    Private Sub UC420107M05P01V01_Kokyaku_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Inside this block a leading dot and Me. refer to the same object, so both spellings
         ' below reach the same controls.

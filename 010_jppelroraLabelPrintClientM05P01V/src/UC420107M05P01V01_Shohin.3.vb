@@ -6,7 +6,7 @@ Partial Class UC420107M05P01V01_Shohin
     ''' and builds the three column-to-control maps. A column added here must be added to all three
     ''' maps, to the registrations and to the length settings.
     ''' </summary>
-    Private Sub UC420107M05P01V01_Shohin_Load(sender As Object, e As EventArgs)
+    Private Sub UC420107M05P01V01_Shohin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Each input control is registered right before its fixed-value counterpart. Labels are
         ' not registered here; they appear only in the label map.
         Me.m_Controls.Add(Me.txtShohinCd)

@@ -7,6 +7,7 @@ Namespace My
 
         Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings), MySettings)
 
+#If _MyType = "WindowsForms" Then
 #Region "My.Settings 自動保存機能"
         Private Shared addedHandler As Boolean
 
@@ -19,9 +20,11 @@ Namespace My
             End If
         End Sub
 #End Region
+#End If
 
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
+#If _MyType = "WindowsForms" Then
                 If Not addedHandler Then
                     SyncLock addedHandlerLockObject
                         If Not addedHandler Then
@@ -30,8 +33,25 @@ Namespace My
                         End If
                     End SyncLock
                 End If
+#End If
                 Return defaultInstance
             End Get
         End Property
     End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.jp.pelrora.LabelPrintClient.M05P01V01.My.MySettings
+            Get
+                Return Global.jp.pelrora.LabelPrintClient.M05P01V01.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

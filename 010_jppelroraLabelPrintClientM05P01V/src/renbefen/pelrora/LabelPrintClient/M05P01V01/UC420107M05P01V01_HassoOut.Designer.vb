@@ -1,5 +1,5 @@
 Imports jp.pelrora.LabelPrintClient.M05P01V01
-Namespace Global.renbefen.pelrora.LabelPrintClient.M05P01V01
+Namespace Global.jp.pelrora.LabelPrintClient.M05P01V01
 Partial Class UC420107M05P01V01_HassoOut
     Inherits UC420107M05P01V01_Base
 
