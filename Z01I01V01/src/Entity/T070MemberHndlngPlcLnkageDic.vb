@@ -1,0 +1,34 @@
+Imports Priralor.Connection
+Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
+
+Namespace Entity
+    ''' <summary>
+    ''' 出荷先発行の連携台帳: the members, PCs and users the logged-in member and PC issue waybills
+    ''' for (moto_saki_kbn "2") or from ("1").
+    ''' </summary>
+    Public Class T070MemberHndlngPlcLnkageDic
+
+        ''' <summary>
+        ''' The linked users issued for: VALUE_MEMBER "member,PC,user" (the three parts a filter stores
+        ''' for 送り状作成先) and DISPLAY_MEMBER their name.
+        ''' </summary>
+        Public Shared Function GetSakiMemberUserList() As DataTable
+            Dim dt As New DataTable
+            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(
+                "SELECT lnk_com_member_id, lnk_com_pc_id, lnk_login_user_id, lnk_member_nm FROM T070MemberHndlngPlcLnkageDic" &
+                " WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND moto_saki_kbn = '2' ORDER BY lnk_com_member_id, lnk_com_pc_id, lnk_login_user_id")
+                query.SetString("com_member_id", SystemContext.ComMemberID)
+                query.SetString("com_pc_id", SystemContext.ComPcID)
+                query.Fill(dt)
+            End Using
+            Dim list As New DataTable
+            list.Columns.Add("VALUE_MEMBER", GetType(String))
+            list.Columns.Add("DISPLAY_MEMBER", GetType(String))
+            For Each row As DataRow In dt.Rows
+                list.Rows.Add(String.Join(",", DBHelper.GetString(row("lnk_com_member_id")).Trim(), DBHelper.GetString(row("lnk_com_pc_id")).Trim(),
+                                          DBHelper.GetString(row("lnk_login_user_id")).Trim()), DBHelper.GetString(row("lnk_member_nm")))
+            Next
+            Return list
+        End Function
+    End Class
+End Namespace
