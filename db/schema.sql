@@ -101,3 +101,43 @@ INSERT INTO T070MsgMst (message_id, message_nm, message_kbn) VALUES
   ('I0742010211', '{0}を選択してください。', 'I'),
   ('I0742010215', '単位を変更したため、重量を換算しました。', 'I'),
   ('I0742010216', '入力済みの記事を記事マスタの内容で置き換えます。よろしいですか？', 'I');
+
+-- ==== 010 M05 import/export filters (取込出力フィルタ) ====
+-- 取込／出力フォーマット情報: the header of a filter of the user, one row per data_nm.
+CREATE TABLE T070MstStgInpOupHer (
+  com_member_id NVARCHAR(20), com_pc_id NVARCHAR(20), login_group_id NVARCHAR(30), login_user_id NVARCHAR(30),
+  data_nm NVARCHAR(60), io_kbn CHAR(1), display_seq INT, filter_sbt CHAR(1), data_ptn CHAR(2), format_sbt NVARCHAR(30),
+  data_form CHAR(1), header_umu CHAR(1), colheader_line_cnt INT, kaigyo_kbn CHAR(1), kugiri_kbn CHAR(1),
+  custom_separator NVARCHAR(5), kakomi_kbn CHAR(1), number_boxed_kbn CHAR(1), charset CHAR(1), sheet_nm NVARCHAR(60),
+  weight_unit CHAR(1), data_type CHAR(1), rec_len INT, kotei_pos INT, kotei_len INT, kotei_reccnt INT, kotei_itemcnt INT,
+  rech_pos INT, rech_size INT, rech_kbn NVARCHAR(10), recb_kbn NVARCHAR(10), file_path NVARCHAR(260), output_meisai CHAR(1),
+  todokesaki_upd_kbn CHAR(1), goirainushi_upd_kbn CHAR(1), syukasaki_upd_kbn CHAR(1), shohin_upd_kbn CHAR(1),
+  torikomi_cnd_kbn CHAR(1), yuubin_sbt_trs_kbn CHAR(1), ins_ymd DATETIME, upd_ymd DATETIME,
+  PRIMARY KEY (com_member_id, com_pc_id, login_group_id, login_user_id, data_nm));
+-- 取込／出力フォーマット明細情報: one row per field of a filter.
+CREATE TABLE T070MstStgInpOupBDw (
+  com_member_id NVARCHAR(20), com_pc_id NVARCHAR(20), login_group_id NVARCHAR(30), login_user_id NVARCHAR(30),
+  filter_nm NVARCHAR(60), field_nm NVARCHAR(60), io_kbn CHAR(1), hd_kbn CHAR(1), item_pos INT, item_len INT,
+  format_kbn CHAR(2), header_break CHAR(1), check_not_null CHAR(1), check_repeat CHAR(1), trim_kbn CHAR(1),
+  item_fix NVARCHAR(200), ins_ymd DATETIME, upd_ymd DATETIME);
+-- 取込／出力フォーマット付帯情報: the parts of a field read from several columns.
+CREATE TABLE T070MstStgAuxInpOupBDw (
+  com_member_id NVARCHAR(20), com_pc_id NVARCHAR(20), login_group_id NVARCHAR(30), login_user_id NVARCHAR(30),
+  filter_nm NVARCHAR(60), field_nm NVARCHAR(60), io_kbn CHAR(1), renban INT, column_seq_no INT, item_fix NVARCHAR(200),
+  split_srt INT, split_len INT, ins_ymd DATETIME, upd_ymd DATETIME);
+-- 配達区分情報: delivery-kind conversions of an import filter.
+CREATE TABLE T070MstConvrnDlvCla (
+  com_member_id NVARCHAR(20), com_pc_id NVARCHAR(20), login_group_id NVARCHAR(30), login_user_id NVARCHAR(30),
+  filter_nm NVARCHAR(60), exchange_sbt CHAR(1), haiso_sbt NVARCHAR(60), dest_yubin_sbt CHAR(2), dest_horei_sbt CHAR(2),
+  dest_moto_chaku_sbt CHAR(2), dest_daibiki_sbt CHAR(2), dest_sec_sbt CHAR(2), dest_comprint_no NVARCHAR(10),
+  ins_ymd DATETIME, upd_ymd DATETIME, del_flag INT DEFAULT 0);
+-- コード変換情報: code conversions of an import filter.
+CREATE TABLE T070MstConvrnCod (
+  com_member_id NVARCHAR(20), com_pc_id NVARCHAR(20), login_group_id NVARCHAR(30), login_user_id NVARCHAR(30),
+  filter_nm NVARCHAR(60), exchange_code_sbt NVARCHAR(2), henkanmae_cd NVARCHAR(100), henkanato1_cd NVARCHAR(100),
+  ins_ymd DATETIME, upd_ymd DATETIME, del_flag INT DEFAULT 0);
+-- 抽出条件項目情報: count/weight limits of an import filter.
+CREATE TABLE T070MstCndCaptur (
+  com_member_id NVARCHAR(20), com_pc_id NVARCHAR(20), login_group_id NVARCHAR(30), login_user_id NVARCHAR(30),
+  filter_nm NVARCHAR(60), seq_no INT, cnt_limit INT, weight_limit DECIMAL(10, 3), imp_exception_sbt CHAR(1),
+  err_file_full_path NVARCHAR(260), ins_ymd DATETIME, upd_ymd DATETIME, del_flag INT DEFAULT 0);

@@ -12,18 +12,24 @@ Namespace Entity
         Friend Const UserScope As String = "com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND login_group_id = :login_group_id AND login_user_id = :login_user_id"
         Private Shared ReadOnly UserColumns As String() = {"com_member_id", "com_pc_id", "login_group_id", "login_user_id"}
 
-        Friend Shared Function Fill(ByVal sql As String, ByVal ParamArray nameValues As Object()) As DataTable
-            Dim dt As New DataTable
-            Using q As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(sql)
-                Bind(q, sql, nameValues)
-                q.Fill(dt)
-            End Using
-            Return dt
+        Friend Shared Function Fill(ByVal sql As String, ByVal ParamArray nameValues As String()) As DataTable
+            Return EntityQuery.Fill(sql, Pairs(sql, nameValues).Select(Function(v) CStr(v)).ToArray())
         End Function
 
         Friend Shared Sub Execute(ByVal da As DataAccess, ByVal sql As String, ByVal ParamArray nameValues As Object())
             Using q As PreparedQuery = da.CreatePreparedQuery(sql)
-                Bind(q, sql, nameValues)
+                Dim values As Object() = Pairs(sql, nameValues)
+                For i As Integer = 0 To values.Length - 1 Step 2
+                    Dim name As String = CStr(values(i))
+                    Dim value As Object = values(i + 1)
+                    If value Is Nothing OrElse IsDBNull(value) Then
+                        q.SetDBNull(name, CommDbType._String)
+                    ElseIf TypeOf value Is DateTime Then
+                        q.SetDate(name, CDate(value))
+                    Else
+                        q.SetString(name, value.ToString())
+                    End If
+                Next
                 q.ExecuteNoQuery()
             End Using
         End Sub
@@ -72,25 +78,17 @@ Namespace Entity
             Next
         End Sub
 
-        Private Shared Sub Bind(ByVal q As PreparedQuery, ByVal sql As String, ByVal nameValues As Object())
+        ''' <summary>The user's IDs when sql has their marks, then the given pairs whose mark sql has.</summary>
+        Private Shared Function Pairs(ByVal sql As String, ByVal nameValues As Object()) As Object()
+            Dim list As New List(Of Object)
             If sql.Contains(":login_user_id") Then
-                q.SetString("com_member_id", SystemContext.ComMemberID)
-                q.SetString("com_pc_id", SystemContext.ComPcID)
-                q.SetString("login_group_id", SystemContext.LoginGroupID)
-                q.SetString("login_user_id", SystemContext.LoginUserID)
+                list.AddRange({"com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID,
+                               "login_group_id", SystemContext.LoginGroupID, "login_user_id", SystemContext.LoginUserID})
             End If
             For i As Integer = 0 To nameValues.Length - 1 Step 2
-                Dim name As String = CStr(nameValues(i))
-                Dim value As Object = nameValues(i + 1)
-                If Not sql.Contains(":" & name) Then Continue For
-                If value Is Nothing OrElse IsDBNull(value) Then
-                    q.SetDBNull(name, CommDbType._String)
-                ElseIf TypeOf value Is DateTime Then
-                    q.SetDate(name, CDate(value))
-                Else
-                    q.SetString(name, value.ToString())
-                End If
+                If sql.Contains(":" & CStr(nameValues(i))) Then list.AddRange({nameValues(i), nameValues(i + 1)})
             Next
-        End Sub
+            Return list.ToArray()
+        End Function
     End Class
 End Namespace

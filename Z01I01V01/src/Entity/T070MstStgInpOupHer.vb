@@ -13,7 +13,7 @@ Namespace Entity
         ''' type (data_ptn in the code master category フィルタ種別).
         ''' </summary>
         Public Shared Function GetMstStgInpOupHerData(ByVal ioKbn As String) As DataTable
-            Return FilterTable.Fill("SELECT h.*, (SELECT c.code_nm FROM T070CodMst c WHERE c.category = 'フィルタ種別' AND c.code_no = h.data_ptn) AS filter_sbt_nm" &
+            Return FilterTable.Fill("SELECT h.*, (SELECT c.code_nm FROM T070CodMst c WHERE RTRIM(c.syscode1) = 'フィルタ種別' AND c.code_no = h.data_ptn) AS filter_sbt_nm" &
                                     " FROM " & TABLE & " h WHERE " & FilterTable.UserScope & " AND io_kbn = :io_kbn ORDER BY display_seq, data_nm",
                                     "io_kbn", ioKbn)
         End Function
