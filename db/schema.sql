@@ -86,7 +86,7 @@ INSERT INTO T070MsgMst (message_id, message_nm, message_kbn) VALUES
   ('I0742010008', '{0}を削除します。よろしいですか？', 'I'),
   ('I0742010009', '{0}を登録します。よろしいですか？', 'I'),
   ('I0742010010', '{0}を更新します。よろしいですか？', 'I'),
-  ('I0742010011', '「{0}」を削除します。よろしいですか？', 'I'),
+  ('I0742010011', '「{0}」を出力します。よろしいですか？', 'I'),
   ('I0742010013', '{0}を登録しました。', 'I'),
   ('I0742010014', '入力内容を破棄して閉じます。よろしいですか？', 'I'),
   ('I0742010015', '登録しますか？', 'I'),
@@ -257,7 +257,8 @@ INSERT INTO T070CodMst (syscode1, code_no, code_nm, code_ryaku_nm, syscode_nm, s
   ('列見出し有無区分', '1', 'あり', 'あり', '', 2),
   ('区切り文字区分', '1', 'カンマ', 'カンマ', '', 1),
   ('区切り文字区分', '2', 'タブ', 'タブ', '', 2),
-  ('区切り文字区分', '3', 'その他', 'その他', '', 3),
+  ('区切り文字区分', '3', 'セミコロン', 'セミコロン', '', 3),
+  ('区切り文字区分', '9', 'その他', 'その他', '', 4),
   ('囲み文字区分', '0', 'なし', 'なし', '', 1),
   ('囲み文字区分', '1', 'ダブルクォーテーション', 'ダブルクォーテーション', '', 2),
   ('改行コード区分', '1', 'CRLF', 'CRLF', '', 1),
@@ -274,8 +275,12 @@ INSERT INTO T070CodMst (syscode1, code_no, code_nm, code_ryaku_nm, syscode_nm, s
   ('出力フィルタフォーマット種別', '01', '標準', '標準', '', 1),
   ('出力フィルタフォーマット種別', '11', '複数明細', '複数明細', '', 2),
   ('出力フィルタフォーマット種別', '12', '複数明細（固定）', '複数明細（固定）', '', 3),
-  ('フィルタ種別', '1', '取込', '取込', '', 1),
-  ('フィルタ種別', '2', '出力', '出力', '', 2),
+  ('フィルタ種別', '1', '発送データ', '発送データ', '', 1),
+  ('フィルタ種別', '2', '発送データ（追跡番号付）', '発送データ（追跡番号付）', '', 2),
+  ('フィルタ種別', '3', '顧客データ', '顧客データ', '', 3),
+  ('フィルタ種別', '4', '商品データ', '商品データ', '', 4),
+  ('フィルタ種別', '5', '記事データ', '記事データ', '', 5),
+  ('フィルタ種別', '6', 'お届け先グループデータ', 'お届け先グループデータ', '', 6),
   ('顧客お届け先種別', '0', '対象外', '対象外', '', 1),
   ('顧客お届け先種別', '1', 'お届け先', 'お届け先', '', 2),
   ('顧客ご依頼主種別', '0', '対象外', '対象外', '', 1),
@@ -637,7 +642,8 @@ CREATE TABLE T070MemberTuisekiNoWaku (
   com_member_id TEXT, com_pc_id TEXT, tsuisekinoshikibetsucd TEXT, kamotsushohincd TEXT, tsuiseki_no_kosu INT);
 CREATE TABLE T070MemberBchShpLnkageDic (
   com_member_id TEXT, com_pc_id TEXT, login_user_id TEXT, lin_shop_cop_cd TEXT, lin_shop_cd TEXT, lin_shop_nm TEXT,
-  syuka_iraisaki_tensho_cd TEXT, del_kbn TEXT DEFAULT '0');
+  syuka_iraisaki_tensho_cd TEXT, saki_nm1 TEXT, saki_nm2 TEXT, saki_keisho_kbn TEXT, saki_zip TEXT, saki_adr1 TEXT,
+  saki_adr2 TEXT, saki_adr3 TEXT, saki_tel TEXT, del_kbn TEXT DEFAULT '0');
 CREATE TABLE T070MemberHndlngPlcLnkageDic (
   com_member_id TEXT, com_pc_id TEXT, login_group_id TEXT, login_user_id TEXT, login_group_nm TEXT, login_user_nm TEXT,
   saki_com_member_id TEXT, saki_com_pc_id TEXT, saki_login_group_id TEXT, saki_login_user_id TEXT,

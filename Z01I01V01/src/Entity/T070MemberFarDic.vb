@@ -5,11 +5,11 @@ Namespace Entity
     ''' <summary>会員台帳申請運賃情報: the options applied for by the member, PC and user (flags ...Flg/...Kbn).</summary>
     Public Class T070MemberFarDic
 
-        ''' <summary>True when the logged-in user has the fixed-data import option (OptFixDatKbn "1").</summary>
+        ''' <summary>True when the logged-in user has the fixed-data import option (optfix_dat_kbn "1").</summary>
         Public Shared Function GetOptfixDatKbn() As Boolean
             Dim dt As New DataTable
             Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(
-                "SELECT OptFixDatKbn FROM T070MemberFarDic WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND login_user_id = :login_user_id")
+                "SELECT optfix_dat_kbn FROM T070MemberFarDic WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND login_user_id = :login_user_id")
                 query.SetString("com_member_id", SystemContext.ComMemberID)
                 query.SetString("com_pc_id", SystemContext.ComPcID)
                 query.SetString("login_user_id", SystemContext.LoginUserID)

@@ -4,7 +4,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 Namespace Entity
     ''' <summary>
     ''' 出荷先発行の連携台帳: the members, PCs and users the logged-in member and PC issue waybills
-    ''' for (moto_saki_kbn "2") or from ("1").
+    ''' for (saki_*).
     ''' </summary>
     Public Class T070MemberHndlngPlcLnkageDic
 
@@ -15,8 +15,8 @@ Namespace Entity
         Public Shared Function GetSakiMemberUserList() As DataTable
             Dim dt As New DataTable
             Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(
-                "SELECT lnk_com_member_id, lnk_com_pc_id, lnk_login_user_id, lnk_member_nm FROM T070MemberHndlngPlcLnkageDic" &
-                " WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND moto_saki_kbn = '2' ORDER BY lnk_com_member_id, lnk_com_pc_id, lnk_login_user_id")
+                "SELECT saki_com_member_id, saki_com_pc_id, saki_login_user_id, saki_login_user_nm FROM T070MemberHndlngPlcLnkageDic" &
+                " WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND del_kbn = '0' ORDER BY saki_com_member_id, saki_com_pc_id, saki_login_user_id")
                 query.SetString("com_member_id", SystemContext.ComMemberID)
                 query.SetString("com_pc_id", SystemContext.ComPcID)
                 query.Fill(dt)
@@ -25,8 +25,8 @@ Namespace Entity
             list.Columns.Add("VALUE_MEMBER", GetType(String))
             list.Columns.Add("DISPLAY_MEMBER", GetType(String))
             For Each row As DataRow In dt.Rows
-                list.Rows.Add(String.Join(",", DBHelper.GetString(row("lnk_com_member_id")).Trim(), DBHelper.GetString(row("lnk_com_pc_id")).Trim(),
-                                          DBHelper.GetString(row("lnk_login_user_id")).Trim()), DBHelper.GetString(row("lnk_member_nm")))
+                list.Rows.Add(String.Join(",", DBHelper.GetString(row("saki_com_member_id")).Trim(), DBHelper.GetString(row("saki_com_pc_id")).Trim(),
+                                          DBHelper.GetString(row("saki_login_user_id")).Trim()), DBHelper.GetString(row("saki_login_user_nm")))
             Next
             Return list
         End Function

@@ -15,7 +15,7 @@ Namespace Forms
     Public Class BaseSubForm
         Inherits Form
 
-        Protected m_Controls As New List(Of IControlEx)
+        Protected m_Controls As New ArrayList
         Protected m_IsCheckGroup As Boolean
 
         Private _editValue As Object
