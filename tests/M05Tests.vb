@@ -42,7 +42,8 @@ Public Class M05Tests
                 _done.Add(frm)
                 Seen.Add(frm.Text & ":" & String.Join("|", TextsOf(frm)))
                 Dim stepOf As Action(Of Form) = If(_steps.Count > 0, _steps.Dequeue(), Answer(DialogResult.OK))
-                stepOf(frm)
+                ' Run after this tick, so a step that opens a modal form leaves the timer free to work it.
+                frm.BeginInvoke(stepOf, frm)
                 Exit For
             Next
         End Sub
@@ -210,6 +211,7 @@ Public Class M05Tests
             Drop(uc.txtTodokeKokyakuTel_1, CStr(frm.lstColumn.Items(2)))
             Drop(uc.txtTodokeKokyakuTel_2, CStr(frm.lstColumn.Items(0)))
             frm.txtFilterName.Text = "CSV取込"
+            frm.txtColumn.Text = "1"
             Click(frm, "btnUpdate_Click")
         End Using
 
@@ -270,6 +272,7 @@ Public Class M05Tests
         AddFilter("既存", "1")
         Using frm = OpenEditor("new", "6", "1"), steps As New FormSteps(Answer(DialogResult.OK))
             frm.txtFilterName.Text = "既存"
+            frm.txtColumn.Text = "1"
             Click(frm, "btnUpdate_Click")
             Assert.Contains(Utility.MessageManger.GetMessage("E0742019022", "既存"), steps.Seen.Single())
         End Using
@@ -311,7 +314,7 @@ Public Class M05Tests
             Dim tables As Hashtable = uc.GetFromData("F", "1")
 
             Dim bdw = DirectCast(tables("BDw"), DataTable).Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r("field_nm")))
-            Assert.Equal({"todoke_kokyaku1_nm", "todoke_kokyaku_tel"}, bdw.Keys.OrderBy(Function(k) k).ToArray())
+            Assert.Equal({"todoke_kokyaku1_nm", "todoke_kokyaku_tel"}, bdw.Keys.OrderBy(Function(k) k, StringComparer.Ordinal).ToArray())
             Assert.Equal("2", CStr(bdw("todoke_kokyaku1_nm")("item_pos")))
             Assert.True(IsDBNull(bdw("todoke_kokyaku_tel")("item_pos")))
             Assert.Equal("0300000000", CStr(bdw("todoke_kokyaku_tel")("item_fix")))
@@ -346,35 +349,43 @@ Public Class M05Tests
         TestDb.Reset()
         AddFilter("消す", "1")
         AddFilter("残す", "1")
-        Dim workFile As String = Path.Combine(Application.StartupPath, "Configuration", "FilterForm.xml")
-        Dim ds As New DataSet
-        Dim dt = ds.Tables.Add("Table1")
-        For Each c In {"com_member_id", "com_pc_id", "login_group_id", "login_user_id", "io_kbn", "data_ptn", "data_nm", "file_path", "Flg"}
-            dt.Columns.Add(c)
-        Next
-        For Each name In {"消す", "残す"}
-            dt.Rows.Add(Configuration.SystemContext.ComMemberID, Configuration.SystemContext.ComPcID, Configuration.SystemContext.LoginGroupID, Configuration.SystemContext.LoginUserID, "1", "1", name, "", "1")
-        Next
-        File.WriteAllText(workFile, ds.GetXml(), Text.Encoding.Unicode)
+        ' The work file sits beside the running program: under the test runner that is the runner's folder.
+        Dim configDir As String = Path.Combine(Application.StartupPath, "Configuration")
+        Dim madeDir As Boolean = Not Directory.Exists(configDir)
+        Directory.CreateDirectory(configDir)
+        Dim workFile As String = Path.Combine(configDir, "FilterForm.xml")
+        Try
+            Dim ds As New DataSet
+            Dim dt = ds.Tables.Add("Table1")
+            For Each c In {"com_member_id", "com_pc_id", "login_group_id", "login_user_id", "io_kbn", "data_ptn", "data_nm", "file_path", "Flg"}
+                dt.Columns.Add(c)
+            Next
+            For Each name In {"消す", "残す"}
+                dt.Rows.Add(Configuration.SystemContext.ComMemberID, Configuration.SystemContext.ComPcID, Configuration.SystemContext.LoginGroupID, Configuration.SystemContext.LoginUserID, "1", "1", name, "", "1")
+            Next
+            File.WriteAllText(workFile, ds.GetXml(), Text.Encoding.Unicode)
 
-        Using frm = OpenList()
-            SelectRow(frm.frgGridInput, "消す")
-            Using steps As New FormSteps(Answer(DialogResult.No))
-                frm.Delete()
+            Using frm = OpenList()
+                SelectRow(frm.frgGridInput, "消す")
+                Using steps As New FormSteps(Answer(DialogResult.No))
+                    frm.Delete()
+                End Using
+                Assert.Equal({1, 1, 1, 1, 1, 1}, CountRows("消す"))
+                Using steps As New FormSteps(Answer(DialogResult.Yes))
+                    frm.Delete()
+                    Assert.Contains(Utility.MessageManger.GetMessage("I0742010008", "消す"), steps.Seen.Single())
+                End Using
+                Assert.Equal({"残す"}, GridNames(frm.frgGridInput))
             End Using
-            Assert.Equal({1, 1, 1, 1, 1, 1}, CountRows("消す"))
-            Using steps As New FormSteps(Answer(DialogResult.Yes))
-                frm.Delete()
-                Assert.Contains(Utility.MessageManger.GetMessage("I0742010008", "消す"), steps.Seen.Single())
-            End Using
-            Assert.Equal({"残す"}, GridNames(frm.frgGridInput))
-        End Using
-        Assert.Equal({0, 0, 0, 0, 0, 0}, CountRows("消す"))
-        Assert.Equal({1, 1, 1, 1, 1, 1}, CountRows("残す"))
-        Dim left As New DataSet
-        left.ReadXml(workFile)
-        Assert.Equal({"残す"}, left.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("data_nm"))).ToArray())
-        File.Delete(workFile)
+            Assert.Equal({0, 0, 0, 0, 0, 0}, CountRows("消す"))
+            Assert.Equal({1, 1, 1, 1, 1, 1}, CountRows("残す"))
+            Dim left As New DataSet
+            left.ReadXml(workFile)
+            Assert.Equal({"残す"}, left.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("data_nm"))).ToArray())
+        Finally
+            File.Delete(workFile)
+            If madeDir Then Directory.Delete(configDir)
+        End Try
     End Sub
 
     <Fact>
@@ -388,7 +399,7 @@ Public Class M05Tests
                 frm.OutputFile()
             End Using
             Assert.True(File.Exists(zip))
-            Assert.ThrowsAny(Of Exception)(Sub() New DataSet().ReadXml(ZipUtility.UnZip(zip, "wrong")))
+            Assert.ThrowsAny(Of Exception)(Sub() Call New DataSet().ReadXml(ZipUtility.UnZip(zip, "wrong")))
 
             For Each expected In {"出す_001", "出す_002"}
                 Using steps As New FormSteps(ChooseFile(zip))
