@@ -244,6 +244,23 @@ Public Class M05Tests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("1", "1", "UC420107M05P01V01_HassoIn")>
+    <InlineData("2", "2", "UC420107M05P01V01_HassoOut")>
+    <InlineData("3", "1", "UC420107M05P01V01_Kokyaku")>
+    <InlineData("4", "2", "UC420107M05P01V01_Shohin")>
+    <InlineData("5", "1", "UC420107M05P01V01_Kiji")>
+    <InlineData("6", "2", "UC420107M05P01V01_Group")>
+    Public Sub EachFilterTypeOpensItsDetailControlWithItsFieldMaps(filterType As String, ioKbn As String, control As String)
+        TestDb.Reset()
+        Using frm = OpenEditor("new", filterType, ioKbn)
+            Dim uc = Detail(frm)
+            Assert.Equal(control, uc.GetType().Name)
+            Assert.NotEmpty(uc.CreatePreviewData(Nothing).Rows)
+            Assert.Empty(DirectCast(uc.GetFromData("F", ioKbn)("BDw"), DataTable).Rows)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PreviewShowsTheFileColumnOrFixedValueOfEachField()
         TestDb.Reset()
