@@ -34,6 +34,18 @@ Namespace Entity
             End Using
         End Sub
 
+        ''' <summary>
+        ''' The rows of the filter <paramref name="filterNm"/> in a detail table, in the order <paramref name="orderBy"/>
+        ''' (" ORDER BY ..." or ""), narrowed by the column/value pairs whose value is not empty.
+        ''' </summary>
+        Friend Shared Function SelectFilter(ByVal table As String, ByVal filterNm As String, ByVal orderBy As String, ByVal ParamArray columnValues As String()) As DataTable
+            Dim sql As String = "SELECT * FROM " & table & " WHERE " & UserScope & " AND filter_nm = :filter_nm"
+            For i As Integer = 0 To columnValues.Length - 1 Step 2
+                If columnValues(i + 1) <> String.Empty Then sql &= " AND " & columnValues(i) & " = :" & columnValues(i)
+            Next
+            Return Fill(sql & orderBy, {"filter_nm", filterNm}.Concat(columnValues).ToArray())
+        End Function
+
         ''' <summary>Deletes the rows of the filter <paramref name="filterNm"/> from a detail table.</summary>
         Friend Shared Sub DeleteFilter(ByVal da As DataAccess, ByVal table As String, ByVal filterNm As String)
             Execute(da, "DELETE FROM " & table & " WHERE " & UserScope & " AND filter_nm = :filter_nm", "filter_nm", filterNm)

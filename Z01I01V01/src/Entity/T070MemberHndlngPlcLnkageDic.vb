@@ -13,14 +13,10 @@ Namespace Entity
         ''' for 送り状作成先) and DISPLAY_MEMBER their name.
         ''' </summary>
         Public Shared Function GetSakiMemberUserList() As DataTable
-            Dim dt As New DataTable
-            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(
+            Dim dt As DataTable = EntityQuery.Fill(
                 "SELECT saki_com_member_id, saki_com_pc_id, saki_login_user_id, saki_login_user_nm FROM T070MemberHndlngPlcLnkageDic" &
-                " WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND del_kbn = '0' ORDER BY saki_com_member_id, saki_com_pc_id, saki_login_user_id")
-                query.SetString("com_member_id", SystemContext.ComMemberID)
-                query.SetString("com_pc_id", SystemContext.ComPcID)
-                query.Fill(dt)
-            End Using
+                " WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND del_kbn = '0' ORDER BY saki_com_member_id, saki_com_pc_id, saki_login_user_id",
+                "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID)
             Dim list As New DataTable
             list.Columns.Add("VALUE_MEMBER", GetType(String))
             list.Columns.Add("DISPLAY_MEMBER", GetType(String))

@@ -1,21 +1,11 @@
-Imports Priralor.Connection
-
 Namespace Entity
     ''' <summary>会員連携台帳: the linkage settings of a member, PC and user (siten_ren_kahi_kbn ...).</summary>
     Public Class T070MemberLinDic
 
         ''' <summary>The row of the member, PC and user, Nothing when there is none.</summary>
         Public Shared Function GetMemberLinDic(ByVal argComMemberId As String, ByVal argComPcId As String, ByVal argLoginUserId As String) As DataRow
-            Dim dt As New DataTable
-            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(
-                "SELECT * FROM T070MemberLinDic WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND login_user_id = :login_user_id")
-                query.SetString("com_member_id", argComMemberId)
-                query.SetString("com_pc_id", argComPcId)
-                query.SetString("login_user_id", argLoginUserId)
-                query.Fill(dt)
-            End Using
-            If dt.Rows.Count = 0 Then Return Nothing
-            Return dt.Rows(0)
+            Return EntityQuery.FirstRow("SELECT * FROM T070MemberLinDic WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND login_user_id = :login_user_id",
+                                        "com_member_id", argComMemberId, "com_pc_id", argComPcId, "login_user_id", argLoginUserId)
         End Function
     End Class
 End Namespace

@@ -9,7 +9,7 @@ Namespace Entity
         Private Const TABLE As String = "T070MstCndCaptur"
 
         Public Shared Function GetMstCndCapturData(ByVal filterNm As String) As DataTable
-            Return FilterTable.Fill("SELECT * FROM " & TABLE & " WHERE " & FilterTable.UserScope & " AND filter_nm = :filter_nm ORDER BY seq_no", "filter_nm", filterNm)
+            Return FilterTable.SelectFilter(TABLE, filterNm, " ORDER BY seq_no")
         End Function
 
         ''' <summary>Replaces the rows of the filter <paramref name="filterNm"/> by those of <paramref name="dt"/>.</summary>

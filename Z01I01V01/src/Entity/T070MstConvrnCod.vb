@@ -10,9 +10,7 @@ Namespace Entity
 
         ''' <summary>The rows of a filter; of one exchange_code_sbt unless <paramref name="exchangeCodeSbt"/> is empty.</summary>
         Public Shared Function GetMstConvrnCodData(ByVal filterNm As String, ByVal exchangeCodeSbt As String) As DataTable
-            Return FilterTable.Fill("SELECT * FROM " & TABLE & " WHERE " & FilterTable.UserScope & " AND filter_nm = :filter_nm" &
-                                    If(exchangeCodeSbt = String.Empty, "", " AND exchange_code_sbt = :exchange_code_sbt"),
-                                    "filter_nm", filterNm, "exchange_code_sbt", exchangeCodeSbt)
+            Return FilterTable.SelectFilter(TABLE, filterNm, "", "exchange_code_sbt", exchangeCodeSbt)
         End Function
 
         ''' <summary>Replaces the rows of the filter <paramref name="filterNm"/> by those of <paramref name="dt"/>.</summary>

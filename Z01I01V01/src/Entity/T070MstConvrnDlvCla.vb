@@ -11,9 +11,7 @@ Namespace Entity
 
         ''' <summary>The rows of a filter; of one exchange_sbt unless <paramref name="exchangeSbt"/> is empty.</summary>
         Public Shared Function GetMstConvrnDlvClaData(ByVal filterNm As String, ByVal exchangeSbt As String) As DataTable
-            Return FilterTable.Fill("SELECT * FROM " & TABLE & " WHERE " & FilterTable.UserScope & " AND filter_nm = :filter_nm" &
-                                    If(exchangeSbt = String.Empty, "", " AND exchange_sbt = :exchange_sbt"),
-                                    "filter_nm", filterNm, "exchange_sbt", exchangeSbt)
+            Return FilterTable.SelectFilter(TABLE, filterNm, "", "exchange_sbt", exchangeSbt)
         End Function
 
         ''' <summary>Replaces the rows of the filter <paramref name="filterNm"/> by those of <paramref name="dt"/>.</summary>

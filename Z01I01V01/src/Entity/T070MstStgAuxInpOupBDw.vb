@@ -9,8 +9,7 @@ Namespace Entity
         Private Const TABLE As String = "T070MstStgAuxInpOupBDw"
 
         Public Shared Function GetDataByFilter(ByVal filterNm As String, ByVal ioKbn As String) As DataTable
-            Return FilterTable.Fill("SELECT * FROM " & TABLE & " WHERE " & FilterTable.UserScope & " AND filter_nm = :filter_nm AND io_kbn = :io_kbn ORDER BY field_nm, renban",
-                                    "filter_nm", filterNm, "io_kbn", ioKbn)
+            Return FilterTable.SelectFilter(TABLE, filterNm, " ORDER BY field_nm, renban", "io_kbn", ioKbn)
         End Function
 
         ''' <summary>Replaces the rows of the filter <paramref name="filterNm"/> by those of <paramref name="dt"/>.</summary>

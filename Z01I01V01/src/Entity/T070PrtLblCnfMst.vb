@@ -1,4 +1,3 @@
-Imports Priralor.Connection
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 
 Namespace Entity
@@ -16,19 +15,13 @@ Namespace Entity
         End Function
 
         Private Shared Function SelectPrintNo(ByVal where As String) As DataTable
-            Dim dt As New DataTable
-            Using query As PreparedQuery = DataAccess.GetInstance().CreatePreparedQuery(
+            Return EntityQuery.Fill(
                 "SELECT RH.comprint_no, stg.constant01 AS report_type_nm FROM T070PrtLblCnfMst AS RH" &
                 " LEFT JOIN T070SigStgMst AS stg ON (stg.sys_code_id = '46' AND stg.code_no = RH.yobi1_kbn)" &
                 " WHERE RH.com_member_id = :com_member_id AND RH.com_pc_id = :com_pc_id AND RH.login_group_id = :login_group_id AND RH.login_user_id = :login_user_id" &
-                " AND RH.comprint_eda_no = 0 AND RH.use_kbn = '1'" & where & " ORDER BY RH.comprint_no")
-                query.SetString("com_member_id", SystemContext.ComMemberID)
-                query.SetString("com_pc_id", SystemContext.ComPcID)
-                query.SetString("login_group_id", SystemContext.LoginGroupID)
-                query.SetString("login_user_id", SystemContext.LoginUserID)
-                query.Fill(dt)
-            End Using
-            Return dt
+                " AND RH.comprint_eda_no = 0 AND RH.use_kbn = '1'" & where & " ORDER BY RH.comprint_no",
+                "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID,
+                "login_group_id", SystemContext.LoginGroupID, "login_user_id", SystemContext.LoginUserID)
         End Function
     End Class
 End Namespace
