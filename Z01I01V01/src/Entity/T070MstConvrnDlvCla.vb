@@ -1,5 +1,3 @@
-Imports Priralor.Connection
-
 Namespace Entity
     ''' <summary>
     ''' 配達区分情報: how an import filter turns a delivery kind (haiso_sbt) into the mail type,
@@ -7,20 +5,11 @@ Namespace Entity
     ''' (exchange_sbt "1"), or a count/weight limit into them ("2").
     ''' </summary>
     Public NotInheritable Class T070MstConvrnDlvCla
-        Private Const TABLE As String = "T070MstConvrnDlvCla"
+        Inherits FilterDetail(Of T070MstConvrnDlvCla)
 
         ''' <summary>The rows of a filter; of one exchange_sbt unless <paramref name="exchangeSbt"/> is empty.</summary>
         Public Shared Function GetMstConvrnDlvClaData(ByVal filterNm As String, ByVal exchangeSbt As String) As DataTable
             Return FilterTable.SelectFilter(TABLE, filterNm, "", "exchange_sbt", exchangeSbt)
         End Function
-
-        ''' <summary>Replaces the rows of the filter <paramref name="filterNm"/> by those of <paramref name="dt"/>.</summary>
-        Public Shared Sub UpdateData(ByVal da As DataAccess, ByVal dt As DataTable, ByVal filterNm As String)
-            FilterTable.ReplaceFilter(da, TABLE, dt, filterNm)
-        End Sub
-
-        Public Shared Sub DeleteData(ByVal da As DataAccess, ByVal filterNm As String)
-            FilterTable.DeleteFilter(da, TABLE, filterNm)
-        End Sub
     End Class
 End Namespace
