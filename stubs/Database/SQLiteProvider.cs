@@ -164,7 +164,7 @@ namespace Priralor.Connection
         public string CommandText
         {
             get { return _text; }
-            set { _text = value; _inner.CommandText = SqlTranslator.Translate(value); }
+            set { _text = value; _inner.CommandText = SqlTranslator.Translate(JetEngine.AttachFiles(_inner.Connection, value)); }
         }
 
         /// <summary>0 is SQL Server's "no limit"; SQLite keeps its own wait for a locked file then.</summary>

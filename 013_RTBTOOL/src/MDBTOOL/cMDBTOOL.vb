@@ -22,8 +22,8 @@ Namespace MDBTOOL
         Public i_Mdbtool_sqltype As Int32 = -1
         Private s_Mdbtool_AccessEngine As String = ""
         Private s_Mdbtool_AccessFile As String = ""
-        Private cMdbtool_Connection As System.Data.OleDb.OleDbConnection = Nothing
-        Private cMdbtool_Accessor As System.Data.OleDb.OleDbCommand = Nothing
+        Private cMdbtool_Connection As System.Data.IDbConnection = Nothing
+        Private cMdbtool_Accessor As System.Data.IDbCommand = Nothing
         '// constructor
         Public Sub New(ByVal s_P_yprmdb_fold_id As String, ByVal s_P_password As String)
             Dim i_ret As Int32 = 0
@@ -114,18 +114,15 @@ FUNCEND:
 
                 ' The file path is folder & "\" & file. For example, folder D:\data and file
                 ' new.accdb give D:\data\new.accdb.
-                cMdbtool_Connection = New System.Data.OleDb.OleDbConnection()
-                cMdbtool_Accessor = New System.Data.OleDb.OleDbCommand()
                 strConnection = String.Format("Provider={0};Data Source={1};Persist Security Info=False;Jet OLEDB:Database Password={2}", _
                                               s_Mdbtool_AccessEngine, _
                                               s_Mdbtool_yprmdb_fold_id & "\" & s_Mdbtool_AccessFile, _
                                               s_Mdbtool_password)
                 '参照設定が必要
-                cMdbtool_Connection.ConnectionString = strConnection
-                cMdbtool_Accessor.Connection = cMdbtool_Connection
+                cMdbtool_Connection = New Priralor.Connection.SQLiteProvider().CreateConnection(strConnection)
                 cMdbtool_Connection.Open()
-                ' CreateCommand replaces the command made above with one bound to the opened
-                ' connection. Both copy methods reuse it.
+                ' CreateCommand makes the command bound to the opened connection. Both copy
+                ' methods reuse it.
                 cMdbtool_Accessor = cMdbtool_Connection.CreateCommand
                 ' 7200 seconds is two hours per statement.
                 cMdbtool_Accessor.CommandTimeout = 7200
