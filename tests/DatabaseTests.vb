@@ -8,7 +8,7 @@ Public Class DatabaseTests
     Private Shared ReadOnly SettingsFile As String = Path.Combine(TestDb.Folder, "Configuration", "Settings.xml")
 
     ''' <summary>Runs body with Settings.xml naming another SQLType, then puts the file back.</summary>
-    Private Shared Sub WithSqlType(ByVal sqlType As String, ByVal body As Action)
+    Friend Shared Sub WithSqlType(ByVal sqlType As String, ByVal body As Action)
         Dim original As String = File.ReadAllText(SettingsFile)
         Try
             File.WriteAllText(SettingsFile, original.Replace("<SQLType>1</SQLType>", "<SQLType>" & sqlType & "</SQLType>"))
