@@ -1,37 +1,25 @@
-Imports System.Diagnostics
 Imports System.IO
-Imports System.Text
-Imports System.Threading.Tasks
 Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.DeleteTool
 
 ' The data delete tool (part 017) is driven through its MainForm on the database of bin/, as the
 ' program opens it; after a delete in Access mode it starts bin/RTBTOOL.exe (the working folder).
 ' RTBTOOL (part 013) and the delete tool's start Ends, so they run as their own process from a
-' temporary install folder, whose message boxes Mono's trace shows (see UpdaterTests).
+' temporary install folder (see InstallFolder).
 <Collection("UI")>
 Public Class ToolsTests
     Implements IDisposable
 
-    Private ReadOnly _dir As String = Path.Combine(Path.GetTempPath(), "tools-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly _inst As New InstallFolder("db/schema.sql", "RTBTOOL.exe", "jppelroraLabelPrintClientDeleteT.exe", "jp.pelrora.LabelPrintClient.Z01I01V01.dll", "Priralor.Connection.dll", "Priralor.Connection.SQLite.dll", "log4net.dll")
     Private Shared ReadOnly Cutoff As Date = Today.AddDays(-30)
 
     Public Sub New()
-        Directory.CreateDirectory(Path.Combine(_dir, "Configuration"))
-        Directory.CreateDirectory(Path.Combine(_dir, "db"))
-        For Each f In {"db/schema.sql", "RTBTOOL.exe", "jppelroraLabelPrintClientDeleteT.exe", "jp.pelrora.LabelPrintClient.Z01I01V01.dll", "Priralor.Connection.dll", "Priralor.Connection.SQLite.dll", "log4net.dll"}
-            File.Copy(f, InDir(f))
-        Next
-        File.WriteAllText(InDir("Configuration/Settings.xml"), File.ReadAllText("Configuration/Settings.xml").Replace("<SQLType>1</SQLType>", "<SQLType>0</SQLType>"))
+        File.WriteAllText(_inst.InDir("Configuration/Settings.xml"), File.ReadAllText("Configuration/Settings.xml").Replace("<SQLType>1</SQLType>", "<SQLType>0</SQLType>"))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.Delete(_dir, True)
+        _inst.Dispose()
     End Sub
-
-    Private Function InDir(name As String) As String
-        Return Path.Combine(_dir, name)
-    End Function
 
     ' ---- the delete tool (017) ----
 
@@ -153,94 +141,60 @@ Public Class ToolsTests
 
     ' ---- programs started by hand from the install folder ----
 
-    ''' <summary>Runs a program of the install folder; returns the first message box it showed or the
-    ''' line of the marker method it entered (the process is then ended), or Nothing when it ended.</summary>
-    Private Function Run(exe As String, args As String, Optional marker As String = "") As String
-        Dim psi As New ProcessStartInfo("mono", "--trace=M:System.Windows.Forms.MessageBox:Show" & If(marker = "", "", "," & marker) & " " & exe & " " & args) With {
-            .WorkingDirectory = _dir, .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Encoding.UTF8}
-        psi.EnvironmentVariables("MONO_IOMAP") = "all"
-        Using p As Process = Process.Start(psi)
-            Dim line As String = Nothing
-            Dim reading As Task = Task.Run(Sub()
-                                               Do
-                                                   line = p.StandardOutput.ReadLine()
-                                               Loop Until line Is Nothing OrElse line.Contains("ENTER:")
-                                           End Sub)
-            Dim ended As Boolean = reading.Wait(60000)
-            If line IsNot Nothing OrElse Not ended Then p.Kill()
-            p.WaitForExit()
-            Assert.True(ended, exe & " did not end")
-            Return line
-        End Using
-    End Function
-
-    ''' <summary>Runs SQL on a database file of the install folder (made from the schema when missing).</summary>
-    Private Function Sql(file As String, text As String) As DataTable
-        Using cn = New Priralor.Connection.SQLiteProvider().CreateConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & InDir(file))
-            cn.Open()
-            Using cmd = cn.CreateCommand()
-                cmd.CommandText = text
-                Dim t As New DataTable()
-                t.Load(cmd.ExecuteReader())
-                Return t
-            End Using
-        End Using
-    End Function
-
     ''' <summary>A database file of the schema whose deleted rows left free pages behind; returns its size.</summary>
     Private Function WithFreeSpace(file As String) As Long
-        Sql(file, "INSERT INTO T070ImpListBody (imp_no, err_msg) WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 2000) SELECT i, hex(randomblob(300)) FROM n")
-        Sql(file, "DELETE FROM T070ImpListBody")
-        Return New FileInfo(InDir(file)).Length
+        _inst.Query(file, "INSERT INTO T070ImpListBody (imp_no, err_msg) WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 2000) SELECT i, hex(randomblob(300)) FROM n")
+        _inst.Query(file, "DELETE FROM T070ImpListBody")
+        Return New FileInfo(_inst.InDir(file)).Length
     End Function
 
     <Fact>
     Public Sub DeleteToolStartsOnlyBesideTheClient()
-        Assert.Contains("ゆうプリＲフォルダ直下で実行してください。", Run("jppelroraLabelPrintClientDeleteT.exe", ""))
+        Assert.Contains("ゆうプリＲフォルダ直下で実行してください。", _inst.Run("jppelroraLabelPrintClientDeleteT.exe", ""))
 
-        File.WriteAllText(InDir("420107K01P01V01.exe"), "client")
-        Assert.Contains("MainForm:Form_Load", Run("jppelroraLabelPrintClientDeleteT.exe", "", "M:jp.pelrora.LabelPrintClient.DeleteTool.MainForm:Form_Load"))
+        File.WriteAllText(_inst.InDir("420107K01P01V01.exe"), "client")
+        Assert.Contains("MainForm:Form_Load", _inst.Run("jppelroraLabelPrintClientDeleteT.exe", "", "M:jp.pelrora.LabelPrintClient.DeleteTool.MainForm:Form_Load"))
     End Sub
 
     <Fact>
     Public Sub RtbtoolWithoutArgumentEndsAtOnce()
         Dim size As Long = WithFreeSpace("labelprint.accdb")
 
-        Assert.Null(Run("RTBTOOL.exe", "", "M:RTBTOOL.mRun:Sub_Run_Init"))
-        Assert.Equal(size, New FileInfo(InDir("labelprint.accdb")).Length)
+        Assert.Null(_inst.Run("RTBTOOL.exe", "", "M:RTBTOOL.mRun:Sub_Run_Init"))
+        Assert.Equal(size, New FileInfo(_inst.InDir("labelprint.accdb")).Length)
     End Sub
 
     <Fact>
     Public Sub Rtbtool000CompactsEachAccessFileOfTheFolderAndEnds()
         Dim sizes = {WithFreeSpace("labelprint.accdb"), WithFreeSpace("labelprint01.accdb")}
 
-        Assert.Null(Run("RTBTOOL.exe", "000"))
+        Assert.Null(_inst.Run("RTBTOOL.exe", "000"))
 
-        Assert.True(New FileInfo(InDir("labelprint.accdb")).Length < sizes(0) / 2)
-        Assert.True(New FileInfo(InDir("labelprint01.accdb")).Length < sizes(1) / 2)
-        Assert.Single(Sql("labelprint.accdb", "SELECT * FROM T070UsrLinMst").Rows)
-        Assert.Empty(Directory.GetFiles(_dir, "*.tmp"))
+        Assert.True(New FileInfo(_inst.InDir("labelprint.accdb")).Length < sizes(0) / 2)
+        Assert.True(New FileInfo(_inst.InDir("labelprint01.accdb")).Length < sizes(1) / 2)
+        Assert.Single(_inst.Query("labelprint.accdb", "SELECT * FROM T070UsrLinMst").Rows)
+        Assert.Empty(Directory.GetFiles(_inst.Dir, "*.tmp"))
     End Sub
 
     <Fact>
     Public Sub Rtbtool100RelinksTheFilesOfTheFolderAndEnds()
         Dim size As Long = WithFreeSpace("labelprint.accdb")
 
-        Assert.Null(Run("RTBTOOL.exe", "100"))
+        Assert.Null(_inst.Run("RTBTOOL.exe", "100"))
 
-        Assert.Equal(size, New FileInfo(InDir("labelprint.accdb")).Length)
+        Assert.Equal(size, New FileInfo(_inst.InDir("labelprint.accdb")).Length)
     End Sub
 
     <Fact>
     Public Sub Rtbtool200CopiesTheRowsOfTheMdbIntoTheAccdbAndEnds()
-        Sql("labelprint.accdb", "INSERT INTO T070ImpListHeader (imp_no, data_nm) VALUES ('2', 'new')")
-        Sql("labelprint.mdb", "UPDATE T070UsrLinMst SET login_user_name = '旧ユーザ'")
-        Sql("labelprint.mdb", "INSERT INTO T070ImpListHeader (imp_no, data_nm) VALUES ('1', 'old')")
+        _inst.Query("labelprint.accdb", "INSERT INTO T070ImpListHeader (imp_no, data_nm) VALUES ('2', 'new')")
+        _inst.Query("labelprint.mdb", "UPDATE T070UsrLinMst SET login_user_name = '旧ユーザ'")
+        _inst.Query("labelprint.mdb", "INSERT INTO T070ImpListHeader (imp_no, data_nm) VALUES ('1', 'old')")
 
-        Assert.Null(Run("RTBTOOL.exe", "200"))
+        Assert.Null(_inst.Run("RTBTOOL.exe", "200"))
 
-        Assert.Equal("旧ユーザ", Sql("labelprint.accdb", "SELECT login_user_name FROM T070UsrLinMst").Rows.Cast(Of DataRow)().Single()(0))
-        Assert.Equal("old", Sql("labelprint.accdb", "SELECT data_nm FROM T070ImpListHeader").Rows.Cast(Of DataRow)().Single()(0))
+        Assert.Equal("旧ユーザ", _inst.Query("labelprint.accdb", "SELECT login_user_name FROM T070UsrLinMst").Rows.Cast(Of DataRow)().Single()(0))
+        Assert.Equal("old", _inst.Query("labelprint.accdb", "SELECT data_nm FROM T070ImpListHeader").Rows.Cast(Of DataRow)().Single()(0))
     End Sub
 
 End Class

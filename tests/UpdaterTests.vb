@@ -1,44 +1,37 @@
 Imports System.Diagnostics
 Imports System.IO
 Imports System.Text
-Imports System.Threading.Tasks
 Imports System.Xml
 
 ' The updater (part 018) ends in Environment.Exit and shows its errors in message boxes, so each test
 ' starts it as its own process, as a user does, in a temporary install folder made from bin/ (the
 ' program, the ADODB and database stand-ins, Configuration/Settings.xml, db/schema.sql, the database)
 ' with the version folders the test stages under verapp/. The client 420107K01P01V01.exe there is a
-' shell script that writes the fields it was started with to started.txt. Mono's trace of
-' MessageBox.Show gives the text of a message box; the box is then closed by ending that process.
+' shell script that writes the fields it was started with to started.txt (see InstallFolder).
 Public Class UpdaterTests
     Implements IDisposable
 
     Private Const UpdaterExe As String = "jppelroraLabelPrintClientK01P01V.exe"
     Private Shared ReadOnly SJis As Encoding = Encoding.GetEncoding("Shift_JIS")
-    Private ReadOnly _dir As String = Path.Combine(Path.GetTempPath(), "upd-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly _inst As New InstallFolder(UpdaterExe, "ADODB.dll", "Priralor.Connection.dll", "Priralor.Connection.SQLite.dll", "log4net.dll", "Configuration/Settings.xml", "db/schema.sql")
 
     Public Sub New()
-        Directory.CreateDirectory(Path.Combine(_dir, "Configuration"))
-        Directory.CreateDirectory(Path.Combine(_dir, "db"))
-        For Each f In {UpdaterExe, "ADODB.dll", "Priralor.Connection.dll", "Priralor.Connection.SQLite.dll", "log4net.dll", "Configuration/Settings.xml", "db/schema.sql"}
-            File.Copy(f, Path.Combine(_dir, f))
-        Next
         File.WriteAllText(InDir("420107K01P01V01.exe"), "#!/bin/sh" & vbLf & "echo ""$@"" > started.tmp && mv started.tmp started.txt" & vbLf)
         Process.Start("chmod", "+x " & InDir("420107K01P01V01.exe")).WaitForExit()
         File.WriteAllText(InDir("readme.txt"), "old")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.Delete(_dir, True)
+        _inst.Dispose()
     End Sub
 
     Private Function InDir(name As String) As String
-        Return Path.Combine(_dir, name)
+        Return _inst.InDir(name)
     End Function
 
     ''' <summary>Stages verapp/ver with the files (path, text, path, text ...) and their FileList.</summary>
     Private Sub Stage(ver As String, ParamArray files As String())
-        Dim verDir As String = Path.Combine(_dir, "verapp", ver)
+        Dim verDir As String = Path.Combine(_inst.Dir, "verapp", ver)
         Dim list As New List(Of String)
         For i As Integer = 0 To files.Length - 1 Step 2
             Dim p As String = Path.Combine(verDir, files(i))
@@ -52,22 +45,7 @@ Public Class UpdaterTests
 
     ''' <summary>Runs the updater from the install folder; returns the message box it showed, if any.</summary>
     Private Function Run(args As String) As String
-        Dim psi As New ProcessStartInfo("mono", "--trace=M:System.Windows.Forms.MessageBox:Show " & UpdaterExe & " " & args) With {
-            .WorkingDirectory = _dir, .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Encoding.UTF8}
-        psi.EnvironmentVariables("MONO_IOMAP") = "all"
-        Using p As Process = Process.Start(psi)
-            Dim line As String = Nothing
-            Dim reading As Task = Task.Run(Sub()
-                                               Do
-                                                   line = p.StandardOutput.ReadLine()
-                                               Loop Until line Is Nothing OrElse line.Contains("MessageBox:Show")
-                                           End Sub)
-            Dim ended As Boolean = reading.Wait(120000)
-            If line IsNot Nothing OrElse Not ended Then p.Kill()
-            p.WaitForExit()
-            Assert.True(ended, "the updater did not end")
-            Return line
-        End Using
+        Return _inst.Run(UpdaterExe, args)
     End Function
 
     Private Function ClientVersion() As String
@@ -76,17 +54,8 @@ Public Class UpdaterTests
         Return doc.GetElementsByTagName("ClientVersion")(0).InnerText
     End Function
 
-    ''' <summary>Runs SQL on a database file of the install folder (made from the schema when missing).</summary>
     Private Function Query(db As String, sql As String) As DataTable
-        Using cn = New Priralor.Connection.SQLiteProvider().CreateConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & InDir(db))
-            cn.Open()
-            Using cmd = cn.CreateCommand()
-                cmd.CommandText = sql
-                Dim t As New DataTable()
-                t.Load(cmd.ExecuteReader())
-                Return t
-            End Using
-        End Using
+        Return _inst.Query(db, sql)
     End Function
 
     ''' <summary>The fields the client was started with; it runs on after the updater has ended.</summary>
