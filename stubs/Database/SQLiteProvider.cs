@@ -137,7 +137,9 @@ namespace Priralor.Connection
         public void Close() { _inner.Close(); }
         public void Dispose() { _inner.Dispose(); }
         public void ChangeDatabase(string databaseName) { _inner.ChangeDatabase(databaseName); }
-        public IDbTransaction BeginTransaction() { return _inner.BeginTransaction(); }
+        // Deferred (SQLite takes its lock at the first write), as SQL Server lets other connections write
+        // while a transaction that has not touched their rows is open (015 stores tracking-number frames so).
+        public IDbTransaction BeginTransaction() { return _inner.BeginTransaction(IsolationLevel.ReadCommitted); }
         public IDbTransaction BeginTransaction(IsolationLevel il) { return _inner.BeginTransaction(il); }
 
         public IDbCommand CreateCommand()
@@ -164,7 +166,7 @@ namespace Priralor.Connection
         public string CommandText
         {
             get { return _text; }
-            set { _text = value; _inner.CommandText = SqlTranslator.Translate(value); }
+            set { _text = value; _inner.CommandText = SqlTranslator.Translate(JetEngine.AttachFiles(_inner.Connection, value)); }
         }
 
         /// <summary>0 is SQL Server's "no limit"; SQLite keeps its own wait for a locked file then.</summary>

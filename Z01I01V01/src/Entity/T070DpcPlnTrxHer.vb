@@ -20,6 +20,52 @@ Namespace Entity
             Public Head As HeadRow
         End Structure
 
+        ''' <summary>業務エラー（一括更新の前に呼び出し側が Nothing に戻す）</summary>
+        Public Shared BizEx As Exception
+
+        ''' <summary>追跡番号 tsuisekiNo の発送予定の管理番号（無いときは空文字）</summary>
+        Public Shared Function GetKanNoByTsuisekiNo(ByVal tsuisekiNo As String) As String
+            Return GetMaxKANRI_NO(tsuisekiNo)
+        End Function
+
+        ''' <summary>追跡番号 tsuisekiNo の発送予定のうち最も新しい管理番号（無いときは空文字）</summary>
+        Public Shared Function GetMaxKANRI_NO(ByVal tsuisekiNo As String) As String
+            Return Priralor.Connection.DBHelper.GetString(EntityQuery.FirstRow( _
+                "SELECT MAX(kanri_no) AS kanri_no FROM T070DpcPlnTrxHer_1" & _
+                " WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND tsuiseki_no = :tsuiseki_no", _
+                "com_member_id", Configuration.SystemContext.ComMemberID, "com_pc_id", Configuration.SystemContext.ComPcID, _
+                "tsuiseki_no", tsuisekiNo)("kanri_no"))
+        End Function
+
+        ''' <summary>
+        ''' 出荷済: records the acceptance date of the center's status row dr (HikiukeSagyoYmd) on
+        ''' shipment kanriNo, so it is known as shipped. acdStatusLbkXst (accident status linkage)
+        ''' changes nothing here.
+        ''' </summary>
+        Public Shared Sub UpdateTsuisekiNo(ByVal db As Priralor.Connection.DataAccess, ByVal kanriNo As String, _
+                                           ByVal dr As DataRow, ByVal acdStatusLbkXst As String)
+            EntityQuery.Execute(db, "UPDATE T070DpcPlnTrxHer_3 SET khikiuke_sagyo_ymd = :khikiuke_sagyo_ymd, koshin_ymd = GETDATE()" & _
+                                " WHERE kanri_no = :kanri_no", _
+                                "khikiuke_sagyo_ymd", Priralor.Connection.DBHelper.GetString(dr("HikiukeSagyoYmd")), "kanri_no", kanriNo)
+        End Sub
+
+        ''' <summary>取消: takes the tracking number off shipment kanriNo, so it can be issued again.</summary>
+        Public Shared Sub ClearTsuisekiNo(ByVal db As Priralor.Connection.DataAccess, ByVal kanriNo As String, ByVal dr As DataRow)
+            EntityQuery.Execute(db, "UPDATE T070DpcPlnTrxHer_1 SET tsuiseki_no = NULL WHERE kanri_no = :kanri_no", "kanri_no", kanriNo)
+        End Sub
+
+        ''' <summary>
+        ''' 代引送金情報: the remittance of the center's settlement row dr (SokinSagyoYmd, SokinAmn fee,
+        ''' SokinKingaku amount) on shipment kanriNo.
+        ''' </summary>
+        Public Shared Sub UpdDaibikiSokinJyoho(ByVal db As Priralor.Connection.DataAccess, ByVal kanriNo As String, ByVal dr As DataRow)
+            EntityQuery.Execute(db, "UPDATE T070DpcPlnTrxHer_3 SET daibikisokin_sagyo_ymd = :sagyo_ymd, daibiki_shinasokin_amn = :sokin_amn," & _
+                                " daibiki_shinasokin_kingaku = :sokin_kingaku, koshin_ymd = GETDATE() WHERE kanri_no = :kanri_no", _
+                                "sagyo_ymd", Priralor.Connection.DBHelper.GetString(dr("SokinSagyoYmd")), _
+                                "sokin_amn", Priralor.Connection.DBHelper.GetString(dr("SokinAmn")), _
+                                "sokin_kingaku", Priralor.Connection.DBHelper.GetString(dr("SokinKingaku")), "kanri_no", kanriNo)
+        End Sub
+
     End Class
 
 End Namespace

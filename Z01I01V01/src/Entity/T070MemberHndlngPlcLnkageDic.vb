@@ -22,6 +22,11 @@ Namespace Entity
             Return ToList(SelectRows(), "saki_com_member_id", "saki_com_pc_id", "saki_login_user_id", "saki_login_user_nm", argBlank)
         End Function
 
+        ''' <summary>出荷先の一覧（空行なし）: フィルタが送り状作成先として持つ値</summary>
+        Public Shared Function GetSakiMemberUserList() As DataTable
+            Return GetMemberUserList(False)
+        End Function
+
         ''' <summary>出荷元の一覧（列は GetMemberUserList と同じ）</summary>
         Public Shared Function GetMotoMemberUserList() As DataTable
             Return ToList(SelectRows(), "com_member_id", "com_pc_id", "login_user_id", "login_user_nm", False)
@@ -48,6 +53,13 @@ Namespace Entity
             Next
             Return list
         End Function
+
+        ''' <summary>
+        ''' Makes the next use read the table afresh. The rows are read from the database at every
+        ''' use, so there is nothing held to drop.
+        ''' </summary>
+        Public Shared Sub TableInit()
+        End Sub
 
     End Class
 

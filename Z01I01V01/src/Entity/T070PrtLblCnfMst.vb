@@ -40,6 +40,16 @@ Namespace Entity
             Return m_PrintNoData.Copy()
         End Function
 
+        ''' <summary>コンビニ受取（convenience_uketori_kbn "1"）の帳票</summary>
+        Public Shared Function SelectPrintNoDropDownItemsConvenience() As DataTable
+            Dim dt As DataTable = SelectPrintNoDropDownItems()
+            Dim result As DataTable = dt.Clone()
+            For Each row As DataRow In dt.Select("convenience_uketori_kbn = '1'")
+                result.ImportRow(row)
+            Next
+            Return result
+        End Function
+
         ''' <summary>帳票の設定行（argPrintNo が空なら使える帳票すべて）</summary>
         Public Shared Function GetPrintNoData(ByVal argData As T070DpcPlnTrxHer.T070DpcPlnTrxData, ByVal argPrintNo As String) As DataTable
             Dim dt As DataTable = SelectPrintNoDropDownItems(argData)
