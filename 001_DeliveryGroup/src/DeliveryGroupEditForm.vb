@@ -264,8 +264,8 @@ Partial Public Class DeliveryGroupEditForm
 
         ' With no header row, the code and name keep their current text.
         If dtResultHead.Rows.Count > 0 Then
-            txtCode.Text = Utility.ReplaceNullValueAsString(dtResultHead.Rows(0).Item("todoke_group_cd"), "")
-            txtName.Text = Utility.ReplaceNullValueAsString(dtResultHead.Rows(0).Item("todoke_group_nm"), "")
+            txtCode.Text = Utility.Core.ReplaceNullValueAsString(dtResultHead.Rows(0).Item("todoke_group_cd"), "")
+            txtName.Text = Utility.Core.ReplaceNullValueAsString(dtResultHead.Rows(0).Item("todoke_group_nm"), "")
         End If
 
     End Sub
@@ -377,7 +377,7 @@ Partial Public Class DeliveryGroupEditForm
 
             ' Only kokyaku_nm is checked here. A null or blank value fails.
             If ColName = "kokyaku_nm" Then
-                Dim checkValue As String = Utility.ReplaceNullValueAsString(DirectCast(frgGrid.Rows(argRow).Item(argCol), Object), "")
+                Dim checkValue As String = Utility.Core.ReplaceNullValueAsString(DirectCast(frgGrid.Rows(argRow).Item(argCol), Object), "")
                 If checkValue.Trim = String.Empty Then
                     MessageBox.Show(MessageManger.GetMessage("E0742019001", "お届け先名称"), "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False

@@ -488,4 +488,36 @@ Public Class EntT070GrpDlivryPlcMst
 
         Return CType(dt.Rows(0)(0), Integer)
     End Function
+
+    ''' <summary>
+    ''' 顧客グループ詳細登録: row 0 of dt (the row GetGridData builds) becomes one entry of the group in
+    ''' the login scope, not deleted. A new group (mode 1) is registered today; in other modes the
+    ''' row's own toroku_ymd is kept when it has one.
+    ''' </summary>
+    Public Sub InsertDetailData(ByVal dAccess As DataAccess, ByVal dt As DataTable, ByVal mode As Integer)
+        Dim dr As DataRow = dt.Rows(0)
+        Dim toroku As String = Core.ReplaceNullValueAsString(dr("toroku_ymd"), "")
+        Dim prep As PreparedQuery = dAccess.CreatePreparedQuery(
+            "INSERT INTO T070GrpDlivryPlcMst (com_member_id, com_pc_id, login_group_id, login_user_id, todoke_group_cd," &
+            " todoke_group_nm, kokyaku_long_cd, sort_seq, del_kbn, toroku_ymd, koshin_login_group_id, koshin_login_user_id, koshin_ymd)" &
+            " VALUES (:com_member_id, :com_pc_id, :login_group_id, :login_user_id, :todoke_group_cd, :todoke_group_nm," &
+            " :kokyaku_long_cd, :sort_seq, '0', :toroku_ymd, :koshin_login_group_id, :koshin_login_user_id, :koshin_ymd)")
+        Try
+            prep.SetString("com_member_id", SystemContext.ComMemberID)
+            prep.SetString("com_pc_id", SystemContext.ComPcID)
+            prep.SetString("login_group_id", If(SystemContext.CommonCust = 0, Space(1), SystemContext.LoginGroupID))
+            prep.SetString("login_user_id", SystemContext.LoginUserID)
+            prep.SetString("todoke_group_cd", Core.ReplaceNullValueAsString(dr("todoke_group_cd"), ""))
+            prep.SetString("todoke_group_nm", Core.ReplaceNullValueAsString(dr("todoke_group_nm"), ""))
+            prep.SetString("kokyaku_long_cd", Core.ReplaceNullValueAsString(dr("kokyaku_long_cd"), ""))
+            prep.SetInt("sort_seq", Core.ReplaceNullValueAsInteger(dr("sort_seq"), 0))
+            prep.SetDate("toroku_ymd", If(mode = 1 OrElse toroku = "", Now, CDate(toroku)))
+            prep.SetString("koshin_login_group_id", SystemContext.LoginGroupID)
+            prep.SetString("koshin_login_user_id", SystemContext.LoginUserID)
+            prep.SetDate("koshin_ymd", Now)
+            prep.ExecuteNoQuery()
+        Finally
+            prep.Dispose()
+        End Try
+    End Sub
 End Class

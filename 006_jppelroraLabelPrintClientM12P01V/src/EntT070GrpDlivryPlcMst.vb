@@ -12,12 +12,9 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Entity
 ''' master statement is limited to SystemContext.ComMemberID and ComPcID plus the login scope, so
 ''' rows of another member, PC or login scope are never read or changed.
 ''' </summary>
-Public Class EntT070GrpDlivryPlcMst
+Partial Public Class EntT070GrpDlivryPlcMst
     Inherits T070GrpDlivryPlcMst
 
-    Public Sub New()
-        MyBase.New()
-    End Sub
 #Region "SEARCH"
     ''' <summary>
     ''' グループ届け先マスタ（T070GrpDlivryPlcMst)の情報を取得する
@@ -31,7 +28,7 @@ Public Class EntT070GrpDlivryPlcMst
         Dim query As PreparedQuery = Nothing
         ' Only the first row of condition is read; any further rows are ignored.
         If condition.Rows.Count > 0 Then
-            row = condition(0)
+            row = condition.Rows(0)
         End If
         '   SQL文を作成
         sql.Append(" SELECT  DISTINCT                                                 ")

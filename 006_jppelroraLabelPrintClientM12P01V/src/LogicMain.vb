@@ -68,7 +68,7 @@ Public Class LogicMain
                     End If
 
                 Next
-                dAccess.commitTransaction()
+                dAccess.Commit()
                 result = True
             Catch ex As Exception
                 Throw New Exception

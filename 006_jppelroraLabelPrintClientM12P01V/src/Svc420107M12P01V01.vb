@@ -284,7 +284,7 @@ Public Class Svc420107M12P01V01
                 DADB.Commit()
 
                 '復旧画面へ遷移
-                Dim frm As New Frm420107M12P01V02(2)
+                Dim frm As New DeliveryGroupEditForm(2)
                 ' Me.frm is used because the local frm now refers to the restore screen. The
                 ' list stays hidden while the modal screen is open and is shown again after it
                 ' closes.

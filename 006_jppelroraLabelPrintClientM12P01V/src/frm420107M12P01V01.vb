@@ -803,7 +803,7 @@ Public Class Frm420107M12P01V01
         Try
             ' This form is hidden while the entry dialog is open. It is shown again and
             ' refreshed after the dialog closes, so a new group appears in the list.
-            Dim f As New Frm420107M12P01V02(1)
+            Dim f As New DeliveryGroupEditForm(1)
             Me.Hide()
             f.ShowDialog()
             Me.Show()

@@ -4,7 +4,8 @@
 Public Module ScreenList
 
     Public ReadOnly Screens As ScreenEntry() = {
-        New ScreenEntry("420107M26P01V01", M26P01V01.Frm420107M26P01V01.FORM_NM, Function() New M26P01V01.Frm420107M26P01V01())
+        New ScreenEntry("420107M26P01V01", M26P01V01.Frm420107M26P01V01.FORM_NM, Function() New M26P01V01.Frm420107M26P01V01()),
+        New ScreenEntry("420107M12P01V01", M12P01V01.Frm420107M12P01V01.FORM_NM, Function() New M12P01V01.Frm420107M12P01V01())
     }
 
     ''' <summary>The screen of the form ID, or Nothing when the client has none of that ID.</summary>

@@ -151,7 +151,8 @@ Namespace Forms
                 If TypeOf target Is EditBase OrElse TypeOf target Is MaskedEditText Then
                     DirectCast(target, Control).Text = String.Empty
                 ElseIf TypeOf target Is CheckBoxEx Then
-                    DirectCast(target, CheckBoxEx).Checked = False
+                    ' Through CheckState: only so does Mono raise CheckStateChanged (006 follows its trash box by it).
+                    DirectCast(target, CheckBoxEx).CheckState = CheckState.Unchecked
                 ElseIf TypeOf target Is DropDown Then
                     Dim list As DropDown = DirectCast(target, DropDown)
                     list.SelectedIndex = If(list.Items.Count > 0, 0, -1)
