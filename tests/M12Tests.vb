@@ -77,6 +77,12 @@ Public Class M12Tests
             Assert.Equal(1, grid.Rows.Count)
             Assert.Equal("表示件数：0", Find(Of LabelEx)(frm, "lblRowCnt").Text)
             Assert.Contains("該当するお届けグループマスタデータはありません。", answerer.Seen.Single())
+
+            ' Leaving the code box fills in the group's name.
+            Find(Of EditText)(frm, "todoke_group_cd").Text = "G2"
+            Find(Of EditText)(frm, "todoke_group_cd").Focus()
+            Find(Of EditText)(frm, "todoke_group_nm").Focus()
+            Assert.Equal("大阪の得意先", Find(Of EditText)(frm, "todoke_group_nm").Text)
         End Using
     End Sub
 
