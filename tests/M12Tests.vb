@@ -30,6 +30,15 @@ Public Class M12Tests
         TestDb.Execute(INSERT_GROUP, "G3", "古い得意先", "L1", "1")
     End Sub
 
+    ''' <summary>Seeds the groups and opens the list; the answerer answers the dialogs it opens.</summary>
+    Private Shared Function OpenList(answerer As DialogAnswerer) As Frm420107M12P01V01
+        Seed()
+        Dim frm As New Frm420107M12P01V01()
+        answerer.Keep(frm)
+        frm.Show()
+        Return frm
+    End Function
+
     Private Shared Function Find(Of T As Control)(frm As Form, name As String) As T
         Return DirectCast(frm.Controls.Find(name, True).Single(), T)
     End Function
@@ -45,10 +54,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub SearchByCodeOrNameInTheLiveListOrTheTrashShowsTheCount()
-        Seed()
-        Using frm As New Frm420107M12P01V01(), answerer As New DialogAnswerer()
-            answerer.Keep(frm)
-            frm.Show()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             Assert.Equal({"G1", "G2"}, Codes(grid))
             Assert.Equal("表示件数：2", Find(Of LabelEx)(frm, "lblRowCnt").Text)
@@ -117,10 +123,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub NewGroupIsRegisteredFromTheEditScreenWithTheCustomersPicked()
-        Seed()
-        Using frm As New Frm420107M12P01V01(), answerer As New DialogAnswerer()
-            answerer.Keep(frm)
-            frm.Show()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
             answerer.Add(NewGroupStep("G5", "名古屋の得意先", "C2"), ChooseCustomer("C2"), DialogResult.OK)
             frm.Insert()
             Assert.StartsWith("お届け先グループデータ編集", answerer.Seen(0))
@@ -133,10 +136,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub NewGroupWithABlankOrUsedCodeIsRefused()
-        Seed()
-        Using frm As New Frm420107M12P01V01(), answerer As New DialogAnswerer()
-            answerer.Keep(frm)
-            frm.Show()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
             answerer.Add(NewGroupStep("", "名前", Nothing), DialogResult.OK, NewGroupStep("G3", "名前", "C1"), ChooseCustomer("C1"), DialogResult.OK)
             frm.Insert()
             Assert.Contains("お届け先グループコードを入力してください。", answerer.Seen(1))
@@ -154,10 +154,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub ModifyPagesThroughTheTickedGroupsAndSavesDeletedAndAddedCustomers()
-        Seed()
-        Using frm As New Frm420107M12P01V01(), answerer As New DialogAnswerer()
-            answerer.Keep(frm)
-            frm.Show()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             grid(1, "選択") = True
             grid(2, "選択") = True
@@ -202,10 +199,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub TourokuRefusesACustomerTwiceInTheGridOrAlreadyInTheGroupOrInItsTrash()
-        Seed()
-        Using frm As New Frm420107M12P01V01(), answerer As New DialogAnswerer()
-            answerer.Keep(frm)
-            frm.Show()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
             ' The same customer twice in a new group.
             answerer.Add(New Action(Of Form)(
                 Sub(edit)
@@ -272,10 +266,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub GroupsGoToTheTrashAndAreRestoredOrPurgedThere()
-        Seed()
-        Using frm As New Frm420107M12P01V01(), answerer As New DialogAnswerer()
-            answerer.Keep(frm)
-            frm.Show()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             grid(1, "選択") = True
             grid.Row = 1
@@ -308,10 +299,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub ColumnDisplaySettingAndConditionPanelStateAreKeptForTheForm()
-        Seed()
-        Using frm As New Frm420107M12P01V01(), answerer As New DialogAnswerer()
-            answerer.Keep(frm)
-            frm.Show()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
             answerer.Add(New Action(Of Form)(
                 Sub(dialog)
                     Dim list = Find(Of CheckedListBox)(dialog, "lstColumns")
@@ -369,10 +357,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub RenamedGroupsAreSavedByUpdateAndANameOver50CharactersIsRefused()
-        Seed()
-        Using frm As New Frm420107M12P01V01(), answerer As New DialogAnswerer()
-            answerer.Keep(frm)
-            frm.Show()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             grid(2, "todoke_group_nm") = New String("名"c, 51)
             grid(2, "update_kbn") = "1"

@@ -15,10 +15,10 @@ Namespace Global.jp.pelrora.LabelPrintClient.H02P01V01
 
     ''' <summary>出荷登録（データ連携付き）: issue 16.</summary>
     Public Class MainForm_1
-        Inherits Form
+        Inherits MainForm
 
         Public Sub New(ByVal argMode As String, ByVal argTodokeGroup As List(Of Dictionary(Of String, String)), ByVal argEntryType As String)
-            Me.Text = "出荷登録 (issue 16)"
+            MyBase.New(argMode, argTodokeGroup, argEntryType)
         End Sub
 
     End Class
