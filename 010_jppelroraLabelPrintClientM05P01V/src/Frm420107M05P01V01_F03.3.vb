@@ -462,11 +462,11 @@ Partial Public Class Frm420107M05P01V01_F03
             Next sh
         Catch ex1 As Exception
         Finally
-            ' The workbook is closed without saving and released before the application quits.
+            ' The workbook is closed without saving and released (when a COM object) before the application quits.
             ' Quitting first would leave this workbook reference pointing at a closed server.
             If Not wb Is Nothing Then
                 wb.Close(False)
-                Marshal.ReleaseComObject(CObj(wb))
+                If Marshal.IsComObject(wb) Then Marshal.ReleaseComObject(CObj(wb))
                 wb = Nothing
             End If
             If Not ex Is Nothing Then
@@ -475,7 +475,7 @@ Partial Public Class Frm420107M05P01V01_F03
                 ex.DisplayAlerts = False
                 ex.Workbooks.Close()
                 ex.Quit()
-                Marshal.ReleaseComObject(CObj(ex))
+                If Marshal.IsComObject(ex) Then Marshal.ReleaseComObject(CObj(ex))
                 ex = Nothing
             End If
             ' Collecting and waiting for finalizers lets any remaining runtime-callable wrappers

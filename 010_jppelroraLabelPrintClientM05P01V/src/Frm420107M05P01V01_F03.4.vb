@@ -435,12 +435,13 @@ Partial Public Class Frm420107M05P01V01_F03
             cboDataType.SetItems(False)
         Else
             cboDataType.SetItems(False)
-            Dim datasource As DataTable = cboDataType.DataSource
+            Dim datasource As Z01I01V01.Controls.DropDownItems = cboDataType.DataSource
             ' RemoveAt(1) twice drops the entries at positions 1 and 2 of the list. Example:
             ' [a,b,c,d] becomes [a,c,d], then [a,d]. The source must hold at least three rows
-            ' here.
-            datasource.Rows.RemoveAt(1)
-            datasource.Rows.RemoveAt(1)
+            ' here. The shortened list is bound again, as a list of items shows no removal itself.
+            datasource.RemoveAt(1)
+            datasource.RemoveAt(1)
+            cboDataType.SetItems(datasource)
         End If
 
         ' After initialization, a filter change only switches controls and reloads the

@@ -805,19 +805,19 @@ Public Class Frm420107M05P01V01_F04
                 lastCol = xlSheet.Cells.SpecialCells(Excel.XlCellType.xlCellTypeLastCell).Column
             Catch ex As Exception
             Finally
-                ' COM cleanup runs in this order: close the workbook without saving, release it,
+                ' COM cleanup runs in this order: close the workbook without saving, release it (a COM object),
                 ' then quit Excel and release the application. The forced collection and finalizer
                 ' wait let the runtime callable wrappers go so the Excel process can end.
                 If xlBook IsNot Nothing Then
                     DirectCast(xlBook, Excel._Workbook).Close(False, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlBook)
+                    If System.Runtime.InteropServices.Marshal.IsComObject(xlBook) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(xlBook)
                     xlBook = Nothing
                 End If
                 If xlApp IsNot Nothing Then
                     xlApp.DisplayAlerts = False
                     xlApp.Workbooks.Close()
                     xlApp.Quit()
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+                    If System.Runtime.InteropServices.Marshal.IsComObject(xlApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
                     xlApp = Nothing
                 End If
                 GC.Collect()

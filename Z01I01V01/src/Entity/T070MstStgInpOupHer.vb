@@ -29,12 +29,34 @@ Namespace Entity
         End Function
 
         ''' <summary>
-        ''' The item rows of the detailed editor's grid for a filter (name and filter type given as SQL
-        ''' text literals). Not written yet: it needs the field list of each filter type, which the
-        ''' detailed editor's issue brings.
+        ''' The rows of the detailed editor's grid: every field of the filter type <paramref name="filterSbt"/>
+        ''' (data_ptn) and direction in T070MstStgInpOupItm's order, with what the filter <paramref name="dataNm"/>
+        ''' saved for it in T070MstStgInpOupBDw (empty for a new filter), and the editor's working columns
+        ''' auxinfo, set_value, set_value_val (text) and chk_sel (0). The name and type come as the SQL
+        ''' text literals the editor builds ('..' or N'..').
         ''' </summary>
         Public Shared Function GetMstStgInpOupDetailSet(ByVal dataNm As String, ByVal filterSbt As String, ByVal ioKbn As String) As DataTable
-            Throw New NotImplementedException("T070MstStgInpOupHer.GetMstStgInpOupDetailSet")
+            Dim dt As DataTable = FilterTable.Fill("SELECT i.order_no, i.field_nm, i.field_janm, b.hd_kbn, b.item_pos, b.item_len, b.format_kbn, b.header_break," &
+                " b.check_not_null, b.check_repeat, b.trim_kbn, b.item_fix FROM T070MstStgInpOupItm i LEFT JOIN T070MstStgInpOupBDw b" &
+                " ON b.field_nm = i.field_nm AND b.io_kbn = i.io_kbn AND b.filter_nm = :filter_nm AND " & FilterTable.UserScope &
+                " WHERE i.io_kbn = :io_kbn AND i.data_ptn = :data_ptn ORDER BY i.order_no",
+                "filter_nm", Unquote(dataNm), "io_kbn", ioKbn, "data_ptn", Unquote(filterSbt))
+            For Each name As String In {"auxinfo", "set_value", "set_value_val"}
+                dt.Columns.Add(name, GetType(String))
+            Next
+            dt.Columns.Add("chk_sel", GetType(Integer)).DefaultValue = 0
+            For Each row As DataRow In dt.Rows
+                row("chk_sel") = 0
+            Next
+            Return dt
+        End Function
+
+        ''' <summary>The text of an SQL text literal ('..' or N'..', quotes doubled).</summary>
+        Private Shared Function Unquote(ByVal literal As String) As String
+            Dim text As String = literal.Trim()
+            If text.StartsWith("N'") Then text = text.Substring(1)
+            If text.Length >= 2 AndAlso text.StartsWith("'") AndAlso text.EndsWith("'") Then text = text.Substring(1, text.Length - 2)
+            Return text.Replace("''", "'")
         End Function
 
         ''' <summary>Replaces the headers named in <paramref name="dt"/> by its rows.</summary>
