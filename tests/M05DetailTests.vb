@@ -3,9 +3,14 @@ Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.M05P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01
 
+''' <summary>
+''' The detailed filter editor of 010 (F03) and its dialogs: import helper F04 (with S03), conversion
+''' settings F05, export helper F06, preview S04; the format presets in filterformat/.
+''' </summary>
 <Collection("UI")>
 Public Class M05DetailTests
 
+#Region "helpers"
     Private Shared Function OpenDetail(mode As String, filterType As String, ioKbn As String, Optional name As String = "") As Frm420107M05P01V01_F03
         Dim frm As New Frm420107M05P01V01_F03(mode, filterType, ioKbn, name)
         frm.Show()
@@ -17,9 +22,53 @@ Public Class M05DetailTests
         Return DirectCast(frm.frgGrid.DataSource, DataTable)
     End Function
 
-    Private Shared Function GridRow(frm As Frm420107M05P01V01_F03, field As String) As Integer
-        Return GridTable(frm).Rows.IndexOf(GridTable(frm).Select("field_nm = '" & field & "'")(0)) + frm.frgGrid.Rows.Fixed
+    Private Shared Function FieldRow(frm As Frm420107M05P01V01_F03, field As String) As DataRow
+        Return GridTable(frm).Select("field_nm = '" & field & "'")(0)
     End Function
+
+    ''' <summary>The grid row of a field.</summary>
+    Private Shared Function GridRow(frm As Frm420107M05P01V01_F03, field As String) As Integer
+        Return GridTable(frm).Rows.IndexOf(FieldRow(frm, field)) + frm.frgGrid.Rows.Fixed
+    End Function
+
+    Private Shared Function TempFile(ext As String) As String
+        Return Path.Combine(Path.GetTempPath(), "m05d-" & Guid.NewGuid().ToString("N") & ext)
+    End Function
+
+    ''' <summary>A Shift_JIS CSV sample of the given lines, each cell in double quotes.</summary>
+    Private Shared Function SampleCsv(ParamArray lines As String()) As String
+        Dim file As String = TempFile(".csv")
+        Dim quoted = lines.Select(Function(l) String.Join(",", l.Split(","c).Select(Function(c) ControlChars.Quote & c & ControlChars.Quote)))
+        IO.File.WriteAllLines(file, quoted, Text.Encoding.GetEncoding("Shift_JIS"))
+        Return file
+    End Function
+
+    ''' <summary>A free layout (no format preset): quoted comma-separated Shift_JIS with one header line.</summary>
+    Private Shared Sub SetFreeCsvLayout(frm As Frm420107M05P01V01_F03, file As String)
+        frm.cboFormatSbt.SelectedValue = "00"
+        frm.cboDataForm.SelectedValue = "1"
+        frm.cboHeaderUmu.SelectedValue = "1"
+        frm.txtColheaderLineCnt.Text = "1"
+        frm.cboKugiriKbn.SelectedValue = "1"
+        frm.cboKakomiKbn.SelectedValue = "1"
+        frm.cboCharSet.SelectedValue = "1"
+        frm.txtFilePath.Text = file
+    End Sub
+
+    ''' <summary>Grid event arguments for a cell, as the grid raises them.</summary>
+    Private Shared Function CellArgs(row As Integer, col As Integer) As C1.Win.C1FlexGrid.RowColEventArgs
+        Return DirectCast(Activator.CreateInstance(GetType(C1.Win.C1FlexGrid.RowColEventArgs), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {row, col}, Nothing), C1.Win.C1FlexGrid.RowColEventArgs)
+    End Function
+
+    ''' <summary>Presses the helper button of a field's row, as its auxinfo cell (grid column 14) does.</summary>
+    Private Shared Sub ClickHelper(frm As Frm420107M05P01V01_F03, field As String)
+        Invoke(frm, "frgGrid_CellButtonClick", frm.frgGrid, CellArgs(GridRow(frm, field), 14))
+    End Sub
+
+    Private Shared Function Values(row As DataRow, ParamArray columns As String()) As String()
+        Return columns.Select(Function(c) Convert.ToString(row(c))).ToArray()
+    End Function
+#End Region
 
     <Fact>
     Public Sub NewDetailedFilterTakesTheLockedLayoutOfTheChosenFormatPreset()
@@ -51,9 +100,97 @@ Public Class M05DetailTests
         End Using
         Assert.Equal("False,False,False,1,1,1,あり,1", seen)
         Dim head As DataRow = TestDb.Query("SELECT * FROM T070MstStgInpOupHer WHERE data_nm = '楽天取込'").Rows(0)
-        Assert.Equal({"1", "2", "1", "RAKUTEN_TSUJO", "1", "1"}, {"io_kbn", "filter_sbt", "data_ptn", "format_sbt", "data_form", "charset"}.Select(Function(c) CStr(head(c))).ToArray())
+        Assert.Equal({"1", "2", "1", "RAKUTEN_TSUJO", "1", "1"}, Values(head, "io_kbn", "filter_sbt", "data_ptn", "format_sbt", "data_form", "charset"))
         Dim aux = TestDb.Query("SELECT field_nm, column_seq_no FROM T070MstStgAuxInpOupBDw WHERE filter_nm = '楽天取込' ORDER BY column_seq_no")
         Assert.Equal(14, aux.Rows.Count)
         Assert.Equal("todoke_kokyaku1_nm", CStr(aux.Rows(4)("field_nm")))
+    End Sub
+
+    <Fact>
+    Public Sub ImportHelperWalksTheSampleRowsAndSetsThePiecesOfAField()
+        TestDb.Reset()
+        Dim csv As String = SampleCsv("受注,氏名,電話", "A1,山田,0312345678")
+        Dim shown As New List(Of String)
+        Using frm = OpenDetail("new", "1", "1")
+            SetFreeCsvLayout(frm, csv)
+            Using steps As New FormSteps(
+                Sub(f)
+                    Dim f04 = DirectCast(f, Frm420107M05P01V01_F04)
+                    shown.Add(String.Join("|", f04.cboColumnSeqNo.Items.Cast(Of Controls.DropDownItem)().Select(Function(i) i.Text)))
+                    shown.Add(CStr(DirectCast(f04.frgGrid.DataSource, DataTable).Rows(0)(1)))
+                    f04.chkColumnSeqNo.Checked = True
+                    f04.cboColumnSeqNo.SelectedValue = "2"
+                    Click(f04, "btnAdd_Click")
+                    f04.chkItemFix.Checked = True
+                    f04.txtItemFix.Text = "様"
+                    Click(f04, "btnAdd_Click")
+                    shown.Add(f04.txtSetValue.Text.Replace(vbCrLf, "/"))
+                    Click(f04, "btnDel_Click")
+                    Click(f04, "btnNext_Click")
+                    f04.chkColumnSeqNo.Checked = True
+                    f04.cboColumnSeqNo.SelectedValue = "3"
+                    f04.txtSplitFrom.Text = "1"
+                    f04.txtSplitTo.Text = "2"
+                    Click(f04, "btnAdd_Click")
+                    Click(f04, "btnPrevious_Click")
+                    shown.Add(f04.txtSetValue.Text.Trim())
+                    Click(f04, "btnClose_Click")
+                End Sub)
+                ClickHelper(frm, "todoke_kokyaku1_nm")
+            End Using
+            Assert.Equal({"1.受注|2.氏名|3.電話", "山田", "2.氏名/様", "2.氏名"}, shown)
+            Assert.Equal({"2", "あり"}, Values(FieldRow(frm, "todoke_kokyaku1_nm"), "set_value_val", "auxinfo"))
+            Assert.Equal({"3(1:2)", "あり"}, Values(FieldRow(frm, "todoke_kokyaku2_nm"), "set_value_val", "auxinfo"))
+
+            frm.txtDataNm.Text = "自由取込"
+            Using steps As New FormSteps()
+                Click(frm, "btnUpdate_Click")
+            End Using
+        End Using
+        Dim aux = TestDb.Query("SELECT field_nm, renban, column_seq_no, split_srt, split_len FROM T070MstStgAuxInpOupBDw WHERE filter_nm = '自由取込' ORDER BY field_nm")
+        Assert.Equal({"todoke_kokyaku1_nm:1:2::", "todoke_kokyaku2_nm:1:3:1:2"}, aux.Rows.Cast(Of DataRow).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) Convert.ToString(v)))))
+        Dim head As DataRow = TestDb.Query("SELECT * FROM T070MstStgInpOupHer WHERE data_nm = '自由取込'").Rows(0)
+        Assert.Equal({"", "1", "1", "1", csv}, Values(head, "format_sbt", "kugiri_kbn", "kakomi_kbn", "colheader_line_cnt", "file_path"))
+    End Sub
+
+    <Fact>
+    Public Sub ExportHelperSetsTheFieldsAndFixedTextOfEachOutputColumn()
+        TestDb.Reset()
+        Dim shown As New List(Of String)
+        Using frm = OpenDetail("new", "1", "2")
+            SetFreeCsvLayout(frm, TempFile(".csv"))
+            Using steps As New FormSteps(
+                Sub(f)
+                    Dim f06 = DirectCast(f, Frm420107M05P01V01_F06)
+                    Dim list As DataTable = DirectCast(f06.frgDBList.DataSource, DataTable)
+                    list.Select("field_nm = 'todoke_kokyaku2_nm'")(0)("chk_sel") = 1
+                    f06.chkColumnSeqNo.Checked = True
+                    Click(f06, "btnAdd_Click")
+                    shown.Add(f06.txtOutputPos.Text & ":" & f06.txtSetValue.Text)
+                    Click(f06, "btnNext_Click")
+                    f06.chkItemFix.Checked = True
+                    f06.txtItemFix.Text = "様"
+                    Click(f06, "btnAdd_Click")
+                    Click(f06, "btnDel_Click")
+                    f06.chkItemFix.Checked = True
+                    f06.txtItemFix.Text = "御中"
+                    Click(f06, "btnAdd_Click")
+                    shown.Add(f06.txtOutputPos.Text & ":" & f06.txtSetValue.Text)
+                    Click(f06, "btnClose_Click")
+                End Sub)
+                ClickHelper(frm, "todoke_kokyaku1_nm")
+            End Using
+            Assert.Equal({"1:[お届け先 名称1]／[お届け先 名称2]", "2:御中"}, shown)
+            ' The rebuilt value keeps the LF of its leading line break (BindAuxData).
+            Assert.Equal({vbLf & "1", "あり"}, Values(FieldRow(frm, "todoke_kokyaku2_nm"), "set_value_val", "auxinfo"))
+
+            frm.txtDataNm.Text = "自由出力"
+            Using steps As New FormSteps()
+                Click(frm, "btnUpdate_Click")
+            End Using
+        End Using
+        Dim aux = TestDb.Query("SELECT field_nm, column_seq_no, column_row_no, column_split_no, item_fix, split_srt, io_kbn FROM T070MstStgAuxInpOupBDw WHERE filter_nm = '自由出力' ORDER BY column_seq_no, column_split_no")
+        Assert.Equal({"todoke_kokyaku1_nm:1:1:1:::2", "todoke_kokyaku2_nm:1:1:2:::2", "_itemfix:2:1:1:御中:-1:2"}, aux.Rows.Cast(Of DataRow).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) Convert.ToString(v)))))
+        Assert.Equal("2", CStr(TestDb.Query("SELECT io_kbn FROM T070MstStgInpOupHer WHERE data_nm = '自由出力'").Rows(0)(0)))
     End Sub
 End Class
