@@ -68,6 +68,19 @@ Public Class M05DetailTests
     Private Shared Function Values(row As DataRow, ParamArray columns As String()) As String()
         Return columns.Select(Function(c) Convert.ToString(row(c))).ToArray()
     End Function
+
+    ''' <summary>Saves a detailed filter of the logged-in user: its header and the given auxiliary rows (field, column).</summary>
+    Private Shared Sub AddDetailFilter(name As String, ioKbn As String, formatSbt As String, weightUnit As String, ParamArray aux As Object())
+        Dim user As Object() = {Configuration.SystemContext.ComMemberID, Configuration.SystemContext.ComPcID, Configuration.SystemContext.LoginGroupID, Configuration.SystemContext.LoginUserID}
+        TestDb.Execute("INSERT INTO T070MstStgInpOupHer (com_member_id, com_pc_id, login_group_id, login_user_id, data_nm, io_kbn, display_seq, filter_sbt, data_ptn, format_sbt," &
+                       " data_form, header_umu, colheader_line_cnt, kugiri_kbn, kakomi_kbn, charset, data_type, weight_unit, kotei_pos, kotei_reccnt, kotei_itemcnt, ins_ymd, upd_ymd)" &
+                       " VALUES (:p0, :p1, :p2, :p3, :p4, :p5, 1, '2', '1', :p6, '1', '1', 1, '1', '1', '1', '1', :p7, 20, 3, 2, '2024-01-01 10:00:00', '2024-01-01 10:00:00')",
+                       user.Concat({name, ioKbn, formatSbt, weightUnit}).ToArray())
+        For i As Integer = 0 To aux.Length - 1 Step 2
+            TestDb.Execute("INSERT INTO T070MstStgAuxInpOupBDw (com_member_id, com_pc_id, login_group_id, login_user_id, filter_nm, io_kbn, field_nm, renban, column_seq_no, column_row_no, column_split_no, ins_ymd, upd_ymd)" &
+                           " VALUES (:p0, :p1, :p2, :p3, :p4, :p5, :p6, 1, :p7, 1, 1, '2024-01-01 10:00:00', '2024-01-01 10:00:00')", user.Concat({name, ioKbn, aux(i), aux(i + 1)}).ToArray())
+        Next
+    End Sub
 #End Region
 
     <Fact>
@@ -192,5 +205,104 @@ Public Class M05DetailTests
         Dim aux = TestDb.Query("SELECT field_nm, column_seq_no, column_row_no, column_split_no, item_fix, split_srt, io_kbn FROM T070MstStgAuxInpOupBDw WHERE filter_nm = '自由出力' ORDER BY column_seq_no, column_split_no")
         Assert.Equal({"todoke_kokyaku1_nm:1:1:1:::2", "todoke_kokyaku2_nm:1:1:2:::2", "_itemfix:2:1:1:御中:-1:2"}, aux.Rows.Cast(Of DataRow).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) Convert.ToString(v)))))
         Assert.Equal("2", CStr(TestDb.Query("SELECT io_kbn FROM T070MstStgInpOupHer WHERE data_nm = '自由出力'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub ModifyLoadsTheSavedFilterReappliesItsFormatLockAndSavesTheChange()
+        TestDb.Reset()
+        AddDetailFilter("標準v2", "1", "YUPA_STANDARD2", "1", "okyakusama_kanri_no", 1, "todoke_kokyaku1_nm", 7)
+        Dim seen As String = Nothing
+        Using list As New Frm420107M05P01V01_F01()
+            list.Show()
+            Application.DoEvents()
+            list.frgGridInput.Select(1, 1, 1, 1)
+            Using steps As New FormSteps(
+                Sub(f)
+                    Dim f03 = DirectCast(f, Frm420107M05P01V01_F03)
+                    seen = String.Join(",", f03.txtDataNm.Enabled, CStr(f03.cboFormatSbt.Value), f03.cboDataForm.Enabled, f03.txtKoteiReccnt.Enabled,
+                                       f03.txtKoteiReccnt.Text, CStr(FieldRow(f03, "todoke_kokyaku1_nm")("set_value_val")).Trim())
+                    f03.txtKoteiReccnt.Text = "8"
+                    Click(f03, "btnUpdate_Click")
+                    f03.Close()
+                End Sub)
+                list.Modify()
+            End Using
+        End Using
+        Assert.Equal("False,11,False,True,3,7", seen)
+        Dim head As DataRow = TestDb.Query("SELECT * FROM T070MstStgInpOupHer WHERE data_nm = '標準v2'").Rows(0)
+        Assert.Equal({"8", "YUPA_STANDARD2"}, Values(head, "kotei_reccnt", "format_sbt"))
+        Assert.Equal("7", CStr(TestDb.Query("SELECT column_seq_no FROM T070MstStgAuxInpOupBDw WHERE filter_nm = '標準v2' AND field_nm = 'todoke_kokyaku1_nm'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub ConversionSettingsOfF05AreSavedWithTheFilter()
+        TestDb.Reset()
+        Using frm = OpenDetail("new", "1", "1")
+            SetFreeCsvLayout(frm, TempFile(".csv"))
+            Using steps As New FormSteps(
+                Sub(f)
+                    Dim f05 = DirectCast(f, Frm420107M05P01V01_F05)
+                    Dim oneToN As DataTable = DirectCast(f05.frgGrid_1n.DataSource, DataTable)
+                    Dim row As DataRow = oneToN.NewRow()
+                    For Each c In {"dest_yubin_sbt", "dest_horei_sbt", "dest_moto_chaku_sbt", "dest_daibiki_sbt", "dest_sec_sbt"}
+                        row(c) = "0"
+                    Next
+                    row("haiso_sbt") = "宅配便"
+                    row("dest_comprint_no") = "YP0001"
+                    oneToN.Rows.Add(row)
+                    f05.txtCntLimit_1.Text = "3"
+                    f05.txtWeightLimit_1.Text = "10"
+                    f05.cboDestYubinSbt_1.Value = "0"
+                    f05.cboDestHoreiSbt_1.Value = "1"
+                    f05.cboDestMotoChakuSbt_1.Value = "0"
+                    f05.cboDestSecSbt_1.Value = "0"
+                    f05.txtDestComprintNo_1.SelectedValue = "YP0001"
+                    Dim keisho As DataTable = DirectCast(f05.frgKeishoChange.DataSource, DataTable)
+                    keisho.Rows.Add(keisho.NewRow())
+                    keisho.Rows(0)("henkanmae_cd") = "殿"
+                    keisho.Rows(0)("henkanato1_cd") = "1"
+                    f05.cboTodokesakiUpdKbn.Value = "1"
+                    f05.cboSyohinMst.Value = "2"
+                    Click(f05, "btnUpdate_Click")
+                End Sub)
+                Click(frm, "btnConditionSetting_Click")
+            End Using
+            frm.txtDataNm.Text = "変換"
+            Using steps As New FormSteps()
+                Click(frm, "btnUpdate_Click")
+            End Using
+        End Using
+        Dim dlv = TestDb.Query("SELECT exchange_sbt, haiso_sbt, dest_horei_sbt, dest_comprint_no FROM T070MstConvrnDlvCla WHERE filter_nm = '変換' ORDER BY exchange_sbt")
+        Assert.Equal({"1:宅配便:0:YP0001", "2:3,10:1:YP0001"}, dlv.Rows.Cast(Of DataRow).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) Convert.ToString(v)))))
+        Assert.Equal({"10", "殿", "1"}, Values(TestDb.Query("SELECT * FROM T070MstConvrnCod WHERE filter_nm = '変換'").Rows(0), "exchange_code_sbt", "henkanmae_cd", "henkanato1_cd"))
+        Dim head As DataRow = TestDb.Query("SELECT * FROM T070MstStgInpOupHer WHERE data_nm = '変換'").Rows(0)
+        Assert.Equal({"1", "", "2", "0", "1"}, Values(head, "todokesaki_upd_kbn", "goirainushi_upd_kbn", "shohin_upd_kbn", "torikomi_cnd_kbn", "yuubin_sbt_trs_kbn"))
+    End Sub
+
+    <Fact>
+    Public Sub ChangingTheWeightUnitRescalesTheWeightsOfTheConversionSettings()
+        TestDb.Reset()
+        AddDetailFilter("重量", "1", "", "1")
+        Dim user As Object() = {Configuration.SystemContext.ComMemberID, Configuration.SystemContext.ComPcID, Configuration.SystemContext.LoginGroupID, Configuration.SystemContext.LoginUserID}
+        TestDb.Execute("INSERT INTO T070MstConvrnDlvCla (com_member_id, com_pc_id, login_group_id, login_user_id, filter_nm, exchange_sbt, haiso_sbt) VALUES (:p0, :p1, :p2, :p3, '重量', '2', '3,5')", user)
+        TestDb.Execute("INSERT INTO T070MstCndCaptur (com_member_id, com_pc_id, login_group_id, login_user_id, filter_nm, seq_no, cnt_limit, weight_limit) VALUES (:p0, :p1, :p2, :p3, '重量', 1, 4, 2)", user)
+        Dim shown As New List(Of String)
+        Dim readF05 As Action(Of Form) =
+            Sub(f)
+                Dim f05 = DirectCast(f, Frm420107M05P01V01_F05)
+                shown.Add(f05.lblWeightUnit_1.Text & ":" & f05.txtCntLimit_1.Text & ":" & f05.txtWeightLimit_1.Text & ":" & f05.txtCndWeightLimit_1.Text)
+                f05.Close()
+            End Sub
+        Using frm = OpenDetail("modify", "1", "1", "重量")
+            Using steps As New FormSteps(readF05, Answer(DialogResult.OK), readF05, Answer(DialogResult.OK), readF05)
+                Click(frm, "btnConditionSetting_Click")
+                frm.cboWeightUnit.SelectedValue = "0"
+                Click(frm, "btnConditionSetting_Click")
+                frm.cboWeightUnit.SelectedValue = "1"
+                Click(frm, "btnConditionSetting_Click")
+                Assert.Equal(2, steps.Seen.Where(Function(t) t.Contains(Utility.MessageManger.GetMessage("I0742010215"))).Count())
+            End Using
+        End Using
+        Assert.Equal({"kg:3:5:2", "g:3:5000:2000", "kg:3:5:2"}, shown)
     End Sub
 End Class
