@@ -81,6 +81,13 @@ Public Class M05DetailTests
                            " VALUES (:p0, :p1, :p2, :p3, :p4, :p5, :p6, 1, :p7, 1, 1, '2024-01-01 10:00:00', '2024-01-01 10:00:00')", user.Concat({name, ioKbn, aux(i), aux(i + 1)}).ToArray())
         Next
     End Sub
+
+    ''' <summary>A fresh database whose member may use the convenience (08) and integrated-label (09) formats.</summary>
+    Private Shared Sub OfferAllFormats()
+        TestDb.Reset()
+        TestDb.Execute("UPDATE T070MemberDic SET mlt_add_mode_kbn = '1', FixLnkageUtlPbyFlg = '1'")
+        Configuration.SystemContext.Initialize()
+    End Sub
 #End Region
 
     <Fact>
@@ -304,5 +311,123 @@ Public Class M05DetailTests
             End Using
         End Using
         Assert.Equal({"kg:3:5:2", "g:3:5000:2000", "kg:3:5:2"}, shown)
+    End Sub
+
+    <Fact>
+    Public Sub PreviewOfAPresetAsksTheColumnCountAndShowsEachFieldsColumnOrFixedValue()
+        OfferAllFormats()
+        Dim shown As DataTable = Nothing
+        Using frm = OpenDetail("new", "1", "1")
+            frm.cboFormatSbt.SelectedValue = "09"
+            Assert.Equal(Path.Combine(My.Application.Info.DirectoryPath, "sample", "sample.csv"), frm.txtFilePath.Text.Replace("\", "/"))
+            FieldRow(frm, "todoke_kokyaku2_nm")("item_fix") = "御中"
+            Using steps As New FormSteps(
+                Sub(s03)
+                    DirectCast(s03, Frm420107M05P01V01_S03).txtCnt.Text = "15"
+                    Click(s03, "btnOk_Click")
+                End Sub,
+                Sub(s04)
+                    shown = DirectCast(DirectCast(s04, Frm420107M05P01V01_S04).frgPreviewList.DataSource, DataTable)
+                    s04.DialogResult = DialogResult.OK
+                End Sub)
+                Click(frm, "btnPreview_Click")
+            End Using
+        End Using
+        Dim values = shown.Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r("field_nm")), Function(r) CStr(r("field_value")))
+        Assert.Equal("5項目目", values("お届け先 名称1"))
+        Assert.Equal("15項目目", values("代引金額"))
+        Assert.Equal("御中", values("お届け先 名称2"))
+        Assert.Equal("", values("お届け先 住所3"))
+    End Sub
+
+    <Fact>
+    Public Sub ExcelSampleGivesTheSheetListAndTheImportHelpersColumns()
+        TestDb.Reset()
+        Dim xlsx As String = TempFile(".xlsx")
+        Using book As New ClosedXML.Excel.XLWorkbook()
+            Dim sheet = book.AddWorksheet("注文")
+            sheet.Cell(1, 1).Value = "番号"
+            sheet.Cell(1, 2).Value = "宛名"
+            sheet.Cell(2, 1).Value = 101
+            sheet.Cell(2, 2).Value = "鈴木"
+            book.AddWorksheet("メモ").Cell(1, 1).Value = "x"
+            book.SaveAs(xlsx)
+        End Using
+        Dim shown As New List(Of String)
+        Using frm = OpenDetail("new", "1", "1")
+            SetFreeCsvLayout(frm, "")
+            frm.cboDataForm.SelectedValue = "2"
+            Using steps As New FormSteps(ChooseFile(xlsx))
+                Click(frm, "btnFilePath_Click")
+            End Using
+            Assert.Equal({"", "注文", "メモ"}, frm.cboSheetNm.Items.Cast(Of Object)().Select(Function(i) CStr(i)).ToArray())
+            frm.cboSheetNm.Text = "注文"
+            Using steps As New FormSteps(
+                Sub(f)
+                    Dim f04 = DirectCast(f, Frm420107M05P01V01_F04)
+                    shown.Add(String.Join("|", f04.cboColumnSeqNo.Items.Cast(Of Controls.DropDownItem)().Select(Function(i) i.Text)))
+                    Dim preview As DataTable = DirectCast(f04.frgGrid.DataSource, DataTable)
+                    shown.Add(String.Join("|", preview.Rows(0).ItemArray))
+                    Click(f04, "btnCancel_Click")
+                End Sub)
+                ClickHelper(frm, "todoke_kokyaku1_nm")
+            End Using
+        End Using
+        Assert.Equal({"1.番号|2.宛名", "101|鈴木"}, shown)
+    End Sub
+
+    <Fact>
+    Public Sub CheckGridItemWantsTheKindOfHeaderDetailDataAndTheSizeOfFixedLengthData()
+        TestDb.Reset()
+        Using frm = OpenDetail("new", "1", "1")
+            Dim row As Integer = GridRow(frm, "todoke_kokyaku1_nm")
+            ' hd_kbn is grid column 5, item_len 7.
+            Dim check As Func(Of Integer, Boolean) = Function(col) CBool(Invoke(frm, "CheckGridItem", frm.frgGrid, row, col))
+            frm.frgGrid(row, "item_pos") = 3
+            Using answerer As New DialogAnswerer()
+                frm.cboDataType.SelectedValue = "1"
+                Assert.True(check(5))
+                frm.cboDataType.SelectedValue = "3"
+                Assert.False(check(5))
+                frm.frgGrid(row, "hd_kbn") = "B"
+                Assert.True(check(5))
+
+                frm.cboDataForm.SelectedValue = "3"
+                Assert.False(check(7))
+                frm.frgGrid(row, "item_len") = 10
+                Assert.True(check(7))
+                Assert.True(CBool(Invoke(frm, "CheckGridItem", frm.frgGrid, 0, 7)))
+                Assert.Equal(2, answerer.Seen.Count)
+                Assert.Contains(Utility.MessageManger.GetMessage("E0742019030", "区分"), answerer.Seen(0))
+                Assert.Contains(Utility.MessageManger.GetMessage("E0742019030", "サイズ"), answerer.Seen(1))
+            End Using
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("1", "01", 14)>
+    <InlineData("1", "02", 14)>
+    <InlineData("1", "03", 15)>
+    <InlineData("1", "04", 14)>
+    <InlineData("1", "05", 15)>
+    <InlineData("1", "06", 14)>
+    <InlineData("1", "08", 16)>
+    <InlineData("1", "09", 15)>
+    <InlineData("1", "10", 19)>
+    <InlineData("1", "11", 21)>
+    <InlineData("1", "12", 23)>
+    <InlineData("2", "10", 19)>
+    <InlineData("2", "11", 21)>
+    <InlineData("2", "12", 23)>
+    Public Sub EveryFormatOfTheListHasAPresetThatMapsItsColumns(ioKbn As String, code As String, fields As Integer)
+        OfferAllFormats()
+        Using frm = OpenDetail("new", "1", ioKbn), answerer As New DialogAnswerer()
+            frm.cboFormatSbt.SelectedValue = code
+            Assert.Equal(code, CStr(frm.cboFormatSbt.SelectedValue))
+            Dim aux As DataTable = DirectCast(GetType(Frm420107M05P01V01_F03).GetField("m_AuxData").GetValue(frm), DataTable)
+            Assert.Equal(fields, aux.Rows.Count)
+            Assert.False(frm.cboDataForm.Enabled)
+            Assert.Empty(answerer.Seen)
+        End Using
     End Sub
 End Class
