@@ -13,6 +13,17 @@ Public Class ShapeContainer
         BackColor = Color.Transparent
     End Sub
 
+    ''' <summary>The lines scale with the container when the form scales to its font.</summary>
+    Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+        MyBase.ScaleControl(factor, specified)
+        ' Mono scales the location and the size in two calls; the lines follow the size.
+        If (specified And BoundsSpecified.Size) = 0 Then Return
+        For Each line As LineShape In Shapes.OfType(Of LineShape)()
+            line.X1 = CInt(line.X1 * factor.Width) : line.X2 = CInt(line.X2 * factor.Width)
+            line.Y1 = CInt(line.Y1 * factor.Height) : line.Y2 = CInt(line.Y2 * factor.Height)
+        Next
+    End Sub
+
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
         For Each line As LineShape In Shapes.OfType(Of LineShape)()
