@@ -170,7 +170,7 @@ Public Class M05DetailTests
         Dim aux = TestDb.Query("SELECT field_nm, renban, column_seq_no, split_srt, split_len FROM T070MstStgAuxInpOupBDw WHERE filter_nm = '自由取込' ORDER BY field_nm")
         Assert.Equal({"todoke_kokyaku1_nm:1:2::", "todoke_kokyaku2_nm:1:3:1:2"}, aux.Rows.Cast(Of DataRow).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) Convert.ToString(v)))))
         Dim head As DataRow = TestDb.Query("SELECT * FROM T070MstStgInpOupHer WHERE data_nm = '自由取込'").Rows(0)
-        Assert.Equal({"", "1", "1", "1", csv}, Values(head, "format_sbt", "kugiri_kbn", "kakomi_kbn", "colheader_line_cnt", "file_path"))
+        Assert.Equal({"", "1", "1", "1", "1", "1", csv}, Values(head, "format_sbt", "data_form", "kugiri_kbn", "kakomi_kbn", "charset", "colheader_line_cnt", "file_path"))
     End Sub
 
     <Fact>
