@@ -1,5 +1,5 @@
 Imports Priralor.Connection
-Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
+Imports jp.pelrora.LabelPrintClient.Z01I01V01
 
 ''' <summary>
 ''' Print service. TestPrint prints a test page of a report form on the printer and tray set for
@@ -9,13 +9,11 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 ''' </summary>
 Public Class Svc420107P01P01V02
 
-    Private ReadOnly m_DataAccess As DataAccess
-
     ''' <summary>The form's setting row being printed.</summary>
     Private m_Row As DataRow
 
+    ''' <summary>The settings are read through the entities, on the shared DataAccess the caller hands in.</summary>
     Public Sub New(ByVal argDataAccess As DataAccess)
-        m_DataAccess = argDataAccess
     End Sub
 
     ''' <summary>
@@ -24,28 +22,12 @@ Public Class Svc420107P01P01V02
     ''' no margins are used.
     ''' </summary>
     Public Sub TestPrint(ByVal argMachineID As String, ByVal argComprintNo As String, ByVal argComprintEdaNo As String)
-        Dim dt As New DataTable()
-        Using query As PreparedQuery = m_DataAccess.CreatePreparedQuery(
-            "SELECT HR.comprint_no, HR.comprint_eda_no, HR.report_nm, PS.printer_nm, PS.tray_cd, PS.tray_nm, PS.yohaku_top, PS.yohaku_left" &
-            " FROM T070SepDefLdgShtMstHer AS HR LEFT JOIN T070MstPrintrStg AS PS" &
-            " ON PS.com_member_id = HR.com_member_id AND PS.com_pc_id = HR.com_pc_id" &
-            " AND PS.login_group_id = HR.login_group_id AND PS.login_user_id = HR.login_user_id" &
-            " AND PS.comprint_no = HR.comprint_no AND PS.comprint_eda_no = HR.comprint_eda_no" &
-            " WHERE HR.com_member_id = :com_member_id AND HR.com_pc_id = :com_pc_id" &
-            " AND HR.login_group_id = :login_group_id AND HR.login_user_id = :login_user_id" &
-            " AND HR.comprint_no = :comprint_no AND HR.comprint_eda_no = :comprint_eda_no")
-            query.SetString("com_member_id", SystemContext.ComMemberID)
-            query.SetString("com_pc_id", SystemContext.ComPcID)
-            query.SetString("login_group_id", SystemContext.LoginGroupID)
-            query.SetString("login_user_id", SystemContext.LoginUserID)
-            query.SetString("comprint_no", argComprintNo)
-            query.SetInt("comprint_eda_no", DBHelper.GetInt(argComprintEdaNo))
-            query.Fill(dt)
-        End Using
-        If dt.Rows.Count = 0 Then
+        Dim rows() As DataRow = Entity.T070MstPrintrStg.GetReportData().AsEnumerable() _
+            .Where(Function(r) DBHelper.GetString(r("comprint_no")) = argComprintNo AndAlso DBHelper.GetString(r("comprint_eda_no")) = argComprintEdaNo).ToArray()
+        If rows.Length = 0 Then
             Throw New ApplicationException("帳票 " & argComprintNo & "-" & argComprintEdaNo & " がありません。")
         End If
-        m_Row = dt.Rows(0)
+        m_Row = rows(0)
 
         Dim printerName As String = DBHelper.GetString(m_Row("printer_nm")).Trim()
         Dim tray As PaperSource = FilePrinter.FilePrinter.PaperSources(printerName) _
