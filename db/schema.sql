@@ -86,7 +86,7 @@ INSERT INTO T070MsgMst (message_id, message_nm, message_kbn) VALUES
   ('I0742010008', '{0}を削除します。よろしいですか？', 'I'),
   ('I0742010009', '{0}を登録します。よろしいですか？', 'I'),
   ('I0742010010', '{0}を更新します。よろしいですか？', 'I'),
-  ('I0742010011', '「{0}」を削除します。よろしいですか？', 'I'),
+  ('I0742010011', '「{0}」を出力します。よろしいですか？', 'I'),
   ('I0742010013', '{0}を登録しました。', 'I'),
   ('I0742010014', '入力内容を破棄して閉じます。よろしいですか？', 'I'),
   ('I0742010015', '登録しますか？', 'I'),
@@ -257,7 +257,8 @@ INSERT INTO T070CodMst (syscode1, code_no, code_nm, code_ryaku_nm, syscode_nm, s
   ('列見出し有無区分', '1', 'あり', 'あり', '', 2),
   ('区切り文字区分', '1', 'カンマ', 'カンマ', '', 1),
   ('区切り文字区分', '2', 'タブ', 'タブ', '', 2),
-  ('区切り文字区分', '3', 'その他', 'その他', '', 3),
+  ('区切り文字区分', '3', 'セミコロン', 'セミコロン', '', 3),
+  ('区切り文字区分', '9', 'その他', 'その他', '', 4),
   ('囲み文字区分', '0', 'なし', 'なし', '', 1),
   ('囲み文字区分', '1', 'ダブルクォーテーション', 'ダブルクォーテーション', '', 2),
   ('改行コード区分', '1', 'CRLF', 'CRLF', '', 1),
@@ -274,8 +275,12 @@ INSERT INTO T070CodMst (syscode1, code_no, code_nm, code_ryaku_nm, syscode_nm, s
   ('出力フィルタフォーマット種別', '01', '標準', '標準', '', 1),
   ('出力フィルタフォーマット種別', '11', '複数明細', '複数明細', '', 2),
   ('出力フィルタフォーマット種別', '12', '複数明細（固定）', '複数明細（固定）', '', 3),
-  ('フィルタ種別', '1', '取込', '取込', '', 1),
-  ('フィルタ種別', '2', '出力', '出力', '', 2),
+  ('フィルタ種別', '1', '発送データ', '発送データ', '', 1),
+  ('フィルタ種別', '2', '発送データ（追跡番号付）', '発送データ（追跡番号付）', '', 2),
+  ('フィルタ種別', '3', '顧客データ', '顧客データ', '', 3),
+  ('フィルタ種別', '4', '商品データ', '商品データ', '', 4),
+  ('フィルタ種別', '5', '記事データ', '記事データ', '', 5),
+  ('フィルタ種別', '6', 'お届け先グループデータ', 'お届け先グループデータ', '', 6),
   ('顧客お届け先種別', '0', '対象外', '対象外', '', 1),
   ('顧客お届け先種別', '1', 'お届け先', 'お届け先', '', 2),
   ('顧客ご依頼主種別', '0', '対象外', '対象外', '', 1),
@@ -358,6 +363,7 @@ CREATE TABLE T070DTplpcPlnTrxHer_1 (
   todoke_mail1_adr TEXT, todoke_mail1_sbt TEXT, todoke_mail2_adr TEXT, todoke_mail2_sbt TEXT,
   todoke_saihaitatsumail_kbn TEXT, tsuiseki_no TEXT, uketsuke_ymd TEXT, yubin_sbt TEXT,
   PRIMARY KEY (com_member_id, com_pc_id, tpl_id));
+INSERT INTO T070DTplpcPlnTrxHer_1 (com_member_id, com_pc_id, tpl_id, tpl_nm, entry_type) VALUES ('0000000001', '001', 1, '標準テンプレート（詳細 郵便）', '04'), ('0000000001', '001', 2, '標準テンプレート（出荷先発行 郵便）', '06');
 CREATE TABLE T070DTplpcPlnTrxHer_2 (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, binrui_kbn TEXT, club_honsu INT, free_biko01 TEXT,
   free_biko02 TEXT, free_biko03 TEXT, free_biko04 TEXT, free_biko05 TEXT, free_biko06 TEXT, free_biko07 TEXT,
@@ -378,6 +384,7 @@ CREATE TABLE T070DTplpcPlnTrxHer_2 (
   syuka_kokyakukana2_kn TEXT, syuka_renkei_kbn TEXT, waremono_kbn TEXT, yupack_doitsuwari_kbn TEXT,
   yupack_fukusuwari_kbn TEXT, yupack_oufukuwari_kbn TEXT, yupack_seisakuwari_kbn TEXT,
   yupack_suryowari_kbn TEXT, yuso_kosu INT, PRIMARY KEY (com_member_id, com_pc_id, tpl_id));
+INSERT INTO T070DTplpcPlnTrxHer_2 (com_member_id, com_pc_id, tpl_id) VALUES ('0000000001', '001', 1), ('0000000001', '001', 2);
 CREATE TABLE T070DTplpcPlnTrxHer_3 (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, chakuunchin_cd TEXT, chitai_kbn TEXT, chosei_amn DECIMAL,
   comgyoshu_kbn TEXT, cvs_cvs_cd TEXT, cvs_gyosya_cd TEXT, cvs_hanbetsu_cd TEXT, cvs_tenpo_cd TEXT,
@@ -408,6 +415,7 @@ CREATE TABLE T070DTplpcPlnTrxHer_3 (
   unchin_siyo_kbn TEXT, unchincalc_ymd DATETIME, unchinshohizei_amn DECIMAL, waribiki_amn DECIMAL,
   warimashi_amn DECIMAL, yoyakumake_ymd DATETIME, yumail_spsiyo_kbn TEXT, yuubinsyokei_amn DECIMAL,
   zip_error_kbn TEXT, PRIMARY KEY (com_member_id, com_pc_id, tpl_id));
+INSERT INTO T070DTplpcPlnTrxHer_3 (com_member_id, com_pc_id, tpl_id) VALUES ('0000000001', '001', 1), ('0000000001', '001', 2);
 CREATE TABLE T070TplDpcPlnTrxBDw (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, meisai_no INT, entry_type TEXT, koshin_login_group_id TEXT,
   koshin_login_user_id TEXT, koshin_ymd DATETIME, shohin_biko01 TEXT, shohin_biko02 TEXT, shohin_biko03 TEXT,
@@ -415,6 +423,7 @@ CREATE TABLE T070TplDpcPlnTrxBDw (
   shohin_biko09 TEXT, shohin_biko10 TEXT, shohin_cd TEXT, shohin_jyuryo DECIMAL, shohin_kingaku DECIMAL,
   shohin_nm TEXT, shohin_suryo DECIMAL, shohin_tanka DECIMAL, tax_rate_kbn TEXT, torikomi_syori_kbn TEXT,
   toroku_ymd DATETIME, tpl_nm TEXT, PRIMARY KEY (com_member_id, com_pc_id, tpl_id, meisai_no));
+INSERT INTO T070TplDpcPlnTrxBDw (com_member_id, com_pc_id, tpl_id, meisai_no, entry_type, tpl_nm) VALUES ('0000000001', '001', 1, 0, '04', '標準テンプレート（詳細 郵便）'), ('0000000001', '001', 2, 0, '06', '標準テンプレート（出荷先発行 郵便）');
 CREATE TABLE T070TplDpcPlnTrxCnf_1 (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, tpl_nm TEXT, entry_type TEXT, binrui_kbn TEXT,
   chakuunchin_cd TEXT, chitai_kbn TEXT, chosei_amn DECIMAL, club_honsu INT, comgyoshu_kbn TEXT,
@@ -469,6 +478,7 @@ CREATE TABLE T070TplDpcPlnTrxCnf_1 (
   yupack_doitsuwari_kbn TEXT, yupack_fukusuwari_kbn TEXT, yupack_oufukuwari_kbn TEXT,
   yupack_seisakuwari_kbn TEXT, yupack_suryowari_kbn TEXT, yuso_kosu INT, yuubinsyokei_amn DECIMAL,
   zip_error_kbn TEXT, PRIMARY KEY (com_member_id, com_pc_id, tpl_id));
+INSERT INTO T070TplDpcPlnTrxCnf_1 (com_member_id, com_pc_id, tpl_id, tpl_nm, entry_type) VALUES ('0000000001', '001', 1, '標準テンプレート（詳細 郵便）', '04'), ('0000000001', '001', 2, '標準テンプレート（出荷先発行 郵便）', '06');
 CREATE TABLE T070TplDpcPlnTrxCnf_2 (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, cvs_cvs_cd TEXT, cvs_gyosya_cd TEXT, cvs_hanbetsu_cd TEXT,
   cvs_tenpo_cd TEXT, daibikisokin_sagyo_ymd DATETIME, del_kbn TEXT, field_yobi01 TEXT, field_yobi02 TEXT,
@@ -492,8 +502,11 @@ CREATE TABLE T070TplDpcPlnTrxCnf_2 (
   trans_shohin_jyuryo DECIMAL, trans_sokosu_suryo DECIMAL, trans_songaiyosyo_amn DECIMAL,
   unchin_siyo_kbn TEXT, unchincalc_ymd DATETIME, yoyakumake_ymd DATETIME, yumail_spsiyo_kbn TEXT,
   PRIMARY KEY (com_member_id, com_pc_id, tpl_id));
+INSERT INTO T070TplDpcPlnTrxCnf_2 (com_member_id, com_pc_id, tpl_id) VALUES ('0000000001', '001', 1), ('0000000001', '001', 2);
 CREATE TABLE T070DTplCnf (
   template_no TEXT, template_nm TEXT, PRIMARY KEY (template_no));
+-- 標準テンプレート (template_no = tpl_id of a standard template; 削除できない)
+INSERT INTO T070DTplCnf VALUES ('1', '標準テンプレート（詳細 郵便）'), ('2', '標準テンプレート（出荷先発行 郵便）');
 
 -- ==== shipments (T070DpcPlnTrxHer_1/_2/_3 and details T070DpcPlnTrxBDw; 002, 008, 015, 017) ====
 CREATE TABLE T070DpcPlnTrxHer_1 (
@@ -637,7 +650,8 @@ CREATE TABLE T070MemberTuisekiNoWaku (
   com_member_id TEXT, com_pc_id TEXT, tsuisekinoshikibetsucd TEXT, kamotsushohincd TEXT, tsuiseki_no_kosu INT);
 CREATE TABLE T070MemberBchShpLnkageDic (
   com_member_id TEXT, com_pc_id TEXT, login_user_id TEXT, lin_shop_cop_cd TEXT, lin_shop_cd TEXT, lin_shop_nm TEXT,
-  syuka_iraisaki_tensho_cd TEXT, del_kbn TEXT DEFAULT '0');
+  syuka_iraisaki_tensho_cd TEXT, saki_nm1 TEXT, saki_nm2 TEXT, saki_keisho_kbn TEXT, saki_zip TEXT, saki_adr1 TEXT,
+  saki_adr2 TEXT, saki_adr3 TEXT, saki_tel TEXT, del_kbn TEXT DEFAULT '0');
 CREATE TABLE T070MemberHndlngPlcLnkageDic (
   com_member_id TEXT, com_pc_id TEXT, login_group_id TEXT, login_user_id TEXT, login_group_nm TEXT, login_user_nm TEXT,
   saki_com_member_id TEXT, saki_com_pc_id TEXT, saki_login_group_id TEXT, saki_login_user_id TEXT,
@@ -720,16 +734,22 @@ CREATE TABLE T070MstConvrnDlvCla (
   ins_ymd DATETIME, upd_ymd DATETIME);
 CREATE TABLE T070MstCndCaptur (
   com_member_id TEXT, com_pc_id TEXT, login_group_id TEXT, login_user_id TEXT, filter_nm TEXT, seq_no INT,
-  field_nm TEXT, imp_exception_sbt TEXT, err_file_full_path TEXT, del_flag TEXT DEFAULT '0', ins_ymd DATETIME,
+  field_nm TEXT, cnt_limit INT, weight_limit DECIMAL, imp_exception_sbt TEXT, err_file_full_path TEXT, del_flag TEXT DEFAULT '0', ins_ymd DATETIME,
   upd_ymd DATETIME);
 
 -- ==== 012, 015, 018 versions and repair; 016 tracking numbers; 017 import lists ====
+-- ver_sbt '01'/'02' masters (one row per table_name), '06' the client, 'AA' tracking status (015),
+-- 'AB' collection/settlement (015); table_name ' ' for kinds without a table.
 CREATE TABLE T070VerInf (
-  ver_sbt TEXT PRIMARY KEY, download_ver TEXT, update_ver TEXT, before_check_date TEXT, com_member_id TEXT);
-INSERT INTO T070VerInf VALUES ('01', '19700101090000', '19700101090000', '19700101090000', '0000000001'),
-  ('06', '1.0.0', '1.0.0', NULL, '0000000001');
+  ver_sbt TEXT, download_ver TEXT, update_ver TEXT, before_check_date TEXT, com_member_id TEXT,
+  table_name TEXT DEFAULT ' ', PRIMARY KEY (ver_sbt, table_name));
+INSERT INTO T070VerInf (ver_sbt, download_ver, update_ver, before_check_date, com_member_id, table_name)
+  VALUES ('01', '19700101090000', '19700101090000', '19700101090000', '0000000001', ' '),
+  ('06', '1.0.0', '1.0.0', NULL, '0000000001', ' '),
+  ('AA', '19700101090000', '19700101090000', NULL, '0000000001', ' '),
+  ('AB', '19700101090000', '19700101090000', NULL, '0000000001', ' ');
 CREATE TABLE T070MemberFarPdtDic (
-  com_member_id TEXT, com_pc_id TEXT, kamotsushohin_cd TEXT, far_ptn_num TEXT, toroku_ymd DATETIME,
+  com_member_id TEXT, com_pc_id TEXT, kamotsushohin_cd TEXT, motochaku_sbt TEXT DEFAULT '0', far_ptn_num TEXT, toroku_ymd DATETIME,
   koshin_ymd DATETIME, koshin_login_user_id CHAR(30));
 -- 排他テーブル
 CREATE TABLE T070XclCtl (
