@@ -11,6 +11,8 @@ Public Module ScreenList
         Screens.Add(New ScreenEntry("420107M04P01V01", M04P01V01.ArticleListForm.FORM_NM, Function() New M04P01V01.ArticleListForm()))
         Screens.Add(New ScreenEntry("420107C07P01V01", "媒体データ取込", Function() New C07P01V01.FrmUSB()))
         Screens.Add(New ScreenEntry("420107M05P01V01", M05P01V01.Frm420107M05P01V01_F01.FORM_NM, Function() New M05P01V01.Frm420107M05P01V01_F01()))
+        Screens.Add(New ScreenEntry("420107M06P01V01", M06P01V01.Frm420107M06P01V01.FORM_NM, Function() New M06P01V01.Frm420107M06P01V01()))
+        Screens.Add(New ScreenEntry("420107M07P01V01", M07P01V01.Frm420107M07P01V01.FORM_NM, Function() New M07P01V01.Frm420107M07P01V01()))
     End Sub
 
     ''' <summary>The screen of the form ID, or Nothing when the client has none of that ID.</summary>

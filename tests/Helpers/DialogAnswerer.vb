@@ -3,21 +3,29 @@ Imports System.Windows.Forms
 ''' <summary>
 ''' Answers the modal message boxes and dialogs a job opens while a test drives it: every tick it
 ''' closes the newest open form that is not one of the forms the test holds, with the next answer.
+''' An answer may instead be an Action(Of Form): it is run on that dialog (posted to its message
+''' loop, so it may fill the dialog and press its buttons, and the dialogs this opens take the next
+''' answers), and the dialog is left for the action to close.
 ''' </summary>
 Public Class DialogAnswerer
     Implements IDisposable
 
     Private ReadOnly _timer As New Timer With {.Interval = 50}
-    Private ReadOnly _answers As New Queue(Of DialogResult)
+    Private ReadOnly _answers As New Queue(Of Object)
     Private ReadOnly _keep As New List(Of Form)
     Public ReadOnly Property Seen As New List(Of String)
 
     Public Sub New(ParamArray answers As DialogResult())
+        Add(answers.Cast(Of Object)().ToArray())
+        AddHandler _timer.Tick, AddressOf Answer
+        _timer.Start()
+    End Sub
+
+    ''' <summary>Queues further answers: DialogResult values or Action(Of Form) steps.</summary>
+    Public Sub Add(ParamArray answers As Object())
         For Each a In answers
             _answers.Enqueue(a)
         Next
-        AddHandler _timer.Tick, AddressOf Answer
-        _timer.Start()
     End Sub
 
     Public Sub Keep(frm As Form)
@@ -29,7 +37,22 @@ Public Class DialogAnswerer
             Dim frm As Form = Application.OpenForms(i)
             If _keep.Contains(frm) OrElse Not frm.Modal Then Continue For
             Seen.Add(frm.Text & ":" & String.Join("|", TextsOf(frm)))
-            frm.DialogResult = If(_answers.Count > 0, _answers.Dequeue(), DialogResult.OK)
+            Dim answer As Object = If(_answers.Count > 0, _answers.Dequeue(), DialogResult.OK)
+            If TypeOf answer Is Action(Of Form) Then
+                _keep.Add(frm)
+                Dim act As Action(Of Form) = DirectCast(answer, Action(Of Form))
+                frm.BeginInvoke(Sub()
+                                    Try
+                                        act(frm)
+                                    Catch ex As Exception
+                                        ' Seen tells the test; the dialog is closed so the job can go on.
+                                        Seen.Add("Exception: " & ex.ToString())
+                                        frm.DialogResult = DialogResult.Cancel
+                                    End Try
+                                End Sub)
+            Else
+                frm.DialogResult = DirectCast(answer, DialogResult)
+            End If
             Exit For
         Next
     End Sub

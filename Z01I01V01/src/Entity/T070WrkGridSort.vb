@@ -17,6 +17,25 @@ Namespace Entity
                 "login_user_id", SystemContext.LoginUserID, "form_id", argFormID, "grid_nm", argGridName)
         End Function
 
+        ''' <summary>
+        ''' Replaces the layout of the form and grid with argSettings (rows of col_nm, disp_flg "1"/"0"
+        ''' and col_width, in display order).
+        ''' </summary>
+        Public Shared Sub SaveGridSort(ByVal argFormID As String, ByVal argGridName As String, ByVal argSettings As DataTable)
+            Dim key() As String = {"com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID,
+                                   "login_user_id", SystemContext.LoginUserID, "form_id", argFormID, "grid_nm", argGridName}
+            EntityQuery.Execute("DELETE FROM T070WrkGridSort WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id" &
+                " AND login_user_id = :login_user_id AND form_id = :form_id AND grid_nm = :grid_nm", key)
+            For i As Integer = 0 To argSettings.Rows.Count - 1
+                Dim row As DataRow = argSettings.Rows(i)
+                Dim values As New List(Of String)(key)
+                values.AddRange(New String() {"col_nm", CStr(row("col_nm")), "sort_seq", CStr(i),
+                                              "disp_flg", CStr(row("disp_flg")), "col_width", CStr(row("col_width"))})
+                EntityQuery.Execute("INSERT INTO T070WrkGridSort (com_member_id, com_pc_id, login_user_id, form_id, grid_nm, col_nm, sort_seq, disp_flg, col_width)" &
+                    " VALUES (:com_member_id, :com_pc_id, :login_user_id, :form_id, :grid_nm, :col_nm, :sort_seq, :disp_flg, :col_width)", values.ToArray())
+            Next
+        End Sub
+
     End Class
 
 End Namespace
