@@ -10,5 +10,11 @@ Namespace Entity
                                                       "com_member_id", SystemContext.ComMemberID, "com_pc_id", SystemContext.ComPcID, "login_user_id", SystemContext.LoginUserID)
             Return row IsNot Nothing AndAlso Priralor.Connection.DBHelper.GetString(row(0)).Trim() = "1"
         End Function
+
+        ''' <summary>The row of the member, PC and user (Nothing when there is none).</summary>
+        Public Shared Function GetRowData(ByVal comMemberId As String, ByVal comPcId As String, ByVal loginUserId As String) As DataRow
+            Return EntityQuery.FirstRow("SELECT * FROM T070MemberFarDic WHERE com_member_id = :com_member_id AND com_pc_id = :com_pc_id AND login_user_id = :login_user_id",
+                                        "com_member_id", comMemberId, "com_pc_id", comPcId, "login_user_id", loginUserId)
+        End Function
     End Class
 End Namespace
