@@ -641,6 +641,11 @@ CREATE TABLE T021Airport (
 -- 荷姿サイズ
 CREATE TABLE T050YpkSiz (
   SizKbn TEXT, YpkSizDiv TEXT, YpkSizNme TEXT, RcdAplSttYmd TEXT, RcdAplTmtYmd TEXT, SysDelFlg TEXT DEFAULT '0');
+INSERT INTO T050YpkSiz (SizKbn, YpkSizDiv, YpkSizNme, RcdAplSttYmd, RcdAplTmtYmd)
+  SELECT k.SizKbn, s.YpkSizDiv, s.YpkSizNme, '20000101', '99991231' FROM
+  (SELECT '01' AS SizKbn UNION ALL SELECT '02' UNION ALL SELECT '03') k,
+  (SELECT '060' AS YpkSizDiv, '60サイズ' AS YpkSizNme UNION ALL SELECT '080', '80サイズ' UNION ALL SELECT '100', '100サイズ'
+   UNION ALL SELECT '120', '120サイズ' UNION ALL SELECT '140', '140サイズ' UNION ALL SELECT '160', '160サイズ' UNION ALL SELECT '170', '170サイズ') s;
 CREATE TABLE T070MemberTuisekiNoWaku (
   com_member_id TEXT, com_pc_id TEXT, tsuisekinoshikibetsucd TEXT, kamotsushohincd TEXT, tsuiseki_no_kosu INT);
 CREATE TABLE T070MemberBchShpLnkageDic (
@@ -689,9 +694,10 @@ INSERT INTO T070PrtLblCnfMst (com_member_id, com_pc_id, login_group_id, login_us
   ('0000000001', '001', 'G001', 'user01', 'YP0002', 0, '1', '2', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
    '2024-01-01 09:00:00', '2024-01-01 09:00:00', 'G001', 'user01');
 -- 申請運賃の台帳: a member, PC and user need a row (007 stops without it).
+-- fpd_shinnsei098: application of cash on delivery with freight paid by the recipient ('1'), read by Biz.BizCommon.
 CREATE TABLE T070MemberFarDic (
-  com_member_id TEXT, com_pc_id TEXT, login_user_id TEXT, FarClcPbyFlg TEXT, optfix_dat_kbn TEXT);
-INSERT INTO T070MemberFarDic VALUES ('0000000001', '001', 'user01', '1', '0');
+  com_member_id TEXT, com_pc_id TEXT, login_user_id TEXT, FarClcPbyFlg TEXT, optfix_dat_kbn TEXT, fpd_shinnsei098 TEXT DEFAULT '0');
+INSERT INTO T070MemberFarDic (com_member_id, com_pc_id, login_user_id, FarClcPbyFlg, optfix_dat_kbn) VALUES ('0000000001', '001', 'user01', '1', '0');
 CREATE TABLE T070MstPrintrStg (
   com_member_id TEXT, com_pc_id TEXT, login_group_id TEXT, login_user_id TEXT, comprint_no TEXT, comprint_eda_no INT,
   printer_nm TEXT, tray_cd TEXT, tray_nm TEXT, yohaku_top DECIMAL, yohaku_left DECIMAL, toroku_ymd DATETIME,

@@ -1,14 +1,16 @@
-' 002 の入力テンプレートの項目の検索が使う。ここはその画面がコンパイルでき開けるだけの宣言で、中身は issue 15 で書く。
-
-''' <summary>住所検索エンジン（郵便番号・JIS）の呼び出し口。ShrJIS_Init* が -1 なら起動エラー。</summary>
+''' <summary>
+''' 住所検索エンジン（郵便番号・JIS）の呼び出し口。エンジンは郵便番号簿 T021PostalCodeList を引く: ShrJIS_InitZip と
+''' ShrJIS_InitJis はそれを読めるか確かめ、読めなければ -1（呼び出し側の「住所検索エンジン起動エラー」）。
+''' 呼び出しの間に開いておくものは無いので、Fin と End は何もしない。
+''' </summary>
 Public Class SearchJisBridge
 
     Public Shared Function ShrJIS_InitZip() As Integer
-        Return 0
+        Return OpenPostalList()
     End Function
 
     Public Shared Function ShrJIS_InitJis() As Integer
-        Return 0
+        Return OpenPostalList()
     End Function
 
     Public Shared Sub ShrJIS_FinZip()
@@ -20,8 +22,19 @@ Public Class SearchJisBridge
     Public Shared Sub ShrJIS_EndZip()
     End Sub
 
-    ''' <summary>電話番号・住所から郵便番号を探し argZip に入れる（見つからなければ空のまま）</summary>
+    ''' <summary>住所 argAdr1 + argAdr2 + argAdr3 の郵便番号を argZip に入れる（見つからなければそのまま）。argTel は使わない。</summary>
     Public Shared Sub ShrJIS_GetZip(ByVal argTel As String, ByVal argAdr1 As String, ByVal argAdr2 As String, ByVal argAdr3 As String, ByRef argZip As String)
+        Dim row As DataRow = Entity.T021PostalCodeList.FindByAddress(argAdr1 & argAdr2 & argAdr3)
+        If row IsNot Nothing Then argZip = Priralor.Connection.DBHelper.GetString(row("PslNum"))
     End Sub
+
+    Private Shared Function OpenPostalList() As Integer
+        Try
+            Entity.EntityQuery.Fill("SELECT COUNT(*) FROM T021PostalCodeList")
+            Return 0
+        Catch ex As Exception
+            Return -1
+        End Try
+    End Function
 
 End Class

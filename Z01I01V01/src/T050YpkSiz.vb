@@ -1,14 +1,11 @@
-' 002 の入力テンプレートの項目の検索が使う。ここはその画面がコンパイルでき開けるだけの宣言で、中身は issue 15 で書く。
-
 ''' <summary>ゆうパックの荷姿サイズ（T050YpkSiz）</summary>
 Public Class T050YpkSiz
 
-    ''' <summary>サイズ区分 argSizeKbn で選べるサイズ（列 VALUE, TEXT）</summary>
+    ''' <summary>サイズ区分 argSizeKbn で今日選べるサイズ（サイズ順）。列 VALUE（サイズ）, TEXT（名称）</summary>
     Public Shared Function FindByPrimaryKey(ByVal argSizeKbn As String) As DataTable
-        Dim dt As New DataTable()
-        dt.Columns.Add("VALUE", GetType(String))
-        dt.Columns.Add("TEXT", GetType(String))
-        Return dt
+        Return Entity.EntityQuery.Fill("SELECT YpkSizDiv AS VALUE, YpkSizNme AS TEXT FROM T050YpkSiz WHERE SizKbn = :SizKbn AND SysDelFlg = '0'" &
+                                       " AND ISNULL(RcdAplSttYmd, '') <= :today AND ISNULL(RcdAplTmtYmd, '99999999') >= :today ORDER BY YpkSizDiv",
+                                       "SizKbn", argSizeKbn, "today", Date.Today.ToString("yyyyMMdd"))
     End Function
 
 End Class

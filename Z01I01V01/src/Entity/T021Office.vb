@@ -1,7 +1,6 @@
-' 002 の入力テンプレートの項目の検索が使う。ここはその画面がコンパイルでき開けるだけの宣言で、検索そのものは issue 15 で書く。
 Namespace Entity
 
-    ''' <summary>郵便局（店所）T021Office</summary>
+    ''' <summary>郵便局（店所）T021Office: 局コード OBsCod、局名 OBsNme、住所 OBsAdr、郵便番号 OBsPslNum（連携店の会社・店コードでも引ける）</summary>
     Public Class T021Office
 
         ''' <summary>郵便局 1 件の値</summary>
@@ -9,9 +8,10 @@ Namespace Entity
             Public OBsPslNum, OBsNme, OBsAdr As String
         End Structure
 
-        ''' <summary>会社コード・店所コードの郵便局（issue 15 まで空）</summary>
-        Public Function GetT021OfficeData(ByVal argCopCd As String, ByVal argShopCd As String) As DataTable
-            Return New DataTable()
+        ''' <summary>連携店（会社コード・店コード）の郵便局</summary>
+        Public Function GetT021OfficeData(ByVal argLinShopCopCd As String, ByVal argLinShopCd As String) As DataTable
+            Return EntityQuery.Fill("SELECT * FROM T021Office WHERE lin_shop_cop_cd = :lin_shop_cop_cd AND lin_shop_cd = :lin_shop_cd AND SysDelFlg = '0'",
+                                    "lin_shop_cop_cd", argLinShopCopCd, "lin_shop_cd", argLinShopCd)
         End Function
 
     End Class

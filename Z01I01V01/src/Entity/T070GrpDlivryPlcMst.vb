@@ -1,12 +1,20 @@
-' 002 の入力テンプレートの項目の検索が使う。ここはその画面がコンパイルでき開けるだけの宣言で、検索そのものは issue 15 で書く。
+Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
+
 Namespace Entity
 
     ''' <summary>お届け先グループマスタ T070GrpDlivryPlcMst</summary>
     Public Class T070GrpDlivryPlcMst
 
-        ''' <summary>お届け先グループコード argCode の名称（issue 15 まで空 = 見つからない）</summary>
+        ''' <summary>
+        ''' お届け先グループコード argCode の名称（見つからないときは空）。ごみ箱のグループも含め、ログインの範囲
+        ''' （CommonCust = 0: ユーザごと（login_group_id が空白）、それ以外: ログイングループ）で探します。
+        ''' </summary>
         Public Shared Function GetTodokeGroupNm(ByVal argCode As String) As String
-            Return String.Empty
+            Dim row As DataRow = EntityQuery.FirstRow("SELECT todoke_group_nm FROM T070GrpDlivryPlcMst WHERE" & LoginScope.USER &
+                                                      " AND todoke_group_cd = :todoke_group_cd",
+                                                      LoginScope.UserValues(SystemContext.CommonCust, "todoke_group_cd", argCode))
+            If row Is Nothing Then Return String.Empty
+            Return Priralor.Connection.DBHelper.GetString(row("todoke_group_nm"))
         End Function
 
     End Class

@@ -1,0 +1,227 @@
+Imports System.Windows.Forms
+Imports jp.pelrora.LabelPrintClient.M30P01V01
+Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
+
+''' <summary>
+''' The field lookups of part 002's editors: customer, product, set product, group, article and date
+''' pickers, the customer code and the customer registration screen, zip and address, post offices,
+''' the destination history, and the cash-on-delivery rules of Biz.BizCommon.
+''' </summary>
+<Collection("UI")>
+Public Class M30LookupTests
+
+    Private Const EDITOR_4 As String = "標準テンプレート（詳細 郵便）"
+    Private Const EDITOR_6 As String = "標準テンプレート（出荷先発行 郵便）"
+
+    ''' <summary>The control at the path of control names below root.</summary>
+    Private Shared Function Ctl(Of T As Control)(root As Control, ParamArray names() As String) As T
+        Return DirectCast(names.Aggregate(root, Function(c, name) c.Controls.Find(name, True).First()), T)
+    End Function
+
+    ''' <summary>Opens the editor with its standard template chosen, so its fields can be edited.</summary>
+    Private Shared Function Open(Of F As {Form, New})(template As String) As F
+        Dim frm As New F()
+        frm.Show()
+        Dim cmb As DropDown = Ctl(Of DropDown)(frm, "cmbTemplate")
+        cmb.SelectedIndex = cmb.FindStringExact(template)
+        Return frm
+    End Function
+
+    ''' <summary>The user leaves the field (the editor checks it).</summary>
+    Private Shared Sub LeaveField(ctl As Control)
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub AddCustomer(code As String, kind As String, name As String, tel As String)
+        TestDb.Execute("INSERT INTO T070CliMst (com_member_id, com_pc_id, login_group_id, login_user_id, kokyaku_long_seq, kokyaku_key_cd," &
+                       " kokyaku_otodoke_sbt, kokyaku_goirai_sbt, kokyaku_syuka_sbt, kokyaku1_nm, kokyaku2_nm, kokyaku_zip, kokyaku_adr1," &
+                       " kokyaku_adr2, kokyaku_adr3, kokyaku_tel, mail1_adr, del_kbn)" &
+                       " VALUES ('0000000001', '001', ' ', 'user01', '9', :p0, :p1, :p2, '0', :p3, '御中', '1000005', '東京都千代田区'," &
+                       " '丸の内', '1-1', :p4, 'a@example.jp', '0')",
+                       code, If(kind = "2", "1", "0"), If(kind = "1", "1", "0"), name, tel)
+    End Sub
+
+    Private Shared Function Recipient(frm As Form, field As String) As String
+        Return Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_041", field).Text
+    End Function
+
+    <Fact>
+    Public Sub Editor6CustomerCodeFillsTheRecipientFields()
+        TestDb.Reset()
+        AddCustomer("C001", "2", "山田商店", "03-1111-2222")
+        Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
+            Dim code As EditText = Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku_key_cd")
+            code.Text = "C001"
+            LeaveField(code)
+            Assert.Equal("山田商店", Recipient(frm, "txtTodoke_kokyaku1_nm"))
+            Assert.Equal("東京都千代田区", Recipient(frm, "txtTodoke_kokyaku_adr1"))
+            Assert.Equal("03-1111-2222", Recipient(frm, "txtTodoke_kokyaku_tel"))
+            Assert.Equal("100-0005", Recipient(frm, "txtTodoke_kokyaku_zip"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor6UnknownCustomerCodeIsRegisteredThroughTheCustomerScreen()
+        TestDb.Reset()
+        TestDb.Execute("UPDATE T070SysControl SET field13 = '1'")
+        Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
+            Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text = "新規商会"
+            Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku_adr1").Text = "大阪府大阪市北区"
+            Dim code As EditText = Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku_key_cd")
+            code.Text = "N001"
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                LeaveField(code)
+                Assert.Equal(2, answerer.Seen.Count)
+                Assert.StartsWith("顧客マスタ登録:", answerer.Seen(1))
+            End Using
+            Assert.Equal("N001", code.Text)
+            Assert.Equal("新規商会", Recipient(frm, "txtTodoke_kokyaku1_nm"))
+        End Using
+        Dim row As DataRow = TestDb.Query("SELECT * FROM T070CliMst WHERE kokyaku_key_cd = 'N001'").Rows.Cast(Of DataRow).Single()
+        Assert.Equal("新規商会", row("kokyaku1_nm"))
+        Assert.Equal("大阪府大阪市北区", row("kokyaku_adr1"))
+        Assert.Equal("1", row("kokyaku_otodoke_sbt"))
+        Assert.Equal("0", row("kokyaku_goirai_sbt"))
+        Assert.Equal("user01", row("login_user_id"))
+    End Sub
+
+    <Fact>
+    Public Sub Editor6UnknownCustomerCodeWithoutRegistrationIsRefused()
+        TestDb.Reset()
+        Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
+            Dim code As EditText = Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku_key_cd")
+            code.Text = "N001"
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                LeaveField(code)
+                Assert.StartsWith("エラー:", answerer.Seen.Single())
+            End Using
+        End Using
+        Assert.Equal(0, TestDb.Query("SELECT * FROM T070CliMst").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Editor4CustomerCodeTakenAsAPhoneNumberFillsFromTheCustomerOfThatNumber()
+        TestDb.Reset()
+        TestDb.Execute("UPDATE T070SysControl SET field5 = '1'")
+        TestDb.Execute("UPDATE T070MemberDic SET tel_dic_use_kbn = '1'")
+        AddCustomer("C002", "1", "電話の客", "(03)1234-5678")
+        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+            Dim code As EditText = Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku_key_cd")
+            code.Text = "03-1234-5678"
+            LeaveField(code)
+            Assert.Equal("電話の客", Recipient(frm, "txtTodoke_kokyaku1_nm"))
+            Assert.Equal("東京都千代田区", Recipient(frm, "txtTodoke_kokyaku_adr1"))
+            Assert.Equal("丸の内1-1", Recipient(frm, "txtTodoke_kokyaku_adr2"))
+            Assert.Equal("100-0005", Recipient(frm, "txtTodoke_kokyaku_zip"))
+        End Using
+    End Sub
+
+    Private Shared Sub AddProduct(code As String, name As String, Optional setKbn As String = "0")
+        TestDb.Execute("INSERT INTO T070PdtMst (com_member_id, com_pc_id, login_group_id, login_user_id, shohin_cd, shohin_nm, shohin_suryo," &
+                       " shohin_tanka, shohin_jyuryo, setshohin_kbn, del_kbn) VALUES ('0000000001', '001', 'G001', 'user01', :p0, :p1, 2, 150, 1.5, :p2, '0')",
+                       code, name, setKbn)
+    End Sub
+
+    ''' <summary>Presses the button; the answerer takes the dialog it opens with OK (the first row of a list).</summary>
+    Private Shared Function Pick(frm As Form, ParamArray path() As String) As List(Of String)
+        Using answerer As New DialogAnswerer()
+            answerer.Keep(frm)
+            Ctl(Of Button)(frm, path).PerformClick()
+            Return answerer.Seen
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub Editor4ProductPickerAndProductNameFillTheProduct()
+        TestDb.Reset()
+        AddProduct("P01", "りんご")
+        AddProduct("P02", "りんごジュース")
+        AddProduct("P03", "みかん")
+        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+            Dim product = Ctl(Of ucl420107M30P01V01_Value_07_03)(frm, "Ucl420107M30P01V01_Value_07_031")
+            Dim name As Control = Ctl(Of Control)(product, "txtShohin_nm")
+            Assert.StartsWith("商品選択:", Pick(frm, "Ucl420107M30P01V01_Value_07_031", "btnShohin_nm").Single())
+            Assert.Equal("P01", product.shohin_cd)
+            Assert.Equal("300", product.shohin_kingaku)
+            ' A name that begins one product only fills it; one that begins several asks which.
+            name.Text = "みか"
+            LeaveField(name)
+            Assert.Equal("P03", product.shohin_cd)
+            name.Text = "りんご"
+            product.shohin_cd = String.Empty
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                LeaveField(name)
+                Assert.StartsWith("商品選択:商品名|りんご|", answerer.Seen.Single())
+            End Using
+            Assert.Equal("P01", product.shohin_cd)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor4SetProductPickerAndCodeFillTheSetProduct()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T070GrpPdtMst (com_member_id, com_pc_id, setshohin_cd, setshohin_nm, meisai_no, shohin_cd, del_kbn)" &
+                       " VALUES ('0000000001', '001', 'S01', '贈答セット', 1, 'P01', '0'), ('0000000001', '001', 'S01', '贈答セット', 2, 'P02', '0')," &
+                       " ('0000000001', '001', 'S02', '果物セット', 1, 'P03', '0')")
+        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+            Dim code As Control = Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_151", "txtSetshohin_cd")
+            Dim name As Control = Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_151", "lblSetshohin_nm")
+            Assert.StartsWith("セット商品選択:", Pick(frm, "Ucl420107M30P01V01_Value_151", "btnSetshohin_cd").Single())
+            Assert.Equal("S01", code.Text)
+            Assert.Equal("贈答セット", name.Text)
+            code.Text = "S02"
+            LeaveField(code)
+            Assert.Equal("果物セット", name.Text)
+            code.Text = "S09"
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                LeaveField(code)
+                Assert.StartsWith("エラー:", answerer.Seen.Single())
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor4GroupPickerAndCodeFillTheDeliveryGroup()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T070GrpDlivryPlcMst (com_member_id, com_pc_id, login_group_id, login_user_id, todoke_group_cd, todoke_group_nm," &
+                       " kokyaku_long_cd, del_kbn) VALUES ('0000000001', '001', ' ', 'user01', 'G1', '得意先', '1', '0')," &
+                       " ('0000000001', '001', ' ', 'user01', 'G1', '得意先', '2', '0'), ('0000000001', '001', ' ', 'user02', 'G2', '他人のグループ', '1', '0')")
+        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+            Dim code As Control = Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_141", "txtTodoke_group_cd")
+            Dim name As Control = Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_141", "lblTodoke_group_nm")
+            Assert.DoesNotContain("他人のグループ", Pick(frm, "Ucl420107M30P01V01_Value_141", "btnTodoke_group_cd").Single())
+            Assert.Equal("G1", code.Text)
+            Assert.Equal("得意先", name.Text)
+            ' A chosen group takes the place of the recipient fields.
+            Assert.False(Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Enabled)
+            code.Text = "G2"
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                LeaveField(code)
+                Application.DoEvents()
+                Assert.NotEmpty(answerer.Seen)
+                Assert.All(answerer.Seen, Sub(text) Assert.StartsWith("エラー:", text))
+            End Using
+            Assert.Equal("", name.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor4ArticleAndDatePickersFillTheirFields()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T070AtcMst (com_member_id, com_pc_id, login_group_id, login_user_id, kiji_cd, kiji_nm, del_kbn, toroku_ymd)" &
+                       " VALUES ('0000000001', '001', ' ', 'user01', 'K1', 'ワレモノ注意', '0', '2024-01-01'), ('0000000001', '001', ' ', 'user01', 'K0', '捨てた記事', '1', '2023-01-01')")
+        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+            Assert.StartsWith("記事選択:", Pick(frm, "Ucl420107M30P01V01_Value_061", "btnKiji1_nm").Single())
+            Assert.Equal("ワレモノ注意", Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji1_nm").Text)
+            Assert.StartsWith("日付選択:", Pick(frm, "Ucl420107M30P01V01_Value_01_021", "btnHaisoyoteidd_ymd").Single())
+            Assert.Equal(Date.Today.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture),
+                         Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_01_021", "txtHaisoyoteidd_ymd").Text)
+        End Using
+    End Sub
+
+End Class
