@@ -1,6 +1,8 @@
 Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.M30P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
+Imports jp.pelrora.LabelPrintClient.Z01I01V01
+Imports jp.pelrora.LabelPrintClient.Z01I01V01.Biz
 
 ''' <summary>
 ''' The field lookups of part 002's editors: customer, product, set product, group, article and date
@@ -222,6 +224,151 @@ Public Class M30LookupTests
             Assert.Equal(Date.Today.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture),
                          Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_01_021", "txtHaisoyoteidd_ymd").Text)
         End Using
+    End Sub
+
+    Private Shared Sub SetRecipient(frm As Form, field As String, text As String)
+        Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_041", field).Text = text
+    End Sub
+
+    <Fact>
+    Public Sub Editor4ZipGivesTheAddressAndTheAddressGivesTheZip()
+        TestDb.Reset()
+        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+            SetRecipient(frm, "txtTodoke_kokyaku_zip", "1000005")
+            Ctl(Of Button)(frm, "Ucl420107M30P01V01_Value_041", "btnZipToAdr").PerformClick()
+            Assert.Equal("東京都千代田区", Recipient(frm, "txtTodoke_kokyaku_adr1"))
+            Assert.Equal("丸の内", Recipient(frm, "txtTodoke_kokyaku_adr2"))
+            ' Leaving a full zip fills an empty address too.
+            SetRecipient(frm, "txtTodoke_kokyaku_adr1", "")
+            SetRecipient(frm, "txtTodoke_kokyaku_adr2", "")
+            SetRecipient(frm, "txtTodoke_kokyaku_zip", "5300001")
+            LeaveField(Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku_zip"))
+            Assert.Equal("大阪府大阪市北区", Recipient(frm, "txtTodoke_kokyaku_adr1"))
+            Assert.Equal("梅田", Recipient(frm, "txtTodoke_kokyaku_adr2"))
+
+            SetRecipient(frm, "txtTodoke_kokyaku_zip", "")
+            SetRecipient(frm, "txtTodoke_kokyaku_adr1", "東京都千代田区")
+            SetRecipient(frm, "txtTodoke_kokyaku_adr2", "千代田1-1")
+            Ctl(Of Button)(frm, "Ucl420107M30P01V01_Value_041", "btnAdrToZip").PerformClick()
+            Assert.Equal("100-0001", Recipient(frm, "txtTodoke_kokyaku_zip"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor4AddressSearchFillsTheChosenAddress()
+        TestDb.Reset()
+        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+            SetRecipient(frm, "txtTodoke_kokyaku_adr1", "千代田")
+            Assert.StartsWith("住所検索:住所|千代田|", Pick(frm, "Ucl420107M30P01V01_Value_041", "btnTodoke_kokyaku_adr").Single())
+            Assert.Equal("100-0001", Recipient(frm, "txtTodoke_kokyaku_zip"))
+            Assert.Equal("東京都千代田区", Recipient(frm, "txtTodoke_kokyaku_adr1"))
+            Assert.Equal("千代田", Recipient(frm, "txtTodoke_kokyaku_adr2"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddressToZipTakesTheLongestMatchingAddressAndKeepsTheRestApart()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T021PostalCodeList (PslNum, AllPfcNme, D20CtyDivWadTwnVlgNme, LclAdrNme, D62AzaChoumeNme, LrgLotCliNme) VALUES" &
+                       " ('1000002', '東京都', '千代田区', '千代田', '一丁目', ''), ('1008999', '東京都', '千代田区', '千代田', '一丁目', '大口事業所')")
+        Dim postal = jp.pelrora.LabelPrintClient.Z01I01V01.Utility.JISUtility.ConvertJisToZip("東京都千代田区", "千代田一丁目", "5番")
+        Assert.Equal("1000002", postal.PslNum)
+        Assert.Equal("東京都千代田区", postal.Kokyaku_adr1)
+        Assert.Equal("千代田一丁目", postal.Kokyaku_adr2)
+        Assert.Equal("5番", postal.Kokyaku_adr3)
+        Assert.Equal("", jp.pelrora.LabelPrintClient.Z01I01V01.Utility.JISUtility.ConvertJisToZip("千代田区", "千代田", "").PslNum)
+    End Sub
+
+    <Fact>
+    Public Sub Editor6PostOfficeSearchForHoldAtOfficeFillsTheOfficeAndItsSortNumber()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T021Office (OBsCod, OBsNme, OBsAdr, OBsPslNum) VALUES ('001', '丸の内郵便局', '東京都千代田区丸の内2-7-2', '1000005')," &
+                       " ('002', '梅田郵便局', '大阪府大阪市北区梅田1-1', '5300001')")
+        TestDb.Execute("INSERT INTO T021SortNo (PslNum, JISCD, DlvOBsCod, OfficeName, SrtNumTmnNum, SrtNumDlvStoNum, SrtNumDlvStoSrt)" &
+                       " VALUES ('1000005', '13101', '001', '丸の内郵便局', '12', '34', '56')")
+        Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
+            Ctl(Of CheckBox)(frm, "Ucl420107M30P01V01_Value_041", "chkTodoke_kyokudome_kbn").Checked = True
+            Dim office As Control = Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kyokudome_zip")
+            office.Text = "丸の内"
+            Assert.StartsWith("郵便局検索:局名・住所|丸の内|", Pick(frm, "Ucl420107M30P01V01_Value_041", "btnSearch").Single())
+            Assert.Equal("丸の内郵便局", office.Text)
+            Assert.Equal("(東京都千代田区丸の内2-7-2)", Recipient(frm, "lblTodoke_kyokudome"))
+            Assert.Equal("12-34-56", Recipient(frm, "lblShiwake_no_barcode"))
+            Assert.Equal("丸の内郵便局", Recipient(frm, "lblHaitatsuten_nm"))
+            ' A typed office name or postal number is looked up when the field is left.
+            Dim control04 = Ctl(Of ucl420107M30P01V01_Value_04)(frm, "Ucl420107M30P01V01_Value_041")
+            control04.ClearkyokudomeData()
+            office.Text = "530-0001"
+            LeaveField(office)
+            Assert.Equal("5300001", control04.todoke_kyokudome_zip)
+            Assert.Equal("大阪府大阪市北区梅田1-1", control04.todoke_kyokudome_adr)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor6HistoryFillsTheRecipientOfTheChosenShipment()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T070DpcPlnTrxHer_1 (com_member_id, com_pc_id, kanri_no, todoke_kokyaku1_nm, todoke_kokyaku_zip, todoke_kokyaku_adr1," &
+                       " todoke_kokyaku_tel, todoke_kyokudome_kbn) VALUES ('0000000001', '001', '1', '古い送り先', '1000001', '東京都千代田区', '03-0000-0001', '0')," &
+                       " ('0000000001', '001', '2', '新しい送り先', '5300001', '大阪府大阪市北区', '06-0000-0002', '0')")
+        Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
+            Assert.StartsWith("お届け先履歴:", Pick(frm, "Ucl420107M30P01V01_Value_041", "btnRireki").Single())
+            Assert.Equal("新しい送り先", Recipient(frm, "txtTodoke_kokyaku1_nm"))
+            Assert.Equal("530-0001", Recipient(frm, "txtTodoke_kokyaku_zip"))
+            Assert.Equal("06-0000-0002", Recipient(frm, "txtTodoke_kokyaku_tel"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor4OffersTheAddServiceOnlyWhenTheMemberTakesCashOnDelivery()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T070MemberTuisekiNoWaku VALUES ('0000000001', '001', '2', '105', 5)")
+        For Each sokin As String In {"0", "1"}
+            TestDb.Execute("UPDATE T070PodStg SET daibiki_sokin_kbn = :p0", sokin)
+            Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+                Ctl(Of RadioButton)(frm, "Ucl420107M30P01V01_Value_02_031", "rdoYubin_sbt9").Checked = True
+                Assert.Equal(sokin = "1", Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_08_021", "CmbAddService").Enabled)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CashOnDeliveryKindFollowsTheSettingsTheLedgerAndTheLinkedShops()
+        TestDb.Reset()
+        Dim data As New Entity.T070DpcPlnTrxHer.T070DpcPlnTrxData
+        data.Head.com_member_id = "0000000001"
+        data.Head.com_pc_id = "001"
+        data.Head.login_user_id = "user01"
+        Dim row As DataRow = Nothing, table As DataTable = Nothing, shops As DataTable = Nothing, linkage As DataTable = Nothing
+        Dim kbn As String = ""
+        Dim Standard = Function() BizCommon.GetDaibikiKbnStandard(data, row, table, kbn, BizCommon.GETKIND.Normal)
+        ' The seeded settings send no cash on delivery.
+        Assert.False(Standard())
+        TestDb.Execute("UPDATE T070PodStg SET daibiki_sokin_kbn = '1', matome_use = '0'")
+        Assert.True(Standard())
+        Assert.Equal("1", kbn)
+        ' Bundling needs both the setting and the fare calculation of the ledger.
+        TestDb.Execute("UPDATE T070PodStg SET matome_use = '1'")
+        Assert.True(BizCommon.GetDaibikiKbnSyukka(data, row, table, kbn, BizCommon.GETKIND.INPUT))
+        Assert.Equal("2", kbn)
+        TestDb.Execute("UPDATE T070MemberFarDic SET FarClcPbyFlg = '0'")
+        Assert.True(Standard())
+        Assert.Equal("1", kbn)
+        ' Branch linkage needs the user's linked shop; nationwide linkage the branch pickup linkage.
+        Assert.False(BizCommon.GetDaibikiKbnShitenCyokusetsu(data, row, table, shops, kbn, BizCommon.GETKIND.JITTAKBN))
+        Assert.False(BizCommon.GetDaibikiKbnZenkoku(data, row, table, shops, linkage, kbn, BizCommon.GETKIND.JITTAKBN))
+        TestDb.Execute("UPDATE T070MemberLinDic SET siten_ren_kahi_kbn = '1', lin_shop_cop_cd = '01', lin_shop_cd = '001'")
+        TestDb.Execute("INSERT INTO T070MemberBchShpLnkageDic (com_member_id, com_pc_id, login_user_id, lin_shop_cop_cd, lin_shop_cd)" &
+                       " VALUES ('0000000001', '001', 'user01', '01', '001')")
+        Assert.True(BizCommon.GetDaibikiKbnShitenCyokusetsu(data, row, table, shops, kbn, BizCommon.GETKIND.JITTAKBN))
+        Assert.Equal("001", shops.Rows(0)("lin_shop_cd"))
+        Assert.True(BizCommon.GetDaibikiKbnZenkoku(data, row, table, shops, linkage, kbn, BizCommon.GETKIND.JITTAKBN))
+        Assert.Equal(1, linkage.Rows.Count)
+        ' Freight paid by the recipient with cash on delivery follows the ledger's application (parcels).
+        data.Head.input_kbn = "1"
+        Assert.False(ServiceBase.CheckUnchinKahi(data))
+        TestDb.Execute("UPDATE T070MemberFarDic SET fpd_shinnsei098 = '1'")
+        Assert.True(ServiceBase.CheckUnchinKahi(data))
     End Sub
 
 End Class
