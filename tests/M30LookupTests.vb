@@ -20,12 +20,25 @@ Public Class M30LookupTests
         Return DirectCast(names.Aggregate(root, Function(c, name) c.Controls.Find(name, True).First()), T)
     End Function
 
-    ''' <summary>Opens the editor with its standard template chosen, so its fields can be edited.</summary>
+    ''' <summary>
+    ''' Opens the editor with the template of that name chosen (its standard one), or with a new one of
+    ''' that name (typed, 新規作成), so its fields can be edited.
+    ''' </summary>
     Private Shared Function Open(Of F As {Form, New})(template As String) As F
         Dim frm As New F()
         frm.Show()
         Dim cmb As DropDown = Ctl(Of DropDown)(frm, "cmbTemplate")
-        cmb.SelectedIndex = cmb.FindStringExact(template)
+        If cmb.FindStringExact(template) >= 0 Then
+            cmb.SelectedIndex = cmb.FindStringExact(template)
+            Return frm
+        End If
+        ' Mono's combo keeps its edit box to itself.
+        Dim edit = GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        DirectCast(edit.GetValue(cmb), Control).Text = template
+        Using answerer As New DialogAnswerer()
+            answerer.Keep(frm)
+            Ctl(Of Button)(frm, "btnNewTemplate").PerformClick()
+        End Using
         Return frm
     End Function
 
@@ -369,6 +382,53 @@ Public Class M30LookupTests
         Assert.False(ServiceBase.CheckUnchinKahi(data))
         TestDb.Execute("UPDATE T070MemberFarDic SET fpd_shinnsei098 = '1'")
         Assert.True(ServiceBase.CheckUnchinKahi(data))
+    End Sub
+
+    <Fact>
+    Public Sub Editor3AirportFillsTheRecipientAddressAndSizesComeFromTheSizeMaster()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T021Airport (AirPrtCod, AirPrtNme, AirPrtPslNum, AirPrtLggAcePleNme, sort_no) VALUES ('HND', '羽田空港', '1440041', '国内線カウンター', 1)")
+        TestDb.Execute("INSERT INTO T021PostalCodeList (PslNum, AllPfcNme, D20CtyDivWadTwnVlgNme, LclAdrNme, D62AzaChoumeNme) VALUES ('1440041', '東京都', '大田区', '羽田空港', '')")
+        Using frm = Open(Of Frm420107M30P01V01_3)("空港")
+            Dim airport As DropDown = Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_131", "cmbKuko_delvrydaynumutlmapIds")
+            Assert.Equal("羽田空港", airport.GetItemText(airport.Items(1)))
+            airport.SelectedIndex = 1
+            Assert.Equal("144-0041", Recipient(frm, "txtTodoke_kokyaku_zip"))
+            Assert.Equal("東京都大田区羽田空港　国内線カウンター", Recipient(frm, "txtTodoke_kokyaku_adr1"))
+            ' The size list of a normal parcel (a blank choice first).
+            Dim sizes As ComboBox = Ctl(Of ComboBox)(frm, "Ucl420107M30P01V01_Value_07_021", "cmbSize_kbn")
+            Assert.Equal({"", "060", "080", "100", "120", "140", "160", "170"}, sizes.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("VALUE"))).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor5UnknownProductNumberIsRegisteredThroughTheProductScreen()
+        TestDb.Reset()
+        TestDb.Execute("UPDATE T070SysControl SET field16 = '1'")
+        Using frm = Open(Of Frm420107M30P01V01_5)("明細")
+            Dim grid As FlexGridEx = Ctl(Of FlexGridEx)(frm, "Ucl420107M30P01V01_Value_171", "frgGrid")
+            Dim rows As DataTable = DirectCast(grid.DataSource, DataTable)
+            Dim row As DataRow = rows.NewRow()
+            row("Sel") = 0
+            row("shohin_cd") = "Z99"
+            row("shohin_nm") = "新商品"
+            row("shohin_suryo") = 4
+            rows.Rows.Add(row)
+            Dim col As Integer = Enumerable.Range(0, grid.Cols.Count).First(Function(c) grid.Cols(c).Name = "shohin_cd")
+            Using answerer As New DialogAnswerer()
+                answerer.Keep(frm)
+                ' The user has typed the number into the cell and leaves it.
+                GetType(C1.Win.C1FlexGrid.C1FlexGrid).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                    Invoke(grid, {New DataGridViewCellEventArgs(col - 1, 1 - grid.Rows.Fixed)})
+                Assert.StartsWith("商品マスタ登録:", answerer.Seen.Last())
+            End Using
+            Assert.Equal("Z99", grid(1, "shohin_cd"))
+        End Using
+        Dim product As DataRow = TestDb.Query("SELECT * FROM T070PdtMst WHERE shohin_cd = 'Z99'").Rows.Cast(Of DataRow).Single()
+        Assert.Equal("新商品", product("shohin_nm"))
+        Assert.Equal(4L, Convert.ToInt64(product("shohin_suryo")))
+        Assert.Equal("0", product("setshohin_kbn"))
+        Assert.NotNull(jp.pelrora.LabelPrintClient.Z01I01V01.Entity.T070PdtMst.FindByPrimaryKeyNotSetShohin("Z99", Nothing))
     End Sub
 
 End Class
