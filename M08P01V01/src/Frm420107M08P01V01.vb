@@ -9,7 +9,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 ''' showSubDialog の表に返す。
 ''' </summary>
 Public Class Frm420107M08P01V01
-    Inherits Z01I01V01.Forms.BaseSubForm
+    Inherits Z01I01V01.Forms.SubEntryForm
 
     Public Property shohin_cd As String
     Public Property shohin_nm As String
@@ -25,33 +25,11 @@ Public Class Frm420107M08P01V01
     Private ReadOnly txtShohin_jyuryo As New EditNumber With {.Name = "txtShohin_jyuryo", .DecPlaces = 1}
     Private ReadOnly txtShohin_tanka As New EditNumber With {.Name = "txtShohin_tanka"}
     Private ReadOnly cmbTax_rate_kbn As New DropDown With {.Name = "cmbTax_rate_kbn", .KBN_NAME = "消費税率区分", .DropDownStyle = ComboBoxStyle.DropDownList}
-    Private WithEvents btnSubmit As New Button With {.Name = "btnSubmit", .Text = "登録"}
-    Private ReadOnly btnCancel As New Button With {.Name = "btnCancel", .Text = "キャンセル", .DialogResult = DialogResult.Cancel}
 
     ''' <param name="argMode">開く種別（1: 登録）</param>
     Public Sub New(ByVal argMode As Integer)
-        Me.Text = "商品マスタ登録"
-        Me.FormBorderStyle = FormBorderStyle.FixedDialog
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.MinimizeBox = False
-        Me.MaximizeBox = False
-        Me.CancelButton = btnCancel
-        Dim fields As Control() = {txtShohin_cd, txtShohin_nm, txtShohin_suryo, txtShohin_jyuryo, txtShohin_tanka, cmbTax_rate_kbn}
-        Dim captions As String() = {"商品番号", "商品名", "数量", "重量", "単価", "税率"}
-        For i As Integer = 0 To fields.Length - 1
-            Me.Controls.Add(New Label With {.Text = captions(i), .Location = New Point(12, 15 + 27 * i), .AutoSize = True})
-            fields(i).SetBounds(110, 12 + 27 * i, 300, 19)
-            Me.Controls.Add(fields(i))
-        Next
-        Dim y As Integer = 12 + 27 * fields.Length
-        btnSubmit.Location = New Point(254, y + 8)
-        btnCancel.Location = New Point(335, y + 8)
-        Me.Controls.AddRange(New Control() {btnSubmit, btnCancel})
-        Me.ClientSize = New Size(422, y + 43)
-    End Sub
-
-    Protected Overrides Sub Initialize()
-        m_Controls.AddRange(New Object() {txtShohin_cd, txtShohin_nm, txtShohin_suryo, txtShohin_jyuryo, txtShohin_tanka, cmbTax_rate_kbn})
+        SetFields("商品マスタ登録", {"商品番号", "商品名", "数量", "重量", "単価", "税率"},
+                  {txtShohin_cd, txtShohin_nm, txtShohin_suryo, txtShohin_jyuryo, txtShohin_tanka, cmbTax_rate_kbn})
     End Sub
 
     ''' <summary>呼び出し側の値を表示する</summary>
@@ -63,10 +41,6 @@ Public Class Frm420107M08P01V01
         txtShohin_jyuryo.Text = shohin_jyuryo
         txtShohin_tanka.Text = shohin_tanka
         If Not String.IsNullOrEmpty(tax_rate_kbn) Then cmbTax_rate_kbn.Value = tax_rate_kbn
-    End Sub
-
-    Private Sub btnSubmit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSubmit.Click
-        If CheckGroup() Then Me.DialogResult = DialogResult.OK
     End Sub
 
     ''' <summary>登録画面を開き、登録で閉じたら商品を登録して、その値の行を argData に加える</summary>

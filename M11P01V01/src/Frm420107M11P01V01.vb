@@ -10,7 +10,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 ''' （CommonCust が 0 なら login_group_id は空白、それ以外はログイングループ）。
 ''' </summary>
 Public Class Frm420107M11P01V01
-    Inherits Z01I01V01.Forms.BaseSubForm
+    Inherits Z01I01V01.Forms.SubEntryForm
 
     Public Property Kokyaku_key_cd As String
     Public Property Kokyaku1_nm As String
@@ -38,41 +38,16 @@ Public Class Frm420107M11P01V01
     Private ReadOnly txtKokyaku_tel As New EditText With {.Name = "txtKokyaku_tel"}
     Private ReadOnly txtMail1_adr As New EditText With {.Name = "txtMail1_adr"}
     Private ReadOnly chkOtodoke As New CheckBoxEx With {.Name = "chkOtodoke", .Text = "お届け先", .AutoSize = True}
-    Private ReadOnly chkGoirai As New CheckBoxEx With {.Name = "chkGoirai", .Text = "ご依頼主", .AutoSize = True}
-    Private ReadOnly chkSyuka As New CheckBoxEx With {.Name = "chkSyuka", .Text = "出荷元", .AutoSize = True}
-    Private WithEvents btnSubmit As New Button With {.Name = "btnSubmit", .Text = "登録"}
-    Private ReadOnly btnCancel As New Button With {.Name = "btnCancel", .Text = "キャンセル", .DialogResult = DialogResult.Cancel}
+    Private ReadOnly chkGoirai As New CheckBoxEx With {.Name = "chkGoirai", .Text = "ご依頼主", .AutoSize = True, .Left = 90}
+    Private ReadOnly chkSyuka As New CheckBoxEx With {.Name = "chkSyuka", .Text = "出荷元", .AutoSize = True, .Left = 180}
 
     ''' <param name="argMode">開く種別（1 = Enm11P0101.JigyoshaSentaku: 入力画面からの登録）</param>
     Public Sub New(ByVal argMode As Integer)
-        Me.Text = "顧客マスタ登録"
-        Me.FormBorderStyle = FormBorderStyle.FixedDialog
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.MinimizeBox = False
-        Me.MaximizeBox = False
-        Me.CancelButton = btnCancel
-        Dim fields As Control() = {txtKokyaku_key_cd, txtKokyaku1_nm, txtKokyaku2_nm, cmbKeisho_kbn, txtKokyaku_zip, txtKokyaku_adr1,
-                                   txtKokyaku_adr2, txtKokyaku_adr3, txtKokyaku_tel, txtMail1_adr}
-        Dim captions As String() = {"顧客コード", "顧客名1", "顧客名2", "敬称", "郵便番号", "住所1", "住所2", "住所3", "電話番号", "メールアドレス"}
-        For i As Integer = 0 To fields.Length - 1
-            Me.Controls.Add(New Label With {.Text = captions(i), .Location = New Point(12, 15 + 27 * i), .AutoSize = True})
-            fields(i).SetBounds(110, 12 + 27 * i, 300, 19)
-            Me.Controls.Add(fields(i))
-        Next
-        Dim y As Integer = 12 + 27 * fields.Length
-        Me.Controls.Add(New Label With {.Text = "顧客区分", .Location = New Point(12, y + 3), .AutoSize = True})
-        chkOtodoke.Location = New Point(110, y)
-        chkGoirai.Location = New Point(200, y)
-        chkSyuka.Location = New Point(290, y)
-        btnSubmit.Location = New Point(254, y + 35)
-        btnCancel.Location = New Point(335, y + 35)
-        Me.Controls.AddRange(New Control() {chkOtodoke, chkGoirai, chkSyuka, btnSubmit, btnCancel})
-        Me.ClientSize = New Size(422, y + 70)
-    End Sub
-
-    Protected Overrides Sub Initialize()
-        m_Controls.AddRange(New Object() {txtKokyaku_key_cd, txtKokyaku1_nm, txtKokyaku2_nm, cmbKeisho_kbn, txtKokyaku_zip, txtKokyaku_adr1,
-                                          txtKokyaku_adr2, txtKokyaku_adr3, txtKokyaku_tel, txtMail1_adr, chkOtodoke, chkGoirai, chkSyuka})
+        Dim kinds As New Panel With {.Name = "pnlKokyaku_sbt"}
+        kinds.Controls.AddRange(New Control() {chkOtodoke, chkGoirai, chkSyuka})
+        SetFields("顧客マスタ登録", {"顧客コード", "顧客名1", "顧客名2", "敬称", "郵便番号", "住所1", "住所2", "住所3", "電話番号", "メールアドレス", "顧客区分"},
+                  {txtKokyaku_key_cd, txtKokyaku1_nm, txtKokyaku2_nm, cmbKeisho_kbn, txtKokyaku_zip, txtKokyaku_adr1, txtKokyaku_adr2,
+                   txtKokyaku_adr3, txtKokyaku_tel, txtMail1_adr, kinds})
     End Sub
 
     ''' <summary>呼び出し側の値を表示する</summary>
@@ -94,10 +69,6 @@ Public Class Frm420107M11P01V01
         For Each kind As CheckBoxEx In {chkOtodoke, chkGoirai, chkSyuka}
             kind.Enabled = Kokyaku_sbt_Enabled
         Next
-    End Sub
-
-    Private Sub btnSubmit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSubmit.Click
-        If CheckGroup() Then Me.DialogResult = DialogResult.OK
     End Sub
 
     ''' <summary>登録画面を開き、登録で閉じたら顧客を登録して、その行を argData に加える</summary>

@@ -9,13 +9,8 @@ Public Class SubDateForm
     Public Property SelectDate As String = String.Empty
 
     Public Sub New()
-        Me.Text = "日付選択"
-        Me.FormBorderStyle = FormBorderStyle.FixedDialog
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.MinimizeBox = False
-        Me.MaximizeBox = False
+        SetDialogFrame(Me, "日付選択", btnCancel)
         Me.AcceptButton = btnOK
-        Me.CancelButton = btnCancel
         btnOK.Location = New Point(calDate.Right - 2 * btnOK.Width - 6, calDate.Bottom + 10)
         btnCancel.Location = New Point(calDate.Right - btnCancel.Width, calDate.Bottom + 10)
         Me.ClientSize = New Size(calDate.Right + 12, btnOK.Bottom + 12)

@@ -21,13 +21,8 @@ Public MustInherit Class SubSelectForm
     ''' <param name="argSearchCaption">the caption of the search box</param>
     ''' <param name="argColumnInfo">the list's columns, one "Name|Caption|Width" a line (the grid's ColumnInfo)</param>
     Protected Sub New(ByVal argTitle As String, ByVal argSearchCaption As String, ByVal argColumnInfo As String)
-        Me.Text = argTitle
-        Me.FormBorderStyle = FormBorderStyle.FixedDialog
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.MinimizeBox = False
-        Me.MaximizeBox = False
+        SetDialogFrame(Me, argTitle, btnCancel)
         Me.ClientSize = New Size(632, 387)
-        Me.CancelButton = btnCancel
         grdList.ColumnInfo = argColumnInfo
         Me.Controls.AddRange(New Control() {New Label With {.Text = argSearchCaption, .Location = New Point(12, 15), .AutoSize = True},
                                             txtSearch, btnSearch, grdList, btnOK, btnCancel})
