@@ -1,4 +1,3 @@
-' 002 の入力テンプレートの項目の検索が使う。ここはその画面がコンパイルでき開けるだけの宣言で、検索そのものは issue 15 で書く。
 Namespace Entity
 
     ''' <summary>記事マスタ T070AtcMst</summary>
