@@ -92,6 +92,18 @@ Public Class M30LookupTests
     End Sub
 
     <Fact>
+    Public Sub Editor4CustomerPickerFillsTheRecipientFields()
+        TestDb.Reset()
+        AddCustomer("C001", "1", "ご依頼主だけの客", "03-0000-0000")
+        AddCustomer("C002", "2", "お届け先の客", "06-1111-2222")
+        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+            Assert.StartsWith("顧客選択:", Pick(frm, TODOKE, "btnTodoke_kokyaku").Single())
+            AssertRecipient(frm, "お届け先の客", "100-0005", "東京都千代田区")
+            Assert.Equal("C002", Text(frm, TODOKE, "txtTodoke_kokyaku_key_cd"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Editor6UnknownCustomerCodeIsRegisteredThroughTheCustomerScreen()
         TestDb.Reset()
         TestDb.Execute("UPDATE T070SysControl SET field13 = '1'")
