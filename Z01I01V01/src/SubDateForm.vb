@@ -1,33 +1,29 @@
-''' <summary>
-''' 日付選択: a calendar dialog; OK closes it with the chosen day in SelectDate as yyyy/MM/dd.
-''' </summary>
+''' <summary>日付を選ぶダイアログ（カレンダー）。日付をクリックするか OK で閉じると、SelectDate が選んだ日付（yyyy/MM/dd）。</summary>
 Public Class SubDateForm
     Inherits Form
 
-    Private ReadOnly calendar As New MonthCalendar With {.MaxSelectionCount = 1, .Location = New Point(8, 8)}
+    Private WithEvents calDate As New MonthCalendar With {.Name = "calDate", .MaxSelectionCount = 1, .Location = New Point(12, 12)}
+    Private ReadOnly btnOK As New Button With {.Name = "btnOK", .Text = "OK", .DialogResult = DialogResult.OK}
+    Private ReadOnly btnCancel As New Button With {.Name = "btnCancel", .Text = "キャンセル", .DialogResult = DialogResult.Cancel}
 
-    ''' <summary>The chosen day, yyyy/MM/dd.</summary>
-    Public ReadOnly Property SelectDate As String
-        Get
-            Return calendar.SelectionStart.ToString("yyyy/MM/dd")
-        End Get
-    End Property
+    Public Property SelectDate As String = String.Empty
 
     Public Sub New()
-        Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK}
-        Dim cancel As New Button With {.Text = "キャンセル", .DialogResult = DialogResult.Cancel}
-        Text = "日付選択"
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        MaximizeBox = False
-        MinimizeBox = False
-        StartPosition = FormStartPosition.CenterParent
-        Controls.Add(calendar)
-        ClientSize = New Size(calendar.Width + 16, calendar.Height + 48)
-        ok.Location = New Point(ClientSize.Width - 170, calendar.Bottom + 8)
-        cancel.Location = New Point(ClientSize.Width - 85, calendar.Bottom + 8)
-        Controls.Add(ok)
-        Controls.Add(cancel)
-        AcceptButton = ok
-        CancelButton = cancel
+        SetDialogFrame(Me, "日付選択", btnCancel)
+        Me.AcceptButton = btnOK
+        btnOK.Location = New Point(calDate.Right - 2 * btnOK.Width - 6, calDate.Bottom + 10)
+        btnCancel.Location = New Point(calDate.Right - btnCancel.Width, calDate.Bottom + 10)
+        Me.ClientSize = New Size(calDate.Right + 12, btnOK.Bottom + 12)
+        Me.Controls.AddRange(New Control() {calDate, btnOK, btnCancel})
     End Sub
+
+    Private Sub calDate_DateSelected(ByVal sender As Object, ByVal e As DateRangeEventArgs) Handles calDate.DateSelected
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
+    Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+        If Me.DialogResult = DialogResult.OK Then SelectDate = calDate.SelectionStart.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture)
+        MyBase.OnFormClosing(e)
+    End Sub
+
 End Class

@@ -1,5 +1,3 @@
-' 002 の入力テンプレートの項目の検索が使う GetKokyakuData は、その画面がコンパイルでき開けるだけの宣言で、検索そのものは issue 15 で書く。
-Imports Priralor.Connection
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 
 Namespace Entity
@@ -15,18 +13,21 @@ Namespace Entity
             Public kokyaku_long_seq As String
         End Structure
 
-        ''' <summary>顧客コード argCode・顧客区分 argKbn（"1" ご依頼主, "2" お届け先, "3" 出荷元）の行（issue 15 まで空）</summary>
+        ''' <summary>
+        ''' 顧客コード argCode・顧客区分 argKbn（"1" ご依頼主, "2" お届け先, "3" 出荷元）の削除されていない顧客
+        ''' （顧客シーケンス順）。ログインの範囲（CommonCust = 0: ユーザごと（login_group_id が空白）、それ以外:
+        ''' ログイングループ）で探します。
+        ''' </summary>
         Public Shared Function GetKokyakuData(ByVal argCode As String, ByVal argKbn As String) As DataTable
-            Return New DataTable()
+            Dim kbnColumn As String = If(argKbn = "1", "kokyaku_goirai_sbt", If(argKbn = "3", "kokyaku_syuka_sbt", "kokyaku_otodoke_sbt"))
+            Return EntityQuery.Fill("SELECT * FROM T070CliMst WHERE" & LoginScope.USER & " AND " & kbnColumn & " = '1'" &
+                                    " AND del_kbn = '0' AND kokyaku_key_cd = :kokyaku_key_cd ORDER BY kokyaku_long_seq",
+                                    LoginScope.UserValues(SystemContext.CommonCust, "kokyaku_key_cd", argCode))
         End Function
 
-        ''' <summary>顧客の行を ProductRow にする（同じ名前の列の値、NULL は空文字）</summary>
+        ''' <summary>顧客の行を ProductRow にする（同じ名前の列の値、NULL や無い列は空文字）</summary>
         Public Shared Function ConvertDrToStructure(ByVal argRow As DataRow) As ProductRow
-            Dim boxed As ValueType = New ProductRow()  ' not Object: VB would copy the boxed value on each call
-            For Each field As Reflection.FieldInfo In GetType(ProductRow).GetFields()
-                If argRow.Table.Columns.Contains(field.Name) Then field.SetValue(boxed, DBHelper.GetString(argRow(field.Name)))
-            Next
-            Return DirectCast(boxed, ProductRow)
+            Return EntityRow.ToStructure(Of ProductRow)(argRow)
         End Function
 
         ''' <summary>
