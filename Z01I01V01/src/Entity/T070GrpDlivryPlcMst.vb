@@ -22,6 +22,18 @@ Namespace Entity
             Return GetTodokeGroupNm(todoke_group_cd)
         End Function
 
+        ''' <summary>
+        ''' この端末の処理 argProcessId がワークテーブルに入れたグループ（value01 = todoke_group_cd）の、ログインの範囲の
+        ''' ごみ箱でない行（todoke_group_cd, todoke_group_nm, sort_seq, kokyaku_long_cd）。ワークテーブルの順、グループの中は sort_seq 順。
+        ''' </summary>
+        Public Shared Function GetWrkTblFwdDatGroups(ByVal argProcessId As String) As DataTable
+            Return EntityQuery.Fill("SELECT CG.todoke_group_cd, CG.todoke_group_nm, CG.sort_seq, CG.kokyaku_long_cd FROM T070GrpDlivryPlcMst CG" &
+                " INNER JOIN T070WrkTblFwdDat WK ON RTRIM(WK.value01) = RTRIM(CG.todoke_group_cd)" &
+                " AND WK.machine_id = :machine_id AND WK.process_id = :process_id WHERE" & LoginScope.USER &
+                " AND CG.del_kbn = '0' ORDER BY WK.sort_seq, CG.sort_seq, CG.kokyaku_long_cd",
+                LoginScope.UserValues(SystemContext.CommonCust, "machine_id", SystemContext.MachineId, "process_id", argProcessId))
+        End Function
+
     End Class
 
 End Namespace
