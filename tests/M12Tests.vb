@@ -19,7 +19,7 @@ Public Class M12Tests
         " VALUES ('0000000001', '001', ' ', 'user01', :p0, :p1, '1', '0', '0', :p2, '', '1000001', '東京都千代田区', '千代田1-1', '', '03-0000-0000', '0')"
 
     ''' <summary>Customers C1 ... C3 (long seq L1 ...); groups G1 (C1, C2), G2 (C3) and G3 (C1) in the trash.</summary>
-    Private Shared Sub Seed()
+    Friend Shared Sub Seed()
         TestDb.Reset()
         For i As Integer = 1 To 3
             TestDb.Execute(INSERT_CUSTOMER, "L" & i, "C" & i, "顧客" & i)

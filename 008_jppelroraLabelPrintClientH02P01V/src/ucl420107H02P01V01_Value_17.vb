@@ -176,7 +176,7 @@ Public Class ucl420107H02P01V01_Value_17
             'グリッド用のDataTableの作成
             Dim tbl As DataTable
             Dim ent As New EntT070DTplpcPlnTrxHer
-            tbl = ent.SelectDetailDataTable         '"SELECT * FROM T070_DPC_PLN_TRX_DTL WHERE 1 = 2"
+            tbl = ent.SelectDetailNoData         '"SELECT * FROM T070_DPC_PLN_TRX_DTL WHERE 1 = 2"
 
             Dim row As DataRow
             For Each dtl As T070DpcPlnTrxBDw In argData.Detail

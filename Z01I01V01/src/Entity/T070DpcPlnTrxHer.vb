@@ -18,6 +18,8 @@ Namespace Entity
         ''' <summary>発送予定データ 1 件</summary>
         Public Structure T070DpcPlnTrxData
             Public Head As HeadRow
+            ''' <summary>商品明細（T070DpcPlnTrxBDw の並び）</summary>
+            Public Detail As ArrayList
         End Structure
 
         ''' <summary>業務エラー（一括更新の前に呼び出し側が Nothing に戻す）</summary>
