@@ -51,12 +51,13 @@ Public Module FormStepActions
         Return Sub(f) f.DialogResult = result
     End Function
 
-    ''' <summary>Types the path into an open or save file dialog and presses its Open/Save button.</summary>
+    ''' <summary>Types the path into an open or save file dialog's file name box and presses its Open/Save button.</summary>
     Public Function ChooseFile(path As String) As Action(Of Form)
         Return Sub(f)
-                   Dim all As List(Of Control) = AllControls(f)
-                   all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = path
-                   all.OfType(Of Button)().First(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save")).PerformClick()
+                   Const fields As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                   Dim dialog As Object = f.GetType().GetField("owner", fields).GetValue(f)
+                   DirectCast(GetType(FileDialog).GetField("fileNameComboBox", fields).GetValue(dialog), ComboBox).Text = path
+                   DirectCast(GetType(FileDialog).GetField("openSaveButton", fields).GetValue(dialog), Button).PerformClick()
                End Sub
     End Function
 
