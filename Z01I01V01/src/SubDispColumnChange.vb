@@ -20,12 +20,9 @@ Public Class SubDispColumnChange
     Public Sub New(ByVal argFormID As String, ByVal argGrid As FlexGridEx)
         m_FormID = argFormID
         m_Grid = argGrid
-        Me.Text = "表示列選択"
-        Me.FormBorderStyle = FormBorderStyle.FixedDialog
-        Me.StartPosition = FormStartPosition.CenterParent
+        SetDialogFrame(Me, "表示列選択", btnCancel)
         Me.ClientSize = New Size(284, 357)
         Me.AcceptButton = btnOK
-        Me.CancelButton = btnCancel
         Me.Controls.AddRange(New Control() {lstColumns, btnOK, btnCancel})
 
         Dim stored As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)

@@ -11,19 +11,14 @@ Public Class SubPrinterForm
     Private ReadOnly cboTray As New ComboBox With {.Name = "cboTray", .DropDownStyle = ComboBoxStyle.DropDownList, .Location = New Point(90, 52), .Width = 260, .DisplayMember = "SourceName"}
 
     Public Sub New()
-        Me.Text = "プリンタ選択"
-        Me.FormBorderStyle = FormBorderStyle.FixedDialog
-        Me.MaximizeBox = False
-        Me.MinimizeBox = False
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.ClientSize = New Size(370, 130)
         Dim btnOK As New Button With {.Text = "決定", .DialogResult = DialogResult.OK, .Location = New Point(180, 90)}
         Dim btnCancel As New Button With {.Text = "キャンセル", .DialogResult = DialogResult.Cancel, .Location = New Point(270, 90)}
+        SetDialogFrame(Me, "プリンタ選択", btnCancel)
+        Me.ClientSize = New Size(370, 130)
         Me.Controls.AddRange(New Control() {
             New Label With {.Text = "プリンタ", .AutoSize = True, .Location = New Point(15, 20)}, cboPrinter,
             New Label With {.Text = "トレイ", .AutoSize = True, .Location = New Point(15, 55)}, cboTray, btnOK, btnCancel})
         Me.AcceptButton = btnOK
-        Me.CancelButton = btnCancel
         AddHandler cboPrinter.SelectedIndexChanged, AddressOf cboPrinter_SelectedIndexChanged
         cboPrinter.Items.AddRange(FilePrinter.FilePrinter.PrinterNames().ToArray())
         cboPrinter.SelectedIndex = 0

@@ -2,7 +2,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
 ''' <summary>
 ''' The frame the pick-list dialogs share (SubPdtMstForm, SubNameSelForm, SubJyusyoForm, SubTodokesakiForm,
-''' SubAtcMstForm, SubYubingyoForm): a search box, 検索 (or Enter in the box), the list Search gives for
+''' SubAtcMstForm, SubYubingyoForm, SubCliMstForm): a search box, 検索 (or Enter in the box), the list Search gives for
 ''' the text, 選択 and キャンセル. The list is filled when the dialog opens, its first row chosen;
 ''' 選択 or a double-click on a row closes the dialog with OK, and SelectedRow is the chosen row.
 ''' </summary>

@@ -1,5 +1,5 @@
-' Home of the name Priralor.Connection.ControlEx.TextBoxEx, which 002 (Frm420107M30P01V01_3.5) and
-' 010 (UC420107M05P01V01_HassoOut.5) cast the framework's EditText to. The framework's own
+' Home of the name Priralor.Connection.ControlEx.TextBoxEx, which 002 (Frm420107M30P01V01_3.5)
+' casts the framework's EditText to. The framework's own
 ' Controls.TextBox derives from it, so those casts hold.
 Namespace Global.Priralor.Connection.ControlEx
 

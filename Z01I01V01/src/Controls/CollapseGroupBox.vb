@@ -117,13 +117,6 @@ Namespace Controls
             ControlPaint.DrawBorder(e.Graphics, New Rectangle(0, top, Me.Width, Me.Height - top), SystemColors.ControlDark, ButtonBorderStyle.Solid)
         End Sub
 
-        ''' <summary>Puts the focus on the box with the cursor at the start (1) or at MaxLength (other values), without selecting the text.</summary>
-        Protected Sub SetCursor(ByVal control As EditBase, ByVal location As Integer)
-            control.HighLightText = False
-            control.SelectionStart = If(location = 1, 0, control.MaxLength)
-            control.Focus()
-        End Sub
-
     End Class
 
 End Namespace

@@ -151,8 +151,7 @@ Namespace Forms
                 If TypeOf target Is EditBase OrElse TypeOf target Is MaskedEditText Then
                     DirectCast(target, Control).Text = String.Empty
                 ElseIf TypeOf target Is CheckBoxEx Then
-                    ' Through CheckState: only so does Mono raise CheckStateChanged (006 follows its trash box by it).
-                    DirectCast(target, CheckBoxEx).CheckState = CheckState.Unchecked
+                    DirectCast(target, CheckBoxEx).Checked = False
                 ElseIf TypeOf target Is DropDown Then
                     Dim list As DropDown = DirectCast(target, DropDown)
                     ' A list of records (bound to a DataTable, e.g. 002's template list) clears to no
