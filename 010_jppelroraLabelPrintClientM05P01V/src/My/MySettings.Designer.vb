@@ -39,19 +39,3 @@ Namespace My
         End Property
     End Class
 End Namespace
-
-Namespace My
-
-    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
-     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
-    Friend Module MySettingsProperty
-
-        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
-        Friend ReadOnly Property Settings() As Global.jp.pelrora.LabelPrintClient.M05P01V01.My.MySettings
-            Get
-                Return Global.jp.pelrora.LabelPrintClient.M05P01V01.My.MySettings.Default
-            End Get
-        End Property
-    End Module
-End Namespace
