@@ -6,7 +6,6 @@ Imports ZIPSUMlib.ZIPSUM
 ''' put in by each test: a parcel from Tokyo (13/101) to Osaka (27100000), cargo C01, size 60,
 ''' shipped 2024-04-01, and a mail item of the standard (all-'Z') rate keys.
 ''' </summary>
-<Collection("UI")>
 Public Class FeeTests
     Implements IDisposable
 

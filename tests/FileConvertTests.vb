@@ -5,7 +5,6 @@ Imports System.Windows.Forms
 ''' The file convert tool (004's Form1 with YPRFileConvert.BusClass): an order file converted into a
 ''' file beside it that the import filter of the same format type reads, by its preset in filterformat/.
 ''' </summary>
-<Collection("UI")>
 Public Class FileConvertTests
 
     Private Shared ReadOnly Sjis As Text.Encoding = Text.Encoding.GetEncoding("Shift_JIS")
@@ -31,14 +30,13 @@ Public Class FileConvertTests
             frm.ComboBox1.SelectedIndex = frm.ComboBox1.FindStringExact(kindText)
             frm.ComboBox2.SelectedIndex = frm.ComboBox2.FindStringExact(headerText)
             If browse Then
-                Using steps As New FormSteps(ChooseFile(file))
+                Using answerer As New DialogAnswerer(ChooseFile(file))
                     frm.Button1.PerformClick()
                 End Using
             Else
                 frm.TextBox1.Text = file
             End If
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 frm.Button2.PerformClick()
                 Return answerer.Seen.Single()
             End Using

@@ -9,7 +9,6 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 ''' The file import/export screen Z01T01V02 as the delivery-group list 006 opens it (ファイル入力 /
 ''' ファイル出力), through filters saved with 010's simple editor.
 ''' </summary>
-<Collection("UI")>
 Public Class FileImportExportTests
 
     ''' <summary>
@@ -18,7 +17,6 @@ Public Class FileImportExportTests
     ''' </summary>
     Private Shared Sub SaveFilter(name As String, ioKbn As String, path As String, ParamArray columns As Integer())
         Using answerer As New DialogAnswerer(DialogResult.OK, DialogResult.OK), f02 As New Frm420107M05P01V01_F02("new", "6", ioKbn)
-            answerer.Keep(f02)
             f02.Show()
             Application.DoEvents()
             f02.txtFilterName.Text = name
@@ -43,7 +41,6 @@ Public Class FileImportExportTests
 
     Private Shared Function OpenList(answerer As DialogAnswerer) As Frm420107M12P01V01
         Dim frm As New Frm420107M12P01V01()
-        answerer.Keep(frm)
         frm.Show()
         Application.DoEvents()
         Return frm
@@ -52,9 +49,9 @@ Public Class FileImportExportTests
     ''' <summary>On the import/export screen: notes the chosen filter and file, presses OK, and cancels the screen if it stays open.</summary>
     Private Shared Function PressOk(shown As List(Of String)) As Action(Of Form)
         Return Sub(f)
-                   shown.Add(f.Text & ":" & f.Controls.Find("cmbFilter", True).Single().Text & ":" & f.Controls.Find("txtFilePath", True).Single().Text)
-                   DirectCast(f.Controls.Find("btnOk", True).Single(), FunctionButton).PerformClick()
-                   If Not f.IsDisposed AndAlso f.Visible Then DirectCast(f.Controls.Find("btnCancel", True).Single(), FunctionButton).PerformClick()
+                   shown.Add(f.Text & ":" & Find(Of Control)(f, "cmbFilter").Text & ":" & Find(Of Control)(f, "txtFilePath").Text)
+                   Find(Of FunctionButton)(f, "btnOk").PerformClick()
+                   If Not f.IsDisposed AndAlso f.Visible Then Find(Of FunctionButton)(f, "btnCancel").PerformClick()
                End Sub
     End Function
 
@@ -94,7 +91,7 @@ Public Class FileImportExportTests
         Dim output As String = TempFile(Nothing)
         SaveFilter("グループ出力", "2", output, 2, 3, 1, 0)
         Using answerer As New DialogAnswerer(), frm = OpenList(answerer)
-            Dim grid = DirectCast(frm.Controls.Find("frgGrid", True).Single(), FlexGridEx)
+            Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             grid(1, "選択") = True
             grid(2, "選択") = True
             Dim shown As New List(Of String)

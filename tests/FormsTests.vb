@@ -2,7 +2,6 @@ Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Forms
 
-<Collection("UI")>
 Public Class FormsTests
 
     ''' <summary>A sub screen listing a required code box, a name box and a check box, as 001 and 006 list theirs.</summary>
@@ -70,7 +69,6 @@ Public Class FormsTests
         Using frm As New EntryForm()
             frm.Show()
             Dim answerer As New DialogAnswerer()
-            answerer.Keep(frm)
             frm.txtCode.LinkLabelControl = frm.lblCode
             frm.txtCode.Text = "   "
             Assert.False(frm.RunCheckGroup())

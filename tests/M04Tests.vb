@@ -3,7 +3,6 @@ Imports jp.pelrora.LabelPrintClient.M04P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
 ''' <summary>Part 009, 記事データ一覧 (ArticleListForm, 420107M04P01V01), opened as the client start opens it: the jobs of its function-key bar.</summary>
-<Collection("UI")>
 Public Class M04Tests
 
     ' The logged-in member, PC and user of the seed rows; with common_kiji_kbn 0 an article is the user's own (group ' ').
@@ -25,37 +24,13 @@ Public Class M04Tests
         Return DirectCast(jp.pelrora.LabelPrintClient.Client.ScreenList.Find(ArticleListForm.FORM_ID).Create(), ArticleListForm)
     End Function
 
-    Private Shared Function Find(Of T As Control)(frm As Control, name As String) As T
-        Return DirectCast(frm.Controls.Find(name, True).Single(), T)
-    End Function
-
-    Private Shared Function Buttons(ctl As Control) As IEnumerable(Of FunctionButton)
-        Return ctl.Controls.OfType(Of FunctionButton)().Concat(ctl.Controls.Cast(Of Control)().SelectMany(Function(c) Buttons(c)))
-    End Function
-
-    ''' <summary>Presses the bar button that runs <paramref name="method"/>.</summary>
-    Private Shared Sub Press(frm As Form, method As String)
-        Dim button As FunctionButton = Buttons(frm).Single(Function(b) b.Method = method)
-        Assert.True(button.Enabled, method)
-        button.PerformClick()
-    End Sub
-
     ''' <summary>Presses the button, answering its message boxes; returns what they said.</summary>
-    Private Shared Function PressAnswered(frm As Form, method As String, ParamArray answers As DialogResult()) As List(Of String)
+    Private Shared Function PressAnswered(frm As Form, method As String, ParamArray answers As Object()) As List(Of String)
         Using answerer As New DialogAnswerer(answers)
-            answerer.Keep(frm)
             Press(frm, method)
             Return answerer.Seen
         End Using
     End Function
-
-    ''' <summary>Types a text into a grid cell as the user does (the grid raises AfterEdit).</summary>
-    Private Shared Sub TypeCell(grid As FlexGridEx, row As Integer, name As String, text As String)
-        grid.Select(row, Enumerable.Range(0, grid.Cols.Count).First(Function(c) grid.Cols(c).Name = name))
-        Assert.True(grid.BeginEdit(False))
-        grid.EditingControl.Text = text
-        grid.EndEdit()
-    End Sub
 
     Private Shared Function GridCodes(grid As FlexGridEx) As String()
         Return Enumerable.Range(1, grid.Rows.Count - 1).Select(Function(r) CStr(grid(r, "kiji_cd"))).ToArray()
@@ -95,7 +70,6 @@ Public Class M04Tests
             Assert.Equal({"", "01", "02"}, bunrui.Items.Cast(Of DropDownItem)().Select(Function(i) CStr(i.Value)))
             bunrui.Value = "01"
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 Find(Of FunctionButton)(frm, "btnSearch").PerformClick()
                 Assert.Contains("該当する記事データはありません。", answerer.Seen.Single())
             End Using
@@ -107,19 +81,19 @@ Public Class M04Tests
             Find(Of FunctionButton)(frm, "btnSearch").PerformClick()
             Assert.Equal({"K03"}, GridCodes(grid))
             Assert.False(grid.Cols("kiji_nm").AllowEditing)
-            Dim bar = Buttons(frm).Where(Function(b) b.Method <> "").ToDictionary(Function(b) b.Method)
-            Assert.False(bar("Insert").Enabled)
-            Assert.False(bar("UpdateDB").Enabled)
-            Assert.True(bar("Recover").Enabled)
-            Assert.Equal("F3 削除", bar("Delete").Text)
+            Dim buttons = Bar(frm).ToDictionary(Function(b) b.Method)
+            Assert.False(buttons("Insert").Enabled)
+            Assert.False(buttons("UpdateDB").Enabled)
+            Assert.True(buttons("Recover").Enabled)
+            Assert.Equal("F3 削除", buttons("Delete").Text)
 
             ' Clear unticks the trash box: the next search is back in the normal view.
             Find(Of FunctionButton)(frm, "btnClear").PerformClick()
             Find(Of FunctionButton)(frm, "btnSearch").PerformClick()
             Assert.Equal({"K01", "K02"}, GridCodes(grid))
             Assert.True(grid.Cols("kiji_nm").AllowEditing)
-            Assert.False(bar("Recover").Enabled)
-            Assert.Equal("F3 ゴミ箱へ", bar("Delete").Text)
+            Assert.False(buttons("Recover").Enabled)
+            Assert.Equal("F3 ゴミ箱へ", buttons("Delete").Text)
         End Using
     End Sub
 
@@ -131,10 +105,10 @@ Public Class M04Tests
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             Press(frm, "Insert")
             Assert.Equal(3, grid.Row)
-            TypeCell(grid, 3, "kiji_cd", "K04")
-            TypeCell(grid, 3, "kiji_nm", "なまもの")
+            EditCell(grid, 3, "kiji_cd", "K04")
+            EditCell(grid, 3, "kiji_nm", "なまもの")
             grid(3, "bunrui_kbn") = "01"
-            TypeCell(grid, 1, "kiji_nm", "ワレモノ")
+            EditCell(grid, 1, "kiji_nm", "ワレモノ")
             Press(frm, "Insert")   ' a row left blank is not registered
 
             Assert.Contains("記事データを登録しました。", PressAnswered(frm, "UpdateDB").Single())
@@ -156,16 +130,16 @@ Public Class M04Tests
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             ' K03 お中元 lies in the trash: still taken.
             Press(frm, "Insert")
-            TypeCell(grid, 3, "kiji_cd", "K03")
-            TypeCell(grid, 3, "kiji_nm", "お中元")
+            EditCell(grid, 3, "kiji_cd", "K03")
+            EditCell(grid, 3, "kiji_nm", "お中元")
             Assert.Contains("同じデータが既に登録されています。記事コードと名称データ", PressAnswered(frm, "UpdateDB").Single())
             Assert.Equal({3, 6}, {grid.Row, grid.Col})
 
             ' Twice among the new rows.
-            TypeCell(grid, 3, "kiji_cd", "K05")
+            EditCell(grid, 3, "kiji_cd", "K05")
             Press(frm, "Insert")
-            TypeCell(grid, 4, "kiji_cd", "K05")
-            TypeCell(grid, 4, "kiji_nm", "お中元")
+            EditCell(grid, 4, "kiji_cd", "K05")
+            EditCell(grid, 4, "kiji_nm", "お中元")
             Assert.Contains("同じデータが既に登録されています。", PressAnswered(frm, "UpdateDB").Single())
             Assert.Equal(4, TestDb.Query("SELECT * FROM T070AtcMst").Rows.Count)
             Assert.Equal("1", DelKbn("K03"))

@@ -7,7 +7,6 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01
 ''' The detailed filter editor of 010 (F03) and its dialogs: import helper F04 (with S03), conversion
 ''' settings F05, export helper F06, preview S04; the format presets in filterformat/.
 ''' </summary>
-<Collection("UI")>
 Public Class M05DetailTests
 
 #Region "helpers"
@@ -97,7 +96,7 @@ Public Class M05DetailTests
         Using list As New Frm420107M05P01V01_F01()
             list.Show()
             Application.DoEvents()
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(s02)
                     Dim s = DirectCast(s02, Frm420107M05P01V01_S02)
                     s.rdoComplexEdit.Checked = True
@@ -133,7 +132,7 @@ Public Class M05DetailTests
         Dim shown As New List(Of String)
         Using frm = OpenDetail("new", "1", "1")
             SetFreeCsvLayout(frm, csv)
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f04 = DirectCast(f, Frm420107M05P01V01_F04)
                     shown.Add(String.Join("|", f04.cboColumnSeqNo.Items.Cast(Of Controls.DropDownItem)().Select(Function(i) i.Text)))
@@ -163,7 +162,7 @@ Public Class M05DetailTests
             Assert.Equal({"3(1:2)", "あり"}, Values(FieldRow(frm, "todoke_kokyaku2_nm"), "set_value_val", "auxinfo"))
 
             frm.txtDataNm.Text = "自由取込"
-            Using steps As New FormSteps()
+            Using answerer As New DialogAnswerer()
                 Click(frm, "btnUpdate_Click")
             End Using
         End Using
@@ -179,7 +178,7 @@ Public Class M05DetailTests
         Dim shown As New List(Of String)
         Using frm = OpenDetail("new", "1", "2")
             SetFreeCsvLayout(frm, TempFile(".csv"))
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f06 = DirectCast(f, Frm420107M05P01V01_F06)
                     Dim list As DataTable = DirectCast(f06.frgDBList.DataSource, DataTable)
@@ -205,7 +204,7 @@ Public Class M05DetailTests
             Assert.Equal({vbLf & "1", "あり"}, Values(FieldRow(frm, "todoke_kokyaku2_nm"), "set_value_val", "auxinfo"))
 
             frm.txtDataNm.Text = "自由出力"
-            Using steps As New FormSteps()
+            Using answerer As New DialogAnswerer()
                 Click(frm, "btnUpdate_Click")
             End Using
         End Using
@@ -223,7 +222,7 @@ Public Class M05DetailTests
             list.Show()
             Application.DoEvents()
             list.frgGridInput.Select(1, 1, 1, 1)
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f03 = DirectCast(f, Frm420107M05P01V01_F03)
                     seen = String.Join(",", f03.txtDataNm.Enabled, CStr(f03.cboFormatSbt.Value), f03.cboDataForm.Enabled, f03.txtKoteiReccnt.Enabled,
@@ -246,7 +245,7 @@ Public Class M05DetailTests
         TestDb.Reset()
         Using frm = OpenDetail("new", "1", "1")
             SetFreeCsvLayout(frm, TempFile(".csv"))
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f05 = DirectCast(f, Frm420107M05P01V01_F05)
                     Dim oneToN As DataTable = DirectCast(f05.frgGrid_1n.DataSource, DataTable)
@@ -275,7 +274,7 @@ Public Class M05DetailTests
                 Click(frm, "btnConditionSetting_Click")
             End Using
             frm.txtDataNm.Text = "変換"
-            Using steps As New FormSteps()
+            Using answerer As New DialogAnswerer()
                 Click(frm, "btnUpdate_Click")
             End Using
         End Using
@@ -301,13 +300,13 @@ Public Class M05DetailTests
                 f05.Close()
             End Sub
         Using frm = OpenDetail("modify", "1", "1", "重量")
-            Using steps As New FormSteps(readF05, Answer(DialogResult.OK), readF05, Answer(DialogResult.OK), readF05)
+            Using answerer As New DialogAnswerer(readF05, DialogResult.OK, readF05, DialogResult.OK, readF05)
                 Click(frm, "btnConditionSetting_Click")
                 frm.cboWeightUnit.SelectedValue = "0"
                 Click(frm, "btnConditionSetting_Click")
                 frm.cboWeightUnit.SelectedValue = "1"
                 Click(frm, "btnConditionSetting_Click")
-                Assert.Equal(2, steps.Seen.Where(Function(t) t.Contains(Utility.MessageManger.GetMessage("I0742010215"))).Count())
+                Assert.Equal(2, answerer.Seen.Where(Function(t) t.Contains(Utility.MessageManger.GetMessage("I0742010215"))).Count())
             End Using
         End Using
         Assert.Equal({"kg:3:5:2", "g:3:5000:2000", "kg:3:5:2"}, shown)
@@ -321,7 +320,7 @@ Public Class M05DetailTests
             frm.cboFormatSbt.SelectedValue = "09"
             Assert.Equal(Path.Combine(My.Application.Info.DirectoryPath, "sample", "sample.csv"), frm.txtFilePath.Text.Replace("\", "/"))
             FieldRow(frm, "todoke_kokyaku2_nm")("item_fix") = "御中"
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(s03)
                     DirectCast(s03, Frm420107M05P01V01_S03).txtCnt.Text = "15"
                     Click(s03, "btnOk_Click")
@@ -357,12 +356,12 @@ Public Class M05DetailTests
         Using frm = OpenDetail("new", "1", "1")
             SetFreeCsvLayout(frm, "")
             frm.cboDataForm.SelectedValue = "2"
-            Using steps As New FormSteps(ChooseFile(xlsx))
+            Using answerer As New DialogAnswerer(ChooseFile(xlsx))
                 Click(frm, "btnFilePath_Click")
             End Using
             Assert.Equal({"", "注文", "メモ"}, frm.cboSheetNm.Items.Cast(Of Object)().Select(Function(i) CStr(i)).ToArray())
             frm.cboSheetNm.Text = "注文"
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f04 = DirectCast(f, Frm420107M05P01V01_F04)
                     shown.Add(String.Join("|", f04.cboColumnSeqNo.Items.Cast(Of Controls.DropDownItem)().Select(Function(i) i.Text)))

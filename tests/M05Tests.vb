@@ -8,7 +8,6 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01
 ''' The import/export filter screens of 010: the list F01, the simple editor F02 with its detail
 ''' controls, and the dialogs S01 (copy), S02 (new), S04 (preview).
 ''' </summary>
-<Collection("UI")>
 Public Class M05Tests
 
     Private Const HEADER_TABLES As String = "T070MstStgInpOupHer"
@@ -106,7 +105,7 @@ Public Class M05Tests
         TestDb.Reset()
         Dim chosen As String = Nothing
         Using frm = OpenList()
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(s02)
                     Dim s = DirectCast(s02, Frm420107M05P01V01_S02)
                     s.rdoSimpleEdit.Checked = True
@@ -129,7 +128,7 @@ Public Class M05Tests
         Dim csv As String = TempFile(".csv")
         File.WriteAllText(csv, "code,name,tel" & vbCrLf & "1,佐藤,03" & vbCrLf, Text.Encoding.Default)
 
-        Using frm = OpenEditor("new", "1", "1"), steps As New FormSteps(ChooseFile(csv), Answer(DialogResult.OK), Answer(DialogResult.OK))
+        Using frm = OpenEditor("new", "1", "1"), answerer As New DialogAnswerer(ChooseFile(csv), DialogResult.OK, DialogResult.OK)
             Click(frm, "btnSelectFilter_Click")
             Assert.Equal("2  ｶﾗﾑ目 name", frm.lstColumn.Items(1))
             Dim uc = DirectCast(Detail(frm), UC420107M05P01V01_HassoIn)
@@ -162,7 +161,7 @@ Public Class M05Tests
             book.SaveAs(xlsx)
         End Using
 
-        Using frm = OpenEditor("new", "6", "1"), steps As New FormSteps(ChooseFile(xlsx))
+        Using frm = OpenEditor("new", "6", "1"), answerer As New DialogAnswerer(ChooseFile(xlsx))
             Assert.True(frm.IsExcelInstall)
             frm.rdoExcel.Checked = True
             Click(frm, "btnSelectFilter_Click")
@@ -193,7 +192,7 @@ Public Class M05Tests
         Dim csv As String = TempFile(".csv")
         File.WriteAllText(csv, "cd,nm" & vbCrLf, Text.Encoding.Default)
         Dim shown As DataTable = Nothing
-        Using frm = OpenEditor("new", "6", "1"), steps As New FormSteps(ChooseFile(csv),
+        Using frm = OpenEditor("new", "6", "1"), answerer As New DialogAnswerer(ChooseFile(csv),
                 Sub(s04)
                     shown = DirectCast(DirectCast(s04, Frm420107M05P01V01_S04).frgPreviewList.DataSource, DataTable)
                     s04.DialogResult = DialogResult.OK
@@ -213,11 +212,11 @@ Public Class M05Tests
     Public Sub SavingANewFilterUnderATakenNameIsRefused()
         TestDb.Reset()
         AddFilter("既存", "1")
-        Using frm = OpenEditor("new", "6", "1"), steps As New FormSteps(Answer(DialogResult.OK))
+        Using frm = OpenEditor("new", "6", "1"), answerer As New DialogAnswerer(DialogResult.OK)
             frm.txtFilterName.Text = "既存"
             frm.txtColumn.Text = "1"
             Click(frm, "btnUpdate_Click")
-            Assert.Contains(Utility.MessageManger.GetMessage("E0742019022", "既存"), steps.Seen.Single())
+            Assert.Contains(Utility.MessageManger.GetMessage("E0742019022", "既存"), answerer.Seen.Single())
         End Using
         Assert.Equal({1, 1, 1, 1, 1, 1}, CountRows("既存"))
     End Sub
@@ -229,7 +228,7 @@ Public Class M05Tests
         Dim loaded As String = Nothing
         Using frm = OpenList()
             SelectRow(frm.frgGridInput, "修正対象")
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f02 = DirectCast(f, Frm420107M05P01V01_F02)
                     Dim uc = DirectCast(Detail(f02), UC420107M05P01V01_HassoIn)
@@ -237,7 +236,7 @@ Public Class M05Tests
                     uc.txtTodokeKokyaku1Nm.Text = "7"
                     Click(f02, "btnUpdate_Click")
                     f02.Close()
-                End Sub, Answer(DialogResult.OK), Answer(DialogResult.OK))
+                End Sub, DialogResult.OK, DialogResult.OK)
                 frm.Modify()
             End Using
         End Using
@@ -273,7 +272,7 @@ Public Class M05Tests
         AddFilter("元", "1")
         Using frm = OpenList()
             SelectRow(frm.frgGridInput, "元")
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim s01 = DirectCast(f, Frm420107M05P01V01_S01)
                     s01.txtNewFilterName.Text = "写"
@@ -310,13 +309,13 @@ Public Class M05Tests
 
             Using frm = OpenList()
                 SelectRow(frm.frgGridInput, "消す")
-                Using steps As New FormSteps(Answer(DialogResult.No))
+                Using answerer As New DialogAnswerer(DialogResult.No)
                     frm.Delete()
                 End Using
                 Assert.Equal({1, 1, 1, 1, 1, 1}, CountRows("消す"))
-                Using steps As New FormSteps(Answer(DialogResult.Yes))
+                Using answerer As New DialogAnswerer(DialogResult.Yes)
                     frm.Delete()
-                    Assert.Contains(Utility.MessageManger.GetMessage("I0742010008", "消す"), steps.Seen.Single())
+                    Assert.Contains(Utility.MessageManger.GetMessage("I0742010008", "消す"), answerer.Seen.Single())
                 End Using
                 Assert.Equal({"残す"}, GridNames(frm.frgGridInput))
             End Using
@@ -338,14 +337,14 @@ Public Class M05Tests
         Dim zip As String = TempFile(".zip")
         Using frm = OpenList()
             SelectRow(frm.frgGridInput, "出す")
-            Using steps As New FormSteps(Answer(DialogResult.OK), ChooseFile(zip))
+            Using answerer As New DialogAnswerer(DialogResult.OK, ChooseFile(zip))
                 frm.OutputFile()
             End Using
             Assert.True(File.Exists(zip))
             Assert.ThrowsAny(Of Exception)(Sub() Call New DataSet().ReadXml(ZipUtility.UnZip(zip, "wrong")))
 
             For Each expected In {"出す_001", "出す_002"}
-                Using steps As New FormSteps(ChooseFile(zip))
+                Using answerer As New DialogAnswerer(ChooseFile(zip))
                     frm.InputFile()
                 End Using
                 Assert.Contains(expected, GridNames(frm.frgGridInput))

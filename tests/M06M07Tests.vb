@@ -6,45 +6,7 @@ Imports jp.pelrora.LabelPrintClient.M06P01V01
 Imports jp.pelrora.LabelPrintClient.M07P01V01
 
 ''' <summary>M06 print label settings (part 007) and M07 printer settings (part 011) on the seed rows (forms YP0001, YP0002 of G001/user01).</summary>
-<Collection("UI")>
 Public Class M06M07Tests
-
-    Private Shared Function Find(Of T As Control)(frm As Form, name As String) As T
-        Return DirectCast(frm.Controls.Find(name, True).Single(), T)
-    End Function
-
-    Private Shared Function ColOf(grid As FlexGridEx, name As String) As Integer
-        Return Enumerable.Range(0, grid.Cols.Count).First(Function(c) grid.Cols(c).Name = name)
-    End Function
-
-    ''' <summary>Types text into a cell as the user does (BeforeEdit, the edit, AfterEdit).</summary>
-    Private Shared Sub EditCell(grid As FlexGridEx, row As Integer, name As String, text As String)
-        grid.Select(row, ColOf(grid, name))
-        Assert.True(grid.BeginEdit(True))
-        grid.EditingControl.Text = text
-        grid.EndEdit()
-    End Sub
-
-    ''' <summary>Clicks the "..." button of a cell.</summary>
-    Private Shared Sub ClickCellButton(grid As FlexGridEx, row As Integer, name As String)
-        Dim index As Integer = ColOf(grid, name) - 1
-        Dim args As New DataGridViewCellMouseEventArgs(index, row - 1, grid.Columns(index).Width - 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {args})
-    End Sub
-
-    ''' <summary>Presses the function-key bar button that runs the form's Public Sub <paramref name="method"/>.</summary>
-    Private Shared Sub Press(frm As Form, method As String)
-        Bar(frm).Single(Function(b) b.Method = method).PerformClick()
-    End Sub
-
-    Private Shared Function Bar(ctl As Control) As List(Of FunctionButton)
-        Dim list As New List(Of FunctionButton)
-        For Each c As Control In ctl.Controls
-            If TypeOf c Is FunctionButton AndAlso DirectCast(c, FunctionButton).Method <> "" Then list.Add(DirectCast(c, FunctionButton))
-            list.AddRange(Bar(c))
-        Next
-        Return list
-    End Function
 
     ' ---- M06 印刷送り状設定 ----
 
@@ -99,7 +61,6 @@ Public Class M06M07Tests
             grid(2, "update_kbn") = "1"
 
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 Press(frm, "UpdateDB")
                 Assert.Contains("印刷ラベル設定マスタを登録しました。", answerer.Seen.Single())
             End Using
@@ -138,13 +99,11 @@ Public Class M06M07Tests
         For Each screen In {("420107M06P01V01", "帳票種類", "report_type_nm"), ("420107M07P01V01", "トレイ", "tray_nm")}
             Using frm As Form = jp.pelrora.LabelPrintClient.Client.ScreenList.Find(screen.Item1).Create(), answerer As New DialogAnswerer()
                 frm.Show()
-                answerer.Keep(frm)
-                answerer.Add(New Action(Of Form)(
-                    Sub(dialog)
-                        Dim list = Find(Of CheckedListBox)(dialog, "lstColumns")
-                        list.SetItemChecked(list.Items.IndexOf(screen.Item2), False)
-                        Find(Of Button)(dialog, "btnOK").PerformClick()
-                    End Sub))
+                answerer.Add(Sub(dialog)
+                                 Dim list = Find(Of CheckedListBox)(dialog, "lstColumns")
+                                 list.SetItemChecked(list.Items.IndexOf(screen.Item2), False)
+                                 Find(Of Button)(dialog, "btnOK").PerformClick()
+                             End Sub)
                 Press(frm, "DisplayColumnChange")
                 Assert.False(Find(Of FlexGridEx)(frm, "frgGrid").Cols(screen.Item3).Visible)
             End Using
@@ -186,7 +145,6 @@ Public Class M06M07Tests
             frm.Show()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 ' Bounds: top -10 .. 999.99, left -18 .. 999.99.
                 For Each edit In {("yohaku_top", "-10", True), ("yohaku_top", "-10.01", False), ("yohaku_top", "999.99", True), ("yohaku_top", "1000", False),
                                   ("yohaku_left", "-18", True), ("yohaku_left", "-18.01", False), ("yohaku_left", "999.99", True), ("yohaku_left", "999.991", False)}
@@ -219,7 +177,6 @@ Public Class M06M07Tests
             frm.Show()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             Using answerer As New DialogAnswerer(DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
-                answerer.Keep(frm)
                 grid(2, "選択") = True
                 Press(frm, "PrinterSearch")
                 Assert.Equal(DBNull.Value, grid(2, "printer_nm"))
@@ -252,7 +209,6 @@ Public Class M06M07Tests
             ' A failing insert rolls the delete back.
             TestDb.Execute("CREATE TRIGGER no_insert BEFORE INSERT ON T070MstPrintrStg BEGIN SELECT RAISE(ABORT, 'no'); END")
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 Press(frm, "Modify")
                 Assert.Contains("プリンター設定を登録します。", answerer.Seen(0))
                 Assert.Contains("プリンター設定の登録に失敗しました。", answerer.Seen(1))
@@ -261,7 +217,6 @@ Public Class M06M07Tests
 
             TestDb.Execute("DROP TRIGGER no_insert")
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 Press(frm, "Modify")
                 Assert.Contains("プリンター設定を登録しました。", answerer.Seen(1))
             End Using
@@ -285,7 +240,6 @@ Public Class M06M07Tests
             frm.Show()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 Press(frm, "Preview")
                 Assert.Contains("送り状を選択してください。", answerer.Seen.Last())
                 Find(Of CheckBoxEx)(frm, "chkAll").Checked = True

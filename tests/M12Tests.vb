@@ -1,13 +1,10 @@
 Imports System.Drawing
 Imports System.Reflection
 Imports System.Windows.Forms
-Imports C1.Win.C1FlexGrid
 Imports jp.pelrora.LabelPrintClient.M12P01V01
-Imports DeliveryGroup
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
 ''' <summary>Delivery groups: the list 006 (お届け先グループデータ一覧) and the edit screen 001 it opens.</summary>
-<Collection("UI")>
 Public Class M12Tests
 
     Private Const INSERT_GROUP As String =
@@ -34,13 +31,8 @@ Public Class M12Tests
     Private Shared Function OpenList(answerer As DialogAnswerer) As Frm420107M12P01V01
         Seed()
         Dim frm As New Frm420107M12P01V01()
-        answerer.Keep(frm)
         frm.Show()
         Return frm
-    End Function
-
-    Private Shared Function Find(Of T As Control)(frm As Form, name As String) As T
-        Return DirectCast(frm.Controls.Find(name, True).Single(), T)
     End Function
 
     Private Shared Function Codes(grid As FlexGridEx) As String()
@@ -96,9 +88,7 @@ Public Class M12Tests
     Private Shared Sub PickCustomer(edit As Form, row As Integer)
         Dim grid = Find(Of FlexGridEx)(edit, "frgGrid")
         grid.Row = row
-        Dim index As Integer = Enumerable.Range(0, grid.Cols.Count).First(Function(c) grid.Cols(c).Name = "kokyaku_nm") - 1
-        Dim click As New DataGridViewCellMouseEventArgs(index, row - 1, grid.Columns(index).Width - 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        GetType(C1FlexGrid).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {click})
+        ClickCellButton(grid, row, "kokyaku_nm")
     End Sub
 
     ''' <summary>Fills code and name on the edit screen (mode 1), picks the customer code of the dialog's search into row 1, then 適用.</summary>
@@ -159,7 +149,7 @@ Public Class M12Tests
             grid(1, "選択") = True
             grid(2, "選択") = True
             Dim pages As New List(Of String)
-            answerer.Add(New Action(Of Form)(
+            answerer.Add(
                 Sub(edit)
                     Dim btnFront = Find(Of FunctionButton)(edit, "btnFrontPage")
                     Dim btnNext = Find(Of FunctionButton)(edit, "btnNextPage")
@@ -175,7 +165,7 @@ Public Class M12Tests
                     Find(Of FunctionButton)(edit, "btnExecute").PerformClick()
                     pages.Add(Customers(edit))
                     Find(Of FunctionButton)(edit, "btnBack").PerformClick()
-                End Sub), DialogResult.OK, ChooseCustomer("C3"), DialogResult.OK, DialogResult.OK)
+                End Sub, DialogResult.OK, ChooseCustomer("C3"), DialogResult.OK, DialogResult.OK)
             frm.Modify()
             Assert.Equal({"G1:顧客1,顧客2,:False/True", "G2:顧客3,:True/False", "G1:顧客2,", "G1:顧客2,顧客3,"}, pages)
             Assert.Contains("お届け先グループデータを更新します。よろしいですか？", answerer.Seen(3))
@@ -184,11 +174,11 @@ Public Class M12Tests
 
             ' A double-clicked group opens alone.
             pages.Clear()
-            answerer.Add(New Action(Of Form)(
+            answerer.Add(
                 Sub(edit)
                     pages.Add(Customers(edit) & ":" & Find(Of FunctionButton)(edit, "btnFrontPage").Enabled & "/" & Find(Of FunctionButton)(edit, "btnNextPage").Enabled)
                     edit.Close()
-                End Sub))
+                End Sub)
             grid.Row = 2
             Dim cell As Rectangle = grid.GetCellDisplayRectangle(0, 1, False)
             GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
@@ -201,7 +191,7 @@ Public Class M12Tests
     Public Sub TourokuRefusesACustomerTwiceInTheGridOrAlreadyInTheGroupOrInItsTrash()
         Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
             ' The same customer twice in a new group.
-            answerer.Add(New Action(Of Form)(
+            answerer.Add(
                 Sub(edit)
                     Find(Of EditText)(edit, "txtCode").Text = "G5"
                     Find(Of EditText)(edit, "txtName").Text = "名古屋"
@@ -209,7 +199,7 @@ Public Class M12Tests
                     PickCustomer(edit, 2)
                     Find(Of FunctionButton)(edit, "btnExecute").PerformClick()
                     edit.Close()
-                End Sub), ChooseCustomer("C1"), ChooseCustomer("C1"), DialogResult.OK)
+                End Sub, ChooseCustomer("C1"), ChooseCustomer("C1"), DialogResult.OK)
             frm.Insert()
             Assert.Contains("指定されたお届け先は既に登録されています。", answerer.Seen(3))
 
@@ -217,26 +207,26 @@ Public Class M12Tests
             ' meanwhile by another PC.
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             grid(1, "選択") = True
-            answerer.Add(New Action(Of Form)(
+            answerer.Add(
                 Sub(edit)
                     Find(Of FlexGridEx)(edit, "frgGrid")(1, "選択") = True
                     Find(Of FunctionButton)(edit, "btnDelete").PerformClick()
                     PickCustomer(edit, 2)
                     Find(Of FunctionButton)(edit, "btnExecute").PerformClick()
                     edit.Close()
-                End Sub), DialogResult.OK, ChooseCustomer("C1"), DialogResult.OK)
+                End Sub, DialogResult.OK, ChooseCustomer("C1"), DialogResult.OK)
             frm.Modify()
             Assert.Contains("指定されたお届け先はゴミ箱に登録されています。", answerer.Seen(7))
 
             grid(1, "選択") = False
             grid(2, "選択") = True
-            answerer.Add(New Action(Of Form)(
+            answerer.Add(
                 Sub(edit)
                     PickCustomer(edit, 2)
                     TestDb.Execute(INSERT_GROUP, "G2", "大阪の得意先", "L2", "0")
                     Find(Of FunctionButton)(edit, "btnExecute").PerformClick()
                     edit.Close()
-                End Sub), ChooseCustomer("C2"), DialogResult.OK)
+                End Sub, ChooseCustomer("C2"), DialogResult.OK)
             frm.Modify()
             Assert.Contains("指定されたお届け先は既に登録されています。", answerer.Seen(10))
             Assert.Equal(11, answerer.Seen.Count)
@@ -249,20 +239,6 @@ Public Class M12Tests
     Private Shared Sub Click(ctl As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
     End Sub
-
-    ''' <summary>Presses the function-key bar button that runs the form's Public Sub <paramref name="method"/>.</summary>
-    Private Shared Sub Press(frm As Form, method As String)
-        Bar(frm).Single(Function(b) b.Method = method).PerformClick()
-    End Sub
-
-    Private Shared Function Bar(ctl As Control) As List(Of FunctionButton)
-        Dim list As New List(Of FunctionButton)
-        For Each c As Control In ctl.Controls
-            If TypeOf c Is FunctionButton AndAlso DirectCast(c, FunctionButton).Method <> "" Then list.Add(DirectCast(c, FunctionButton))
-            list.AddRange(Bar(c))
-        Next
-        Return list
-    End Function
 
     <Fact>
     Public Sub GroupsGoToTheTrashAndAreRestoredOrPurgedThere()
@@ -300,12 +276,12 @@ Public Class M12Tests
     <Fact>
     Public Sub ColumnDisplaySettingAndConditionPanelStateAreKeptForTheForm()
         Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
-            answerer.Add(New Action(Of Form)(
+            answerer.Add(
                 Sub(dialog)
                     Dim list = Find(Of CheckedListBox)(dialog, "lstColumns")
                     list.SetItemChecked(list.Items.IndexOf("お届け先グループ名"), False)
                     Find(Of Button)(dialog, "btnOK").PerformClick()
-                End Sub))
+                End Sub)
             Press(frm, "DisplayColumnChange")
             Assert.False(Find(Of FlexGridEx)(frm, "frgGrid").Cols("todoke_group_nm").Visible)
             Dim grpDetail = Find(Of CollapseGroupBox)(frm, "grpDetail")

@@ -17,13 +17,13 @@ Partial Public Class M30Tests
 
     ''' <summary>記事１ (shown, not kept) and 記事２ as every editor has them.</summary>
     Private Shared Sub FillKiji(frm As Form)
-        Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji1_nm").Text = "記事1"
-        Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji2_nm").Text = "記事2"
-        Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_061", "lblKiji1_nm").IsTemplateEnable = True
-        Ctl(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
-        SetKeep(Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji1_nm"), ToggleState.Off)
-        SetKeep(Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji2_nm"), ToggleState.On)
-        Ctl(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 0
+        Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji1_nm").Text = "記事1"
+        Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji2_nm").Text = "記事2"
+        Find(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_061", "lblKiji1_nm").IsTemplateEnable = True
+        Find(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
+        SetKeep(Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji1_nm"), ToggleState.Off)
+        SetKeep(Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji2_nm"), ToggleState.On)
+        Find(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 0
     End Sub
 
     ''' <summary>Clicks the keep button if it is not in that state (the editors start them differently).</summary>
@@ -32,11 +32,11 @@ Partial Public Class M30Tests
     End Sub
 
     Private Shared Sub AssertKijiReloaded(frm As Form)
-        Assert.Equal("記事1", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji1_nm").Text)
-        Assert.Equal("記事2", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji2_nm").Text)
-        Assert.True(Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_061", "lblKiji1_nm").IsTemplateEnable)
-        Assert.Equal(ToggleState.Off, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji1_nm").ToggleState)
-        Assert.Equal(ToggleState.On, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji2_nm").ToggleState)
+        Assert.Equal("記事1", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji1_nm").Text)
+        Assert.Equal("記事2", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_061", "txtKiji2_nm").Text)
+        Assert.True(Find(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_061", "lblKiji1_nm").IsTemplateEnable)
+        Assert.Equal(ToggleState.Off, Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji1_nm").ToggleState)
+        Assert.Equal(ToggleState.On, Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_061", "btnKiji2_nm").ToggleState)
     End Sub
 
     ''' <summary>The head row as saved, and the flags of 記事 (記事１ shown, not kept; 記事２ not shown, kept).</summary>
@@ -51,7 +51,7 @@ Partial Public Class M30Tests
     End Function
 
     Private Shared Function Grid(frm As Form) As FlexGridEx
-        Return Ctl(Of FlexGridEx)(frm, "Ucl420107M30P01V01_Value_171", "frgGrid")
+        Return Find(Of FlexGridEx)(frm, "Ucl420107M30P01V01_Value_171", "frgGrid")
     End Function
 
     ''' <summary>Two product rows typed into the detail grid (each edit on the new-row line adds a row).</summary>
@@ -92,7 +92,6 @@ Partial Public Class M30Tests
         Dim hasKiji As Boolean = frm.Controls.Find("Ucl420107M30P01V01_Value_061", True).Any()
         Dim hasDetail As Boolean = frm.Controls.Find("Ucl420107M30P01V01_Value_171", True).Any()
         Using answerer As New DialogAnswerer()
-            answerer.Keep(frm)
             NewTemplate(frm, name)
             fill()
             If hasDetail Then FillDetail(frm)
@@ -113,16 +112,16 @@ Partial Public Class M30Tests
             frm.Show()
             RegisterAndChoose(frm, "かんたん",
                 Sub()
-                    Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_021", "rdoChaku_sbt").Checked = True
-                    Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text = "山田"
-                    Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_071", "txtShohin_nm").Text = "品物"
-                    Ctl(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_071", "chkWaremono_Kbn").Checked = True
+                    Find(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_021", "rdoChaku_sbt").Checked = True
+                    Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text = "山田"
+                    Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_071", "txtShohin_nm").Text = "品物"
+                    Find(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_071", "chkWaremono_Kbn").Checked = True
                 End Sub)
-            Assert.True(Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_021", "rdoChaku_sbt").Checked)
-            Assert.Equal("山田", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text)
-            Assert.Equal("品物", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_071", "txtShohin_nm").Text)
-            Assert.True(Ctl(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_071", "chkWaremono_Kbn").Checked)
-            Assert.True(Ctl(Of FunctionButton)(frm, "btnDelete").Enabled)
+            Assert.True(Find(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_021", "rdoChaku_sbt").Checked)
+            Assert.Equal("山田", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_041", "txtTodoke_kokyaku1_nm").Text)
+            Assert.Equal("品物", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_071", "txtShohin_nm").Text)
+            Assert.True(Find(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_071", "chkWaremono_Kbn").Checked)
+            Assert.True(Find(Of FunctionButton)(frm, "btnDelete").Enabled)
         End Using
         Dim head As DataRow = SavedHead("かんたん", "01")
         Assert.Equal("1", head("motochaku_sbt"))
@@ -139,14 +138,14 @@ Partial Public Class M30Tests
             ' This editor has no 記事: お届け先の名前 is shown and not kept instead.
             RegisterAndChoose(frm, "かんたん郵便",
                 Sub()
-                    Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_04_011", "txtTodoke_kokyaku1_nm").Text = "佐藤"
-                    Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_04_011", "lblTodoke_kokyaku_nm").IsTemplateEnable = True
-                    Ctl(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
-                    SetKeep(Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_04_011", "btnTodoke_kokyaku_nm"), ToggleState.Off)
+                    Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_04_011", "txtTodoke_kokyaku1_nm").Text = "佐藤"
+                    Find(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_04_011", "lblTodoke_kokyaku_nm").IsTemplateEnable = True
+                    Find(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
+                    SetKeep(Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_04_011", "btnTodoke_kokyaku_nm"), ToggleState.Off)
                 End Sub)
-            Assert.Equal("佐藤", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_04_011", "txtTodoke_kokyaku1_nm").Text)
-            Assert.True(Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_04_011", "lblTodoke_kokyaku_nm").IsTemplateEnable)
-            Assert.Equal(ToggleState.Off, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_04_011", "btnTodoke_kokyaku_nm").ToggleState)
+            Assert.Equal("佐藤", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_04_011", "txtTodoke_kokyaku1_nm").Text)
+            Assert.True(Find(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_04_011", "lblTodoke_kokyaku_nm").IsTemplateEnable)
+            Assert.Equal(ToggleState.Off, Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_04_011", "btnTodoke_kokyaku_nm").ToggleState)
         End Using
         Dim head As DataRow = TemplateRows("T070DTplpcPlnTrxHer_1", "かんたん郵便").Rows.Cast(Of DataRow).Single()
         Assert.Equal("02", head("entry_type"))
@@ -161,13 +160,13 @@ Partial Public Class M30Tests
             frm.Show()
             RegisterAndChoose(frm, "詳細",
                 Sub()
-                    Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_02_021", "rdoDaibiki_sbt").Checked = True
-                    Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_011", "txtOkyakusama_kanri_no").Text = "K-3"
-                    Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ3"
+                    Find(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_02_021", "rdoDaibiki_sbt").Checked = True
+                    Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_011", "txtOkyakusama_kanri_no").Text = "K-3"
+                    Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ3"
                 End Sub)
-            Assert.True(Ctl(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_02_021", "rdoDaibiki_sbt").Checked)
-            Assert.Equal("K-3", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_011", "txtOkyakusama_kanri_no").Text)
-            Assert.Equal("メモ3", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
+            Assert.True(Find(Of RadioButtonEx)(frm, "Ucl420107M30P01V01_Value_02_021", "rdoDaibiki_sbt").Checked)
+            Assert.Equal("K-3", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_011", "txtOkyakusama_kanri_no").Text)
+            Assert.Equal("メモ3", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
         End Using
         Dim head As DataRow = SavedHead("詳細", "03")
         Assert.Equal("1", head("daibiki_sbt"))
@@ -182,12 +181,12 @@ Partial Public Class M30Tests
                        " VALUES ('0000000001', '001', 'user01', '本社', '0000000002', '001', 'user02', '倉庫')")
         Using frm As New Frm420107M30P01V01_5()
             frm.Show()
-            Dim moto As DropDown = Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_101", "cmbMoto_commember_id")
-            Dim saki As DropDown = Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_11_011", "cmbSaki_com_member_id")
+            Dim moto As DropDown = Find(Of DropDown)(frm, "Ucl420107M30P01V01_Value_101", "cmbMoto_commember_id")
+            Dim saki As DropDown = Find(Of DropDown)(frm, "Ucl420107M30P01V01_Value_11_011", "cmbSaki_com_member_id")
             RegisterAndChoose(frm, "出荷先ゆうパック",
                 Sub()
                     Assert.False(moto.Enabled)
-                    Assert.Equal(ToggleState.Pressed, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_101", "btnMoto_commember_id").ToggleState)
+                    Assert.Equal(ToggleState.Pressed, Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_101", "btnMoto_commember_id").ToggleState)
                     saki.SelectedValue = "0000000002,001,user02"
                 End Sub)
             Assert.Equal("0000000002,001,user02", saki.SelectedValue)
@@ -206,8 +205,8 @@ Partial Public Class M30Tests
                        " VALUES ('0000000001', '001', 'user01', '01', '001', '本店')")
         Using frm As New Frm420107M30P01V01_7()
             frm.Show()
-            RegisterAndChoose(frm, "R-PS", Sub() Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ7")
-            Assert.Equal("メモ7", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
+            RegisterAndChoose(frm, "R-PS", Sub() Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ7")
+            Assert.Equal("メモ7", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
         End Using
         SavedHead("R-PS", "07")
         AssertDetailSaved("R-PS")
@@ -218,11 +217,10 @@ Partial Public Class M30Tests
         TestDb.Reset()
         Using frm As New Frm420107M30P01V01_3()
             frm.Show()
-            Dim tabs As TabControl = Ctl(Of TabControl)(frm, "TabControlEx1")
+            Dim tabs As TabControl = Find(Of TabControl)(frm, "TabControlEx1")
             tabs.SelectedIndex = 1
             Assert.Equal(0, tabs.SelectedIndex)
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 NewTemplate(frm, "タブ")
             End Using
             tabs.SelectedIndex = 1
@@ -231,7 +229,7 @@ Partial Public Class M30Tests
 
             FillDetail(frm)
             frm.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(Keys.A Or Keys.Alt)})
-            Assert.True(Ctl(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_171", "chkSelectAll").Checked)
+            Assert.True(Find(Of CheckBoxEx)(frm, "Ucl420107M30P01V01_Value_171", "chkSelectAll").Checked)
             Assert.All(DirectCast(Grid(frm).DataSource, DataTable).Rows.Cast(Of DataRow), Sub(r) Assert.Equal(1L, Convert.ToInt64(r("Sel"))))
         End Using
     End Sub

@@ -10,18 +10,11 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 ''' address, post offices, the destination history, airports, sizes, the product registration screen
 ''' and the cash-on-delivery rules of Biz.BizCommon.
 ''' </summary>
-<Collection("UI")>
-Public Class M30LookupTests
+Partial Public Class M30Tests
 
-    Private Const EDITOR_4 As String = "標準テンプレート（詳細 郵便）"
     Private Const EDITOR_6 As String = "標準テンプレート（出荷先発行 郵便）"
     ''' <summary>The recipient group (お届け先) of every editor tried here.</summary>
     Private Const TODOKE As String = "Ucl420107M30P01V01_Value_041"
-
-    ''' <summary>The control at the path of control names below root.</summary>
-    Private Shared Function Ctl(Of T As Control)(root As Control, ParamArray names() As String) As T
-        Return DirectCast(names.Aggregate(root, Function(c, name) c.Controls.Find(name, True).First()), T)
-    End Function
 
     ''' <summary>
     ''' Opens the editor with the template of that name chosen (its standard one), or with a new one of
@@ -30,22 +23,18 @@ Public Class M30LookupTests
     Private Shared Function Open(Of F As {Form, New})(template As String) As F
         Dim frm As New F()
         frm.Show()
-        Dim cmb As DropDown = Ctl(Of DropDown)(frm, "cmbTemplate")
-        If cmb.FindStringExact(template) >= 0 Then
-            cmb.SelectedIndex = cmb.FindStringExact(template)
+        If Find(Of DropDown)(frm, "cmbTemplate").FindStringExact(template) >= 0 Then
+            Choose(frm, template)
         Else
-            ' Mono's combo keeps its edit box to itself.
-            Dim edit = GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            DirectCast(edit.GetValue(cmb), Control).Text = template
-            Answered(frm, Sub() Ctl(Of Button)(frm, "btnNewTemplate").PerformClick())
+            TypeName(frm, template)
+            Answered(Sub() Click(frm, "btnNewTemplate"))
         End If
         Return frm
     End Function
 
     ''' <summary>Does what the user does; the messages and dialogs it opens are answered OK (a list with its first row): their captions and texts.</summary>
-    Private Shared Function Answered(frm As Form, act As Action) As List(Of String)
+    Private Shared Function Answered(act As Action) As List(Of String)
         Using answerer As New DialogAnswerer()
-            answerer.Keep(frm)
             act()
             Application.DoEvents()
             Return answerer.Seen
@@ -54,18 +43,18 @@ Public Class M30LookupTests
 
     ''' <summary>Types the text into the field at the path and leaves it (the editor checks it).</summary>
     Private Shared Function Type(frm As Form, text As String, ParamArray path() As String) As List(Of String)
-        Dim field As Control = Ctl(Of Control)(frm, path)
+        Dim field As Control = Find(Of Control)(frm, path)
         field.Text = text
-        Return Answered(frm, Sub() GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(field, {EventArgs.Empty}))
+        Return Answered(Sub() GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(field, {EventArgs.Empty}))
     End Function
 
     ''' <summary>Presses the button at the path.</summary>
     Private Shared Function Pick(frm As Form, ParamArray path() As String) As List(Of String)
-        Return Answered(frm, Sub() Ctl(Of Button)(frm, path).PerformClick())
+        Return Answered(Sub() Find(Of Button)(frm, path).PerformClick())
     End Function
 
     Private Shared Function Text(frm As Form, ParamArray path() As String) As String
-        Return Ctl(Of Control)(frm, path).Text
+        Return Find(Of Control)(frm, path).Text
     End Function
 
     ''' <summary>The name, zip and first address line of the recipient.</summary>
@@ -96,7 +85,7 @@ Public Class M30LookupTests
         TestDb.Reset()
         AddCustomer("C001", "1", "ご依頼主だけの客", "03-0000-0000")
         AddCustomer("C002", "2", "お届け先の客", "06-1111-2222")
-        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+        Using frm = Open(Of Frm420107M30P01V01_4)(STANDARD_4)
             Assert.StartsWith("顧客選択:", Pick(frm, TODOKE, "btnTodoke_kokyaku").Single())
             AssertRecipient(frm, "お届け先の客", "100-0005", "東京都千代田区")
             Assert.Equal("C002", Text(frm, TODOKE, "txtTodoke_kokyaku_key_cd"))
@@ -108,8 +97,8 @@ Public Class M30LookupTests
         TestDb.Reset()
         TestDb.Execute("UPDATE T070SysControl SET field13 = '1'")
         Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
-            Ctl(Of Control)(frm, TODOKE, "txtTodoke_kokyaku1_nm").Text = "新規商会"
-            Ctl(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr1").Text = "大阪府大阪市北区"
+            Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku1_nm").Text = "新規商会"
+            Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr1").Text = "大阪府大阪市北区"
             Dim seen As List(Of String) = Type(frm, "N001", TODOKE, "txtTodoke_kokyaku_key_cd")
             Assert.Equal(2, seen.Count)
             Assert.StartsWith("顧客マスタ登録:", seen(1))
@@ -136,7 +125,7 @@ Public Class M30LookupTests
         TestDb.Execute("UPDATE T070SysControl SET field5 = '1'")
         TestDb.Execute("UPDATE T070MemberDic SET tel_dic_use_kbn = '1'")
         AddCustomer("C002", "1", "電話の客", "(03)1234-5678")
-        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+        Using frm = Open(Of Frm420107M30P01V01_4)(STANDARD_4)
             Type(frm, "03-1234-5678", TODOKE, "txtTodoke_kokyaku_key_cd")
             AssertRecipient(frm, "電話の客", "100-0005", "東京都千代田区")
             Assert.Equal("丸の内1-1", Text(frm, TODOKE, "txtTodoke_kokyaku_adr2"))
@@ -155,8 +144,8 @@ Public Class M30LookupTests
         AddProduct("P01", "りんご")
         AddProduct("P02", "りんごジュース")
         AddProduct("P03", "みかん")
-        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
-            Dim product = Ctl(Of ucl420107M30P01V01_Value_07_03)(frm, "Ucl420107M30P01V01_Value_07_031")
+        Using frm = Open(Of Frm420107M30P01V01_4)(STANDARD_4)
+            Dim product = Find(Of ucl420107M30P01V01_Value_07_03)(frm, "Ucl420107M30P01V01_Value_07_031")
             Assert.StartsWith("商品選択:", Pick(frm, "Ucl420107M30P01V01_Value_07_031", "btnShohin_nm").Single())
             Assert.Equal({"P01", "300"}, {product.shohin_cd, product.shohin_kingaku})
             ' A name that begins one product only fills it; one that begins several asks which.
@@ -174,7 +163,7 @@ Public Class M30LookupTests
         TestDb.Execute("INSERT INTO T070GrpPdtMst (com_member_id, com_pc_id, setshohin_cd, setshohin_nm, meisai_no, shohin_cd, del_kbn)" &
                        " VALUES ('0000000001', '001', 'S01', '贈答セット', 1, 'P01', '0'), ('0000000001', '001', 'S01', '贈答セット', 2, 'P02', '0')," &
                        " ('0000000001', '001', 'S02', '果物セット', 1, 'P03', '0')")
-        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+        Using frm = Open(Of Frm420107M30P01V01_4)(STANDARD_4)
             Const SET_SHOHIN As String = "Ucl420107M30P01V01_Value_151"
             Assert.StartsWith("セット商品選択:", Pick(frm, SET_SHOHIN, "btnSetshohin_cd").Single())
             Assert.Equal({"S01", "贈答セット"}, {Text(frm, SET_SHOHIN, "txtSetshohin_cd"), Text(frm, SET_SHOHIN, "lblSetshohin_nm")})
@@ -190,12 +179,12 @@ Public Class M30LookupTests
         TestDb.Execute("INSERT INTO T070GrpDlivryPlcMst (com_member_id, com_pc_id, login_group_id, login_user_id, todoke_group_cd, todoke_group_nm," &
                        " kokyaku_long_cd, del_kbn) VALUES ('0000000001', '001', ' ', 'user01', 'G1', '得意先', '1', '0')," &
                        " ('0000000001', '001', ' ', 'user01', 'G1', '得意先', '2', '0'), ('0000000001', '001', ' ', 'user02', 'G2', '他人のグループ', '1', '0')")
-        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+        Using frm = Open(Of Frm420107M30P01V01_4)(STANDARD_4)
             Const GROUP As String = "Ucl420107M30P01V01_Value_141"
             Assert.StartsWith("お届け先グループ選択:", Pick(frm, GROUP, "btnTodoke_group_cd").Single())
             Assert.Equal({"G1", "得意先"}, {Text(frm, GROUP, "txtTodoke_group_cd"), Text(frm, GROUP, "lblTodoke_group_nm")})
             ' A chosen group takes the place of the recipient fields.
-            Assert.False(Ctl(Of Control)(frm, TODOKE, "txtTodoke_kokyaku1_nm").Enabled)
+            Assert.False(Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku1_nm").Enabled)
             ' Another user's group is not this user's (the editor checks the code twice on leaving).
             Dim seen As List(Of String) = Type(frm, "G2", GROUP, "txtTodoke_group_cd")
             Assert.NotEmpty(seen)
@@ -209,7 +198,7 @@ Public Class M30LookupTests
         TestDb.Reset()
         TestDb.Execute("INSERT INTO T070AtcMst (com_member_id, com_pc_id, login_group_id, login_user_id, kiji_cd, kiji_nm, del_kbn, toroku_ymd)" &
                        " VALUES ('0000000001', '001', ' ', 'user01', 'K1', 'ワレモノ注意', '0', '2024-01-01'), ('0000000001', '001', ' ', 'user01', 'K0', '捨てた記事', '1', '2023-01-01')")
-        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
+        Using frm = Open(Of Frm420107M30P01V01_4)(STANDARD_4)
             Assert.StartsWith("記事選択:", Pick(frm, "Ucl420107M30P01V01_Value_061", "btnKiji1_nm").Single())
             Assert.Equal("ワレモノ注意", Text(frm, "Ucl420107M30P01V01_Value_061", "txtKiji1_nm"))
             Assert.StartsWith("日付選択:", Pick(frm, "Ucl420107M30P01V01_Value_01_021", "btnHaisoyoteidd_ymd").Single())
@@ -220,18 +209,18 @@ Public Class M30LookupTests
     <Fact>
     Public Sub Editor4ZipGivesTheAddressAndTheAddressGivesTheZip()
         TestDb.Reset()
-        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
-            Ctl(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_zip").Text = "1000005"
+        Using frm = Open(Of Frm420107M30P01V01_4)(STANDARD_4)
+            Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_zip").Text = "1000005"
             Pick(frm, TODOKE, "btnZipToAdr")
             Assert.Equal({"東京都千代田区", "丸の内"}, {Text(frm, TODOKE, "txtTodoke_kokyaku_adr1"), Text(frm, TODOKE, "txtTodoke_kokyaku_adr2")})
             ' Leaving a full zip fills an empty address too.
-            Ctl(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr1").Text = ""
-            Ctl(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr2").Text = ""
+            Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr1").Text = ""
+            Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr2").Text = ""
             Type(frm, "5300001", TODOKE, "txtTodoke_kokyaku_zip")
             Assert.Equal("大阪府大阪市北区", Text(frm, TODOKE, "txtTodoke_kokyaku_adr1"))
 
-            Ctl(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr1").Text = "東京都千代田区"
-            Ctl(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr2").Text = "千代田1-1"
+            Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr1").Text = "東京都千代田区"
+            Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr2").Text = "千代田1-1"
             Pick(frm, TODOKE, "btnAdrToZip")
             Assert.Equal("100-0001", Text(frm, TODOKE, "txtTodoke_kokyaku_zip"))
         End Using
@@ -240,8 +229,8 @@ Public Class M30LookupTests
     <Fact>
     Public Sub Editor4AddressSearchFillsTheChosenAddress()
         TestDb.Reset()
-        Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
-            Ctl(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr1").Text = "千代田"
+        Using frm = Open(Of Frm420107M30P01V01_4)(STANDARD_4)
+            Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr1").Text = "千代田"
             Assert.StartsWith("住所検索:住所|千代田|", Pick(frm, TODOKE, "btnTodoke_kokyaku_adr").Single())
             AssertRecipient(frm, "", "100-0001", "東京都千代田区")
             Assert.Equal("千代田", Text(frm, TODOKE, "txtTodoke_kokyaku_adr2"))
@@ -266,13 +255,13 @@ Public Class M30LookupTests
         TestDb.Execute("INSERT INTO T021SortNo (PslNum, JISCD, DlvOBsCod, OfficeName, SrtNumTmnNum, SrtNumDlvStoNum, SrtNumDlvStoSrt)" &
                        " VALUES ('1000005', '13101', '001', '丸の内郵便局', '12', '34', '56')")
         Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
-            Ctl(Of CheckBox)(frm, TODOKE, "chkTodoke_kyokudome_kbn").Checked = True
-            Ctl(Of Control)(frm, TODOKE, "txtTodoke_kyokudome_zip").Text = "丸の内"
+            Find(Of CheckBox)(frm, TODOKE, "chkTodoke_kyokudome_kbn").Checked = True
+            Find(Of Control)(frm, TODOKE, "txtTodoke_kyokudome_zip").Text = "丸の内"
             Assert.StartsWith("郵便局検索:局名・住所|丸の内|", Pick(frm, TODOKE, "btnSearch").Single())
             Assert.Equal({"丸の内郵便局", "(東京都千代田区丸の内2-7-2)", "12-34-56", "丸の内郵便局"},
                          {"txtTodoke_kyokudome_zip", "lblTodoke_kyokudome", "lblShiwake_no_barcode", "lblHaitatsuten_nm"}.Select(Function(name) Text(frm, TODOKE, name)).ToArray())
             ' A typed office name or postal number is looked up when the field is left.
-            Dim recipient = Ctl(Of ucl420107M30P01V01_Value_04)(frm, TODOKE)
+            Dim recipient = Find(Of ucl420107M30P01V01_Value_04)(frm, TODOKE)
             recipient.ClearkyokudomeData()
             Type(frm, "530-0001", TODOKE, "txtTodoke_kyokudome_zip")
             Assert.Equal({"5300001", "大阪府大阪市北区梅田1-1"}, {recipient.todoke_kyokudome_zip, recipient.todoke_kyokudome_adr})
@@ -297,12 +286,12 @@ Public Class M30LookupTests
         TestDb.Execute("INSERT INTO T021Airport (AirPrtCod, AirPrtNme, AirPrtPslNum, AirPrtLggAcePleNme, sort_no) VALUES ('HND', '羽田空港', '1440041', '国内線カウンター', 1)")
         TestDb.Execute("INSERT INTO T021PostalCodeList (PslNum, AllPfcNme, D20CtyDivWadTwnVlgNme, LclAdrNme, D62AzaChoumeNme) VALUES ('1440041', '東京都', '大田区', '羽田空港', '')")
         Using frm = Open(Of Frm420107M30P01V01_3)("空港")
-            Dim airport As DropDown = Ctl(Of DropDown)(frm, "Ucl420107M30P01V01_Value_131", "cmbKuko_delvrydaynumutlmapIds")
+            Dim airport As DropDown = Find(Of DropDown)(frm, "Ucl420107M30P01V01_Value_131", "cmbKuko_delvrydaynumutlmapIds")
             Assert.Equal("羽田空港", airport.GetItemText(airport.Items(1)))
             airport.SelectedIndex = 1
             AssertRecipient(frm, "", "144-0041", "東京都大田区羽田空港　国内線カウンター")
             ' The size list of a normal parcel (a blank choice first).
-            Dim sizes As ComboBox = Ctl(Of ComboBox)(frm, "Ucl420107M30P01V01_Value_07_021", "cmbSize_kbn")
+            Dim sizes As ComboBox = Find(Of ComboBox)(frm, "Ucl420107M30P01V01_Value_07_021", "cmbSize_kbn")
             Assert.Equal({"", "060", "080", "100", "120", "140", "160", "170"}, sizes.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("VALUE"))).ToArray())
         End Using
     End Sub
@@ -312,7 +301,7 @@ Public Class M30LookupTests
         TestDb.Reset()
         TestDb.Execute("UPDATE T070SysControl SET field16 = '1'")
         Using frm = Open(Of Frm420107M30P01V01_5)("明細")
-            Dim grid As FlexGridEx = Ctl(Of FlexGridEx)(frm, "Ucl420107M30P01V01_Value_171", "frgGrid")
+            Dim grid As FlexGridEx = Find(Of FlexGridEx)(frm, "Ucl420107M30P01V01_Value_171", "frgGrid")
             Dim rows As DataTable = DirectCast(grid.DataSource, DataTable)
             rows.Rows.Add(rows.NewRow())
             grid(1, "shohin_cd") = "Z99"
@@ -320,7 +309,7 @@ Public Class M30LookupTests
             grid(1, "shohin_suryo") = 4
             Dim col As Integer = Enumerable.Range(0, grid.Cols.Count).First(Function(c) grid.Cols(c).Name = "shohin_cd")
             ' The user has typed the number into the cell and leaves it.
-            Dim seen = Answered(frm, Sub() GetType(C1.Win.C1FlexGrid.C1FlexGrid).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Dim seen = Answered(Sub() GetType(C1.Win.C1FlexGrid.C1FlexGrid).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                                     Invoke(grid, {New DataGridViewCellEventArgs(col - 1, 1 - grid.Rows.Fixed)}))
             Assert.StartsWith("商品マスタ登録:", seen.Last())
             Assert.Equal("Z99", grid(1, "shohin_cd"))
@@ -336,9 +325,9 @@ Public Class M30LookupTests
         TestDb.Execute("INSERT INTO T070MemberTuisekiNoWaku VALUES ('0000000001', '001', '2', '105', 5)")
         For Each sokin As String In {"0", "1"}
             TestDb.Execute("UPDATE T070PodStg SET daibiki_sokin_kbn = :p0", sokin)
-            Using frm = Open(Of Frm420107M30P01V01_4)(EDITOR_4)
-                Ctl(Of RadioButton)(frm, "Ucl420107M30P01V01_Value_02_031", "rdoYubin_sbt9").Checked = True
-                Assert.Equal(sokin = "1", Ctl(Of Control)(frm, "Ucl420107M30P01V01_Value_08_021", "CmbAddService").Enabled)
+            Using frm = Open(Of Frm420107M30P01V01_4)(STANDARD_4)
+                Find(Of RadioButton)(frm, "Ucl420107M30P01V01_Value_02_031", "rdoYubin_sbt9").Checked = True
+                Assert.Equal(sokin = "1", Find(Of Control)(frm, "Ucl420107M30P01V01_Value_08_021", "CmbAddService").Enabled)
             End Using
         Next
     End Sub

@@ -6,34 +6,24 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 ''' Part 002 (入力テンプレート): the menu, and the editors 4 (詳細 郵便) and 6 (出荷先発行 郵便) driven
 ''' as a user does. The schema seeds one standard template per editor (tpl_id 1 for "04", 2 for "06").
 ''' </summary>
-<Collection("UI")>
 Partial Public Class M30Tests
 
     Private Const STANDARD_4 As String = "標準テンプレート（詳細 郵便）"
 
-    ''' <summary>The control at the path of control names below root.</summary>
-    Private Shared Function Ctl(Of T As Control)(root As Control, ParamArray names() As String) As T
-        Dim c As Control = root
-        For Each name As String In names
-            c = c.Controls.Find(name, True).First()
-        Next
-        Return DirectCast(c, T)
-    End Function
-
     Private Shared Sub Click(frm As Form, name As String)
-        Ctl(Of Button)(frm, name).PerformClick()
+        Find(Of Button)(frm, name).PerformClick()
     End Sub
 
     ''' <summary>Types into the template box as a user does (Mono's combo keeps its edit box to itself).</summary>
     Private Shared Sub TypeName(frm As Form, name As String)
-        Dim cmb As DropDown = Ctl(Of DropDown)(frm, "cmbTemplate")
+        Dim cmb As DropDown = Find(Of DropDown)(frm, "cmbTemplate")
         Dim edit = GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         DirectCast(edit.GetValue(cmb), Control).Text = name
     End Sub
 
     ''' <summary>Chooses the template of that name in the list (the editor loads it).</summary>
     Private Shared Sub Choose(frm As Form, name As String)
-        Dim cmb As DropDown = Ctl(Of DropDown)(frm, "cmbTemplate")
+        Dim cmb As DropDown = Find(Of DropDown)(frm, "cmbTemplate")
         cmb.SelectedIndex = cmb.FindStringExact(name)
     End Sub
 
@@ -41,11 +31,11 @@ Partial Public Class M30Tests
     Private Shared Sub CreateOn4(frm As Form, name As String)
         TypeName(frm, name)
         Click(frm, "btnNewTemplate")
-        Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_021", "txtOkyakusama_kanri_no").Text = "K-001"
-        Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ1"
-        Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_161", "lblFree_biko01").IsTemplateEnable = True
-        Ctl(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
-        Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_161", "btnFree_biko01").PerformClick()
+        Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_021", "txtOkyakusama_kanri_no").Text = "K-001"
+        Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ1"
+        Find(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_161", "lblFree_biko01").IsTemplateEnable = True
+        Find(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
+        Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_161", "btnFree_biko01").PerformClick()
         Click(frm, "btnSubmit")
     End Sub
 
@@ -59,9 +49,9 @@ Partial Public Class M30Tests
         TestDb.Reset()
         Using frm As New MainForm()
             frm.Show()
-            Assert.False(Ctl(Of FunctionButton)(frm, "FunctionButton5").Visible)
-            Assert.False(Ctl(Of FunctionButton)(frm, "FunctionButton7").Visible)
-            Assert.True(Ctl(Of FunctionButton)(frm, "FunctionButton4").Visible)
+            Assert.False(Find(Of FunctionButton)(frm, "FunctionButton5").Visible)
+            Assert.False(Find(Of FunctionButton)(frm, "FunctionButton7").Visible)
+            Assert.True(Find(Of FunctionButton)(frm, "FunctionButton4").Visible)
         End Using
         TestDb.Execute("INSERT INTO T070MemberHndlngPlcLnkageDic (com_member_id, com_pc_id, login_user_id, saki_com_member_id, saki_com_pc_id, saki_login_user_id)" &
                        " VALUES ('0000000001', '001', 'user01', '0000000002', '001', 'user02')")
@@ -69,9 +59,9 @@ Partial Public Class M30Tests
                        " VALUES ('0000000001', '001', 'user01', '01', '001', '本店')")
         Using frm As New MainForm()
             frm.Show()
-            Assert.True(Ctl(Of FunctionButton)(frm, "FunctionButton5").Visible)
-            Assert.True(Ctl(Of FunctionButton)(frm, "FunctionButton7").Visible)
-            Assert.False(Ctl(Of FunctionButton)(frm, "FunctionButton6").Visible)
+            Assert.True(Find(Of FunctionButton)(frm, "FunctionButton5").Visible)
+            Assert.True(Find(Of FunctionButton)(frm, "FunctionButton7").Visible)
+            Assert.False(Find(Of FunctionButton)(frm, "FunctionButton6").Visible)
         End Using
     End Sub
 
@@ -81,7 +71,6 @@ Partial Public Class M30Tests
         Dim frm As New MainForm()
         frm.Show()
         Using answerer As New DialogAnswerer()
-            answerer.Keep(frm)
             Click(frm, "FunctionButton4")
             Assert.Equal("発送予定データテンプレート（郵便）", answerer.Seen.Single().Split(":"c)(0))
         End Using
@@ -95,7 +84,6 @@ Partial Public Class M30Tests
         Using frm As New Frm420107M30P01V01_4()
             frm.Show()
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 Click(frm, "btnNewTemplate")
                 TypeName(frm, STANDARD_4)
                 Click(frm, "btnNewTemplate")
@@ -104,8 +92,8 @@ Partial Public Class M30Tests
                 Assert.Contains("同じデータが既に登録されています。", answerer.Seen(1))
             End Using
             ' Still choosing a template: nothing can be saved.
-            Assert.True(Ctl(Of DropDown)(frm, "cmbTemplate").Enabled)
-            Assert.False(Ctl(Of FunctionButton)(frm, "btnSubmit").Enabled)
+            Assert.True(Find(Of DropDown)(frm, "cmbTemplate").Enabled)
+            Assert.False(Find(Of FunctionButton)(frm, "btnSubmit").Enabled)
         End Using
     End Sub
 
@@ -115,14 +103,13 @@ Partial Public Class M30Tests
         Using frm As New Frm420107M30P01V01_4()
             frm.Show()
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 CreateOn4(frm, "テスト郵便")
                 Assert.Contains("入力テンプレートデータを登録します。よろしいですか？", answerer.Seen(0))
                 Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen(1))
             End Using
             ' After the save the editor is back at the template choice, the new one listed.
-            Assert.Equal(-1, Ctl(Of DropDown)(frm, "cmbTemplate").SelectedIndex)
-            Assert.NotEqual(-1, Ctl(Of DropDown)(frm, "cmbTemplate").FindStringExact("テスト郵便"))
+            Assert.Equal(-1, Find(Of DropDown)(frm, "cmbTemplate").SelectedIndex)
+            Assert.NotEqual(-1, Find(Of DropDown)(frm, "cmbTemplate").FindStringExact("テスト郵便"))
         End Using
         Dim head As DataRow = TemplateRows("T070DTplpcPlnTrxHer_1", "テスト郵便").Rows.Cast(Of DataRow).Single()
         Assert.Equal("04", head("entry_type"))
@@ -140,7 +127,6 @@ Partial Public Class M30Tests
         Using frm As New Frm420107M30P01V01_4()
             frm.Show()
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 CreateOn4(frm, "フラグ")
             End Using
         End Using
@@ -153,10 +139,10 @@ Partial Public Class M30Tests
         Using frm As New Frm420107M30P01V01_4()
             frm.Show()
             Choose(frm, "フラグ")
-            Assert.True(Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_161", "lblFree_biko01").IsTemplateEnable)
-            Assert.False(Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_161", "lblFree_biko02").IsTemplateEnable)
-            Assert.Equal(ToggleState.Off, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_161", "btnFree_biko01").ToggleState)
-            Assert.Equal(ToggleState.On, Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_161", "btnFree_biko02").ToggleState)
+            Assert.True(Find(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_161", "lblFree_biko01").IsTemplateEnable)
+            Assert.False(Find(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_161", "lblFree_biko02").IsTemplateEnable)
+            Assert.Equal(ToggleState.Off, Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_161", "btnFree_biko01").ToggleState)
+            Assert.Equal(ToggleState.On, Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_161", "btnFree_biko02").ToggleState)
         End Using
     End Sub
 
@@ -166,19 +152,17 @@ Partial Public Class M30Tests
         Using frm As New Frm420107M30P01V01_4()
             frm.Show()
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 CreateOn4(frm, "更新用")
             End Using
         End Using
         Using frm As New Frm420107M30P01V01_4()
             frm.Show()
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 Choose(frm, "更新用")
-                Dim memo As EditText = Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01")
+                Dim memo As EditText = Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01")
                 Assert.Equal("メモ1", memo.Text)
-                Assert.Equal("K-001", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_021", "txtOkyakusama_kanri_no").Text)
-                Assert.False(Ctl(Of DropDown)(frm, "cmbTemplate").Enabled)
+                Assert.Equal("K-001", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_021", "txtOkyakusama_kanri_no").Text)
+                Assert.False(Find(Of DropDown)(frm, "cmbTemplate").Enabled)
                 memo.Text = "メモ2"
                 Click(frm, "btnSubmit")
                 Assert.Contains("入力テンプレートデータを更新します。よろしいですか？", answerer.Seen(0))
@@ -196,18 +180,17 @@ Partial Public Class M30Tests
         Using frm As New Frm420107M30P01V01_4()
             frm.Show()
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 Choose(frm, STANDARD_4)
-                Assert.False(Ctl(Of FunctionButton)(frm, "btnDelete").Enabled)
+                Assert.False(Find(Of FunctionButton)(frm, "btnDelete").Enabled)
                 Click(frm, "btnClear")
 
                 CreateOn4(frm, "削除用")
                 Choose(frm, "削除用")
-                Assert.True(Ctl(Of FunctionButton)(frm, "btnDelete").Enabled)
+                Assert.True(Find(Of FunctionButton)(frm, "btnDelete").Enabled)
                 Click(frm, "btnDelete")
                 Assert.Contains("入力テンプレートデータを削除します。よろしいですか？", answerer.Seen(2))
             End Using
-            Assert.Equal(-1, Ctl(Of DropDown)(frm, "cmbTemplate").FindStringExact("削除用"))
+            Assert.Equal(-1, Find(Of DropDown)(frm, "cmbTemplate").FindStringExact("削除用"))
         End Using
         For Each table As String In {"T070DTplpcPlnTrxHer_1", "T070DTplpcPlnTrxHer_2", "T070DTplpcPlnTrxHer_3",
                                      "T070TplDpcPlnTrxCnf_1", "T070TplDpcPlnTrxCnf_2", "T070TplDpcPlnTrxBDw"}
@@ -223,13 +206,12 @@ Partial Public Class M30Tests
         Using frm As New Frm420107M30P01V01_4()
             frm.Show()
             Using answerer As New DialogAnswerer(DialogResult.Cancel)
-                answerer.Keep(frm)
                 CreateOn4(frm, "取消")
                 Assert.Single(answerer.Seen)
             End Using
             ' The input stays for another try.
-            Assert.Equal("メモ1", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
-            Assert.True(Ctl(Of FunctionButton)(frm, "btnSubmit").Enabled)
+            Assert.Equal("メモ1", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
+            Assert.True(Find(Of FunctionButton)(frm, "btnSubmit").Enabled)
         End Using
         Assert.Equal(0, TestDb.Query("SELECT * FROM T070DTplpcPlnTrxHer_1 WHERE tpl_nm = :p0", "取消").Rows.Count)
     End Sub
@@ -242,11 +224,10 @@ Partial Public Class M30Tests
         Using frm As New Frm420107M30P01V01_4()
             frm.Show()
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 CreateOn4(frm, "失敗")
                 Assert.Contains("入力テンプレートデータの登録に失敗しました。", answerer.Seen(1))
             End Using
-            Assert.True(Ctl(Of FunctionButton)(frm, "btnSubmit").Enabled)
+            Assert.True(Find(Of FunctionButton)(frm, "btnSubmit").Enabled)
         End Using
         For Each table As String In {"T070DTplpcPlnTrxHer_1", "T070DTplpcPlnTrxHer_2", "T070DTplpcPlnTrxHer_3", "T070TplDpcPlnTrxBDw", "T070TplDpcPlnTrxCnf_1"}
             Assert.Equal(0, TestDb.Query("SELECT * FROM " & table & " WHERE tpl_id = 3").Rows.Count)
@@ -259,17 +240,17 @@ Partial Public Class M30Tests
         Dim frm As New Frm420107M30P01V01_4()
         frm.Show()
         Choose(frm, STANDARD_4)
-        Dim label As TemplateLabelEx = Ctl(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_161", "lblFree_biko01")
-        Dim keep As ToggleButton = Ctl(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_161", "btnFree_biko01")
+        Dim label As TemplateLabelEx = Find(Of TemplateLabelEx)(frm, "Ucl420107M30P01V01_Value_161", "lblFree_biko01")
+        Dim keep As ToggleButton = Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_161", "btnFree_biko01")
         label.IsTemplateEnable = True
         Click(frm, "btnClear")
         ' やり直し resets the template flags (label not shown, not kept) and the template choice.
         Assert.False(label.IsTemplateEnable)
         Assert.Equal(ToggleState.Off, keep.ToggleState)
-        Assert.Equal(0, Ctl(Of TabControl)(frm, "TabControlEx1").SelectedIndex)
-        Assert.Equal(-1, Ctl(Of DropDown)(frm, "cmbTemplate").SelectedIndex)
-        Assert.True(Ctl(Of DropDown)(frm, "cmbTemplate").Enabled)
-        Assert.False(Ctl(Of FunctionButton)(frm, "btnSubmit").Enabled)
+        Assert.Equal(0, Find(Of TabControl)(frm, "TabControlEx1").SelectedIndex)
+        Assert.Equal(-1, Find(Of DropDown)(frm, "cmbTemplate").SelectedIndex)
+        Assert.True(Find(Of DropDown)(frm, "cmbTemplate").Enabled)
+        Assert.False(Find(Of FunctionButton)(frm, "btnSubmit").Enabled)
         Click(frm, "btnCancel")
         Assert.True(frm.IsDisposed)
     End Sub
@@ -280,18 +261,17 @@ Partial Public Class M30Tests
         Using frm As New Frm420107M30P01V01_6()
             frm.Show()
             Using answerer As New DialogAnswerer()
-                answerer.Keep(frm)
                 Choose(frm, "標準テンプレート（出荷先発行 郵便）")
-                Assert.False(Ctl(Of FunctionButton)(frm, "btnDelete").Enabled)
+                Assert.False(Find(Of FunctionButton)(frm, "btnDelete").Enabled)
                 Click(frm, "btnClear")
                 TypeName(frm, "出荷先")
                 Click(frm, "btnNewTemplate")
-                Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ6"
+                Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ6"
                 Click(frm, "btnSubmit")
                 Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen(1))
                 Choose(frm, "出荷先")
-                Assert.Equal("メモ6", Ctl(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
-                Assert.True(Ctl(Of FunctionButton)(frm, "btnDelete").Enabled)
+                Assert.Equal("メモ6", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
+                Assert.True(Find(Of FunctionButton)(frm, "btnDelete").Enabled)
             End Using
         End Using
         Assert.Equal("06", TemplateRows("T070DTplpcPlnTrxHer_1", "出荷先").Rows(0)("entry_type"))

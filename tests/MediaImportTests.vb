@@ -3,7 +3,6 @@ Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.C07P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
-<Collection("UI")>
 Public Class MediaImportTests
 
     Private Const TAB As String = vbTab
@@ -46,11 +45,10 @@ Public Class MediaImportTests
     ''' <summary>Opens FrmUSB, picks the medium's folder as the drive and presses OK; the messages shown.</summary>
     Private Shared Function RunOk(dir As String) As List(Of String)
         Using frm As New FrmUSB(), answerer As New DialogAnswerer()
-            answerer.Keep(frm)
             frm.Show()
-            Dim cmbUSB = DirectCast(frm.Controls.Find("cmbUSB", True).Single(), DropDown)
+            Dim cmbUSB = Find(Of DropDown)(frm, "cmbUSB")
             cmbUSB.SelectedIndex = cmbUSB.Items.Add(dir)
-            DirectCast(frm.Controls.Find("btnOK", True).Single(), FunctionButton).PerformClick()
+            Find(Of FunctionButton)(frm, "btnOK").PerformClick()
             Assert.True(frm.IsDisposed)
             Return answerer.Seen
         End Using
@@ -119,7 +117,7 @@ Public Class MediaImportTests
         TestDb.Reset()
         Using frm As New FrmUSB()
             frm.Show()
-            DirectCast(frm.Controls.Find("btnConcel", True).Single(), FunctionButton).PerformClick()
+            Find(Of FunctionButton)(frm, "btnConcel").PerformClick()
             Assert.True(frm.IsDisposed)
         End Using
     End Sub

@@ -11,7 +11,6 @@ Imports jp.pelrora.LabelPrintClient.ゆうプリRリカバリーツール
 ' Application.ExecutablePath, to the name the tool is run under. Its settings, backups and trace
 ' log lie in its folder (My.Application.Info.DirectoryPath): tests/xunit.runner.json turns shadow
 ' copying off so that this folder is bin/.
-<Collection("UI")>
 Public Class RecoveryTests
     Implements IDisposable
 
@@ -46,11 +45,10 @@ Public Class RecoveryTests
     End Sub
 
     ''' <summary>Opens the tool as run under exeName, clicks the button and answers the boxes; returns them.</summary>
-    Private Shared Function Run(exeName As String, button As String, ParamArray answers As DialogResult()) As List(Of String)
+    Private Shared Function Run(exeName As String, button As String, ParamArray answers As Object()) As List(Of String)
         _exePath = Path.Combine(Bin, exeName)
         Dim frm As New MainForm()
         Using answerer As New DialogAnswerer(answers)
-            answerer.Keep(frm)
             frm.Show()
             GetType(MainForm).GetMethod(button, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm, EventArgs.Empty})
             ' キャンセル closes the tool; after 実行 it stays open.
@@ -60,7 +58,7 @@ Public Class RecoveryTests
         End Using
     End Function
 
-    Private Shared Function Recover(ParamArray answers As DialogResult()) As List(Of String)
+    Private Shared Function Recover(ParamArray answers As Object()) As List(Of String)
         Return Run("ゆうプリRリカバリーツール_32bit.exe", "BtnOK_Click", answers)
     End Function
 

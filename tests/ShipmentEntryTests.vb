@@ -10,12 +10,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 ''' enclosed-items grid, and the label-instruction screen (part 014) it opens for the shipments it
 ''' registered. The groups are those of M12Tests: G1 (customers C1, C2), G2 (C3).
 ''' </summary>
-<Collection("UI")>
 Public Class ShipmentEntryTests
-
-    Private Shared Function Find(Of T As Control)(frm As Control, name As String) As T
-        Return DirectCast(frm.Controls.Find(name, True).Single(), T)
-    End Function
 
     Private Shared Function Items(frm As Control) As FlexGridEx
         Return Find(Of FlexGridEx)(frm, "frgGrid")
@@ -52,7 +47,6 @@ Public Class ShipmentEntryTests
     ''' <summary>The list 006 with the groups of the given rows ticked.</summary>
     Private Shared Function OpenList(answerer As DialogAnswerer, ParamArray ticked As Integer()) As Frm420107M12P01V01
         Dim list As New Frm420107M12P01V01()
-        answerer.Keep(list)
         list.Show()
         For Each row In ticked
             Find(Of FlexGridEx)(list, "frgGrid")(row, "選択") = True
@@ -162,7 +156,6 @@ Public Class ShipmentEntryTests
     Public Sub LabelInstructionScreenWritesTheCheckedFieldsToTheRegisteredShipments()
         M12Tests.Seed()
         Using answerer As New DialogAnswerer(), frm As MainForm = OpenEntry("G1", "01")
-            answerer.Keep(frm)
             Find(Of FunctionButton)(frm, "btnSubmit").PerformClick()
             answerer.Add(New Action(Of Form)(
                 Sub(label)

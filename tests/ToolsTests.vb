@@ -6,7 +6,6 @@ Imports jp.pelrora.LabelPrintClient.DeleteTool
 ' program opens it; after a delete in Access mode it starts bin/RTBTOOL.exe (the working folder).
 ' RTBTOOL (part 013) and the delete tool's start Ends, so they run as their own process from a
 ' temporary install folder (see InstallFolder).
-<Collection("UI")>
 Public Class ToolsTests
     Implements IDisposable
 
@@ -58,7 +57,6 @@ Public Class ToolsTests
     Private Shared Function RunDelete(days As String, ParamArray untick As String()) As List(Of String)
         Using frm As New MainForm()
             Dim answerer As New DialogAnswerer()
-            answerer.Keep(frm)
             frm.Show()
             frm.Controls("txtDays").Text = days
             For Each name In untick

@@ -2,17 +2,12 @@ Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.M26P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
-<Collection("UI")>
 Public Class TrackingNumberListTests
 
     Private Const INSERT_RANGE As String =
         "INSERT INTO T070TsuisekiNo (com_member_id, com_pc_id, tsuisekinoshikibetsucd, kamotsushohincD, tsuisekino_sbt," &
         " tsuisekinofrom, tsuisekinoto, tsuiseki_no_now, loop_kbn, conp_ymd, canter_delete_flg)" &
         " VALUES ('0000000001', '001', :p0, :p1, '1', :p2, :p3, :p4, '0', :p5, '0')"
-
-    Private Shared Function Find(Of T As Control)(frm As Form, name As String) As T
-        Return DirectCast(frm.Controls.Find(name, True).Single(), T)
-    End Function
 
     <Fact>
     Public Sub ListShowsRangesWithTheCountLeftAndDropsUsedUpOnes()

@@ -2,48 +2,43 @@ Imports System.Windows.Forms
 
 ''' <summary>
 ''' Answers the modal message boxes and dialogs a job opens while a test drives it: every tick it
-''' closes the newest open form that is not one of the forms the test holds, with the next answer.
-''' An answer may instead be an Action(Of Form): it is run on that dialog (posted to its message
-''' loop, so it may fill the dialog and press its buttons, and the dialogs this opens take the next
-''' answers), and the dialog is left for the action to close.
+''' closes the newest open modal form with the next answer (OK when none is left). An answer may
+''' instead be a Sub taking the form: it is run on that dialog (posted to its message loop, so it
+''' may fill the dialog and press its buttons, and the dialogs this opens take the next answers),
+''' and the dialog is left for it to close.
 ''' </summary>
 Public Class DialogAnswerer
     Implements IDisposable
 
     Private ReadOnly _timer As New Timer With {.Interval = 50}
     Private ReadOnly _answers As New Queue(Of Object)
-    Private ReadOnly _keep As New List(Of Form)
+    Private ReadOnly _worked As New List(Of Form)
     Public ReadOnly Property Seen As New List(Of String)
 
-    Public Sub New(ParamArray answers As DialogResult())
-        Add(answers.Cast(Of Object)().ToArray())
+    Public Sub New(ParamArray answers As Object())
+        Add(answers)
         AddHandler _timer.Tick, AddressOf Answer
         _timer.Start()
     End Sub
 
-    ''' <summary>Queues further answers: DialogResult values or Action(Of Form) steps.</summary>
+    ''' <summary>Queues further answers: DialogResult values or Subs taking the dialog.</summary>
     Public Sub Add(ParamArray answers As Object())
         For Each a In answers
             _answers.Enqueue(a)
         Next
     End Sub
 
-    Public Sub Keep(frm As Form)
-        _keep.Add(frm)
-    End Sub
-
     Private Sub Answer(sender As Object, e As EventArgs)
         For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
             Dim frm As Form = Application.OpenForms(i)
-            If _keep.Contains(frm) OrElse Not frm.Modal Then Continue For
+            If _worked.Contains(frm) OrElse Not frm.Modal Then Continue For
             Seen.Add(frm.Text & ":" & String.Join("|", TextsOf(frm)))
             Dim answer As Object = If(_answers.Count > 0, _answers.Dequeue(), DialogResult.OK)
-            If TypeOf answer Is Action(Of Form) Then
-                _keep.Add(frm)
-                Dim act As Action(Of Form) = DirectCast(answer, Action(Of Form))
+            If TypeOf answer Is [Delegate] Then
+                _worked.Add(frm)
                 frm.BeginInvoke(Sub()
                                     Try
-                                        act(frm)
+                                        DirectCast(answer, [Delegate]).DynamicInvoke(frm)
                                     Catch ex As Exception
                                         ' Seen tells the test; the dialog is closed so the job can go on.
                                         Seen.Add("Exception: " & ex.ToString())
