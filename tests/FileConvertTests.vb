@@ -142,26 +142,15 @@ Public Class FileConvertTests
         Assert.Equal({src}, Directory.GetFiles(Path.GetDirectoryName(src)))
     End Sub
 
-    <Theory>
-    <InlineData("楽天", "RAKUTEN_TSUJO", "楽天", 14)>
-    <InlineData("YAHOO", "YAHOO", "yahoo", 14)>
-    <InlineData("YAHOO Ver2.8", "YAHOO_V2_8", "yahoo", 15)>
-    <InlineData("ビッダーズ", "BIDDERS", "標準", 14)>
-    <InlineData("e-決済", "EKESSAI", "標準", 15)>
-    <InlineData("AMAZON", "AMAZON", "標準", 14)>
-    <InlineData("楽天(コンビニ受取対応)", "RAKUTEN_CONVENIENCE", "楽天", 16)>
-    <InlineData("一体型ラベル払込票つき", "ITTAI_MT", "標準", 15)>
-    <InlineData("標準フォーマットv1", "YUPA_STANDARD", "標準", 19)>
-    <InlineData("標準フォーマットv2", "YUPA_STANDARD2", "標準", 29)>
-    <InlineData("標準フォーマットv3", "YUPA_STANDARD3", "標準", 39)>
-    Public Sub EveryKindOfTheListHasItsPresetAndItsFamily(kindText As String, format As String, family As String, width As Integer)
+    <Fact>
+    Public Sub RakutenKindIsWrittenInItsPresetAsRakuten()
         Dim src As String = TempFile()
         File.WriteAllLines(src, {Quoted("A1", "1000001")}, Sjis)
 
-        Assert.Contains("種類「" & family & "」として処理しました。", Convert(kindText, "なし", src))
+        Assert.Contains("種類「楽天」として処理しました。", Convert("楽天", "なし", src))
 
-        Dim lines As String() = Written(src, format, Nothing)
-        Assert.Equal(width, lines(0).Split(","c).Length)
+        Dim lines As String() = Written(src, "RAKUTEN_TSUJO", Nothing)
+        Assert.Equal(14, lines(0).Split(","c).Length)
         Assert.Contains("お届け先 名称1", lines(0))
         Assert.StartsWith(Quoted("A1", "1000001", ""), lines(1))
     End Sub

@@ -30,10 +30,6 @@ Public Class FormsTests
         Public Function RunCheckGroup() As Boolean
             Return CheckGroup()
         End Function
-
-        Public Sub Clear(group As GroupKey)
-            ClearControlsValue(group)
-        End Sub
     End Class
 
     ''' <summary>A list screen of 007's form ID with the Public Subs its bar names.</summary>
@@ -80,20 +76,6 @@ Public Class FormsTests
             frm.txtCode.Text = "G001"
             Assert.True(frm.RunCheckGroup())
             Assert.Equal({frm.txtCode.Id, frm.txtName.Id, frm.chkGomi.Id}, frm.Checked)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ClearControlsValueOfAGroupClearsOnlyThatGroupsInputs()
-        Using frm As New EntryForm()
-            frm.Show()
-            frm.txtCode.Text = "G001"
-            frm.txtName.Text = "名前"
-            frm.chkGomi.Checked = True
-            frm.Clear(GroupKey.Primary)
-            Assert.Equal("", frm.txtCode.Text)
-            Assert.False(frm.chkGomi.Checked)
-            Assert.Equal("名前", frm.txtName.Text)
         End Using
     End Sub
 

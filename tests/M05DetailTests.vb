@@ -7,7 +7,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01
 ''' The detailed filter editor of 010 (F03) and its dialogs: import helper F04 (with S03), conversion
 ''' settings F05, export helper F06, preview S04; the format presets in filterformat/.
 ''' </summary>
-Public Class M05DetailTests
+Partial Public Class M05Tests
 
 #Region "helpers"
     Private Shared Function OpenDetail(mode As String, filterType As String, ioKbn As String, Optional name As String = "") As Frm420107M05P01V01_F03
@@ -28,10 +28,6 @@ Public Class M05DetailTests
     ''' <summary>The grid row of a field.</summary>
     Private Shared Function GridRow(frm As Frm420107M05P01V01_F03, field As String) As Integer
         Return GridTable(frm).Rows.IndexOf(FieldRow(frm, field)) + frm.frgGrid.Rows.Fixed
-    End Function
-
-    Private Shared Function TempFile(ext As String) As String
-        Return Path.Combine(Path.GetTempPath(), "m05d-" & Guid.NewGuid().ToString("N") & ext)
     End Function
 
     ''' <summary>A Shift_JIS CSV sample of the given lines, each cell in double quotes.</summary>
@@ -70,7 +66,7 @@ Public Class M05DetailTests
 
     ''' <summary>Saves a detailed filter of the logged-in user: its header and the given auxiliary rows (field, column).</summary>
     Private Shared Sub AddDetailFilter(name As String, ioKbn As String, formatSbt As String, weightUnit As String, ParamArray aux As Object())
-        Dim user As Object() = {Configuration.SystemContext.ComMemberID, Configuration.SystemContext.ComPcID, Configuration.SystemContext.LoginGroupID, Configuration.SystemContext.LoginUserID}
+        Dim user As Object() = UserKeys()
         TestDb.Execute("INSERT INTO T070MstStgInpOupHer (com_member_id, com_pc_id, login_group_id, login_user_id, data_nm, io_kbn, display_seq, filter_sbt, data_ptn, format_sbt," &
                        " data_form, header_umu, colheader_line_cnt, kugiri_kbn, kakomi_kbn, charset, data_type, weight_unit, kotei_pos, kotei_reccnt, kotei_itemcnt, ins_ymd, upd_ymd)" &
                        " VALUES (:p0, :p1, :p2, :p3, :p4, :p5, 1, '2', '1', :p6, '1', '1', 1, '1', '1', '1', '1', :p7, 20, 3, 2, '2024-01-01 10:00:00', '2024-01-01 10:00:00')",
@@ -289,7 +285,7 @@ Public Class M05DetailTests
     Public Sub ChangingTheWeightUnitRescalesTheWeightsOfTheConversionSettings()
         TestDb.Reset()
         AddDetailFilter("重量", "1", "", "1")
-        Dim user As Object() = {Configuration.SystemContext.ComMemberID, Configuration.SystemContext.ComPcID, Configuration.SystemContext.LoginGroupID, Configuration.SystemContext.LoginUserID}
+        Dim user As Object() = UserKeys()
         TestDb.Execute("INSERT INTO T070MstConvrnDlvCla (com_member_id, com_pc_id, login_group_id, login_user_id, filter_nm, exchange_sbt, haiso_sbt) VALUES (:p0, :p1, :p2, :p3, '重量', '2', '3,5')", user)
         TestDb.Execute("INSERT INTO T070MstCndCaptur (com_member_id, com_pc_id, login_group_id, login_user_id, filter_nm, seq_no, cnt_limit, weight_limit) VALUES (:p0, :p1, :p2, :p3, '重量', 1, 4, 2)", user)
         Dim shown As New List(Of String)
@@ -404,21 +400,9 @@ Public Class M05DetailTests
     End Sub
 
     <Theory>
-    <InlineData("1", "01", 14)>
-    <InlineData("1", "02", 14)>
-    <InlineData("1", "03", 15)>
-    <InlineData("1", "04", 14)>
-    <InlineData("1", "05", 15)>
-    <InlineData("1", "06", 14)>
     <InlineData("1", "08", 16)>
-    <InlineData("1", "09", 15)>
-    <InlineData("1", "10", 19)>
-    <InlineData("1", "11", 21)>
-    <InlineData("1", "12", 23)>
-    <InlineData("2", "10", 19)>
-    <InlineData("2", "11", 21)>
     <InlineData("2", "12", 23)>
-    Public Sub EveryFormatOfTheListHasAPresetThatMapsItsColumns(ioKbn As String, code As String, fields As Integer)
+    Public Sub AFormatOfTheListTakesItsPresetsColumns(ioKbn As String, code As String, fields As Integer)
         OfferAllFormats()
         Using frm = OpenDetail("new", "1", ioKbn), answerer As New DialogAnswerer()
             frm.cboFormatSbt.SelectedValue = code

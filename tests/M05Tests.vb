@@ -10,7 +10,6 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01
 ''' </summary>
 Public Class M05Tests
 
-    Private Const HEADER_TABLES As String = "T070MstStgInpOupHer"
     Private Shared ReadOnly DetailTables As String() = {"T070MstStgInpOupBDw", "T070MstStgAuxInpOupBDw", "T070MstConvrnDlvCla", "T070MstConvrnCod", "T070MstCndCaptur"}
 
 #Region "helpers"
@@ -26,7 +25,7 @@ Public Class M05Tests
 
     ''' <summary>Saves a filter of the logged-in user with one row in each detail table.</summary>
     Private Shared Sub AddFilter(name As String, ioKbn As String, Optional formatSbt As String = "")
-        Dim user As Object() = {Configuration.SystemContext.ComMemberID, Configuration.SystemContext.ComPcID, Configuration.SystemContext.LoginGroupID, Configuration.SystemContext.LoginUserID}
+        Dim user As Object() = UserKeys()
         TestDb.Execute("INSERT INTO T070MstStgInpOupHer (com_member_id, com_pc_id, login_group_id, login_user_id, data_nm, io_kbn, display_seq, filter_sbt, data_ptn, format_sbt, data_form, header_umu, colheader_line_cnt, kugiri_kbn, kakomi_kbn, ins_ymd, upd_ymd)" &
                        " VALUES (:p0, :p1, :p2, :p3, :p4, :p5, 1, '1', '1', :p6, '1', '1', 1, '1', '1', '2024-01-01 10:00:00', '2024-01-01 10:00:00')", user.Concat({name, ioKbn, formatSbt}).ToArray())
         TestDb.Execute("INSERT INTO T070MstStgInpOupBDw (com_member_id, com_pc_id, login_group_id, login_user_id, filter_nm, field_nm, io_kbn, item_pos, ins_ymd, upd_ymd)" &
@@ -72,6 +71,11 @@ Public Class M05Tests
         frm.Show()
         Application.DoEvents()
         Return frm
+    End Function
+
+    ''' <summary>The member, PC, group and user of the logged-in user, the first columns of every filter table.</summary>
+    Private Shared Function UserKeys() As Object()
+        Return {Configuration.SystemContext.ComMemberID, Configuration.SystemContext.ComPcID, Configuration.SystemContext.LoginGroupID, Configuration.SystemContext.LoginUserID}
     End Function
 
     Private Shared Function TempFile(ext As String) As String

@@ -62,10 +62,6 @@ Public Class RecoveryTests
         Return Run("ゆうプリRリカバリーツール_32bit.exe", "BtnOK_Click", answers)
     End Function
 
-    Private Sub UseAccess()
-        File.WriteAllText(SettingsFile, _settings.Replace("<SQLType>1</SQLType>", "<SQLType>0</SQLType>"))
-    End Sub
-
     ''' <summary>Runs SQL on an Access file of bin/ through DataAccess, as the tool reaches it.</summary>
     Private Shared Function OnAccess(file As String, stmt As String) As DataTable
         DataAccess.SetProperty(DataAccess.PROVIDER, "Priralor.Connection.SQLiteProvider, Priralor.Connection.SQLite", "test")
@@ -116,34 +112,36 @@ Public Class RecoveryTests
 
     <Fact>
     Public Sub AccessRecoveryKeepsOldCopiesAndRebuildsTheColumnsWithTheirData()
-        UseAccess()
-        OldAccessColumns()
+        TestDb.WithSqlType("0", Sub()
+                                    OldAccessColumns()
 
-        Dim boxes = Recover(DialogResult.OK, DialogResult.OK)
+                                    Dim boxes = Recover(DialogResult.OK, DialogResult.OK)
 
-        Assert.Contains("リカバリーが完了しました。", boxes.Last())
-        Assert.Contains("koshin_login_user_id ", Columns("labelprint_old.accdb", "T070MemberFarPdtDic"))
-        Assert.Contains("koshin_login_user_id", Columns("labelprint.accdb", "T070MemberFarPdtDic"))
-        Assert.DoesNotContain(Columns("labelprint.accdb", "T070DTplpcPlnTrxHer_2"), Function(c) c.EndsWith(" ") OrElse c.EndsWith("_wk"))
-        Assert.Equal("user01", OnAccess("labelprint.accdb", "SELECT koshin_login_user_id FROM T070MemberFarPdtDic").Rows(0)(0))
-        Dim tpl = OnAccess("labelprint.accdb", "SELECT kuko_delvrydaynumpslnum, kuko_delvrydaynumobscod FROM T070DTplpcPlnTrxHer_2 WHERE tpl_id = 99").Rows(0)
-        Assert.Equal({"123456", "12345"}, tpl.ItemArray)
-        Assert.Equal("1", OnAccess("labelprint.accdb", "SELECT acd_status_lbk_xst FROM T070MemberDic").Rows(0)(0))
+                                    Assert.Contains("リカバリーが完了しました。", boxes.Last())
+                                    Assert.Contains("koshin_login_user_id ", Columns("labelprint_old.accdb", "T070MemberFarPdtDic"))
+                                    Assert.Contains("koshin_login_user_id", Columns("labelprint.accdb", "T070MemberFarPdtDic"))
+                                    Assert.DoesNotContain(Columns("labelprint.accdb", "T070DTplpcPlnTrxHer_2"), Function(c) c.EndsWith(" ") OrElse c.EndsWith("_wk"))
+                                    Assert.Equal("user01", OnAccess("labelprint.accdb", "SELECT koshin_login_user_id FROM T070MemberFarPdtDic").Rows(0)(0))
+                                    Dim tpl = OnAccess("labelprint.accdb", "SELECT kuko_delvrydaynumpslnum, kuko_delvrydaynumobscod FROM T070DTplpcPlnTrxHer_2 WHERE tpl_id = 99").Rows(0)
+                                    Assert.Equal({"123456", "12345"}, tpl.ItemArray)
+                                    Assert.Equal("1", OnAccess("labelprint.accdb", "SELECT acd_status_lbk_xst FROM T070MemberDic").Rows(0)(0))
+                                End Sub)
     End Sub
 
     <Fact>
     Public Sub AccessRecoveryOnColumnsAlreadyRebuiltRollsEverythingBack()
         ' The old names are missing, so the copies into the work columns fail and the file's
         ' transaction is rolled back: the data stays as it was.
-        UseAccess()
-        OnAccess("labelprint.accdb", "INSERT INTO T070MemberFarPdtDic (com_member_id, koshin_login_user_id) VALUES ('0000000001', 'user01')")
+        TestDb.WithSqlType("0", Sub()
+                                    OnAccess("labelprint.accdb", "INSERT INTO T070MemberFarPdtDic (com_member_id, koshin_login_user_id) VALUES ('0000000001', 'user01')")
 
-        Dim boxes = Recover(DialogResult.OK, DialogResult.OK)
+                                    Dim boxes = Recover(DialogResult.OK, DialogResult.OK)
 
-        Assert.Contains("リカバリーが中断しました。", boxes.Last())
-        Assert.Equal("user01", OnAccess("labelprint.accdb", "SELECT koshin_login_user_id FROM T070MemberFarPdtDic").Rows(0)(0))
-        Assert.Equal("0", OnAccess("labelprint.accdb", "SELECT acd_status_lbk_xst FROM T070MemberDic").Rows(0)(0))
-        Assert.DoesNotContain(Columns("labelprint.accdb", "T070MemberFarPdtDic"), Function(c) c.EndsWith("_wk"))
+                                    Assert.Contains("リカバリーが中断しました。", boxes.Last())
+                                    Assert.Equal("user01", OnAccess("labelprint.accdb", "SELECT koshin_login_user_id FROM T070MemberFarPdtDic").Rows(0)(0))
+                                    Assert.Equal("0", OnAccess("labelprint.accdb", "SELECT acd_status_lbk_xst FROM T070MemberDic").Rows(0)(0))
+                                    Assert.DoesNotContain(Columns("labelprint.accdb", "T070MemberFarPdtDic"), Function(c) c.EndsWith("_wk"))
+                                End Sub)
     End Sub
 
     <Fact>

@@ -115,18 +115,18 @@ Public Class ToolsTests
     <Fact>
     Public Sub InAccessModeTheDeleteIsFollowedByRtbtoolCompactingTheDatabase()
         Dim db As String = Path.Combine(TestDb.Folder, "labelprint.accdb")
-        DatabaseTests.WithSqlType("0", Sub()
-                                           SeedSections()
-                                           TestDb.Execute("INSERT INTO T070ImpListBody (imp_no, err_msg) WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 2000) SELECT i, hex(randomblob(300)) FROM n")
-                                           Dim size As Long = New FileInfo(db).Length
+        TestDb.WithSqlType("0", Sub()
+                                    SeedSections()
+                                    TestDb.Execute("INSERT INTO T070ImpListBody (imp_no, err_msg) WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 2000) SELECT i, hex(randomblob(300)) FROM n")
+                                    Dim size As Long = New FileInfo(db).Length
 
-                                           Dim seen = RunDelete("30")
+                                    Dim seen = RunDelete("30")
 
-                                           Assert.Contains("「4」件のデータを削除しました。", seen.Last())
-                                           Assert.True(WaitFor(Function() New FileInfo(db).Length < size / 2 AndAlso Not File.Exists(db & ".tmp")), "the database was not compacted")
-                                           Priralor.Connection.DataAccess.CloseAll()
-                                           Assert.Equal("H_NEW,P_NEW", Shipments())
-                                       End Sub)
+                                    Assert.Contains("「4」件のデータを削除しました。", seen.Last())
+                                    Assert.True(WaitFor(Function() New FileInfo(db).Length < size / 2 AndAlso Not File.Exists(db & ".tmp")), "the database was not compacted")
+                                    Priralor.Connection.DataAccess.CloseAll()
+                                    Assert.Equal("H_NEW,P_NEW", Shipments())
+                                End Sub)
     End Sub
 
     Private Shared Function WaitFor(condition As Func(Of Boolean)) As Boolean

@@ -27,6 +27,20 @@ Public NotInheritable Class TestDb
         End If
     End Sub
 
+    ''' <summary>Runs body with Settings.xml naming another SQLType (on a fresh database), then puts the file back.</summary>
+    Public Shared Sub WithSqlType(ByVal sqlType As String, ByVal body As Action)
+        Dim settings As String = Path.Combine(Folder, "Configuration", "Settings.xml")
+        Dim original As String = File.ReadAllText(settings)
+        Try
+            File.WriteAllText(settings, original.Replace("<SQLType>1</SQLType>", "<SQLType>" & sqlType & "</SQLType>"))
+            Reset()
+            body()
+        Finally
+            File.WriteAllText(settings, original)
+            Reset()
+        End Try
+    End Sub
+
     Public Shared Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
         Using query As PreparedQuery = Prepare(sql, values)
             Return query.ExecuteNoQuery()
