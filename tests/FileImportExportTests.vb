@@ -39,7 +39,7 @@ Public Class FileImportExportTests
         Return path
     End Function
 
-    Private Shared Function OpenList(answerer As DialogAnswerer) As Frm420107M12P01V01
+    Private Shared Function OpenList() As Frm420107M12P01V01
         Dim frm As New Frm420107M12P01V01()
         frm.Show()
         Application.DoEvents()
@@ -66,7 +66,7 @@ Public Class FileImportExportTests
     Private Shared Function ImportTwoGroups() As List(Of String)
         SaveFilter("グループ取込", "1", TempFile(TWO_GROUPS), 1, 2, 3, 4)
         Dim shown As New List(Of String)
-        Using answerer As New DialogAnswerer(), frm = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm = OpenList()
             answerer.Add(PressOk(shown), DialogResult.OK, DialogResult.OK)
             frm.FileInput()
             shown.AddRange(answerer.Seen)
@@ -90,7 +90,7 @@ Public Class FileImportExportTests
         ImportTwoGroups()
         Dim output As String = TempFile(Nothing)
         SaveFilter("グループ出力", "2", output, 2, 3, 1, 0)
-        Using answerer As New DialogAnswerer(), frm = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm = OpenList()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             grid(1, "選択") = True
             grid(2, "選択") = True
@@ -110,7 +110,7 @@ Public Class FileImportExportTests
         TestDb.Reset()
         SaveFilter("グループ取込", "1", TempFile("コード,名称,顧客" & vbCrLf & "G7,名古屋,L1" & vbCrLf & ",福岡,L3" & vbCrLf), 1, 2, 3)
         Dim shown As New List(Of String)
-        Using answerer As New DialogAnswerer(), frm = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm = OpenList()
             answerer.Add(PressOk(shown), DialogResult.OK)
             frm.FileInput()
             Assert.Contains("3行目のお届け先グループコードは必須入力です。", answerer.Seen(1))

@@ -84,10 +84,10 @@ Public Class FormsTests
         Using frm As New ListForm()
             frm.Show()
             frm.PressKey(Keys.F1)
-            Dim bar = frm.Controls.OfType(Of Panel)().Single().Controls.OfType(Of FunctionButton)().ToList()
-            bar(1).PerformClick()
+            Dim buttons = Bar(frm)
+            buttons(1).PerformClick()
             Assert.Equal({"UpdateDB", "DisplayColumnChange"}, frm.Calls)
-            Assert.Equal({"F1 更新", "F2 表示列変更"}, bar.Select(Function(b) b.Text))
+            Assert.Equal({"F1 更新", "F2 表示列変更"}, buttons.Select(Function(b) b.Text))
 
             ' A disabled button's key runs nothing.
             frm.EnableButton("更新", False)

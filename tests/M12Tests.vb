@@ -27,8 +27,8 @@ Public Class M12Tests
         TestDb.Execute(INSERT_GROUP, "G3", "古い得意先", "L1", "1")
     End Sub
 
-    ''' <summary>Seeds the groups and opens the list; the answerer answers the dialogs it opens.</summary>
-    Private Shared Function OpenList(answerer As DialogAnswerer) As Frm420107M12P01V01
+    ''' <summary>Seeds the groups and opens the list.</summary>
+    Private Shared Function OpenList() As Frm420107M12P01V01
         Seed()
         Dim frm As New Frm420107M12P01V01()
         frm.Show()
@@ -46,7 +46,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub SearchByCodeOrNameInTheLiveListOrTheTrashShowsTheCount()
-        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             Assert.Equal({"G1", "G2"}, Codes(grid))
             Assert.Equal("表示件数：2", Find(Of LabelEx)(frm, "lblRowCnt").Text)
@@ -113,7 +113,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub NewGroupIsRegisteredFromTheEditScreenWithTheCustomersPicked()
-        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
             answerer.Add(NewGroupStep("G5", "名古屋の得意先", "C2"), ChooseCustomer("C2"), DialogResult.OK)
             frm.Insert()
             Assert.StartsWith("お届け先グループデータ編集", answerer.Seen(0))
@@ -126,7 +126,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub NewGroupWithABlankOrUsedCodeIsRefused()
-        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
             answerer.Add(NewGroupStep("", "名前", Nothing), DialogResult.OK, NewGroupStep("G3", "名前", "C1"), ChooseCustomer("C1"), DialogResult.OK)
             frm.Insert()
             Assert.Contains("お届け先グループコードを入力してください。", answerer.Seen(1))
@@ -144,7 +144,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub ModifyPagesThroughTheTickedGroupsAndSavesDeletedAndAddedCustomers()
-        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             grid(1, "選択") = True
             grid(2, "選択") = True
@@ -189,7 +189,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub TourokuRefusesACustomerTwiceInTheGridOrAlreadyInTheGroupOrInItsTrash()
-        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
             ' The same customer twice in a new group.
             answerer.Add(
                 Sub(edit)
@@ -242,7 +242,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub GroupsGoToTheTrashAndAreRestoredOrPurgedThere()
-        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             grid(1, "選択") = True
             grid.Row = 1
@@ -275,7 +275,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub ColumnDisplaySettingAndConditionPanelStateAreKeptForTheForm()
-        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
             answerer.Add(
                 Sub(dialog)
                     Dim list = Find(Of CheckedListBox)(dialog, "lstColumns")
@@ -314,9 +314,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub ClearEmptiesTheSearchConditionsAndTheNextSearchLeavesTheTrash()
-        Seed()
-        Using frm As New Frm420107M12P01V01()
-            frm.Show()
+        Using frm = OpenList()
             Click(Find(Of CheckBoxEx)(frm, "chkGomi"))
             Find(Of FunctionButton)(frm, "btnSearch").PerformClick()
             Find(Of EditText)(frm, "todoke_group_cd").Text = "G1"
@@ -333,7 +331,7 @@ Public Class M12Tests
 
     <Fact>
     Public Sub RenamedGroupsAreSavedByUpdateAndANameOver50CharactersIsRefused()
-        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
             Dim grid = Find(Of FlexGridEx)(frm, "frgGrid")
             grid(2, "todoke_group_nm") = New String("名"c, 51)
             grid(2, "update_kbn") = "1"

@@ -307,7 +307,7 @@ Partial Public Class M30Tests
             grid(1, "shohin_cd") = "Z99"
             grid(1, "shohin_nm") = "新商品"
             grid(1, "shohin_suryo") = 4
-            Dim col As Integer = Enumerable.Range(0, grid.Cols.Count).First(Function(c) grid.Cols(c).Name = "shohin_cd")
+            Dim col As Integer = ColOf(grid, "shohin_cd")
             ' The user has typed the number into the cell and leaves it.
             Dim seen = Answered(Sub() GetType(C1.Win.C1FlexGrid.C1FlexGrid).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                                     Invoke(grid, {New DataGridViewCellEventArgs(col - 1, 1 - grid.Rows.Fixed)}))

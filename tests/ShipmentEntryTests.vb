@@ -18,7 +18,7 @@ Public Class ShipmentEntryTests
 
     ''' <summary>Types a value into a cell as the user does (typing on the new-row line adds a row).</summary>
     Private Shared Sub TypeCell(grid As FlexGridEx, row As Integer, col As String, value As String)
-        Dim c As Integer = Enumerable.Range(0, grid.Cols.Count).First(Function(i) grid.Cols(i).Name = col)
+        Dim c As Integer = ColOf(grid, col)
         Dim args As New DataGridViewCellValueEventArgs(c - 1, row - 1) With {.Value = value}
         GetType(C1FlexGrid).GetMethod("OnCellValuePushed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {args})
     End Sub
@@ -45,7 +45,7 @@ Public Class ShipmentEntryTests
     End Function
 
     ''' <summary>The list 006 with the groups of the given rows ticked.</summary>
-    Private Shared Function OpenList(answerer As DialogAnswerer, ParamArray ticked As Integer()) As Frm420107M12P01V01
+    Private Shared Function OpenList(ParamArray ticked As Integer()) As Frm420107M12P01V01
         Dim list As New Frm420107M12P01V01()
         list.Show()
         For Each row In ticked
@@ -59,7 +59,7 @@ Public Class ShipmentEntryTests
         M12Tests.Seed()
         TestDb.Execute("UPDATE T070MemberDic SET ReservLnkageUtlPbyFlg = '1'")
         Dim opened As String = Nothing
-        Using answerer As New DialogAnswerer(), list As Frm420107M12P01V01 = OpenList(answerer, 1)
+        Using answerer As New DialogAnswerer(), list As Frm420107M12P01V01 = OpenList(1)
             answerer.Add(New Action(Of Form)(
                 Sub(entry)
                     opened = entry.GetType().Name & ":" & entry.Text & ":" & Find(Of FlexGridEx)(entry, "frgTodoke").Rows.Count
@@ -86,7 +86,7 @@ Public Class ShipmentEntryTests
     Public Sub NewYubinRegistersTheShipmentOfTheGroupsOnlyDestination()
         M12Tests.Seed()
         Dim opened As String = Nothing
-        Using answerer As New DialogAnswerer(), list As Frm420107M12P01V01 = OpenList(answerer, 2)
+        Using answerer As New DialogAnswerer(), list As Frm420107M12P01V01 = OpenList(2)
             answerer.Add(New Action(Of Form)(
                 Sub(entry)
                     opened = entry.GetType().Name & ":" & entry.Text
@@ -107,7 +107,7 @@ Public Class ShipmentEntryTests
     <Fact>
     Public Sub NewShipmentIsRefusedWithNoGroupOrTwoGroupsTicked()
         M12Tests.Seed()
-        Using answerer As New DialogAnswerer(), list As Frm420107M12P01V01 = OpenList(answerer)
+        Using answerer As New DialogAnswerer(), list As Frm420107M12P01V01 = OpenList()
             list.NewYupack()
             Assert.Contains("お届けグループデータを選択してください。", answerer.Seen.Last())
             Find(Of FlexGridEx)(list, "frgGrid")(1, "選択") = True

@@ -4,9 +4,9 @@ Imports System.Text
 Imports System.Threading.Tasks
 
 ''' <summary>
-''' A temporary install folder made from files of bin/, for programs that end in End or
-''' Environment.Exit and so run as their own process, as a user starts them. Mono's trace of
-''' MessageBox.Show gives the text of a message box; the box is then closed by ending that process.
+''' A temporary install folder made from files of bin/. Programs that end in End or Environment.Exit
+''' run from it as their own process, as a user starts them (Run): Mono's trace of MessageBox.Show
+''' gives the text of a message box; the box is then closed by ending that process.
 ''' </summary>
 Public Class InstallFolder
     Implements IDisposable
