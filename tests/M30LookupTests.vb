@@ -12,7 +12,6 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 ''' </summary>
 Partial Public Class M30Tests
 
-    Private Const EDITOR_6 As String = "標準テンプレート（出荷先発行 郵便）"
     ''' <summary>The recipient group (お届け先) of every editor tried here.</summary>
     Private Const TODOKE As String = "Ucl420107M30P01V01_Value_041"
 
@@ -73,7 +72,7 @@ Partial Public Class M30Tests
     Public Sub Editor6CustomerCodeFillsTheRecipientFields()
         TestDb.Reset()
         AddCustomer("C001", "2", "山田商店", "03-1111-2222")
-        Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
+        Using frm = Open(Of Frm420107M30P01V01_6)(STANDARD_6)
             Assert.Empty(Type(frm, "C001", TODOKE, "txtTodoke_kokyaku_key_cd"))
             AssertRecipient(frm, "山田商店", "100-0005", "東京都千代田区")
             Assert.Equal("03-1111-2222", Text(frm, TODOKE, "txtTodoke_kokyaku_tel"))
@@ -96,7 +95,7 @@ Partial Public Class M30Tests
     Public Sub Editor6UnknownCustomerCodeIsRegisteredThroughTheCustomerScreen()
         TestDb.Reset()
         TestDb.Execute("UPDATE T070SysControl SET field13 = '1'")
-        Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
+        Using frm = Open(Of Frm420107M30P01V01_6)(STANDARD_6)
             Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku1_nm").Text = "新規商会"
             Find(Of Control)(frm, TODOKE, "txtTodoke_kokyaku_adr1").Text = "大阪府大阪市北区"
             Dim seen As List(Of String) = Type(frm, "N001", TODOKE, "txtTodoke_kokyaku_key_cd")
@@ -113,7 +112,7 @@ Partial Public Class M30Tests
     <Fact>
     Public Sub Editor6UnknownCustomerCodeWithoutRegistrationIsRefused()
         TestDb.Reset()
-        Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
+        Using frm = Open(Of Frm420107M30P01V01_6)(STANDARD_6)
             Assert.StartsWith("エラー:", Type(frm, "N001", TODOKE, "txtTodoke_kokyaku_key_cd").Single())
         End Using
         Assert.Equal(0, TestDb.Query("SELECT * FROM T070CliMst").Rows.Count)
@@ -254,7 +253,7 @@ Partial Public Class M30Tests
                        " ('002', '梅田郵便局', '大阪府大阪市北区梅田1-1', '5300001')")
         TestDb.Execute("INSERT INTO T021SortNo (PslNum, JISCD, DlvOBsCod, OfficeName, SrtNumTmnNum, SrtNumDlvStoNum, SrtNumDlvStoSrt)" &
                        " VALUES ('1000005', '13101', '001', '丸の内郵便局', '12', '34', '56')")
-        Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
+        Using frm = Open(Of Frm420107M30P01V01_6)(STANDARD_6)
             Find(Of CheckBox)(frm, TODOKE, "chkTodoke_kyokudome_kbn").Checked = True
             Find(Of Control)(frm, TODOKE, "txtTodoke_kyokudome_zip").Text = "丸の内"
             Assert.StartsWith("郵便局検索:局名・住所|丸の内|", Pick(frm, TODOKE, "btnSearch").Single())
@@ -274,7 +273,7 @@ Partial Public Class M30Tests
         TestDb.Execute("INSERT INTO T070DpcPlnTrxHer_1 (com_member_id, com_pc_id, kanri_no, todoke_kokyaku1_nm, todoke_kokyaku_zip, todoke_kokyaku_adr1," &
                        " todoke_kokyaku_tel, todoke_kyokudome_kbn) VALUES ('0000000001', '001', '1', '古い送り先', '1000001', '東京都千代田区', '03-0000-0001', '0')," &
                        " ('0000000001', '001', '2', '新しい送り先', '5300001', '大阪府大阪市北区', '06-0000-0002', '0')")
-        Using frm = Open(Of Frm420107M30P01V01_6)(EDITOR_6)
+        Using frm = Open(Of Frm420107M30P01V01_6)(STANDARD_6)
             Assert.StartsWith("お届け先履歴:", Pick(frm, TODOKE, "btnRireki").Single())
             AssertRecipient(frm, "新しい送り先", "530-0001", "大阪府大阪市北区")
         End Using

@@ -9,6 +9,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 Partial Public Class M30Tests
 
     Private Const STANDARD_4 As String = "標準テンプレート（詳細 郵便）"
+    Private Const STANDARD_6 As String = "標準テンプレート（出荷先発行 郵便）"
 
     Private Shared Sub Click(frm As Form, name As String)
         Find(Of Button)(frm, name).PerformClick()
@@ -261,7 +262,7 @@ Partial Public Class M30Tests
         Using frm As New Frm420107M30P01V01_6()
             frm.Show()
             Using answerer As New DialogAnswerer()
-                Choose(frm, "標準テンプレート（出荷先発行 郵便）")
+                Choose(frm, STANDARD_6)
                 Assert.False(Find(Of FunctionButton)(frm, "btnDelete").Enabled)
                 Click(frm, "btnClear")
                 TypeName(frm, "出荷先")
