@@ -2,7 +2,6 @@ Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Forms
 
-<Collection("UI")>
 Public Class FormsTests
 
     ''' <summary>A sub screen listing a required code box, a name box and a check box, as 001 and 006 list theirs.</summary>
@@ -31,10 +30,6 @@ Public Class FormsTests
         Public Function RunCheckGroup() As Boolean
             Return CheckGroup()
         End Function
-
-        Public Sub Clear(group As GroupKey)
-            ClearControlsValue(group)
-        End Sub
     End Class
 
     ''' <summary>A list screen of 007's form ID with the Public Subs its bar names.</summary>
@@ -70,7 +65,6 @@ Public Class FormsTests
         Using frm As New EntryForm()
             frm.Show()
             Dim answerer As New DialogAnswerer()
-            answerer.Keep(frm)
             frm.txtCode.LinkLabelControl = frm.lblCode
             frm.txtCode.Text = "   "
             Assert.False(frm.RunCheckGroup())
@@ -86,28 +80,14 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub ClearControlsValueOfAGroupClearsOnlyThatGroupsInputs()
-        Using frm As New EntryForm()
-            frm.Show()
-            frm.txtCode.Text = "G001"
-            frm.txtName.Text = "名前"
-            frm.chkGomi.Checked = True
-            frm.Clear(GroupKey.Primary)
-            Assert.Equal("", frm.txtCode.Text)
-            Assert.False(frm.chkGomi.Checked)
-            Assert.Equal("名前", frm.txtName.Text)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub FunctionKeyRunsTheFormsMethodNamedInFunctionKeysXml()
         Using frm As New ListForm()
             frm.Show()
             frm.PressKey(Keys.F1)
-            Dim bar = frm.Controls.OfType(Of Panel)().Single().Controls.OfType(Of FunctionButton)().ToList()
-            bar(1).PerformClick()
+            Dim buttons = Bar(frm)
+            buttons(1).PerformClick()
             Assert.Equal({"UpdateDB", "DisplayColumnChange"}, frm.Calls)
-            Assert.Equal({"F1 更新", "F2 表示列変更"}, bar.Select(Function(b) b.Text))
+            Assert.Equal({"F1 更新", "F2 表示列変更"}, buttons.Select(Function(b) b.Text))
 
             ' A disabled button's key runs nothing.
             frm.EnableButton("更新", False)

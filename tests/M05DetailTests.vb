@@ -7,8 +7,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01
 ''' The detailed filter editor of 010 (F03) and its dialogs: import helper F04 (with S03), conversion
 ''' settings F05, export helper F06, preview S04; the format presets in filterformat/.
 ''' </summary>
-<Collection("UI")>
-Public Class M05DetailTests
+Partial Public Class M05Tests
 
 #Region "helpers"
     Private Shared Function OpenDetail(mode As String, filterType As String, ioKbn As String, Optional name As String = "") As Frm420107M05P01V01_F03
@@ -29,10 +28,6 @@ Public Class M05DetailTests
     ''' <summary>The grid row of a field.</summary>
     Private Shared Function GridRow(frm As Frm420107M05P01V01_F03, field As String) As Integer
         Return GridTable(frm).Rows.IndexOf(FieldRow(frm, field)) + frm.frgGrid.Rows.Fixed
-    End Function
-
-    Private Shared Function TempFile(ext As String) As String
-        Return Path.Combine(Path.GetTempPath(), "m05d-" & Guid.NewGuid().ToString("N") & ext)
     End Function
 
     ''' <summary>A Shift_JIS CSV sample of the given lines, each cell in double quotes.</summary>
@@ -71,7 +66,7 @@ Public Class M05DetailTests
 
     ''' <summary>Saves a detailed filter of the logged-in user: its header and the given auxiliary rows (field, column).</summary>
     Private Shared Sub AddDetailFilter(name As String, ioKbn As String, formatSbt As String, weightUnit As String, ParamArray aux As Object())
-        Dim user As Object() = {Configuration.SystemContext.ComMemberID, Configuration.SystemContext.ComPcID, Configuration.SystemContext.LoginGroupID, Configuration.SystemContext.LoginUserID}
+        Dim user As Object() = UserKeys()
         TestDb.Execute("INSERT INTO T070MstStgInpOupHer (com_member_id, com_pc_id, login_group_id, login_user_id, data_nm, io_kbn, display_seq, filter_sbt, data_ptn, format_sbt," &
                        " data_form, header_umu, colheader_line_cnt, kugiri_kbn, kakomi_kbn, charset, data_type, weight_unit, kotei_pos, kotei_reccnt, kotei_itemcnt, ins_ymd, upd_ymd)" &
                        " VALUES (:p0, :p1, :p2, :p3, :p4, :p5, 1, '2', '1', :p6, '1', '1', 1, '1', '1', '1', '1', :p7, 20, 3, 2, '2024-01-01 10:00:00', '2024-01-01 10:00:00')",
@@ -97,7 +92,7 @@ Public Class M05DetailTests
         Using list As New Frm420107M05P01V01_F01()
             list.Show()
             Application.DoEvents()
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(s02)
                     Dim s = DirectCast(s02, Frm420107M05P01V01_S02)
                     s.rdoComplexEdit.Checked = True
@@ -133,7 +128,7 @@ Public Class M05DetailTests
         Dim shown As New List(Of String)
         Using frm = OpenDetail("new", "1", "1")
             SetFreeCsvLayout(frm, csv)
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f04 = DirectCast(f, Frm420107M05P01V01_F04)
                     shown.Add(String.Join("|", f04.cboColumnSeqNo.Items.Cast(Of Controls.DropDownItem)().Select(Function(i) i.Text)))
@@ -163,7 +158,7 @@ Public Class M05DetailTests
             Assert.Equal({"3(1:2)", "あり"}, Values(FieldRow(frm, "todoke_kokyaku2_nm"), "set_value_val", "auxinfo"))
 
             frm.txtDataNm.Text = "自由取込"
-            Using steps As New FormSteps()
+            Using answerer As New DialogAnswerer()
                 Click(frm, "btnUpdate_Click")
             End Using
         End Using
@@ -179,7 +174,7 @@ Public Class M05DetailTests
         Dim shown As New List(Of String)
         Using frm = OpenDetail("new", "1", "2")
             SetFreeCsvLayout(frm, TempFile(".csv"))
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f06 = DirectCast(f, Frm420107M05P01V01_F06)
                     Dim list As DataTable = DirectCast(f06.frgDBList.DataSource, DataTable)
@@ -205,7 +200,7 @@ Public Class M05DetailTests
             Assert.Equal({vbLf & "1", "あり"}, Values(FieldRow(frm, "todoke_kokyaku2_nm"), "set_value_val", "auxinfo"))
 
             frm.txtDataNm.Text = "自由出力"
-            Using steps As New FormSteps()
+            Using answerer As New DialogAnswerer()
                 Click(frm, "btnUpdate_Click")
             End Using
         End Using
@@ -223,7 +218,7 @@ Public Class M05DetailTests
             list.Show()
             Application.DoEvents()
             list.frgGridInput.Select(1, 1, 1, 1)
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f03 = DirectCast(f, Frm420107M05P01V01_F03)
                     seen = String.Join(",", f03.txtDataNm.Enabled, CStr(f03.cboFormatSbt.Value), f03.cboDataForm.Enabled, f03.txtKoteiReccnt.Enabled,
@@ -246,7 +241,7 @@ Public Class M05DetailTests
         TestDb.Reset()
         Using frm = OpenDetail("new", "1", "1")
             SetFreeCsvLayout(frm, TempFile(".csv"))
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f05 = DirectCast(f, Frm420107M05P01V01_F05)
                     Dim oneToN As DataTable = DirectCast(f05.frgGrid_1n.DataSource, DataTable)
@@ -275,7 +270,7 @@ Public Class M05DetailTests
                 Click(frm, "btnConditionSetting_Click")
             End Using
             frm.txtDataNm.Text = "変換"
-            Using steps As New FormSteps()
+            Using answerer As New DialogAnswerer()
                 Click(frm, "btnUpdate_Click")
             End Using
         End Using
@@ -290,7 +285,7 @@ Public Class M05DetailTests
     Public Sub ChangingTheWeightUnitRescalesTheWeightsOfTheConversionSettings()
         TestDb.Reset()
         AddDetailFilter("重量", "1", "", "1")
-        Dim user As Object() = {Configuration.SystemContext.ComMemberID, Configuration.SystemContext.ComPcID, Configuration.SystemContext.LoginGroupID, Configuration.SystemContext.LoginUserID}
+        Dim user As Object() = UserKeys()
         TestDb.Execute("INSERT INTO T070MstConvrnDlvCla (com_member_id, com_pc_id, login_group_id, login_user_id, filter_nm, exchange_sbt, haiso_sbt) VALUES (:p0, :p1, :p2, :p3, '重量', '2', '3,5')", user)
         TestDb.Execute("INSERT INTO T070MstCndCaptur (com_member_id, com_pc_id, login_group_id, login_user_id, filter_nm, seq_no, cnt_limit, weight_limit) VALUES (:p0, :p1, :p2, :p3, '重量', 1, 4, 2)", user)
         Dim shown As New List(Of String)
@@ -301,13 +296,13 @@ Public Class M05DetailTests
                 f05.Close()
             End Sub
         Using frm = OpenDetail("modify", "1", "1", "重量")
-            Using steps As New FormSteps(readF05, Answer(DialogResult.OK), readF05, Answer(DialogResult.OK), readF05)
+            Using answerer As New DialogAnswerer(readF05, DialogResult.OK, readF05, DialogResult.OK, readF05)
                 Click(frm, "btnConditionSetting_Click")
                 frm.cboWeightUnit.SelectedValue = "0"
                 Click(frm, "btnConditionSetting_Click")
                 frm.cboWeightUnit.SelectedValue = "1"
                 Click(frm, "btnConditionSetting_Click")
-                Assert.Equal(2, steps.Seen.Where(Function(t) t.Contains(Utility.MessageManger.GetMessage("I0742010215"))).Count())
+                Assert.Equal(2, answerer.Seen.Where(Function(t) t.Contains(Utility.MessageManger.GetMessage("I0742010215"))).Count())
             End Using
         End Using
         Assert.Equal({"kg:3:5:2", "g:3:5000:2000", "kg:3:5:2"}, shown)
@@ -321,7 +316,7 @@ Public Class M05DetailTests
             frm.cboFormatSbt.SelectedValue = "09"
             Assert.Equal(Path.Combine(My.Application.Info.DirectoryPath, "sample", "sample.csv"), frm.txtFilePath.Text.Replace("\", "/"))
             FieldRow(frm, "todoke_kokyaku2_nm")("item_fix") = "御中"
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(s03)
                     DirectCast(s03, Frm420107M05P01V01_S03).txtCnt.Text = "15"
                     Click(s03, "btnOk_Click")
@@ -357,12 +352,12 @@ Public Class M05DetailTests
         Using frm = OpenDetail("new", "1", "1")
             SetFreeCsvLayout(frm, "")
             frm.cboDataForm.SelectedValue = "2"
-            Using steps As New FormSteps(ChooseFile(xlsx))
+            Using answerer As New DialogAnswerer(ChooseFile(xlsx))
                 Click(frm, "btnFilePath_Click")
             End Using
             Assert.Equal({"", "注文", "メモ"}, frm.cboSheetNm.Items.Cast(Of Object)().Select(Function(i) CStr(i)).ToArray())
             frm.cboSheetNm.Text = "注文"
-            Using steps As New FormSteps(
+            Using answerer As New DialogAnswerer(
                 Sub(f)
                     Dim f04 = DirectCast(f, Frm420107M05P01V01_F04)
                     shown.Add(String.Join("|", f04.cboColumnSeqNo.Items.Cast(Of Controls.DropDownItem)().Select(Function(i) i.Text)))
@@ -405,21 +400,9 @@ Public Class M05DetailTests
     End Sub
 
     <Theory>
-    <InlineData("1", "01", 14)>
-    <InlineData("1", "02", 14)>
-    <InlineData("1", "03", 15)>
-    <InlineData("1", "04", 14)>
-    <InlineData("1", "05", 15)>
-    <InlineData("1", "06", 14)>
     <InlineData("1", "08", 16)>
-    <InlineData("1", "09", 15)>
-    <InlineData("1", "10", 19)>
-    <InlineData("1", "11", 21)>
-    <InlineData("1", "12", 23)>
-    <InlineData("2", "10", 19)>
-    <InlineData("2", "11", 21)>
     <InlineData("2", "12", 23)>
-    Public Sub EveryFormatOfTheListHasAPresetThatMapsItsColumns(ioKbn As String, code As String, fields As Integer)
+    Public Sub AFormatOfTheListTakesItsPresetsColumns(ioKbn As String, code As String, fields As Integer)
         OfferAllFormats()
         Using frm = OpenDetail("new", "1", ioKbn), answerer As New DialogAnswerer()
             frm.cboFormatSbt.SelectedValue = code

@@ -11,7 +11,6 @@ Imports jp.pelrora.LabelPrintClient.ゆうプリRリカバリーツール
 ' Application.ExecutablePath, to the name the tool is run under. Its settings, backups and trace
 ' log lie in its folder (My.Application.Info.DirectoryPath): tests/xunit.runner.json turns shadow
 ' copying off so that this folder is bin/.
-<Collection("UI")>
 Public Class RecoveryTests
     Implements IDisposable
 
@@ -46,11 +45,10 @@ Public Class RecoveryTests
     End Sub
 
     ''' <summary>Opens the tool as run under exeName, clicks the button and answers the boxes; returns them.</summary>
-    Private Shared Function Run(exeName As String, button As String, ParamArray answers As DialogResult()) As List(Of String)
+    Private Shared Function Run(exeName As String, button As String, ParamArray answers As Object()) As List(Of String)
         _exePath = Path.Combine(Bin, exeName)
         Dim frm As New MainForm()
         Using answerer As New DialogAnswerer(answers)
-            answerer.Keep(frm)
             frm.Show()
             GetType(MainForm).GetMethod(button, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm, EventArgs.Empty})
             ' キャンセル closes the tool; after 実行 it stays open.
@@ -60,13 +58,9 @@ Public Class RecoveryTests
         End Using
     End Function
 
-    Private Shared Function Recover(ParamArray answers As DialogResult()) As List(Of String)
+    Private Shared Function Recover(ParamArray answers As Object()) As List(Of String)
         Return Run("ゆうプリRリカバリーツール_32bit.exe", "BtnOK_Click", answers)
     End Function
-
-    Private Sub UseAccess()
-        File.WriteAllText(SettingsFile, _settings.Replace("<SQLType>1</SQLType>", "<SQLType>0</SQLType>"))
-    End Sub
 
     ''' <summary>Runs SQL on an Access file of bin/ through DataAccess, as the tool reaches it.</summary>
     Private Shared Function OnAccess(file As String, stmt As String) As DataTable
@@ -118,34 +112,36 @@ Public Class RecoveryTests
 
     <Fact>
     Public Sub AccessRecoveryKeepsOldCopiesAndRebuildsTheColumnsWithTheirData()
-        UseAccess()
-        OldAccessColumns()
+        TestDb.WithSqlType("0", Sub()
+                                    OldAccessColumns()
 
-        Dim boxes = Recover(DialogResult.OK, DialogResult.OK)
+                                    Dim boxes = Recover(DialogResult.OK, DialogResult.OK)
 
-        Assert.Contains("リカバリーが完了しました。", boxes.Last())
-        Assert.Contains("koshin_login_user_id ", Columns("labelprint_old.accdb", "T070MemberFarPdtDic"))
-        Assert.Contains("koshin_login_user_id", Columns("labelprint.accdb", "T070MemberFarPdtDic"))
-        Assert.DoesNotContain(Columns("labelprint.accdb", "T070DTplpcPlnTrxHer_2"), Function(c) c.EndsWith(" ") OrElse c.EndsWith("_wk"))
-        Assert.Equal("user01", OnAccess("labelprint.accdb", "SELECT koshin_login_user_id FROM T070MemberFarPdtDic").Rows(0)(0))
-        Dim tpl = OnAccess("labelprint.accdb", "SELECT kuko_delvrydaynumpslnum, kuko_delvrydaynumobscod FROM T070DTplpcPlnTrxHer_2 WHERE tpl_id = 99").Rows(0)
-        Assert.Equal({"123456", "12345"}, tpl.ItemArray)
-        Assert.Equal("1", OnAccess("labelprint.accdb", "SELECT acd_status_lbk_xst FROM T070MemberDic").Rows(0)(0))
+                                    Assert.Contains("リカバリーが完了しました。", boxes.Last())
+                                    Assert.Contains("koshin_login_user_id ", Columns("labelprint_old.accdb", "T070MemberFarPdtDic"))
+                                    Assert.Contains("koshin_login_user_id", Columns("labelprint.accdb", "T070MemberFarPdtDic"))
+                                    Assert.DoesNotContain(Columns("labelprint.accdb", "T070DTplpcPlnTrxHer_2"), Function(c) c.EndsWith(" ") OrElse c.EndsWith("_wk"))
+                                    Assert.Equal("user01", OnAccess("labelprint.accdb", "SELECT koshin_login_user_id FROM T070MemberFarPdtDic").Rows(0)(0))
+                                    Dim tpl = OnAccess("labelprint.accdb", "SELECT kuko_delvrydaynumpslnum, kuko_delvrydaynumobscod FROM T070DTplpcPlnTrxHer_2 WHERE tpl_id = 99").Rows(0)
+                                    Assert.Equal({"123456", "12345"}, tpl.ItemArray)
+                                    Assert.Equal("1", OnAccess("labelprint.accdb", "SELECT acd_status_lbk_xst FROM T070MemberDic").Rows(0)(0))
+                                End Sub)
     End Sub
 
     <Fact>
     Public Sub AccessRecoveryOnColumnsAlreadyRebuiltRollsEverythingBack()
         ' The old names are missing, so the copies into the work columns fail and the file's
         ' transaction is rolled back: the data stays as it was.
-        UseAccess()
-        OnAccess("labelprint.accdb", "INSERT INTO T070MemberFarPdtDic (com_member_id, koshin_login_user_id) VALUES ('0000000001', 'user01')")
+        TestDb.WithSqlType("0", Sub()
+                                    OnAccess("labelprint.accdb", "INSERT INTO T070MemberFarPdtDic (com_member_id, koshin_login_user_id) VALUES ('0000000001', 'user01')")
 
-        Dim boxes = Recover(DialogResult.OK, DialogResult.OK)
+                                    Dim boxes = Recover(DialogResult.OK, DialogResult.OK)
 
-        Assert.Contains("リカバリーが中断しました。", boxes.Last())
-        Assert.Equal("user01", OnAccess("labelprint.accdb", "SELECT koshin_login_user_id FROM T070MemberFarPdtDic").Rows(0)(0))
-        Assert.Equal("0", OnAccess("labelprint.accdb", "SELECT acd_status_lbk_xst FROM T070MemberDic").Rows(0)(0))
-        Assert.DoesNotContain(Columns("labelprint.accdb", "T070MemberFarPdtDic"), Function(c) c.EndsWith("_wk"))
+                                    Assert.Contains("リカバリーが中断しました。", boxes.Last())
+                                    Assert.Equal("user01", OnAccess("labelprint.accdb", "SELECT koshin_login_user_id FROM T070MemberFarPdtDic").Rows(0)(0))
+                                    Assert.Equal("0", OnAccess("labelprint.accdb", "SELECT acd_status_lbk_xst FROM T070MemberDic").Rows(0)(0))
+                                    Assert.DoesNotContain(Columns("labelprint.accdb", "T070MemberFarPdtDic"), Function(c) c.EndsWith("_wk"))
+                                End Sub)
     End Sub
 
     <Fact>
