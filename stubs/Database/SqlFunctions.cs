@@ -30,32 +30,13 @@ namespace Priralor.Connection
             return SqlTranslator.IsoDate(DateTime.Now, true);
         }
 
-        /// <summary>CONVERT(type, value): date, datetime, the text types and the numbers.</summary>
+        /// <summary>CONVERT(type, value) to the types the client converts to: date, or a date and time.</summary>
         internal static object Convert(object type, object value)
         {
             if (value == null || value is DBNull) return DBNull.Value;
-            string name = Regex.Replace(type.ToString().ToLowerInvariant(), @"\(.*\)", "");
-            switch (name)
-            {
-                case "date":
-                case "datetime":
-                case "datetime2":
-                case "smalldatetime":
-                    DateTime? d = SqlTranslator.ParseDate(value);
-                    if (!d.HasValue) throw new FormatException("Conversion failed when converting date and/or time from character string.");
-                    return SqlTranslator.IsoDate(d.Value, name != "date");
-                case "int":
-                case "bigint":
-                case "smallint":
-                    return System.Convert.ToInt64(System.Convert.ToDecimal(value, CultureInfo.InvariantCulture));
-                case "decimal":
-                case "numeric":
-                case "money":
-                case "float":
-                    return System.Convert.ToDouble(value, CultureInfo.InvariantCulture);
-                default:
-                    return System.Convert.ToString(value, CultureInfo.InvariantCulture);
-            }
+            DateTime? d = SqlTranslator.ParseDate(value);
+            if (!d.HasValue) throw new FormatException("Conversion failed when converting date and/or time from character string.");
+            return SqlTranslator.IsoDate(d.Value, !string.Equals(type.ToString(), "date", StringComparison.OrdinalIgnoreCase));
         }
     }
 
@@ -95,7 +76,7 @@ namespace Priralor.Connection
         public override object Invoke(object[] args) { return SqlFunctions.Convert("datetime", args[0]); }
     }
 
-    /// <summary>Jet Format(date, 'YYYY/MM/DD'): the date tokens yyyy, yy, mm, m, dd, d, hh, h, nn, ss.</summary>
+    /// <summary>Jet Format(date, 'YYYY/MM/DD'), the one form the client gives.</summary>
     [SqliteFunction(Name = "FORMAT", Arguments = 2, FuncType = FunctionType.Scalar)]
     internal class FormatFunction : SqliteFunction
     {
@@ -104,20 +85,8 @@ namespace Priralor.Connection
             if (args[0] == null || args[0] is DBNull) return DBNull.Value;
             DateTime? d = SqlTranslator.ParseDate(args[0]);
             if (!d.HasValue) return args[0].ToString();
-            string net = Regex.Replace(args[1].ToString(), "yyyy|yy|mm|m|dd|d|hh|h|nn|ss|[/:]", m =>
-            {
-                switch (m.Value.ToLowerInvariant())
-                {
-                    case "mm": return "MM";
-                    case "m": return "%M";
-                    case "hh": return "HH";
-                    case "h": return "%H";
-                    case "nn": return "mm";
-                    case "/": return "'/'";
-                    case ":": return "':'";
-                    default: return m.Value.ToLowerInvariant();
-                }
-            }, RegexOptions.IgnoreCase);
+            string net = Regex.Replace(args[1].ToString(), "yyyy|mm|dd|/", m =>
+                m.Value == "/" ? "'/'" : m.Value.ToLowerInvariant() == "mm" ? "MM" : m.Value.ToLowerInvariant(), RegexOptions.IgnoreCase);
             return d.Value.ToString(net, CultureInfo.InvariantCulture);
         }
     }

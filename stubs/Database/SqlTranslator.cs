@@ -13,8 +13,8 @@ namespace Priralor.Connection
     /// Rewrites one command text, token by token:
     /// N'..' becomes '..'; a quoted date ('2024/01/15', '1/15/2024 10:00:00') and a Jet date
     /// #2024/01/15# become ISO text ('2024-01-15'), the Jet one compared as a date (COLLATE JETDATE);
-    /// ISNULL( becomes IFNULL(; the type of CONVERT(type, x) becomes text; "+" next to text is "||" and
-    /// a number compared with "=" to text is written as text;
+    /// ISNULL( becomes IFNULL(; the type of CONVERT(date|datetime2, x) becomes text; "+" next to text
+    /// or RTRIM(..) is "||" and a number compared with "=" to RTRIM(..) is written as text;
     /// DELETE t FROM ... and Jet DELETE t.* FROM ... become DELETE FROM t WHERE rowid IN (SELECT ...);
     /// the table hint WITH (TABLOCKX) of SqlHelper.LockTable is dropped; BACKUP DATABASE ... TO
     /// DISK = 'f' becomes VACUUM INTO 'f', DBCC SHRINKFILE becomes VACUUM and ALTER DATABASE does nothing.
@@ -33,17 +33,10 @@ namespace Priralor.Connection
         private static readonly string[] DateFormats = {
             "yyyy/M/d", "yyyy/M/d H:m", "yyyy/M/d H:m:s", "yyyy/M/d H:m:s.FFFFFFF",
             "M/d/yyyy", "M/d/yyyy H:m", "M/d/yyyy H:m:s", "M/d/yyyy h:m:s tt",
-            "yyyy-M-d", "yyyy-M-d H:m", "yyyy-M-d H:m:s", "yyyy-M-d H:m:s.FFFFFFF", "yyyy-M-dTH:m:s.FFFFFFF",
-            "yyyyMMdd", "yyyyMMddHHmmss" };
+            "yyyy-M-d", "yyyy-M-d H:m", "yyyy-M-d H:m:s", "yyyy-M-d H:m:s.FFFFFFF", "yyyy-M-dTH:m:s.FFFFFFF" };
 
         private static readonly Regex QuotedDate = new Regex(
             @"^(\d{4}/\d{1,2}/\d{1,2}|\d{1,2}/\d{1,2}/\d{4})( \d{1,2}:\d{1,2}(:\d{1,2})?( [AP]M)?)?$");
-
-        private static readonly HashSet<string> TextFunctions = new HashSet<string>(
-            StringComparer.OrdinalIgnoreCase) { "RTRIM", "LTRIM", "TRIM" };
-
-        private static readonly HashSet<string> TableHints = new HashSet<string>(
-            StringComparer.OrdinalIgnoreCase) { "TABLOCKX" };
 
         /// <summary>Parses the date forms the client writes; null when the value is no date.</summary>
         public static DateTime? ParseDate(object value)
@@ -155,34 +148,17 @@ namespace Priralor.Connection
         private static void QuoteConvertType(List<Token> t, int open)
         {
             int type = Next(t, open);
-            if (type < 0 || t[type].Kind != Kind.Word) return;
-            int after = Next(t, type);
-            string name = t[type].Value;
-            int last = type;
-            if (after >= 0 && t[after].Value == "(")
-            {
-                last = Close(t, after);
-                if (last < 0) return;
-                for (int i = type + 1; i <= last; i++) name += t[i].Value;
-                after = Next(t, last);
-            }
-            if (after < 0 || t[after].Value != ",") return;
-            t[type] = new Token(Kind.Text, "'" + name.Replace(" ", "") + "'");
-            t.RemoveRange(type + 1, last - type);
+            int comma = type < 0 ? -1 : Next(t, type);
+            if (comma >= 0 && t[type].Kind == Kind.Word && t[comma].Value == ",")
+                t[type] = new Token(Kind.Text, "'" + t[type].Value + "'");
         }
 
+        /// <summary>WITH (TABLOCKX), the one table hint the code gives.</summary>
         private static bool IsTableHint(List<Token> t, int open)
         {
-            int close = Close(t, open);
-            if (close < 0) return false;
-            bool any = false;
-            for (int i = open + 1; i < close; i++)
-            {
-                if (t[i].Kind == Kind.Space || t[i].Value == ",") continue;
-                if (t[i].Kind != Kind.Word || !TableHints.Contains(t[i].Value)) return false;
-                any = true;
-            }
-            return any;
+            int hint = Next(t, open);
+            int close = hint < 0 ? -1 : Next(t, hint);
+            return close >= 0 && Is(t[hint], "TABLOCKX") && t[close].Value == ")";
         }
 
         private static void RemoveGroup(List<Token> t, int word, int open)
@@ -197,7 +173,7 @@ namespace Priralor.Connection
             int l = Prev(t, plus), r = Next(t, plus);
             if (l >= 0 && t[l].Kind == Kind.Text) return true;
             if (r >= 0 && t[r].Kind == Kind.Text) return true;
-            if (r >= 0 && t[r].Kind == Kind.Word && TextFunctions.Contains(t[r].Value)) return true;
+            if (r >= 0 && Is(t[r], "RTRIM")) return true;
             if (l >= 0 && t[l].Value == ")")
             {
                 int depth = 0;
@@ -207,7 +183,7 @@ namespace Priralor.Connection
                     else if (t[i].Value == "(" && --depth == 0)
                     {
                         int f = Prev(t, i);
-                        return f >= 0 && t[f].Kind == Kind.Word && TextFunctions.Contains(t[f].Value);
+                        return f >= 0 && Is(t[f], "RTRIM");
                     }
                 }
             }
