@@ -28,6 +28,12 @@ Partial Public Class Frm420107M30P01V01_3
         End If
     End Sub
 
+    Private Sub cmbTemplate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbTemplate.KeyDown
+        If e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
+            e.Handled = False
+        End If
+    End Sub
+
     ''' <summary>
     ''' テンプレートが選ばれたら読み込む
     ''' </summary>
