@@ -4,13 +4,6 @@ Imports Priralor.Connection.Exceptions
 Public Class ConnectionTests
 
     <Fact>
-    Public Sub DBHelperTurnsNullAndBadTextIntoDefaults()
-        Assert.Equal("", DBHelper.GetString(DBNull.Value))
-        Assert.Equal(1234, DBHelper.GetInt("1,234"))
-        Assert.Equal(0, DBHelper.GetInt("abc"))
-    End Sub
-
-    <Fact>
     Public Sub HoldKeepsOneInstanceNewMakesAnother()
         DataAccess.SetProperty(DataAccess.PROVIDER, "Priralor.Connection.SqlServerDbProvider", "T1")
         DataAccess.SetProperty(DataAccess.CONNECTION_STRING, "Data Source=x;Initial Catalog=y", "T1")

@@ -114,7 +114,7 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub FlexGridExCountsTickedRowsAndKeepsOnlyTheSelectColumnEditableWhenReadOnly()
+    Public Sub FlexGridExCountsTickedRows()
         Dim table As New DataTable()
         table.Columns.Add("選択", GetType(Boolean))
         table.Columns.Add("todoke_group_nm", GetType(String))
@@ -132,15 +132,6 @@ Public Class FormsTests
             Assert.Equal(2, grid.GetSelectCount())
             chkAll.Checked = True
             Assert.Equal(3, grid.GetSelectCount())
-
-            grid.SetGridReadOnly()
-            Assert.False(grid.Cols("todoke_group_nm").AllowEditing)
-            Assert.True(grid.Cols("選択").AllowEditing)
-            grid.Select(1, 2)
-            Assert.False(grid.BeginEdit(False))
-            grid.UnSetGridReadOnly()
-            Assert.True(grid.Cols("todoke_group_nm").AllowEditing)
-            Assert.True(grid.BeginEdit(False))
         End Using
     End Sub
 

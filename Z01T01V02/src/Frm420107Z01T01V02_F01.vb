@@ -18,7 +18,6 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Utility
 Public Class Frm420107Z01T01V02_F01
 
     Public Const MODE_INPUT As String = "1"
-    Public Const MODE_OUTPUT As String = "2"
 
     Private Const DATA_NAME As String = "お届け先グループデータ"
 

@@ -37,8 +37,7 @@
 '   exactly the listed columns.
 '
 ' StyleInfo (key "<grid>.StyleInfo"):
-'   One line per setting, "<Style>.<Property>=<Colour>", Style Normal, Alternate (every second
-'   data row) or Fixed (headers), Property BackColor or ForeColor, Colour a colour name
+'   "Alternate.BackColor=<Colour>", the back colour of every second data row, a colour name
 '   ("LightCyan") or "#RRGGBB". Empty: the grid's own colours. Example:
 '     Alternate.BackColor=LightCyan
 
@@ -177,22 +176,7 @@ Public Class C1FlexGrid
             m_StyleInfo = value
             For Each line As String In If(value, "").Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
                 Dim kv() As String = line.Split("="c)
-                Dim key() As String = kv(0).Trim().Split("."c)
-                If kv.Length < 2 OrElse key.Length < 2 Then Continue For
-                Dim color As Color = ColorTranslator.FromHtml(kv(1).Trim())
-                Dim targets As New List(Of DataGridViewCellStyle)
-                Select Case key(0)
-                    Case "Normal" : targets.Add(DefaultCellStyle)
-                    Case "Alternate" : targets.Add(AlternatingRowsDefaultCellStyle)
-                    Case "Fixed"
-                        EnableHeadersVisualStyles = False
-                        targets.Add(ColumnHeadersDefaultCellStyle)
-                        targets.Add(RowHeadersDefaultCellStyle)
-                End Select
-                For Each style As DataGridViewCellStyle In targets
-                    If key(1) = "BackColor" Then style.BackColor = color
-                    If key(1) = "ForeColor" Then style.ForeColor = color
-                Next
+                If kv.Length = 2 AndAlso kv(0).Trim() = "Alternate.BackColor" Then AlternatingRowsDefaultCellStyle.BackColor = ColorTranslator.FromHtml(kv(1).Trim())
             Next
         End Set
     End Property
@@ -518,7 +502,7 @@ Public Class C1FlexGrid
         If m_Syncing Then Return
         Dim r As Integer = e.RowIndex + m_Rows.Fixed
         Dim c As Integer = e.ColumnIndex + m_Cols.Fixed
-        RaiseEvent BeforeRowColChange(Me, New RangeEventArgs(m_Range, New CellRange(r, c, r, c)))
+        RaiseEvent BeforeRowColChange(Me, New RangeEventArgs(New CellRange(r, c, r, c)))
     End Sub
 
     Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
@@ -531,10 +515,9 @@ Public Class C1FlexGrid
     Protected Overrides Sub OnSelectionChanged(ByVal e As EventArgs)
         MyBase.OnSelectionChanged(e)
         If m_Syncing OrElse m_Moving OrElse m_View Is Nothing Then Return
-        Dim old As CellRange = m_Range
         m_Range = Selection
         RaiseEvent SelChange(Me, EventArgs.Empty)
-        RaiseEvent AfterSelChange(Me, New RangeEventArgs(old, m_Range))
+        RaiseEvent AfterSelChange(Me, New RangeEventArgs(m_Range))
     End Sub
 
     Protected Overrides Sub OnColumnHeaderMouseClick(ByVal e As DataGridViewCellMouseEventArgs)

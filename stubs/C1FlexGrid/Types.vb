@@ -81,12 +81,10 @@ End Class
 Public Class RangeEventArgs
     Inherits EventArgs
 
-    Public ReadOnly OldRange As CellRange
     Public ReadOnly NewRange As CellRange
-    Public Cancel As Boolean
 
-    Friend Sub New(ByVal oldR As CellRange, ByVal newR As CellRange)
-        OldRange = oldR : NewRange = newR
+    Friend Sub New(ByVal newR As CellRange)
+        NewRange = newR
     End Sub
 End Class
 

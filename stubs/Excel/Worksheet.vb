@@ -104,19 +104,13 @@ Public Class Range
     End Property
 
     ''' <summary>
-    ''' Ctrl+arrow from the first cell: xlUp -4162, xlDown -4121, xlToRight -4161; any other value
-    ''' (xlToLeft -4159, and the 1 the client passes) moves left. Like Excel, from a filled cell
-    ''' next to a filled one it goes to the end of that block, otherwise to the next filled cell or
-    ''' the sheet's edge.
+    ''' Ctrl+Left from the first cell, whatever the direction (the client passes 1). Like Excel,
+    ''' from a filled cell next to a filled one it goes to the end of that block, otherwise to the
+    ''' next filled cell or the sheet's edge.
     ''' </summary>
     Public ReadOnly Property [End](ByVal Direction As Integer) As Range
         Get
             Dim dr As Integer = 0, dc As Integer = -1
-            Select Case Direction
-                Case -4162 : dr = -1 : dc = 0
-                Case -4121 : dr = 1 : dc = 0
-                Case -4161 : dr = 0 : dc = 1
-            End Select
             Dim r As Integer = _row1, c As Integer = _col1
             If Not Inside(r + dr, c + dc) Then Return New Range(_sheet, r, c, r, c)
             Dim inBlock As Boolean = Filled(r, c) AndAlso Filled(r + dr, c + dc)
