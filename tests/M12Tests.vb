@@ -274,6 +274,18 @@ Public Class M12Tests
     End Sub
 
     <Fact>
+    Public Sub SelectAllEnablesTheButtonsAndSendsEveryGroupToTheTrash()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
+            Click(Find(Of CheckBoxEx)(frm, "chkAll"))
+            Assert.Equal("選択件数：2", Find(Of LabelEx)(frm, "lblSelectedCnt").Text)
+            Assert.All(Bar(frm).Where(Function(b) b.Method = "Modify" OrElse b.Method = "FileOutput"), Sub(b) Assert.True(b.Enabled))
+            Press(frm, "Delete")
+            Assert.Equal(1, Find(Of FlexGridEx)(frm, "frgGrid").Rows.Count)
+            Assert.Empty(Groups("del_kbn = '0'"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ColumnDisplaySettingAndConditionPanelStateAreKeptForTheForm()
         Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
             answerer.Add(

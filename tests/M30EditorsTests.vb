@@ -199,6 +199,19 @@ Partial Public Class M30Tests
     End Sub
 
     <Fact>
+    Public Sub Editor5ProductPickedOnTheNewRowLineFillsANewRow()
+        TestDb.Reset()
+        AddProduct("P01", "りんご")
+        Using frm = Open(Of Frm420107M30P01V01_5)("明細")
+            Dim g As FlexGridEx = Grid(frm)
+            g.Select(1, ColOf(g, "shohin_cd"))
+            Answered(Sub() ClickCellButton(g, 1, "shohin_cd"))
+            Assert.Equal({"P01", "りんご"}, {g(1, "shohin_cd"), g(1, "shohin_nm")})
+            Assert.Equal(1, DirectCast(g.DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Editor7RegistersAndReloadsATemplate()
         TestDb.Reset()
         TestDb.Execute("INSERT INTO T070MemberBchShpLnkageDic (com_member_id, com_pc_id, login_user_id, lin_shop_cop_cd, lin_shop_cd, lin_shop_nm)" &

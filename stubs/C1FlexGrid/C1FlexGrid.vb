@@ -3,7 +3,8 @@
 ' with the grid's own indexing: Rows and Cols count the fixed rows/columns, so with the usual
 ' one header row and one fixed (row-header) column the first data cell is (1, 1), and loops run
 ' "For i = 1 To grid.Rows.Count - 1". With AllowAddNew an empty new-row line follows the data
-' rows and is counted in Rows.Count; typing into it adds a row to the bound table (AfterAddRow).
+' rows and is counted in Rows.Count; typing into it or clicking a cell's "..." on it adds a row to
+' the bound table (AfterAddRow).
 ' DataSource takes a DataTable (shown through its DefaultView) or a DataView; Item/Rows(i)(col)
 ' read and write the bound DataRow; an unbound grid keeps its cells itself.
 '
@@ -710,6 +711,10 @@ Public Class C1FlexGrid
         If m_Cols(e.ColumnIndex + m_Cols.Fixed).IsMapped Then
             BeginEdit(False)
         Else
+            If e.RowIndex >= m_View.Count Then
+                m_View.AddNew().EndEdit()
+                RaiseEvent AfterAddRow(Me, New RowColEventArgs(e.RowIndex + m_Rows.Fixed, e.ColumnIndex + m_Cols.Fixed))
+            End If
             RaiseEvent CellButtonClick(Me, New RowColEventArgs(e.RowIndex + m_Rows.Fixed, e.ColumnIndex + m_Cols.Fixed))
         End If
     End Sub

@@ -2,7 +2,8 @@ Namespace Controls
 
     ''' <summary>
     ''' The screens' grid. Grid column 1 is the select column (選択): AllCheckBox ticks or clears it
-    ''' on every data row, GetSelectCount counts the ticked rows. SetGridReadOnly locks every column
+    ''' on every data row and raises AfterSelChange once (where the screens count the ticked rows and
+    ''' enable their buttons), GetSelectCount counts the ticked rows. SetGridReadOnly locks every column
     ''' but the select column (rows stay selectable, as in trash mode); UnSetGridReadOnly gives the
     ''' columns back the editing they had. SortByTable applies the user's column layout of the form
     ''' and grid stored in T070WrkGridSort.
@@ -39,6 +40,7 @@ Namespace Controls
             For row As Integer = Rows.Fixed To DataRowEnd()
                 Me(row, SELECT_COL) = _allCheckBox.Checked
             Next
+            OnSelectionChanged(EventArgs.Empty)
         End Sub
 
         Public Function GetSelectCount() As Integer
