@@ -314,15 +314,19 @@ Public Class C1FlexGrid
     Private Sub StoreEdit(ByVal rowIndex As Integer, ByVal columnIndex As Integer, ByVal value As Object)
         Dim row As Integer = rowIndex + m_Rows.Fixed
         Dim col As Integer = columnIndex + m_Cols.Fixed
-        If rowIndex >= m_View.Count Then
-            m_View.AddNew().EndEdit()
-            RaiseEvent AfterAddRow(Me, New RowColEventArgs(row, col))
-        End If
+        AddRowOnNewRowLine(rowIndex, columnIndex)
         Try
             SetData(row, col, value)
         Catch ex As Exception
             ' A text the column's type cannot hold leaves the cell as it was.
         End Try
+    End Sub
+
+    ''' <summary>On the new-row line, adds a row to the bound table first (AfterAddRow).</summary>
+    Private Sub AddRowOnNewRowLine(ByVal rowIndex As Integer, ByVal columnIndex As Integer)
+        If rowIndex < m_View.Count Then Return
+        m_View.AddNew().EndEdit()
+        RaiseEvent AfterAddRow(Me, New RowColEventArgs(rowIndex + m_Rows.Fixed, columnIndex + m_Cols.Fixed))
     End Sub
 
     Private Shared Function ToBoolean(ByVal value As Object) As Boolean
@@ -694,10 +698,7 @@ Public Class C1FlexGrid
         If m_Cols(e.ColumnIndex + m_Cols.Fixed).IsMapped Then
             BeginEdit(False)
         Else
-            If e.RowIndex >= m_View.Count Then
-                m_View.AddNew().EndEdit()
-                RaiseEvent AfterAddRow(Me, New RowColEventArgs(e.RowIndex + m_Rows.Fixed, e.ColumnIndex + m_Cols.Fixed))
-            End If
+            AddRowOnNewRowLine(e.RowIndex, e.ColumnIndex)
             RaiseEvent CellButtonClick(Me, New RowColEventArgs(e.RowIndex + m_Rows.Fixed, e.ColumnIndex + m_Cols.Fixed))
         End If
     End Sub
