@@ -65,6 +65,10 @@ Public Class ShipmentEntryTests
                     opened = entry.GetType().Name & ":" & entry.Text & ":" & Find(Of FlexGridEx)(entry, "frgTodoke").Rows.Count
                     Find(Of RadioButtonEx)(entry, "rdoChaku_sbt").Checked = True
                     Find(Of EditText)(entry, "txtKiji1_nm").Text = "取扱注意"
+                    ' Fields the template editors keep under other columns: weight kind, order date, discount.
+                    Find(Of RadioButtonEx)(entry, "rdo_Jyuryo_sbt1").Checked = True
+                    Find(Of EditDate)(entry, "txtOrderYmd").Text = "2024/06/30"
+                    Find(Of RadioButtonEx)(entry, "rdoYupack_fukusuwari_kbn").Checked = True
                     AddItem(entry, "A01", "2", "500", "8")
                     AddItem(entry, "B02", "1", "300", "10")
                     Find(Of FunctionButton)(entry, "btnSubmit").PerformClick()
@@ -74,9 +78,10 @@ Public Class ShipmentEntryTests
             Assert.Equal("MainForm_1:データ連携付ゆうパック新規:3", opened)
             Assert.Contains("発送予定データを登録しました。", answerer.Seen.Last())
         End Using
-        Assert.Equal({"C1:顧客1:G1:01:1:user01:取扱注意:1", "C2:顧客2:G1:01:1:user01:取扱注意:1"},
+        Assert.Equal({"C1:顧客1:G1:01:1:user01:取扱注意:1:1:20240630:0:1", "C2:顧客2:G1:01:1:user01:取扱注意:1:1:20240630:0:1"},
                      Column("SELECT todoke_kokyaku_key_cd || ':' || todoke_kokyaku1_nm || ':' || todoke_group_cd || ':' || entry_type || ':' ||" &
-                            " motochaku_sbt || ':' || moto_login_user_id || ':' || kiji1_nm || ':' || input_kbn FROM T070DpcPlnTrxHer_1" &
+                            " motochaku_sbt || ':' || moto_login_user_id || ':' || kiji1_nm || ':' || input_kbn || ':' || field_yobi05 || ':' ||" &
+                            " field_yobi07 || ':' || yupack_doitsuwari_kbn || ':' || yupack_fukusuwari_kbn FROM T070DpcPlnTrxHer_1" &
                             " JOIN T070DpcPlnTrxHer_2 USING (kanri_no) JOIN T070DpcPlnTrxHer_3 USING (kanri_no) ORDER BY kanri_no"))
         Assert.Equal({"0000000001:1:A01:1000:8", "0000000001:2:B02:300:10", "0000000002:1:A01:1000:8", "0000000002:2:B02:300:10"},
                      Column("SELECT kanri_no || ':' || meisai_no || ':' || shohin_cd || ':' || shohin_kingaku || ':' || tax_rate_kbn FROM T070DpcPlnTrxBDw ORDER BY kanri_no, meisai_no"))
@@ -92,6 +97,12 @@ Public Class ShipmentEntryTests
                     opened = entry.GetType().Name & ":" & entry.Text
                     Find(Of RadioButtonEx)(entry, "rdoYubin_sbt2").Checked = True
                     Find(Of EditText)(entry, "txtShohin_nm").Text = "書籍"
+                    ' Fields the template editors keep under other columns: thickness, out-of-spec box, delivery place.
+                    Find(Of DropDown)(entry, "cmbAtsusa_kbn").SelectedValue = "2"
+                    Find(Of CheckBoxEx)(entry, "chkTeikeigaiKikakugai_Flg").Checked = True
+                    Find(Of CheckBoxEx)(entry, "chkShiteibasyo_Flg").Checked = True
+                    Find(Of DropDown)(entry, "cmbShiteibasyo_Kibou1").SelectedValue = "02"
+                    Find(Of DropDown)(entry, "cmbShiteibasyo_Chime").SelectedValue = "1"
                     AddItem(entry, "C03", "3", "100", "10")
                     Find(Of FunctionButton)(entry, "btnSubmit").PerformClick()
                     entry.Close()
@@ -99,7 +110,9 @@ Public Class ShipmentEntryTests
             list.NewYubin()
         End Using
         Assert.Equal("MainForm:郵便商品新規", opened)
-        Assert.Equal({"C3:G2:02:2"}, Column("SELECT todoke_kokyaku_key_cd || ':' || todoke_group_cd || ':' || entry_type || ':' || yubin_sbt FROM T070DpcPlnTrxHer_1"))
+        Assert.Equal({"C3:G2:02:2:2:1:6:02:1"}, Column("SELECT todoke_kokyaku_key_cd || ':' || todoke_group_cd || ':' || entry_type || ':' || yubin_sbt || ':' ||" &
+                                                       " size_kbn || ':' || field_yobi03 || ':' || cvs_hanbetsu_cd || ':' || cvs_gyosya_cd || ':' || cvs_tenpo_cd" &
+                                                       " FROM T070DpcPlnTrxHer_1 JOIN T070DpcPlnTrxHer_2 USING (kanri_no) JOIN T070DpcPlnTrxHer_3 USING (kanri_no)"))
         Assert.Equal({"1::書籍::", "2:C03::3:300"}, Column("SELECT meisai_no || ':' || IFNULL(shohin_cd, '') || ':' || IFNULL(shohin_nm, '') || ':' ||" &
                                                            " IFNULL(shohin_suryo, '') || ':' || IFNULL(shohin_kingaku, '') FROM T070DpcPlnTrxBDw ORDER BY meisai_no"))
     End Sub

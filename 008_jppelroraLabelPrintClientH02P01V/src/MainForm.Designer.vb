@@ -75,7 +75,6 @@ Partial Class MainForm
         'Ucl420107H02P01V01_Value_171
         '
         Me.Ucl420107H02P01V01_Value_171.Name = "Ucl420107H02P01V01_Value_171"
-        Me.Ucl420107H02P01V01_Value_171.Size = New System.Drawing.Size(610, 207)
         Me.Ucl420107H02P01V01_Value_171.TabIndex = 9
         '
         'pnlButtons

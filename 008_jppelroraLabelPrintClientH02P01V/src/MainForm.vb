@@ -38,6 +38,14 @@ Public Class MainForm
         {"01", YUPACK_KANYI}, {"02", YUBIAN_KANYI}, {"03", YUPACK_SYOSEI}, {"04", YUBIAN_SYOSEI},
         {"05", YUPACK_SYOSEI}, {"06", YUBIAN_SYOSEI}, {"07", YUPACK_SYOSEI}}
 
+    ''' <summary>
+    ''' 名前が列名でない部品の列：入力テンプレートのサービスの GetData がその部品を書く列
+    ''' （Svc420107M30P01V01_2・_4、SvcYupackBase。どれも編集画面の欄を直に読み、対応を外に出していない）
+    ''' </summary>
+    Private Shared ReadOnly ColumnOf As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
+        {"Atsusa_kbn", "size_kbn"}, {"TeikeigaiKikakugai_Flg", "field_yobi03"}, {"OrderYmd", "field_yobi07"}, {"Jyuryo_sbt", "field_yobi05"},
+        {"Shiteibasyo_Flg", "cvs_hanbetsu_cd"}, {"Shiteibasyo_Kibou1", "cvs_gyosya_cd"}, {"Shiteibasyo_Kibou2", "cvs_cvs_cd"}, {"Shiteibasyo_Chime", "cvs_tenpo_cd"}}
+
     Private ReadOnly m_EntryType As String
     Private ReadOnly m_TodokeGroupCd As New List(Of String)
     Private ReadOnly m_Panels As New List(Of Control)
@@ -95,8 +103,9 @@ Public Class MainForm
 
     ''' <summary>
     ''' 入力を列名ごとの値にする。項目欄の部品は名前が列を表す：txt/cmb/chk + 列名、rdo + 列名 + 値
-    ''' （rdoHorei_sbt1 → horei_sbt = "1"、値の無い rdoDaibiki_sbt は "1"）。日付の "/"、数値の "," は除く。
-    ''' 元払・着払は rdoChaku_sbt が選ばれていれば着払。
+    ''' （rdoHorei_sbt1 → horei_sbt = "1"、値の無い rdoDaibiki_sbt は "1"）。名前が列名でない部品は ColumnOf の列へ。
+    ''' 日付の "/"、数値の "," は除く。元払・着払は rdoChaku_sbt が選ばれていれば着払。割引は選んだ方の列が "1"
+    ''' （割引なし rdoWari_kbn0 は両方 "0"）、指定場所ありは判別コード "6"。
     ''' </summary>
     Private Function ReadFields() As Dictionary(Of String, String)
         Dim values As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
@@ -119,10 +128,16 @@ Public Class MainForm
         values("yubin_sbt") = "0"
         values("motochaku_sbt") = "0"
         values("daibiki_sbt") = "0"
+        values("yupack_doitsuwari_kbn") = "0"
+        values("yupack_fukusuwari_kbn") = "0"
         For Each panel As Control In m_Panels
             ReadFields(panel, values)
         Next
         If values.ContainsKey("chaku_sbt") Then values("motochaku_sbt") = "1"
+        For Each name As KeyValuePair(Of String, String) In ColumnOf
+            If values.ContainsKey(name.Key) Then values(name.Value) = values(name.Key)
+        Next
+        values("cvs_hanbetsu_cd") = If(values("cvs_hanbetsu_cd") = "1", "6", "")
         Return values
     End Function
 
