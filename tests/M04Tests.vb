@@ -189,4 +189,14 @@ Public Class M04Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FunctionKeyBarLiesBelowTheScaledHeaderLabels()
+        TestDb.Reset()
+        Using frm = Open()
+            frm.Show()
+            Dim user As Label = Bar(frm)(0).Parent.Controls.OfType(Of Label)().Single(Function(l) l.Text.StartsWith("ユーザー："))
+            Assert.All(Bar(frm), Sub(b) Assert.True(b.Top > user.Bottom, b.Text))
+        End Using
+    End Sub
+
 End Class

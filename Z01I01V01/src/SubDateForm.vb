@@ -2,7 +2,7 @@
 Public Class SubDateForm
     Inherits Form
 
-    Private WithEvents calDate As New MonthCalendar With {.Name = "calDate", .MaxSelectionCount = 1, .Location = New Point(12, 12)}
+    Private WithEvents calDate As New MonthCalendar With {.Name = "calDate", .MaxSelectionCount = 1, .Location = New Point(12, 12), .Font = New Font("MS UI Gothic", 10.5!)}
     Private ReadOnly btnOK As New Button With {.Name = "btnOK", .Text = "OK", .DialogResult = DialogResult.OK}
     Private ReadOnly btnCancel As New Button With {.Name = "btnCancel", .Text = "キャンセル", .DialogResult = DialogResult.Cancel}
 

@@ -65,7 +65,7 @@ Namespace Forms
                     .Text = ButtonText(entry, entry.@caption),
                     .TabStop = False,
                     .Size = New Size(width - 4, BUTTON_HEIGHT),
-                    .Location = New Point(10 + (index Mod FncCount) * width, 122 + (index \ FncCount) * (BUTTON_HEIGHT + 3))}
+                    .Location = New Point(10 + (index Mod FncCount) * width, lblUser.Bottom + 7 + (index \ FncCount) * (BUTTON_HEIGHT + 3))}
                 m_FunctionButtons.Add(button)
                 pnlHeader.Controls.Add(button)
             Next
