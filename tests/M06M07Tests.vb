@@ -73,24 +73,29 @@ Public Class M06M07Tests
     End Sub
 
     <Fact>
-    Public Sub M06LabelImageButtonStartsTheTargetHeldInSetting35()
+    Public Sub M06LabelImageButtonOpensTheUrlHeldInSetting35()
         TestDb.Reset()
-        Dim script As String = Path.Combine(TestDb.Folder, "open_label_image.sh")
-        Dim opened As String = Path.Combine(TestDb.Folder, "open_label_image.txt")
-        File.Delete(opened)
-        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo started > '" & opened & "'" & vbLf)
+        ' A stand-in xdg-open on PATH writes the URL it was started with.
+        Dim dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "xdg-" & Guid.NewGuid().ToString("N"))).FullName
+        Dim script As String = Path.Combine(dir, "xdg-open")
+        Dim opened As String = Path.Combine(dir, "url.txt")
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$1"" > '" & opened & ".tmp' && mv '" & opened & ".tmp' '" & opened & "'" & vbLf)
         Process.Start("chmod", "+x " & script).WaitForExit()
-        TestDb.Execute("UPDATE T070SigStgMst SET constant01 = :p0 WHERE sys_code_id = '35' AND code_no = '0'", script)
+        Dim url As String = "https://example.com/label/image?kind=1&size=2"
+        TestDb.Execute("UPDATE T070SigStgMst SET constant01 = :p0 WHERE sys_code_id = '35' AND code_no = '0'", url)
+        Dim pathVar As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & pathVar)
         Using frm As New Frm420107M06P01V01()
             frm.Show()
             Find(Of FunctionButton)(frm, "btnOpenBrowser").PerformClick()
         End Using
+        Environment.SetEnvironmentVariable("PATH", pathVar)
         Dim waited As Integer = 0
         While Not File.Exists(opened) AndAlso waited < 5000
             Threading.Thread.Sleep(100)
             waited += 100
         End While
-        Assert.True(File.Exists(opened))
+        Assert.Equal(url, File.ReadAllText(opened).TrimEnd())
     End Sub
 
     <Fact>

@@ -80,6 +80,22 @@ Public Class UpdaterTests
         Assert.Equal("0,1,2,3,4,5,6,,0000,", Started())
     End Sub
 
+    <Fact>
+    Public Sub UpdateWaitsUntilTheClientHasEnded()
+        Stage("1.0.1", "readme.txt", "new")
+        ' The client of bin/, started as a user starts it.
+        Dim client As Process = Process.Start("mono", "420107K01P01V01.exe")
+        Dim update = Threading.Tasks.Task.Run(Function() _inst.Run(UpdaterExe, "0,1,2,3,4,5,6,1.0.1,1.0.0COPY"))
+        Try
+            Threading.Thread.Sleep(5000)
+            Assert.Equal("old", File.ReadAllText(_inst.InDir("readme.txt")))
+        Finally
+            client.Kill()
+        End Try
+        update.Wait()
+        Assert.Equal("new", File.ReadAllText(_inst.InDir("readme.txt")))
+    End Sub
+
     <Theory>
     <InlineData("1", "labelprint.db")>
     <InlineData("0", "labelprint.accdb,labelprint01.accdb,labelprint02.accdb,labelprint03.accdb")>

@@ -151,8 +151,12 @@ Public Class Frm420107M06P01V01
             Dim url As String
             url = Priralor.Connection.DBHelper.GetString(dr.Item("CONSTANT01"))
             ' Process.Start passes the string to the shell, so a URL opens in the default
-            ' browser.
-            Call System.Diagnostics.Process.Start(url)
+            ' browser; Mono's cannot, so there the desktop's handler xdg-open is started with it.
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then
+                Call System.Diagnostics.Process.Start("xdg-open", url)
+            Else
+                Call System.Diagnostics.Process.Start(url)
+            End If
         End If
     End Sub
 End Class

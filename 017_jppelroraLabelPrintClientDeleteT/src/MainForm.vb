@@ -124,6 +124,8 @@ Partial Public Class MainForm
         ' IME input is disabled so that full-width digits cannot be entered, since they would
         ' bypass the KeyPress check.
         txtDays.ImeMode = Windows.Forms.ImeMode.Disable
+        ' Under Mono the box is otherwise stacked below GroupBox2, neither drawn nor clickable.
+        ckRireki_ListDel.BringToFront()
 
         ' With empty text this clears the help label.
         ChangeDays()

@@ -170,9 +170,11 @@ Public Class MainClass
                     Dim prcName As String
                     Try
                         prcName = prc.ProcessName.ToUpper()
-                    Catch ex As InvalidOperationException
+                        ' Under Mono the process is Mono's: its command line names the program.
+                        If prcName.StartsWith("MONO") Then prcName = Path.GetFileNameWithoutExtension(Array.Find(File.ReadAllText("/proc/" & prc.Id & "/cmdline").Split(ChrW(0)), Function(a) a.EndsWith(".exe")) & "").ToUpper()
+                    Catch ex As Exception When TypeOf ex Is InvalidOperationException OrElse TypeOf ex Is IOException
                         ' Under Mono the name is read when asked for: a process that ended after
-                        ' the list was taken has none and is passed over.
+                        ' the list was taken has none (nor a command line) and is passed over.
                         Continue For
                     End Try
                     WriteTraceLog("GetProcesses", prcName)
