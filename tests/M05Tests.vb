@@ -196,9 +196,18 @@ Public Class M05Tests
         Dim csv As String = TempFile(".csv")
         File.WriteAllText(csv, "cd,nm" & vbCrLf, Text.Encoding.Default)
         Dim shown As DataTable = Nothing
+        Dim drawn As Boolean = False
         Using frm = OpenEditor("new", "6", "1"), answerer As New DialogAnswerer(ChooseFile(csv),
                 Sub(s04)
-                    shown = DirectCast(DirectCast(s04, Frm420107M05P01V01_S04).frgPreviewList.DataSource, DataTable)
+                    Dim grid = DirectCast(s04, Frm420107M05P01V01_S04).frgPreviewList
+                    shown = DirectCast(grid.DataSource, DataTable)
+                    ' The first row's value is drawn: its cell holds dark pixels.
+                    Using bmp As New Drawing.Bitmap(grid.Width, grid.Height)
+                        grid.DrawToBitmap(bmp, New Drawing.Rectangle(0, 0, grid.Width, grid.Height))
+                        Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(1, 0, False)
+                        cell.Inflate(-3, -3)
+                        drawn = Enumerable.Range(cell.Left, cell.Width).Any(Function(x) Enumerable.Range(cell.Top, cell.Height).Any(Function(y) bmp.GetPixel(x, y).GetBrightness() < 0.5))
+                    End Using
                     s04.DialogResult = DialogResult.OK
                 End Sub)
             Click(frm, "btnSelectFilter_Click")
@@ -210,6 +219,7 @@ Public Class M05Tests
         End Using
         Dim values = shown.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("field_value"))).ToList()
         Assert.Equal({"nm", "固定名", "", ""}, values)
+        Assert.True(drawn)
     End Sub
 
     <Fact>
@@ -284,6 +294,7 @@ Public Class M05Tests
                 End Sub)
                 frm.Copy()
             End Using
+            Assert.True(frm.Enabled)
             Assert.Contains("写", GridNames(frm.frgGridInput))
         End Using
         Assert.Equal({1, 1, 1, 1, 1, 1}, CountRows("写"))

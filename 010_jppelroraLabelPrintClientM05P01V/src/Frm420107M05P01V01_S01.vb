@@ -113,7 +113,7 @@ Public Class Frm420107M05P01V01_S01
             da.Commit()
             ' The dialog closes only after a successful commit. On failure the exception
             ' propagates after rollback.
-            Me.Dispose()
+            Me.Close()
         Catch ex As Exception
             da.Rollback()
             Throw ex
@@ -124,6 +124,6 @@ Public Class Frm420107M05P01V01_S01
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

@@ -225,6 +225,10 @@ Public Class RowCollection
         Set(ByVal value As Integer)
             m_Fixed = Math.Min(1, Math.Max(0, value))
             m_Grid.ColumnHeadersVisible = m_Fixed > 0
+            ' Without column headers Mono gives row 0 a top border, and its text then no longer fits the
+            ' row; cells keep only their right and bottom borders.
+            m_Grid.AdvancedCellBorderStyle.Top = DataGridViewAdvancedCellBorderStyle.None
+            m_Grid.AdvancedCellBorderStyle.Left = DataGridViewAdvancedCellBorderStyle.None
         End Set
     End Property
 
