@@ -60,6 +60,30 @@ Public Class FileImportExportTests
             .Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("g"))).ToArray()
     End Function
 
+    ''' <summary>
+    ''' The import helper F04 of a field in 010's detailed editor: adds its pieces in order, each a file
+    ''' column ("2"), bytes of one ("3:5:2", from byte 5 two bytes) or a fixed text ("=X"), and closes.
+    ''' </summary>
+    Private Shared Function Pieces(ParamArray list As String()) As Action(Of Form)
+        Return Sub(f)
+                   Dim f04 = DirectCast(f, Frm420107M05P01V01_F04)
+                   For Each piece In list
+                       Dim parts As String() = (piece & "::").Split(":"c)
+                       f04.chkColumnSeqNo.Checked = Not piece.StartsWith("=")
+                       f04.chkItemFix.Checked = piece.StartsWith("=")
+                       If f04.chkItemFix.Checked Then
+                           f04.txtItemFix.Text = piece.Substring(1)
+                       Else
+                           f04.cboColumnSeqNo.SelectedValue = parts(0)
+                           f04.txtSplitFrom.Text = parts(1)
+                           f04.txtSplitTo.Text = parts(2)
+                       End If
+                       Click(f04, "btnAdd_Click")
+                   Next
+                   Click(f04, "btnClose_Click")
+               End Sub
+    End Function
+
     Private Const TWO_GROUPS As String = "コード,名称,顧客,連番" & vbCrLf & "G7,""名古屋, 本店"",L1,1" & vbCrLf & "G7,""名古屋, 本店"",L2,2" & vbCrLf & "G8,福岡,L3,1" & vbCrLf
 
     ''' <summary>Saves an import filter for a file of TWO_GROUPS and runs 006's ファイル入力 with it; what the screens showed.</summary>
@@ -124,6 +148,27 @@ Public Class FileImportExportTests
             Assert.Equal(4, answerer.Seen.Count)
         End Using
         Assert.Equal({"G7:名古屋:L1:0:user01"}, Groups())
+    End Sub
+
+    <Fact>
+    Public Sub ImportJoinsTheColumnsFixedTextsAndByteSlicesOfADetailedFilter()
+        TestDb.Reset()
+        Dim csv As String = TempFile("コード,名称,顧客" & vbCrLf & "G7,Jay One,顧客L1" & vbCrLf & "G8,Jay Two,顧客L2" & vbCrLf)
+        Using f03 = M05Tests.OpenDetail("new", "6", "1"), answerer As New DialogAnswerer(Pieces("1"), Pieces("2", "=X"), Pieces("3:5:2"))
+            M05Tests.SetFreeCsvLayout(f03, csv)
+            For Each field In {"todoke_group_cd", "todoke_group_nm", "kokyaku_long_cd"}
+                M05Tests.ClickHelper(f03, field)
+            Next
+            f03.txtDataNm.Text = "詳細取込"
+            Click(f03, "btnUpdate_Click")
+        End Using
+        Dim shown As New List(Of String)
+        Using answerer As New DialogAnswerer(), frm = OpenList()
+            answerer.Add(PressOk(shown), DialogResult.OK, DialogResult.OK)
+            frm.FileInput()
+            Assert.Contains("お届け先グループデータ（2件）を登録しました。", answerer.Seen.Last())
+        End Using
+        Assert.Equal({"G7:Jay OneX:L1:0:user01", "G8:Jay TwoX:L2:0:user01"}, Groups())
     End Sub
 
 End Class

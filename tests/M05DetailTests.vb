@@ -10,7 +10,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01
 Partial Public Class M05Tests
 
 #Region "helpers"
-    Private Shared Function OpenDetail(mode As String, filterType As String, ioKbn As String, Optional name As String = "") As Frm420107M05P01V01_F03
+    Friend Shared Function OpenDetail(mode As String, filterType As String, ioKbn As String, Optional name As String = "") As Frm420107M05P01V01_F03
         Dim frm As New Frm420107M05P01V01_F03(mode, filterType, ioKbn, name)
         frm.Show()
         Application.DoEvents()
@@ -39,7 +39,7 @@ Partial Public Class M05Tests
     End Function
 
     ''' <summary>A free layout (no format preset): quoted comma-separated Shift_JIS with one header line.</summary>
-    Private Shared Sub SetFreeCsvLayout(frm As Frm420107M05P01V01_F03, file As String)
+    Friend Shared Sub SetFreeCsvLayout(frm As Frm420107M05P01V01_F03, file As String)
         frm.cboFormatSbt.SelectedValue = "00"
         frm.cboDataForm.SelectedValue = "1"
         frm.cboHeaderUmu.SelectedValue = "1"
@@ -56,7 +56,7 @@ Partial Public Class M05Tests
     End Function
 
     ''' <summary>Presses the helper button of a field's row, as its auxinfo cell (grid column 14) does.</summary>
-    Private Shared Sub ClickHelper(frm As Frm420107M05P01V01_F03, field As String)
+    Friend Shared Sub ClickHelper(frm As Frm420107M05P01V01_F03, field As String)
         Invoke(frm, "frgGrid_CellButtonClick", frm.frgGrid, CellArgs(GridRow(frm, field), 14))
     End Sub
 

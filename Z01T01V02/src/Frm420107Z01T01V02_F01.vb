@@ -10,8 +10,8 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Utility
 ''' <summary>
 ''' ファイル入力・出力画面: the user picks an import ("1") or export ("2") filter of the data type
 ''' argDataKbn (M05's T070MstStgInpOupHer, data_ptn; CSV/TXT filters, data_form "1") and a file.
-''' Import reads the file as the filter lays it out (header rows, separator, quote, the column of
-''' each field or its fixed value) and registers the delivery groups it holds; export writes the
+''' Import reads the file as the filter lays it out (header rows, separator, quote, the pieces of
+''' each field) and registers the delivery groups it holds; export writes the
 ''' groups the screen argFormID put into the work table T070WrkTblFwdDat in the same layout.
 ''' Data type 6 (delivery groups) is the one the program opens.
 ''' </summary>
@@ -30,10 +30,11 @@ Public Class Frm420107Z01T01V02_F01
     ''' <summary>Fields every registered row has (001 saves a group with a code, a name and a customer per row).</summary>
     Private Shared ReadOnly RequiredFields As String() = {"todoke_group_cd", "todoke_group_nm", "kokyaku_long_cd"}
 
-    ''' <summary>Where a filter puts one field: a fixed value, else its file columns (1-based) joined.</summary>
+    ''' <summary>Where a filter puts one field: its auxiliary rows, else a fixed value, else its file columns (1-based) joined.</summary>
     Private Class FieldLayout
         Public Fix As String
         Public Positions As New List(Of Integer)
+        Public Aux As New List(Of DataRow)
         Public Required As Boolean
     End Class
 
@@ -144,10 +145,7 @@ Public Class Frm420107Z01T01V02_F01
                 Dim row As DataRow = groups.NewRow()
                 For Each field As String In GroupFields.Keys
                     Dim value As String = String.Empty
-                    If layout.ContainsKey(field) Then
-                        value = If(layout(field).Fix <> String.Empty, layout(field).Fix,
-                                   String.Concat(layout(field).Positions.Select(Function(p) If(p >= 1 AndAlso p <= values.Length, values(p - 1), String.Empty))))
-                    End If
+                    If layout.ContainsKey(field) Then value = FieldValue(layout(field), values)
                     If value = String.Empty AndAlso (RequiredFields.Contains(field) OrElse (layout.ContainsKey(field) AndAlso layout(field).Required)) Then
                         MessageBox.Show(MessageManger.GetMessage("E0742019030", lineNo & "行目の" & GroupFields(field)), "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Return False
@@ -241,7 +239,7 @@ Public Class Frm420107Z01T01V02_F01
 
     ''' <summary>
     ''' The group fields the filter places: the detail rows (item_pos, item_fix, check_not_null) and
-    ''' the auxiliary rows of a field read from several columns (column_seq_no by renban).
+    ''' the auxiliary rows of a field made of several pieces (by renban).
     ''' </summary>
     Private Function GetLayout(ByVal head As DataRow) As Dictionary(Of String, FieldLayout)
         Dim filterNm As String = GetString(head("data_nm"))
@@ -254,9 +252,41 @@ Public Class Frm420107Z01T01V02_F01
         Next
         For Each row As DataRow In T070MstStgAuxInpOupBDw.GetDataByFilter(filterNm, _mode).Rows
             Dim field As String = GetString(row("field_nm")).Trim()
-            If layout.ContainsKey(field) Then layout(field).Positions.Add(GetInt(row("column_seq_no")))
+            If layout.ContainsKey(field) Then
+                layout(field).Positions.Add(GetInt(row("column_seq_no")))
+                layout(field).Aux.Add(row)
+            End If
         Next
         Return layout
+    End Function
+
+    ''' <summary>
+    ''' The value of a field in a file row. A field with auxiliary rows joins them in renban order, as
+    ''' 010's detailed editor makes them: split_srt -1 a fixed text (item_fix), else the file column,
+    ''' or split_len bytes of it from byte split_srt, counted in Shift_JIS as the editor counts bytes.
+    ''' A field without them takes its fixed value, else its column.
+    ''' </summary>
+    Private Shared Function FieldValue(ByVal layout As FieldLayout, ByVal values As String()) As String
+        If layout.Aux.Count = 0 Then
+            Return If(layout.Fix <> String.Empty, layout.Fix, String.Concat(layout.Positions.Select(Function(p) Column(values, p))))
+        End If
+        Dim value As New StringBuilder()
+        For Each row As DataRow In layout.Aux
+            Dim text As String = Column(values, GetInt(row("column_seq_no")))
+            If GetInt(row("split_srt")) = -1 Then
+                value.Append(GetString(row("item_fix")))
+            ElseIf GetInt(row("split_srt")) > 0 Then
+                value.Append(New LpcString(text, Encoding.GetEncoding("Shift_JIS")).substringB(GetInt(row("split_srt")) - 1, GetInt(row("split_len"))))
+            Else
+                value.Append(text)
+            End If
+        Next
+        Return value.ToString()
+    End Function
+
+    ''' <summary>The file column at a 1-based position (empty where the row has none).</summary>
+    Private Shared Function Column(ByVal values As String(), ByVal position As Integer) As String
+        Return If(position >= 1 AndAlso position <= values.Length, values(position - 1), String.Empty)
     End Function
 
 End Class
