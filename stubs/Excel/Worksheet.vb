@@ -110,15 +110,14 @@ Public Class Range
     ''' </summary>
     Public ReadOnly Property [End](ByVal Direction As Integer) As Range
         Get
-            Dim dr As Integer = 0, dc As Integer = -1
-            Dim r As Integer = _row1, c As Integer = _col1
-            If Not Inside(r + dr, c + dc) Then Return New Range(_sheet, r, c, r, c)
-            Dim inBlock As Boolean = Filled(r, c) AndAlso Filled(r + dr, c + dc)
-            r += dr : c += dc
-            Do While Inside(r + dr, c + dc) AndAlso (If(inBlock, Filled(r + dr, c + dc), Not Filled(r, c)))
-                r += dr : c += dc
+            Dim c As Integer = _col1
+            If c = 1 Then Return New Range(_sheet, _row1, c, _row1, c)
+            Dim inBlock As Boolean = Filled(_row1, c) AndAlso Filled(_row1, c - 1)
+            c -= 1
+            Do While c > 1 AndAlso (If(inBlock, Filled(_row1, c - 1), Not Filled(_row1, c)))
+                c -= 1
             Loop
-            Return New Range(_sheet, r, c, r, c)
+            Return New Range(_sheet, _row1, c, _row1, c)
         End Get
     End Property
 
@@ -129,10 +128,6 @@ Public Class Range
         Dim r As Integer = If(lastRow Is Nothing, 1, lastRow.RowNumber())
         Dim c As Integer = If(lastCol Is Nothing, 1, lastCol.ColumnNumber())
         Return New Range(_sheet, r, c, r, c)
-    End Function
-
-    Private Shared Function Inside(ByVal r As Integer, ByVal c As Integer) As Boolean
-        Return r >= 1 AndAlso r <= MaxRow AndAlso c >= 1 AndAlso c <= MaxColumn
     End Function
 
     Private Function Filled(ByVal r As Integer, ByVal c As Integer) As Boolean
