@@ -35,7 +35,7 @@ Public Class FileImportExportTests
 
     Private Shared Function TempFile(text As String) As String
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "z01t_" & Guid.NewGuid().ToString("N") & ".csv")
-        If text IsNot Nothing Then File.WriteAllText(path, text, Encoding.Default)
+        If text IsNot Nothing Then File.WriteAllText(path, text, Encoding.GetEncoding("Shift_JIS"))
         Return path
     End Function
 
@@ -126,7 +126,7 @@ Public Class FileImportExportTests
         End Using
         Assert.Equal({"""顧客ロングコード"",""お届け先グループコード"",""お届け先グループ名称""",
                       """L1"",""G7"",""名古屋, 本店""", """L2"",""G7"",""名古屋, 本店""", """L3"",""G8"",""福岡"""},
-                     File.ReadAllLines(output, Encoding.Default))
+                     File.ReadAllLines(output, Encoding.GetEncoding("Shift_JIS")))
     End Sub
 
     <Fact>
@@ -153,7 +153,7 @@ Public Class FileImportExportTests
     <Fact>
     Public Sub ImportJoinsTheColumnsFixedTextsAndByteSlicesOfADetailedFilter()
         TestDb.Reset()
-        Dim csv As String = TempFile("コード,名称,顧客" & vbCrLf & "G7,Jay One,顧客L1" & vbCrLf & "G8,Jay Two,顧客L2" & vbCrLf)
+        Dim csv As String = TempFile("コード,名称,顧客" & vbCrLf & "G7,東京グループ,顧客L1" & vbCrLf & "G8,大阪グループ,顧客L2" & vbCrLf)
         Using f03 = M05Tests.OpenDetail("new", "6", "1"), answerer As New DialogAnswerer(Pieces("1"), Pieces("2", "=X"), Pieces("3:5:2"))
             M05Tests.SetFreeCsvLayout(f03, csv)
             For Each field In {"todoke_group_cd", "todoke_group_nm", "kokyaku_long_cd"}
@@ -168,7 +168,7 @@ Public Class FileImportExportTests
             frm.FileInput()
             Assert.Contains("お届け先グループデータ（2件）を登録しました。", answerer.Seen.Last())
         End Using
-        Assert.Equal({"G7:Jay OneX:L1:0:user01", "G8:Jay TwoX:L2:0:user01"}, Groups())
+        Assert.Equal({"G7:東京グループX:L1:0:user01", "G8:大阪グループX:L2:0:user01"}, Groups())
     End Sub
 
 End Class

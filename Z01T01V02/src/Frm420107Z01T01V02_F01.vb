@@ -132,7 +132,7 @@ Public Class Frm420107Z01T01V02_F01
         groups.Columns.Add("toroku_ymd")
         Dim dao As New DeliveryGroup.EntT070GrpDlivryPlcMst
 
-        Using parser As New TextFieldParser(path, Encoding.Default)
+        Using parser As New TextFieldParser(path, FileEncoding(head))
             parser.SetDelimiters(Separator(head))
             parser.HasFieldsEnclosedInQuotes = GetString(head("kakomi_kbn")) = "1"
             Dim lineNo As Integer = 0
@@ -194,7 +194,7 @@ Public Class Frm420107Z01T01V02_F01
         End If
         Dim layout As Dictionary(Of String, FieldLayout) = GetLayout(head)
         Dim groups As DataTable = T070GrpDlivryPlcMst.GetWrkTblFwdDatGroups(_formId)
-        Using writer As New StreamWriter(path, False, Encoding.Default)
+        Using writer As New StreamWriter(path, False, FileEncoding(head))
             Select Case GetString(head("kaigyo_kbn"))
                 Case "2" : writer.NewLine = vbLf
                 Case "3" : writer.NewLine = vbCr
@@ -233,6 +233,16 @@ Public Class Frm420107Z01T01V02_F01
             Case "3" : Return ";"
             Case "9" : Return GetString(head("custom_separator"))
             Case Else : Return ","
+        End Select
+    End Function
+
+    ''' <summary>The encoding of the filter's 文字コード (charset), as 010's helpers map it: 2 EUC-JP, 3 UTF-8, 4 Unicode, else Shift_JIS.</summary>
+    Private Shared Function FileEncoding(ByVal head As DataRow) As Encoding
+        Select Case GetString(head("charset"))
+            Case "2" : Return Encoding.GetEncoding("euc-jp")
+            Case "3" : Return Encoding.UTF8
+            Case "4" : Return Encoding.Unicode
+            Case Else : Return Encoding.GetEncoding("Shift-JIS")
         End Select
     End Function
 
