@@ -69,6 +69,9 @@ Public Class ShipmentEntryTests
                     Find(Of RadioButtonEx)(entry, "rdo_Jyuryo_sbt1").Checked = True
                     Find(Of EditDate)(entry, "txtOrderYmd").Text = "2024/06/30"
                     Find(Of RadioButtonEx)(entry, "rdoYupack_fukusuwari_kbn").Checked = True
+                    ' 午後 and 不在留置期間 as 002 writes them: "02" and the list's text.
+                    Find(Of RadioButtonEx)(entry, "rdoHaisoyoteitime_kbn2").Checked = True
+                    Find(Of DropDown)(entry, "cmbTomeoki_kikan").SelectedValue = "2"
                     AddItem(entry, "A01", "2", "500", "8")
                     AddItem(entry, "B02", "1", "300", "10")
                     Find(Of FunctionButton)(entry, "btnSubmit").PerformClick()
@@ -78,10 +81,10 @@ Public Class ShipmentEntryTests
             Assert.Equal("MainForm_1:データ連携付ゆうパック新規:3", opened)
             Assert.Contains("発送予定データを登録しました。", answerer.Seen.Last())
         End Using
-        Assert.Equal({"C1:顧客1:G1:01:1:user01:取扱注意:1:1:20240630:0:1", "C2:顧客2:G1:01:1:user01:取扱注意:1:1:20240630:0:1"},
+        Assert.Equal({"C1:顧客1:G1:01:1:user01:取扱注意:1:1:20240630:0:1:02:10日", "C2:顧客2:G1:01:1:user01:取扱注意:1:1:20240630:0:1:02:10日"},
                      Column("SELECT todoke_kokyaku_key_cd || ':' || todoke_kokyaku1_nm || ':' || todoke_group_cd || ':' || entry_type || ':' ||" &
                             " motochaku_sbt || ':' || moto_login_user_id || ':' || kiji1_nm || ':' || input_kbn || ':' || field_yobi05 || ':' ||" &
-                            " field_yobi07 || ':' || yupack_doitsuwari_kbn || ':' || yupack_fukusuwari_kbn FROM T070DpcPlnTrxHer_1" &
+                            " field_yobi07 || ':' || yupack_doitsuwari_kbn || ':' || yupack_fukusuwari_kbn || ':' || haisoyoteitime_kbn || ':' || tomeoki_kikan FROM T070DpcPlnTrxHer_1" &
                             " JOIN T070DpcPlnTrxHer_2 USING (kanri_no) JOIN T070DpcPlnTrxHer_3 USING (kanri_no) ORDER BY kanri_no"))
         Assert.Equal({"0000000001:1:A01:1000:8", "0000000001:2:B02:300:10", "0000000002:1:A01:1000:8", "0000000002:2:B02:300:10"},
                      Column("SELECT kanri_no || ':' || meisai_no || ':' || shohin_cd || ':' || shohin_kingaku || ':' || tax_rate_kbn FROM T070DpcPlnTrxBDw ORDER BY kanri_no, meisai_no"))

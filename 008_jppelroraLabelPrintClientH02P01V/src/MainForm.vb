@@ -138,6 +138,11 @@ Public Class MainForm
             If values.ContainsKey(name.Key) Then values(name.Value) = values(name.Key)
         Next
         values("cvs_hanbetsu_cd") = If(values("cvs_hanbetsu_cd") = "1", "6", "")
+        ' 002 の編集画面が書くように：午前・午後は "01"・"02"、不在留置期間は一覧の表示
+        If values.ContainsKey("haisoyoteitime_kbn") Then values("haisoyoteitime_kbn") = "0" & values("haisoyoteitime_kbn")
+        For Each tomeoki As Control In pnlBody.Controls.Find("cmbTomeoki_kikan", True)
+            values("tomeoki_kikan") = tomeoki.Text
+        Next
         Return values
     End Function
 
