@@ -130,6 +130,19 @@ Partial Public Class M30Tests
         Assert.Equal("品物", TemplateRows("T070TplDpcPlnTrxBDw", "かんたん").Rows(0)("shohin_nm"))
     End Sub
 
+    ''' <summary>The groups keep their inputs inside (お届け先's mail rows) and a fixed label a whole line (料金's 料金／運賃).</summary>
+    <Fact>
+    Public Sub Editor1sGroupsHoldTheirInputsAndEachFixedLabelALine()
+        TestDb.Reset()
+        Using frm As New Frm420107M30P01V01_1()
+            frm.Show()
+            Dim todoke = Find(Of Control)(frm, "Ucl420107M30P01V01_Value_041")
+            Assert.All(todoke.Controls.Cast(Of Control)(), Sub(c) Assert.True(c.Bottom <= todoke.Height, c.Name))
+            Dim fee = Find(Of Control)(frm, "Ucl420107M30P01V01_Value_091")
+            Assert.All(fee.Controls.OfType(Of Label)().Where(Function(l) Not l.AutoSize), Sub(l) Assert.True(l.Height > l.Font.Height, l.Name))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Editor2RegistersAndReloadsATemplate()
         TestDb.Reset()

@@ -125,7 +125,7 @@ Partial Class ucl420107H02P01V01_Value_17
         Me.lblSeikyu_kingaku.Location = New System.Drawing.Point(364, 185)
         Me.lblSeikyu_kingaku.Name = "lblSeikyu_kingaku"
         Me.lblSeikyu_kingaku.Padding = New System.Windows.Forms.Padding(3, 3, 0, 0)
-        Me.lblSeikyu_kingaku.Size = New System.Drawing.Size(72, 14)
+        Me.lblSeikyu_kingaku.Size = New System.Drawing.Size(71, 14)
         Me.lblSeikyu_kingaku.TabIndex = 69
         Me.lblSeikyu_kingaku.Text = "0"
         Me.lblSeikyu_kingaku.TextAlign = System.Drawing.ContentAlignment.TopRight

@@ -30,6 +30,27 @@ Namespace Controls
             End If
         End Sub
 
+        ''' <summary>
+        ''' Draws the caption again where it does not fit whole in the button less 4 px a side, as Mono
+        ''' then leaves out its lines (a low button, a second line, a caption as wide as the button).
+        ''' </summary>
+        Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
+            MyBase.OnPaint(pevent)
+            Dim inner As Rectangle = Rectangle.Inflate(Me.ClientRectangle, -4, -4)
+            If Me.Text = String.Empty OrElse Me.Image IsNot Nothing OrElse TextRenderer.MeasureText(pevent.Graphics, Me.Text, Me.Font, New Size(inner.Width, Integer.MaxValue), TextFormatFlags.WordBreak).Height <= inner.Height Then Return
+            Dim area As Rectangle = Rectangle.Inflate(Me.ClientRectangle, -2, -2)
+            Using brush As New SolidBrush(Me.BackColor)
+                pevent.Graphics.FillRectangle(brush, area)
+            End Using
+            Dim left As Boolean = (Me.TextAlign And (ContentAlignment.TopLeft Or ContentAlignment.MiddleLeft Or ContentAlignment.BottomLeft)) <> 0
+            Dim flags As TextFormatFlags = If(left, TextFormatFlags.Left, TextFormatFlags.HorizontalCenter) Or TextFormatFlags.VerticalCenter Or TextFormatFlags.WordBreak Or TextFormatFlags.NoClipping Or TextFormatFlags.NoPadding
+            If Me.Enabled Then
+                TextRenderer.DrawText(pevent.Graphics, Me.Text, Me.Font, area, Me.ForeColor, flags)
+            Else
+                ControlPaint.DrawStringDisabled(pevent.Graphics, Me.Text, Me.Font, Me.BackColor, area, flags)
+            End If
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

@@ -5,10 +5,10 @@ Namespace Controls
     ''' its title line (collapseBox.IsPlus True, Minimize) or opens it again (Maxmize). Groups of the
     ''' same parent with the same non-zero Parallel_ID stand side by side and fold together; the
     ''' controls below them move up or down by the height the row gains or loses. The group's inputs
-    ''' are listed in m_Controls for the form to take over.
+    ''' are listed in m_Controls for the form to take over, as in PanelEx.
     ''' </summary>
     Public Class CollapseGroupBox
-        Inherits UserControl
+        Inherits PanelEx
 
         ''' <summary>The +/- box with the caption at the top of the group.</summary>
         Public Class CaptionBox
@@ -52,7 +52,6 @@ Namespace Controls
         End Class
 
         Public WithEvents collapseBox As New CaptionBox
-        Public m_Controls As New List(Of IControlEx)
         Protected m_hsControl As New Dictionary(Of String, List(Of Control))
 
         Private _fullHeight As Integer

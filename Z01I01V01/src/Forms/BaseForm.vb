@@ -16,7 +16,7 @@ Namespace Forms
     Public Class BaseForm
         Inherits BaseSubForm
 
-        Private Const BUTTON_HEIGHT As Integer = 34
+        Private Const BUTTON_HEIGHT As Integer = 30
 
         Private ReadOnly pnlHeader As New Panel With {.Dock = DockStyle.Top, .Height = 190}
         Private ReadOnly lblProgramName As New Label With {.AutoSize = True, .Location = New Point(15, 15), .Font = New Font("MS UI Gothic", 19.0!)}
