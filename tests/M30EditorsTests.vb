@@ -130,7 +130,7 @@ Partial Public Class M30Tests
         Assert.Equal("品物", TemplateRows("T070TplDpcPlnTrxBDw", "かんたん").Rows(0)("shohin_nm"))
     End Sub
 
-    ''' <summary>The groups keep their inputs inside (お届け先's mail rows) and a fixed label a whole line (料金's 料金／運賃).</summary>
+    ''' <summary>The groups keep their inputs inside (お届け先's mail rows, editor 3's 空港・ゴルフ・スキー keep toggles) and a fixed label a whole line (料金's 料金／運賃).</summary>
     <Fact>
     Public Sub Editor1sGroupsHoldTheirInputsAndEachFixedLabelALine()
         TestDb.Reset()
@@ -140,6 +140,11 @@ Partial Public Class M30Tests
             Assert.All(todoke.Controls.Cast(Of Control)(), Sub(c) Assert.True(c.Bottom <= todoke.Height, c.Name))
             Dim fee = Find(Of Control)(frm, "Ucl420107M30P01V01_Value_091")
             Assert.All(fee.Controls.OfType(Of Label)().Where(Function(l) Not l.AutoSize), Sub(l) Assert.True(l.Height > l.Font.Height, l.Name))
+        End Using
+        Using frm As New Frm420107M30P01V01_3()
+            frm.Show()
+            Dim airport = Find(Of Control)(frm, "Ucl420107M30P01V01_Keep_131")
+            Assert.All(airport.Controls.Cast(Of Control)(), Sub(c) Assert.True(c.Bottom <= airport.Height, c.Name))
         End Using
     End Sub
 

@@ -51,7 +51,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         'btnKukoriyo_kbn
         '
         Me.btnKukoriyo_kbn.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.btnKukoriyo_kbn.Location = New System.Drawing.Point(210, 22)
+        Me.btnKukoriyo_kbn.Location = New System.Drawing.Point(104, 22)
         Me.btnKukoriyo_kbn.Name = "btnKukoriyo_kbn"
         Me.btnKukoriyo_kbn.Size = New System.Drawing.Size(104, 22)
         Me.btnKukoriyo_kbn.TabIndex = 2
@@ -66,7 +66,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         '
         Me.lblKuko_delvrydaynumutlmapIds.AutoSize = True
         Me.lblKuko_delvrydaynumutlmapIds.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.lblKuko_delvrydaynumutlmapIds.Location = New System.Drawing.Point(330, 26)
+        Me.lblKuko_delvrydaynumutlmapIds.Location = New System.Drawing.Point(218, 26)
         Me.lblKuko_delvrydaynumutlmapIds.Name = "lblKuko_delvrydaynumutlmapIds"
         Me.lblKuko_delvrydaynumutlmapIds.TabIndex = 3
         Me.lblKuko_delvrydaynumutlmapIds.Text = "空港・カウンター名"
@@ -75,7 +75,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         'btnKuko_delvrydaynumutlmapIds
         '
         Me.btnKuko_delvrydaynumutlmapIds.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.btnKuko_delvrydaynumutlmapIds.Location = New System.Drawing.Point(530, 22)
+        Me.btnKuko_delvrydaynumutlmapIds.Location = New System.Drawing.Point(336, 22)
         Me.btnKuko_delvrydaynumutlmapIds.Name = "btnKuko_delvrydaynumutlmapIds"
         Me.btnKuko_delvrydaynumutlmapIds.Size = New System.Drawing.Size(104, 22)
         Me.btnKuko_delvrydaynumutlmapIds.TabIndex = 4
@@ -90,7 +90,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         '
         Me.lblRiyobin_nm.AutoSize = True
         Me.lblRiyobin_nm.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.lblRiyobin_nm.Location = New System.Drawing.Point(10, 51)
+        Me.lblRiyobin_nm.Location = New System.Drawing.Point(450, 26)
         Me.lblRiyobin_nm.Name = "lblRiyobin_nm"
         Me.lblRiyobin_nm.TabIndex = 5
         Me.lblRiyobin_nm.Text = "利用便名"
@@ -99,7 +99,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         'btnRiyobin_nm
         '
         Me.btnRiyobin_nm.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.btnRiyobin_nm.Location = New System.Drawing.Point(210, 47)
+        Me.btnRiyobin_nm.Location = New System.Drawing.Point(518, 22)
         Me.btnRiyobin_nm.Name = "btnRiyobin_nm"
         Me.btnRiyobin_nm.Size = New System.Drawing.Size(104, 22)
         Me.btnRiyobin_nm.TabIndex = 6
@@ -114,7 +114,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         '
         Me.lblLeisure_kbn.AutoSize = True
         Me.lblLeisure_kbn.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.lblLeisure_kbn.Location = New System.Drawing.Point(330, 51)
+        Me.lblLeisure_kbn.Location = New System.Drawing.Point(632, 26)
         Me.lblLeisure_kbn.Name = "lblLeisure_kbn"
         Me.lblLeisure_kbn.TabIndex = 7
         Me.lblLeisure_kbn.Text = "レジャー"
@@ -123,7 +123,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         'btnLeisure_kbn
         '
         Me.btnLeisure_kbn.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.btnLeisure_kbn.Location = New System.Drawing.Point(530, 47)
+        Me.btnLeisure_kbn.Location = New System.Drawing.Point(700, 22)
         Me.btnLeisure_kbn.Name = "btnLeisure_kbn"
         Me.btnLeisure_kbn.Size = New System.Drawing.Size(104, 22)
         Me.btnLeisure_kbn.TabIndex = 8
@@ -138,7 +138,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         '
         Me.lblPlay_ymd.AutoSize = True
         Me.lblPlay_ymd.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.lblPlay_ymd.Location = New System.Drawing.Point(10, 76)
+        Me.lblPlay_ymd.Location = New System.Drawing.Point(10, 51)
         Me.lblPlay_ymd.Name = "lblPlay_ymd"
         Me.lblPlay_ymd.TabIndex = 9
         Me.lblPlay_ymd.Text = "プレー・搭乗日"
@@ -147,7 +147,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         'btnPlay_ymd
         '
         Me.btnPlay_ymd.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.btnPlay_ymd.Location = New System.Drawing.Point(210, 72)
+        Me.btnPlay_ymd.Location = New System.Drawing.Point(104, 47)
         Me.btnPlay_ymd.Name = "btnPlay_ymd"
         Me.btnPlay_ymd.Size = New System.Drawing.Size(104, 22)
         Me.btnPlay_ymd.TabIndex = 10
@@ -162,7 +162,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         '
         Me.lblPlay_hh.AutoSize = True
         Me.lblPlay_hh.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.lblPlay_hh.Location = New System.Drawing.Point(330, 76)
+        Me.lblPlay_hh.Location = New System.Drawing.Point(218, 51)
         Me.lblPlay_hh.Name = "lblPlay_hh"
         Me.lblPlay_hh.TabIndex = 11
         Me.lblPlay_hh.Text = "プレー・搭乗時間"
@@ -171,7 +171,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         'btnPlay_hh
         '
         Me.btnPlay_hh.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.btnPlay_hh.Location = New System.Drawing.Point(530, 72)
+        Me.btnPlay_hh.Location = New System.Drawing.Point(336, 47)
         Me.btnPlay_hh.Name = "btnPlay_hh"
         Me.btnPlay_hh.Size = New System.Drawing.Size(104, 22)
         Me.btnPlay_hh.TabIndex = 12
@@ -186,7 +186,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         '
         Me.lblClub_honsu.AutoSize = True
         Me.lblClub_honsu.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.lblClub_honsu.Location = New System.Drawing.Point(10, 101)
+        Me.lblClub_honsu.Location = New System.Drawing.Point(450, 51)
         Me.lblClub_honsu.Name = "lblClub_honsu"
         Me.lblClub_honsu.TabIndex = 13
         Me.lblClub_honsu.Text = "クラブ本数"
@@ -195,7 +195,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         'btnClub_honsu
         '
         Me.btnClub_honsu.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.btnClub_honsu.Location = New System.Drawing.Point(210, 97)
+        Me.btnClub_honsu.Location = New System.Drawing.Point(518, 47)
         Me.btnClub_honsu.Name = "btnClub_honsu"
         Me.btnClub_honsu.Size = New System.Drawing.Size(104, 22)
         Me.btnClub_honsu.TabIndex = 14
@@ -210,7 +210,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         '
         Me.lblFukurosyuka_ymd.AutoSize = True
         Me.lblFukurosyuka_ymd.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.lblFukurosyuka_ymd.Location = New System.Drawing.Point(330, 101)
+        Me.lblFukurosyuka_ymd.Location = New System.Drawing.Point(632, 51)
         Me.lblFukurosyuka_ymd.Name = "lblFukurosyuka_ymd"
         Me.lblFukurosyuka_ymd.TabIndex = 15
         Me.lblFukurosyuka_ymd.Text = "復路集荷日"
@@ -219,7 +219,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         'btnFukurosyuka_ymd
         '
         Me.btnFukurosyuka_ymd.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        Me.btnFukurosyuka_ymd.Location = New System.Drawing.Point(530, 97)
+        Me.btnFukurosyuka_ymd.Location = New System.Drawing.Point(700, 47)
         Me.btnFukurosyuka_ymd.Name = "btnFukurosyuka_ymd"
         Me.btnFukurosyuka_ymd.Size = New System.Drawing.Size(104, 22)
         Me.btnFukurosyuka_ymd.TabIndex = 16
@@ -267,7 +267,7 @@ Partial Class ucl420107M30P01V01_Keep_13
         Me.Controls.Add(Me.btnKeepAll)
         Me.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
         Me.Name = "ucl420107M30P01V01_Keep_13"
-        Me.Size = New System.Drawing.Size(995, 125)
+        Me.Size = New System.Drawing.Size(995, 81)
         Me.Controls.SetChildIndex(Me.collapseBox, 0)
         Me.ResumeLayout(False)
         Me.PerformLayout()
