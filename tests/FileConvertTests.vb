@@ -30,6 +30,9 @@ Public Class FileConvertTests
             frm.ComboBox1.SelectedIndex = frm.ComboBox1.FindStringExact(kindText)
             frm.ComboBox2.SelectedIndex = frm.ComboBox2.FindStringExact(headerText)
             If browse Then
+                ' Mono's dialog opens in its last folder, lists every file and hangs when it closes while
+                ' drawing the pictures of a folder that holds images (as /tmp may): it opens in the file's own.
+                GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", Path.GetDirectoryName(file)})
                 Using answerer As New DialogAnswerer(ChooseFile(file))
                     frm.Button1.PerformClick()
                 End Using
