@@ -116,10 +116,10 @@ namespace Priralor.Connection
 			}
 			try
 			{
-				// Returns true only when the value is numerically 0, e.g. 0 gives true and 1 gives
-				// false. Non-numeric values also convert to 0 inside GetDecimal, so they return
-				// true as well.
-				if (DBHelper.GetDecimal(obj) == 0)
+				// Returns true only when the value is numerically non-zero, e.g. 1 gives true and 0 gives
+				// false. Non-numeric values convert to 0 inside GetDecimal, so they return
+				// false as well.
+				if (DBHelper.GetDecimal(obj) != 0)
 				{return true;}
 				else
 				{return false;}
