@@ -164,10 +164,11 @@ namespace Priralor.Connection
             // Every occurrence is replaced. The value is always quoted, even when it is numeric.
             while(_replacedIdx >= 0)
             {
-				_resultCommandText = _resultCommandText.Substring(0, _replacedIdx) + "'" + argParamValue.ToString() + "'"
+                string _quotedValue = "'" + argParamValue.ToString() + "'";
+				_resultCommandText = _resultCommandText.Substring(0, _replacedIdx) + _quotedValue
 									+ _resultCommandText.Substring((_replacedIdx + _replacedParam.Length));
-                // The search runs again on the rewritten text, starting from the beginning.
-                _replacedIdx = _resultCommandText.IndexOf(_replacedParam);
+                // The search runs again on the rewritten text, starting after the inserted value.
+                _replacedIdx = _resultCommandText.IndexOf(_replacedParam, _replacedIdx + _quotedValue.Length);
             }
             return _resultCommandText;
         }
