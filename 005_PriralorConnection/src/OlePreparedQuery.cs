@@ -134,15 +134,15 @@ namespace Priralor.Connection
         public override void SetDate(string argKey, DateTime argValue)
         {
 			// The final value comes from the if/else below, which writes every position again.
-			this.SetParameter(argKey, OleDbType.DBDate, argValue);
+			this.SetParameter(argKey, OleDbType.Date, argValue);
             // DateTime.MinValue, which is what Convert.ToDateTime(null) returns, is sent as NULL.
             if(argValue == Convert.ToDateTime(null))
             {
-				this.SetParameter(argKey, OleDbType.DBDate, Convert.DBNull);
+				this.SetParameter(argKey, OleDbType.Date, Convert.DBNull);
             }
             else
             {
-				this.SetParameter(argKey, OleDbType.DBDate, argValue);
+				this.SetParameter(argKey, OleDbType.Date, argValue);
             }
         }
 
@@ -152,7 +152,7 @@ namespace Priralor.Connection
         /// <param name="argParamName">参数名称</param>
         public override void SetDate(string argParamName)
         {
-			this.SetParameter(argParamName, OleDbType.DBDate);
+			this.SetParameter(argParamName, OleDbType.Date);
         }
 
         /// <summary>
