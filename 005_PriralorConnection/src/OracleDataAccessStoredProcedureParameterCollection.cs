@@ -63,12 +63,12 @@ namespace Priralor.Connection
 		public override void SetLong(string argParamName, long argParamValue, int argSize, System.Data.ParameterDirection argDirection)
 		{
 			// OracleDbType.Long is Oracle's LONG character type, not a 64-bit number.
-			SetParameter(argParamName, argParamValue, OracleDbType.Long, argSize, argDirection);
+			SetParameter(argParamName, argParamValue, OracleDbType.Int64, argSize, argDirection);
 		}
 
 		public override void SetLong(string argParamName, int argSize, System.Data.ParameterDirection argDirection)
 		{
-			SetParameter(argParamName, OracleDbType.Long, argSize, argDirection);
+			SetParameter(argParamName, OracleDbType.Int64, argSize, argDirection);
 		}
 
 		public override void SetDouble(string argParamName, double argParamValue, int argSize, System.Data.ParameterDirection argDirection)
@@ -83,14 +83,13 @@ namespace Priralor.Connection
 
 		public override void SetDecimal(string argParamName, decimal argParamValue, int argSize, ParameterDirection argDirection)
 		{
-			// Decimal values are bound as Double, so precision beyond that of a double may be
-			// lost.
-			SetParameter(argParamName, argParamValue, OracleDbType.Double, argSize, argDirection);
+			// Decimal values are bound as Decimal, so their full precision is kept.
+			SetParameter(argParamName, argParamValue, OracleDbType.Decimal, argSize, argDirection);
 		}
 
 		public override void SetDecimal(string argParamName, int argSize, ParameterDirection argDirection)
 		{
-			SetParameter(argParamName, OracleDbType.Double, argSize, argDirection);
+			SetParameter(argParamName, OracleDbType.Decimal, argSize, argDirection);
 		}
 		
 		public override void SetString(string argParamName, string argParamValue, int argSize, System.Data.ParameterDirection argDirection)
