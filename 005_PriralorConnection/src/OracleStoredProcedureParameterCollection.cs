@@ -99,8 +99,8 @@ namespace Priralor.Connection
         /// <param name="argDirection">参数方向</param>
         public override void SetLong(string argParamName, long argParamValue, int argSize, ParameterDirection argDirection)
         {
-			// Long, double and decimal values all go out as OracleType.Double in this collection.
-			this.SetParameter(argParamName, argParamValue, OracleType.Double, argSize, argDirection);
+			// Long values go out as OracleType.Number so that every digit is kept.
+			this.SetParameter(argParamName, argParamValue, OracleType.Number, argSize, argDirection);
         }
 
         /// <summary>
@@ -111,7 +111,7 @@ namespace Priralor.Connection
         /// <param name="argDirection">参数方向</param>
 		public override void SetLong(string argParamName, int argSize, ParameterDirection argDirection)
         {
-			this.SetParameter(argParamName, OracleType.Double, argSize, argDirection);
+			this.SetParameter(argParamName, OracleType.Number, argSize, argDirection);
         }
 
         /// <summary>
@@ -146,8 +146,8 @@ namespace Priralor.Connection
 		/// <param name="argDirection">参数方向</param>
 		public override void SetDecimal(string argParamName, Decimal argParamValue, int argSize, ParameterDirection argDirection)
 		{
-			// Decimal values are sent as OracleType.Double as well.
-			this.SetParameter(argParamName, argParamValue, OracleType.Double, argSize, argDirection);
+			// Decimal values are sent as OracleType.Number as well.
+			this.SetParameter(argParamName, argParamValue, OracleType.Number, argSize, argDirection);
 		}
 
 		/// <summary>
@@ -158,7 +158,7 @@ namespace Priralor.Connection
 		/// <param name="argDirection">参数方向</param>
 		public override void SetDecimal(string argParamName, int argSize, ParameterDirection argDirection)
 		{
-			this.SetParameter(argParamName, OracleType.Double, argSize, argDirection);
+			this.SetParameter(argParamName, OracleType.Number, argSize, argDirection);
 		}
 
 		/// <summary>
