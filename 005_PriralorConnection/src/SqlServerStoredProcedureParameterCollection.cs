@@ -104,8 +104,8 @@ namespace Priralor.Connection
         /// <param name="argDirection">参数方向</param>
         public override void SetLong(string argParamName, long argParamValue, int argSize, ParameterDirection argDirection)
         {
-			// Long values are sent as SqlDbType.Float, the same type SetDouble uses.
-			this.SetParameter(argParamName, argParamValue, SqlDbType.Float, argSize, argDirection);
+			// Long values are sent as SqlDbType.BigInt.
+			this.SetParameter(argParamName, argParamValue, SqlDbType.BigInt, argSize, argDirection);
         }
 
         /// <summary>
@@ -116,9 +116,9 @@ namespace Priralor.Connection
         /// <param name="argDirection">参数方向</param>
 		public override void SetLong(string argParamName, int argSize, ParameterDirection argDirection)
         {
-			// Uses the Float type like the valued overload, so input and output long parameters
+			// Uses the BigInt type like the valued overload, so input and output long parameters
 			// share one SQL type.
-			this.SetParameter(argParamName, SqlDbType.Float, argSize, argDirection);
+			this.SetParameter(argParamName, SqlDbType.BigInt, argSize, argDirection);
         }
 
         /// <summary>
@@ -242,9 +242,8 @@ namespace Priralor.Connection
 			// isNullable false, precision 0, scale 0, no source column and DataRowVersion.Default.
 			// These matter only if the command is used by a data adapter.
 			_sqlPar = new SqlParameter(_paramName, (SqlDbType) argDbType, argSize, argDirection, false, 0, 0, string.Empty, DataRowVersion.Default, null);
-            _sqlPar.Value = argParamValue;
-            // The value is assigned before Add. A null argParamValue stays null here, and is not
-            // turned into DBNull.
+            _sqlPar.Value = argParamValue ?? DBNull.Value;
+            // The value is assigned before Add. A null argParamValue is turned into DBNull.
             _sqlServerCommand.Parameters.Add(_sqlPar);
         }
 
