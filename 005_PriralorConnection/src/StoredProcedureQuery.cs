@@ -80,9 +80,7 @@ namespace Priralor.Connection
 			try
 			{
 				IDataAdapter dataAdapter = _dataAccess.DbProvider.CreateDataAdapter(_command);
-				// The procedure is executed once here and again by the adapter's Fill, so it runs
-				// twice per call.
-				_command.ExecuteNonQuery();
+				// The procedure is executed once, by the adapter's Fill.
 				int i = dataAdapter.Fill(argDataSet);
 				return i;
 			}
@@ -102,7 +100,6 @@ namespace Priralor.Connection
 			{
 				IDataAdapter dataAdapter = _dataAccess.DbProvider.CreateDataAdapter(_command);
 				System.Data.Common.DbDataAdapter myAdapter = (System.Data.Common.DbDataAdapter) dataAdapter;
-				_command.ExecuteNonQuery();
 				int i = myAdapter.Fill(argDataTable);
 				return i;
 			}
@@ -404,6 +401,7 @@ namespace Priralor.Connection
 			// The caller's table is copied so marking rows as Added and adding index columns never
 			// changes it.
 			DataTable dtTemp = dt.Copy();
+			dtTemp.AcceptChanges();
 			foreach( DataRow dr in dtTemp.Rows )
 			{
 				// The adapter sends only Added rows to the insert command, so every row is forced
