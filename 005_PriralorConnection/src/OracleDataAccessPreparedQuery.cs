@@ -49,8 +49,7 @@ namespace Priralor.Connection
         /// <param name="argParamValue">参数值</param>
         public override void SetLong(string argParamName, long argParamValue)
         {
-			// Long values go out as OracleDbType.Double, as in the other providers.
-			this.SetParameter(argParamName, OracleDbType.Double, argParamValue);
+			this.SetParameter(argParamName, OracleDbType.Int64, argParamValue);
         }
 
         /// <summary>
@@ -59,7 +58,7 @@ namespace Priralor.Connection
         /// <param name="argParamName">参数名称</param>
         public override void SetLong(string argParamName)
         {
-			this.SetParameter(argParamName, OracleDbType.Double);
+			this.SetParameter(argParamName, OracleDbType.Int64);
         }
 
         /// <summary>

@@ -43,8 +43,8 @@ namespace Priralor.Connection
 		/// <param name="argParamValue"></param>
 		public override void SetLong(string argParamName,Int64 argParamValue)
 		{
-			// Long values are bound as Double for Oracle.
-			SetParameter(argParamName,OracleType.Double,argParamValue);
+			// Long values are bound as Number for Oracle, so that every digit is kept.
+			SetParameter(argParamName,OracleType.Number,argParamValue);
 		}
 		/// <summary>
 		/// 赋长整型值
@@ -52,7 +52,7 @@ namespace Priralor.Connection
 		/// <param name="argParamName"></param>
 		public override void SetLong(string argParamName)
 		{
-			SetParameter(argParamName,OracleType.Double);
+			SetParameter(argParamName,OracleType.Number);
 		}
 		/// <summary>
 		/// 赋雙精度浮點型值

@@ -852,8 +852,8 @@ namespace Priralor.Connection
 		/// <param name="argParamValue"></param>
 		public override void SetLong(string argParamName,Int64 argParamValue)
 		{
-			// Long values are sent as Float.
-			SetParameter(argParamName,SqlDbType.Float,argParamValue);
+			// Long values are sent as BigInt.
+			SetParameter(argParamName,SqlDbType.BigInt,argParamValue);
 		}
 		/// <summary>
 		/// 赋长整型值
@@ -861,7 +861,7 @@ namespace Priralor.Connection
 		/// <param name="argParamName"></param>
 		public override void SetLong(string argParamName)
 		{
-			SetParameter(argParamName,SqlDbType.Float);
+			SetParameter(argParamName,SqlDbType.BigInt);
 		}
 		/// <summary>
 		/// 赋雙精度浮點型值
