@@ -78,12 +78,12 @@ namespace Priralor.Connection
 
 		public override void SetDate(string argParamName, DateTime argParamValue, int argSize, ParameterDirection argDirection)
 		{
-			this.SetParameter(argParamName, argParamValue, OleDbType.DBDate, argSize, argDirection);
+			this.SetParameter(argParamName, argParamValue, OleDbType.Date, argSize, argDirection);
 		}
 
 		public override void SetDate(string argParamName, int argSize, ParameterDirection argDirection)
 		{
-			this.SetParameter(argParamName, OleDbType.DBDate, argSize, argDirection);
+			this.SetParameter(argParamName, OleDbType.Date, argSize, argDirection);
 		}
 
 		/// <summary>
@@ -97,7 +97,7 @@ namespace Priralor.Connection
 		{
 			OleDbParameter _olePar = new OleDbParameter(argParamName, (OleDbType) argDbType, argSize);
 			_olePar.Direction = argDirection;
-			_olePar.Value = argParamValue;
+			_olePar.Value = argParamValue ?? DBNull.Value;
 			_oleCommand.Parameters.Add(_olePar);
 		}
 
