@@ -15,4 +15,16 @@ Public Class ConnectionTests
         Assert.Throws(Of InvalidParameterException)(Function() DataAccess.GetInstance("T1"))
     End Sub
 
+    <Fact>
+    Public Sub ReplacedLogEndsWhenAValueHoldsItsOwnMark()
+        TestDb.Reset()
+        DataAccess.SetProperty(DataAccess.LOG_TYPE, "replaced")
+        Try
+            Assert.Equal("2-1 :p0 Bldg", TestDb.Query("SELECT :p0 AS address", "2-1 :p0 Bldg").Rows(0)("address"))
+        Finally
+            DataAccess.SetProperty(DataAccess.LOG_TYPE, Nothing)
+            DataAccess.GetInstance()
+        End Try
+    End Sub
+
 End Class
