@@ -362,7 +362,7 @@ INSERT INTO T070SigStgMst (sys_code_id, code_no, code_nm, constant01, constant02
   ('80', 'YP0001', '送り状チェック', '0', '0', '0', '0', 1),
   ('80', 'YP0002', '送り状チェック', '0', '0', '1', '0', 2);
 
--- ==== 002 input templates (T070DTplpcPlnTrxHer_1/_2/_3, T070TplDpcPlnTrxBDw, T070TplDpcPlnTrxCnf_1/_2, T070DTplCnf) ====
+-- ==== M30P01V01 input templates (T070DTplpcPlnTrxHer_1/_2/_3, T070TplDpcPlnTrxBDw, T070TplDpcPlnTrxCnf_1/_2, T070DTplCnf) ====
 CREATE TABLE T070DTplpcPlnTrxHer_1 (
   com_member_id TEXT, com_pc_id TEXT, tpl_id INT, tpl_nm TEXT, entry_type TEXT, daibiki_sbt TEXT,
   daihyo_tsuiseki_no TEXT, goirai_customerbar_cd TEXT, goirai_keisho_kbn TEXT, goirai_kokyaku1_nm TEXT,
@@ -530,7 +530,7 @@ CREATE TABLE T070DTplCnf (
 -- 標準テンプレート (template_no = tpl_id of a standard template; 削除できない)
 INSERT INTO T070DTplCnf VALUES ('1', '標準テンプレート（詳細 郵便）'), ('2', '標準テンプレート（出荷先発行 郵便）');
 
--- ==== shipments (T070DpcPlnTrxHer_1/_2/_3 and details T070DpcPlnTrxBDw; 002, 008, 015, 017) ====
+-- ==== shipments (T070DpcPlnTrxHer_1/_2/_3 and details T070DpcPlnTrxBDw; M30P01V01, H02P01V01, C07P01V01, DeleteTool) ====
 CREATE TABLE T070DpcPlnTrxHer_1 (
   com_member_id TEXT, com_pc_id TEXT, kanri_no TEXT, login_group_id TEXT, login_user_id TEXT,
   daibiki_sbt TEXT, daihyo_tsuiseki_no TEXT, entry_type TEXT, goirai_customerbar_cd TEXT,
@@ -613,7 +613,7 @@ CREATE TABLE T070DpcPlnTrxBDw (
   shohin_jyuryo DECIMAL, shohin_kingaku DECIMAL, shohin_nm TEXT, shohin_suryo DECIMAL, shohin_tanka DECIMAL,
   tax_rate_kbn TEXT, torikomi_syori_kbn TEXT, toroku_ymd DATETIME, PRIMARY KEY (kanri_no, meisai_no));
 
--- ==== 001, 006 delivery groups; 009 articles ====
+-- ==== DeliveryGroup, M12P01V01 delivery groups; M04P01V01 articles ====
 CREATE TABLE T070GrpDlivryPlcMst (
   com_member_id TEXT, com_pc_id TEXT, login_group_id TEXT, login_user_id TEXT, todoke_group_cd TEXT,
   todoke_group_nm TEXT, kokyaku_long_cd TEXT, sort_seq INT, del_kbn TEXT DEFAULT '0', toroku_ymd DATETIME,
@@ -636,7 +636,7 @@ CREATE TABLE T070AtcMst (
   bunrui_kbn TEXT, del_kbn TEXT DEFAULT '0', toroku_ymd DATETIME, koshin_login_group_id TEXT,
   koshin_login_user_id TEXT, koshin_ymd DATETIME);
 
--- ==== 002 masters the entry screens read ====
+-- ==== M30P01V01 masters the entry screens read ====
 CREATE TABLE T070PdtMst (
   com_member_id TEXT, com_pc_id TEXT, login_group_id TEXT, login_user_id TEXT, shohin_cd TEXT, shohin_nm TEXT,
   shohin_suryo DECIMAL, shohin_tanka DECIMAL, shohin_jyuryo DECIMAL, tax_rate_kbn TEXT, size_kbn TEXT,
@@ -692,7 +692,7 @@ CREATE TABLE T070PodStg (
   com_member_id TEXT, com_pc_id TEXT, daibiki_sokin_kbn TEXT, matome_use TEXT, tax_calc_kbn TEXT, tax_rate_kbn TEXT);
 INSERT INTO T070PodStg VALUES ('0000000001', '001', '0', '0', '1', '');
 
--- ==== 007 print settings, 011 printers ====
+-- ==== M06P01V01 print settings, M07P01V01 printers ====
 CREATE TABLE T070DefLdgShtMst (
   comprint_no TEXT PRIMARY KEY, report_nm TEXT, report_file_nm TEXT, report_type TEXT);
 CREATE TABLE T070SepDefLdgShtMstHer (
@@ -721,7 +721,7 @@ INSERT INTO T070PrtLblCnfMst (com_member_id, com_pc_id, login_group_id, login_us
    '2024-01-01 09:00:00', '2024-01-01 09:00:00', 'G001', 'user01'),
   ('0000000001', '001', 'G001', 'user01', 'YP0002', 0, '1', '2', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
    '2024-01-01 09:00:00', '2024-01-01 09:00:00', 'G001', 'user01');
--- 申請運賃の台帳: a member, PC and user need a row (007 stops without it).
+-- 申請運賃の台帳: a member, PC and user need a row (M06P01V01 stops without it).
 -- fpd_shinnsei098: application of cash on delivery with freight paid by the recipient ('1'), read by Biz.BizCommon.
 CREATE TABLE T070MemberFarDic (
   com_member_id TEXT, com_pc_id TEXT, login_user_id TEXT, FarClcPbyFlg TEXT, optfix_dat_kbn TEXT, fpd_shinnsei098 TEXT DEFAULT '0');
@@ -734,7 +734,7 @@ CREATE TABLE T070MstPrintrStg (
 CREATE TABLE T070MstKnrPrtNo (
   comprint_no TEXT PRIMARY KEY, comprint_nm TEXT);
 
--- ==== 010 import/export filters ====
+-- ==== M05P01V01 import/export filters ====
 CREATE TABLE T070MstStgInpOupHer (
   com_member_id TEXT, com_pc_id TEXT, login_group_id TEXT, login_user_id TEXT, io_kbn TEXT, data_nm TEXT,
   data_ptn TEXT, filter_sbt TEXT, format_sbt TEXT, display_seq INT, file_path TEXT, sheet_nm TEXT, charset TEXT,
@@ -765,9 +765,9 @@ CREATE TABLE T070MstCndCaptur (
   field_nm TEXT, cnt_limit INT, weight_limit DECIMAL, imp_exception_sbt TEXT, err_file_full_path TEXT, del_flag TEXT DEFAULT '0', ins_ymd DATETIME,
   upd_ymd DATETIME);
 
--- ==== 012, 015, 018 versions and repair; 016 tracking numbers; 017 import lists ====
--- ver_sbt '01'/'02' masters (one row per table_name), '06' the client, 'AA' tracking status (015),
--- 'AB' collection/settlement (015); table_name ' ' for kinds without a table.
+-- ==== RecoveryTool, C07P01V01, K01P01V01 versions and repair; M26P01V01 tracking numbers; DeleteTool import lists ====
+-- ver_sbt '01'/'02' masters (one row per table_name), '06' the client, 'AA' tracking status (C07P01V01),
+-- 'AB' collection/settlement (C07P01V01); table_name ' ' for kinds without a table.
 CREATE TABLE T070VerInf (
   ver_sbt TEXT, download_ver TEXT, update_ver TEXT, before_check_date TEXT, com_member_id TEXT,
   table_name TEXT DEFAULT ' ', PRIMARY KEY (ver_sbt, table_name));
@@ -791,7 +791,7 @@ CREATE TABLE T070ImpListHeader (
 CREATE TABLE T070ImpListBody (
   imp_no TEXT, row_no INT, kanri_no TEXT, err_msg TEXT);
 
--- ==== 019 PAKSUMlib, 020 ZIPSUMlib: fee masters (read only; dates are 'yyyymmdd' text) ====
+-- ==== PAKSUMlib, ZIPSUMlib: fee masters (read only; dates are 'yyyymmdd' text) ====
 CREATE TABLE T021Area (
   AllPfcCod TEXT, CtyDivWadTwnVlgCod TEXT, RcdAplSttYmd TEXT, RcdAplTmtYmd TEXT,
   ZneBloCod TEXT, ZneAllPfcCod TEXT, ZneZn1Cod TEXT, ZneZn2Cod TEXT, SysDelFlg TEXT DEFAULT '0');
@@ -845,7 +845,7 @@ CREATE TABLE T070WrkGridSort (
   sort_seq INT DEFAULT 0, disp_flg TEXT DEFAULT '1', col_width INT DEFAULT 0,
   PRIMARY KEY (com_member_id, com_pc_id, login_user_id, form_id, grid_nm, col_nm));
 
--- ==== 010 detailed filter editor ====
+-- ==== M05P01V01 detailed filter editor ====
 -- 取込／出力項目定義: the fields a filter of each type (data_ptn, フィルタ種別) maps, per direction
 -- (io_kbn 1 import, 2 export), in the order the detailed editor's grid lists them; the same fields
 -- and Japanese names as the simple editor's detail controls (shipping data 1/2: HassoIn/HassoOut;

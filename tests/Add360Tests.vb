@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>The setup tool (part 003) run in an install folder of its own, answering its boxes OK.</summary>
+''' <summary>The setup tool (Add360) run in an install folder of its own, answering its boxes OK.</summary>
 Public Class Add360Tests
     Implements IDisposable
 

@@ -2,7 +2,7 @@ Imports PAKSUMlib.PAKSUM
 Imports ZIPSUMlib.ZIPSUM
 
 ''' <summary>
-''' The fee libraries 019 (cPAKSUM, parcel charges) and 020 (cZIPSUM, mail postage) on master rows
+''' The fee libraries PAKSUMlib (cPAKSUM, parcel charges) and ZIPSUMlib (cZIPSUM, mail postage) on master rows
 ''' put in by each test: a parcel from Tokyo (13/101) to Osaka (27100000), cargo C01, size 60,
 ''' shipped 2024-04-01, and a mail item of the standard (all-'Z') rate keys.
 ''' </summary>

@@ -6,7 +6,7 @@ Imports jp.pelrora.LabelPrintClient.M12P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
 ''' <summary>
-''' The file import/export screen Z01T01V02 as the delivery-group list 006 opens it (ファイル入力 /
+''' The file import/export screen Z01T01V02 as the delivery-group list M12P01V01 opens it (ファイル入力 /
 ''' ファイル出力), through filters saved with 010's simple editor.
 ''' </summary>
 Public Class FileImportExportTests

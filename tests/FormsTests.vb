@@ -4,7 +4,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Forms
 
 Public Class FormsTests
 
-    ''' <summary>A sub screen listing a required code box, a name box and a check box, as 001 and 006 list theirs.</summary>
+    ''' <summary>A sub screen listing a required code box, a name box and a check box, as DeliveryGroup and M12P01V01 list theirs.</summary>
     Private Class EntryForm
         Inherits BaseSubForm
         Public ReadOnly txtCode As New EditText With {.IsRequired = True, .Name = "txtCode", .Group = GroupKey.Primary}

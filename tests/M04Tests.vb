@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.M04P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
-''' <summary>Part 009, 記事データ一覧 (ArticleListForm, 420107M04P01V01), opened as the client start opens it: the jobs of its function-key bar.</summary>
+''' <summary>Part M04P01V01, 記事データ一覧 (ArticleListForm, 420107M04P01V01), opened as the client start opens it: the jobs of its function-key bar.</summary>
 Public Class M04Tests
 
     ' The logged-in member, PC and user of the seed rows; with common_kiji_kbn 0 an article is the user's own (group ' ').

@@ -4,7 +4,7 @@ Imports jp.pelrora.LabelPrintClient.M05P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01
 
 ''' <summary>
-''' The detailed filter editor of 010 (F03) and its dialogs: import helper F04 (with S03), conversion
+''' The detailed filter editor of M05P01V01 (F03) and its dialogs: import helper F04 (with S03), conversion
 ''' settings F05, export helper F06, preview S04; the format presets in filterformat/.
 ''' </summary>
 Partial Public Class M05Tests

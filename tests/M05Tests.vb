@@ -5,7 +5,7 @@ Imports jp.pelrora.LabelPrintClient.M05P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01
 
 ''' <summary>
-''' The import/export filter screens of 010: the list F01, the simple editor F02 with its detail
+''' The import/export filter screens of M05P01V01: the list F01, the simple editor F02 with its detail
 ''' controls, and the dialogs S01 (copy), S02 (new), S04 (preview).
 ''' </summary>
 Public Class M05Tests

@@ -5,7 +5,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 Imports jp.pelrora.LabelPrintClient.M06P01V01
 Imports jp.pelrora.LabelPrintClient.M07P01V01
 
-''' <summary>M06 print label settings (part 007) and M07 printer settings (part 011) on the seed rows (forms YP0001, YP0002 of G001/user01).</summary>
+''' <summary>M06 print label settings (M06P01V01) and M07 printer settings (M07P01V01) on the seed rows (forms YP0001, YP0002 of G001/user01).</summary>
 Public Class M06M07Tests
 
     ' ---- M06 印刷送り状設定 ----

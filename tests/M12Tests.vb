@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.M12P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
-''' <summary>Delivery groups: the list 006 (お届け先グループデータ一覧) and the edit screen 001 it opens.</summary>
+''' <summary>Delivery groups: the list M12P01V01 (お届け先グループデータ一覧) and the edit screen DeliveryGroup it opens.</summary>
 Public Class M12Tests
 
     Private Const INSERT_GROUP As String =

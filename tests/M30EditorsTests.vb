@@ -3,7 +3,7 @@ Imports jp.pelrora.LabelPrintClient.M30P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
 ''' <summary>
-''' Part 002, the editors 1 (かんたん ゆうパック), 2 (かんたん 郵便), 3 (詳細 ゆうパック), 5 (出荷先発行 ゆうパック)
+''' Part M30P01V01, the editors 1 (かんたん ゆうパック), 2 (かんたん 郵便), 3 (詳細 ゆうパック), 5 (出荷先発行 ゆうパック)
 ''' and 7 (R-PS連携): a template is created with some fields and keep flags, registered, chosen again
 ''' and found as it was saved. The helpers are those of M30Tests.vb.
 ''' </summary>

@@ -3,7 +3,7 @@ Imports jp.pelrora.LabelPrintClient.M30P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
 ''' <summary>
-''' Part 002 (入力テンプレート): the menu, and the editors 4 (詳細 郵便) and 6 (出荷先発行 郵便) driven
+''' Part M30P01V01 (入力テンプレート): the menu, and the editors 4 (詳細 郵便) and 6 (出荷先発行 郵便) driven
 ''' as a user does. The schema seeds one standard template per editor (tpl_id 1 for "04", 2 for "06").
 ''' </summary>
 Partial Public Class M30Tests

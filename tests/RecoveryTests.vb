@@ -5,7 +5,7 @@ Imports HarmonyLib
 Imports Priralor.Connection
 Imports jp.pelrora.LabelPrintClient.ゆうプリRリカバリーツール
 
-' The recovery tool (part 012) is driven in the test host from bin/, where it is installed. It
+' The recovery tool (RecoveryTool) is driven in the test host from bin/, where it is installed. It
 ' checks its own file name (Application.ExecutablePath) against the CPUMode of the settings; in the
 ' test host that path is the test host's, so each test sets it, through a Harmony patch of
 ' Application.ExecutablePath, to the name the tool is run under. Its settings, backups and trace

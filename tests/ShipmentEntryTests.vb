@@ -6,8 +6,8 @@ Imports jp.pelrora.LabelPrintClient.M12P01V01
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
 ''' <summary>
-''' Shipment entry (part 008, ゆうパック新規 / 郵便商品新規) as the delivery-group list 006 opens it, its
-''' enclosed-items grid, and the label-instruction screen (part 014) it opens for the shipments it
+''' Shipment entry (H02P01V01, ゆうパック新規 / 郵便商品新規) as the delivery-group list M12P01V01 opens it, its
+''' enclosed-items grid, and the label-instruction screen (H02P01V02) it opens for the shipments it
 ''' registered. The groups are those of M12Tests: G1 (customers C1, C2), G2 (C3).
 ''' </summary>
 Public Class ShipmentEntryTests
@@ -44,7 +44,7 @@ Public Class ShipmentEntryTests
         Return TestDb.Query(sql).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(0))).ToArray()
     End Function
 
-    ''' <summary>The list 006 with the groups of the given rows ticked.</summary>
+    ''' <summary>The list M12P01V01 with the groups of the given rows ticked.</summary>
     Private Shared Function OpenList(ParamArray ticked As Integer()) As Frm420107M12P01V01
         Dim list As New Frm420107M12P01V01()
         list.Show()
@@ -69,7 +69,7 @@ Public Class ShipmentEntryTests
                     Find(Of RadioButtonEx)(entry, "rdo_Jyuryo_sbt1").Checked = True
                     Find(Of EditDate)(entry, "txtOrderYmd").Text = "2024/06/30"
                     Find(Of RadioButtonEx)(entry, "rdoYupack_fukusuwari_kbn").Checked = True
-                    ' 午後 and 不在留置期間 as 002 writes them: "02" and the list's text.
+                    ' 午後 and 不在留置期間 as M30P01V01 writes them: "02" and the list's text.
                     Find(Of RadioButtonEx)(entry, "rdoHaisoyoteitime_kbn2").Checked = True
                     Find(Of DropDown)(entry, "cmbTomeoki_kikan").SelectedValue = "2"
                     AddItem(entry, "A01", "2", "500", "8")

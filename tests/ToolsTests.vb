@@ -2,9 +2,9 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports jp.pelrora.LabelPrintClient.DeleteTool
 
-' The data delete tool (part 017) is driven through its MainForm on the database of bin/, as the
+' The data delete tool (DeleteTool) is driven through its MainForm on the database of bin/, as the
 ' program opens it; after a delete in Access mode it starts bin/RTBTOOL.exe (the working folder).
-' RTBTOOL (part 013) and the delete tool's start Ends, so they run as their own process from a
+' RTBTOOL and the delete tool's start Ends, so they run as their own process from a
 ' temporary install folder (see InstallFolder).
 Public Class ToolsTests
     Implements IDisposable
@@ -20,7 +20,7 @@ Public Class ToolsTests
         _inst.Dispose()
     End Sub
 
-    ' ---- the delete tool (017) ----
+    ' ---- the delete tool (DeleteTool) ----
 
     ''' <summary>A shipment (header parts _1/_2/_3 and one detail row) registered or printed on the given days.</summary>
     Private Shared Sub Ship(kanriNo As String, delKbn As String, toroku As Date, okuriprint As Object)

@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Text
 Imports System.Xml
 
-' The updater (part 018) ends in Environment.Exit and shows its errors in message boxes, so each test
+' The updater (K01P01V01) ends in Environment.Exit and shows its errors in message boxes, so each test
 ' starts it as its own process, as a user does, in a temporary install folder made from bin/ (the
 ' program, the ADODB and database stand-ins, Configuration/Settings.xml, db/schema.sql, the database)
 ' with the version folders the test stages under verapp/. The client 420107K01P01V01.exe there is a

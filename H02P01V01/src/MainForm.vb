@@ -9,7 +9,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Utility
 Imports jp.pelrora.LabelPrintClient.H02P01V02
 
 ''' <summary>
-''' ゆうパック新規・郵便商品新規（発送予定データの入力）。入力種別の項目欄（入力テンプレートの編集画面と同じ 002 の
+''' ゆうパック新規・郵便商品新規（発送予定データの入力）。入力種別の項目欄（入力テンプレートの編集画面と同じ M30P01V01 の
 ''' Value 欄）と同梱物の明細を入力し、登録でお届け先グループのお届け先ごとに発送予定データを 1 件ずつ作る。
 ''' ご依頼主の会員はログイン中の会員・操作者。登録した発送予定にはラベル指示で送り状などを付け直せる。
 ''' </summary>
@@ -138,7 +138,7 @@ Public Class MainForm
             If values.ContainsKey(name.Key) Then values(name.Value) = values(name.Key)
         Next
         values("cvs_hanbetsu_cd") = If(values("cvs_hanbetsu_cd") = "1", "6", "")
-        ' 002 の編集画面が書くように：午前・午後は "01"・"02"、不在留置期間は一覧の表示
+        ' M30P01V01 の編集画面が書くように：午前・午後は "01"・"02"、不在留置期間は一覧の表示
         If values.ContainsKey("haisoyoteitime_kbn") Then values("haisoyoteitime_kbn") = "0" & values("haisoyoteitime_kbn")
         For Each tomeoki As Control In pnlBody.Controls.Find("cmbTomeoki_kikan", True)
             values("tomeoki_kikan") = tomeoki.Text

@@ -13,7 +13,7 @@ Public Class Svc420107H02P01V01
 
     ''' <summary>
     ''' お届け先グループ argCodes のお届け先：T070CliMst の列と todoke_group_cd。ごみ箱のお届け先、お届け先で
-    ''' ない顧客は除く。ログインの範囲は 006 の一覧と同じ（CommonCust = 0: ユーザごと、それ以外: ログイングループ）。
+    ''' ない顧客は除く。ログインの範囲は M12P01V01 の一覧と同じ（CommonCust = 0: ユーザごと、それ以外: ログイングループ）。
     ''' </summary>
     Public Function GetTodokesaki(ByVal argCodes As IEnumerable(Of String)) As DataTable
         Dim dt As New DataTable

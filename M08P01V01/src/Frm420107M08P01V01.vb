@@ -3,7 +3,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
 ''' <summary>
-''' 商品マスタ登録画面（M08）。002 の入力テンプレート（出荷先発行 ゆうパック）が、明細に商品マスタに無い商品番号が
+''' 商品マスタ登録画面（M08）。M30P01V01 の入力テンプレート（出荷先発行 ゆうパック）が、明細に商品マスタに無い商品番号が
 ''' 入ったときに開く。呼び出し側が入れた値を表示し、登録（商品名は必須）で閉じると、画面の値で商品マスタ T070PdtMst に
 ''' ログインの会員・PC・グループ・ユーザーの商品を 1 件登録して（setShohin が True ならセット商品として）、その値を
 ''' showSubDialog の表に返す。

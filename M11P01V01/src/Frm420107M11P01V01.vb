@@ -3,7 +3,7 @@ Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Controls
 
 ''' <summary>
-''' 顧客マスタ登録画面（M11）。002 の入力テンプレートが、顧客マスタに無い顧客コードを登録するときに開く。
+''' 顧客マスタ登録画面（M11）。M30P01V01 の入力テンプレートが、顧客マスタに無い顧客コードを登録するときに開く。
 ''' 呼び出し側が入れた値（Kokyaku_*、Mail1_adr、顧客区分）を表示し、登録（顧客名1 は必須）で閉じると、画面の値で
 ''' 顧客マスタ T070CliMst に 1 件登録して、その行を showSubDialog の表に返す。Kokyaku_sbt_Enabled が False なら
 ''' 顧客区分（お届け先・ご依頼主・出荷元）は変えられない。登録する行はログインの会員・PC・ユーザーのもの

@@ -5,7 +5,7 @@ Imports C1.Win.C1FlexGrid
 
 ''' <summary>
 ''' ucl420107M30P01V01_Value_17 明細（商品の一覧）。グリッドは T070TplDpcPlnTrxBDw の行（先頭に選択列 Sel）を
-''' 表示し、そのまま編集する。008 の ucl420107H02P01V01_Value_17 と同じ作り。
+''' 表示し、そのまま編集する。H02P01V01 の ucl420107H02P01V01_Value_17 と同じ作り。
 ''' </summary>
 Public Class ucl420107M30P01V01_Value_17
 

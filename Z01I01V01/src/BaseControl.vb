@@ -1,5 +1,5 @@
 ''' <summary>
-''' Base of the center-interface dialogs (015 FrmUSB): a form whose long work runs inside a
+''' Base of the center-interface dialogs (C07P01V01 FrmUSB): a form whose long work runs inside a
 ''' WaitingForm. The WaitingForm calls ProcessWithWaitingForm once it is shown and
 ''' CancelWaitingForm when its cancel button is pressed.
 ''' </summary>

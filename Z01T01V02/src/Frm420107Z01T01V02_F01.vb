@@ -26,7 +26,7 @@ Public Class Frm420107Z01T01V02_F01
         {"todoke_group_cd", "お届け先グループコード"}, {"todoke_group_nm", "お届け先グループ名称"},
         {"sort_seq", "登録連番"}, {"kokyaku_long_cd", "顧客ロングコード"}}
 
-    ''' <summary>Fields every registered row has (001 saves a group with a code, a name and a customer per row).</summary>
+    ''' <summary>Fields every registered row has (DeliveryGroup saves a group with a code, a name and a customer per row).</summary>
     Private Shared ReadOnly RequiredFields As String() = {"todoke_group_cd", "todoke_group_nm", "kokyaku_long_cd"}
 
     ''' <summary>Where a filter puts one field: its auxiliary rows, else a fixed value, else its file columns (1-based) joined.</summary>
@@ -119,7 +119,7 @@ Public Class Frm420107Z01T01V02_F01
     End Sub
 
     ''' <summary>
-    ''' Reads the delivery-group rows of the file and registers them in one transaction, as 001 saves
+    ''' Reads the delivery-group rows of the file and registers them in one transaction, as DeliveryGroup saves
     ''' a new group. A row lacking a required field, or whose group and customer are registered
     ''' already, is named and nothing is registered. True when registered.
     ''' </summary>
@@ -169,7 +169,7 @@ Public Class Frm420107Z01T01V02_F01
                     Dim one As DataTable = groups.Clone()
                     one.ImportRow(row)
                     dao.InsertDetailData(da, one, 1)
-                    ' One name per group, as 001 keeps it: the group's last row names it.
+                    ' One name per group, as DeliveryGroup keeps it: the group's last row names it.
                     dao.UpdateKokyakuGroupName(da, CStr(row("todoke_group_cd")), CStr(row("todoke_group_nm")))
                 Next
                 da.Commit()

@@ -1,5 +1,5 @@
 ' Stand-in for the ADODB.Connection COM object (Microsoft ActiveX Data Objects) that the updater
-' (part 018) creates with CreateObject("ADODB.Connection"). There is no COM here: Mono's CreateObject
+' (K01P01V01) creates with CreateObject("ADODB.Connection"). There is no COM here: Mono's CreateObject
 ' takes the class of the program's folder whose ProgId attribute (or full name) fits, so this
 ' assembly only has to lie beside the program. The SQL goes to the database stand-in
 ' (Priralor.Connection.SQLiteProvider) for the database file the connection string names.

@@ -1,4 +1,4 @@
-' Stand-in for the ADODB.Recordset COM object that the updater (part 018) creates with
+' Stand-in for the ADODB.Recordset COM object that the updater (K01P01V01) creates with
 ' CreateObject("ADODB.Recordset") and gets back from Connection.Execute: it stands on the first
 ' record of the first result, which is all the updater reads (Fields(name).Value).
 <ProgId("ADODB.Recordset")>

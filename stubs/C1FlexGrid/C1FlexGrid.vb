@@ -24,7 +24,7 @@
 '   fixed column, grid column 0 is then the first data column) and its width (default 20).
 '   Blank lines are skipped. Drop-down lists (DataMap) and ellipsis buttons (ComboList "...") are
 '   set by the code, not here; a column carrying either must not be readonly, or the list or
-'   button is not offered. Example (009: kiji_cd is grid column 6):
+'   button is not offered. Example (M04P01V01: kiji_cd is grid column 6):
 '     Fixed|1|20
 '     選択|選択|40|check
 '     com_member_id|||hidden readonly

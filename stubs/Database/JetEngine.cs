@@ -1,4 +1,4 @@
-// Stand-in for what the Access (Jet/ACE) engine does for the database tool RTBTOOL (part 013)
+// Stand-in for what the Access (Jet/ACE) engine does for the database tool RTBTOOL
 // besides running SQL: compacting a database file into a new one (JRO's JetEngine.CompactDatabase)
 // and reading a table of another database file named in a statement as [file;PWD=..].[table].
 // The files are SQLite files: compaction is VACUUM INTO, the other file an attached database.

@@ -1,4 +1,4 @@
-// Stand-in for the SQL Server and Access (Jet/ACE) database servers: an IProvider of part 005 that
+// Stand-in for the SQL Server and Access (Jet/ACE) database servers: an IProvider of PriralorConnection that
 // hands every connection on to an SQLite file through Mono.Data.Sqlite. SQL Server and ODBC
 // connection strings map to <folder of the running program>/<catalog>.db, Access ones to the named
 // file itself (its contents are SQLite). A missing file is made from db/schema.sql beside the program.
@@ -138,7 +138,7 @@ namespace Priralor.Connection
         public void Dispose() { _inner.Dispose(); }
         public void ChangeDatabase(string databaseName) { _inner.ChangeDatabase(databaseName); }
         // Deferred (SQLite takes its lock at the first write), as SQL Server lets other connections write
-        // while a transaction that has not touched their rows is open (015 stores tracking-number frames so).
+        // while a transaction that has not touched their rows is open (C07P01V01 stores tracking-number frames so).
         public IDbTransaction BeginTransaction() { return _inner.BeginTransaction(IsolationLevel.ReadCommitted); }
         public IDbTransaction BeginTransaction(IsolationLevel il) { return _inner.BeginTransaction(il); }
 

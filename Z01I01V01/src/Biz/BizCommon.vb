@@ -6,7 +6,7 @@ Namespace Biz
     ''' <summary>
     ''' 代引区分の判定: 発送予定データ argData の会員・PC が代金引換を取り扱えるか、引換金を取りまとめるか。
     ''' 会員・PC の郵便窓口設定 T070PodStg と、会員・PC・ユーザーの申請運賃台帳 T070MemberFarDic で決める
-    ''' （007 の帳票一覧と同じ読み方）:
+    ''' （M06P01V01 の帳票一覧と同じ読み方）:
     ''' - 設定行が無いか、郵便窓口送金方法区分 daibiki_sokin_kbn が "0"（空も "0"）なら代引を取り扱わず False。
     ''' - argKbn は、まとめ送り matome_use が "0" 以外で運賃計算利用 FarClcPbyFlg が "1" なら "2"（引換金の取りまとめ）、ほかは "1"。
     ''' - argRow は設定行、argTable は設定行に台帳の列（FarClcPbyFlg、着払の代引の申請 fpd_shinnsei098）を付けた表。

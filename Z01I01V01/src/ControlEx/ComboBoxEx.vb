@@ -1,4 +1,4 @@
-' Home of the name Priralor.Connection.ControlEx.ComboBoxEx, which 002 casts the
+' Home of the name Priralor.Connection.ControlEx.ComboBoxEx, which M30P01V01 casts the
 ' framework's DropDown to. Controls.DropDown derives from it.
 Namespace Global.Priralor.Connection.ControlEx
 

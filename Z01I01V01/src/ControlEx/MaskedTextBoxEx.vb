@@ -1,4 +1,4 @@
-' Home of the name Priralor.Connection.ControlEx.MaskedTextBoxEx, which 002 casts the
+' Home of the name Priralor.Connection.ControlEx.MaskedTextBoxEx, which M30P01V01 casts the
 ' framework's MaskedEditText to. Controls.MaskedTextBox derives from it.
 Namespace Global.Priralor.Connection.ControlEx
 

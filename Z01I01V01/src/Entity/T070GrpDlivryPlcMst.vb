@@ -17,7 +17,7 @@ Namespace Entity
             Return Priralor.Connection.DBHelper.GetString(row("todoke_group_nm"))
         End Function
 
-        ''' <summary>GetTodokeGroupNm の名称（001 と 006 のサービスが呼ぶ名前）</summary>
+        ''' <summary>GetTodokeGroupNm の名称（DeliveryGroup と M12P01V01 のサービスが呼ぶ名前）</summary>
         Public Function GetTodokeGroupNameByCode(ByVal todoke_group_cd As String) As String
             Return GetTodokeGroupNm(todoke_group_cd)
         End Function
