@@ -132,9 +132,9 @@ Public Class DeliveryGroupService
             For i As Integer = 1 To frm.frgGrid.Rows.Count - 1 Step 1
 
                 ' Only changed rows are checked, and only if their key differs from the
-                ' original key. In mode 1 every changed row is checked. VB's And/Or evaluate
-                ' both sides, so a null code throws on Trim and ends up in the Catch.
-                If CType(frm.frgGrid.Item(i, "change_kbn"), String) = "1" And (CType(frm.frgGrid.Item(i, "kokyaku_long_cd"), String).Trim <> CType(frm.frgGrid.Item(i, "gen_kokyaku_long_cd"), String).Trim Or model = 1) Then
+                ' original key. In mode 1 every changed row is checked. A null code is compared
+                ' as an empty string.
+                If CType(frm.frgGrid.Item(i, "change_kbn"), String) = "1" And (Core.ReplaceNullValueAsString(frm.frgGrid.Item(i, "kokyaku_long_cd"), "").Trim <> Core.ReplaceNullValueAsString(frm.frgGrid.Item(i, "gen_kokyaku_long_cd"), "").Trim Or model = 1) Then
                     'キーの重複チェック
 
                     If dt.Select("todoke_group_cd ='" & Replace(CType(frm.frgGrid.Item(i, "todoke_group_cd"), String), "'", "''") & "' AND kokyaku_long_cd ='" & Replace(CType(frm.frgGrid.Item(i, "kokyaku_long_cd"), String), "'", "''") & "'").Count > 1 Then
@@ -230,13 +230,6 @@ Public Class DeliveryGroupService
                 Next
 
 
-                ' This runs inside the transaction, before Commit, and the Catch does not undo
-                ' it.
-                For i As Integer = 1 To frm.frgGrid.Rows.Count - 1 Step 1
-                    fnc.SetInitGridData(i)
-                Next
-
-
                 'お届け先グループマスタの更新
                 dao.UpdateKokyakuGroupName(da, frm.txtCode.Text.Trim(), frm.txtName.Text.Trim())
 
@@ -261,16 +254,16 @@ Public Class DeliveryGroupService
                     End If
                 Next
 
-                For i As Integer = 1 To frm.frgGrid.Rows.Count - 1 Step 1
-                    fnc.SetInitGridData(i)
-                Next
-
                 'お届け先グループマスタの更新
                 dao.UpdateKokyakuGroupName(da, frm.txtCode.Text.Trim(), frm.txtName.Text.Trim())
             End If
 
             ' トランザクション終了
             da.Commit()
+
+            For i As Integer = 1 To frm.frgGrid.Rows.Count - 1 Step 1
+                fnc.SetInitGridData(i)
+            Next
 
 
             MessageBox.Show(MessageManger.GetMessage("I0742010013", New String() {"お届け先グループデータ"}), "情報", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
