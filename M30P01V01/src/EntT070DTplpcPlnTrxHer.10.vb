@@ -55,6 +55,8 @@ Partial Public Class EntT070DTplpcPlnTrxHer
                 ' The affected row count is not checked, so an item with no matching row
                 ' changes nothing and raises no error here.
                 stmt.ExecuteNoQuery()
+                stmt.Dispose()
+                stmt = Nothing
             Next
         Catch ex As Exception
             Throw ex
