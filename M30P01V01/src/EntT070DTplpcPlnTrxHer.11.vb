@@ -290,6 +290,8 @@ Partial Public Class EntT070DTplpcPlnTrxHer
             command.ExecuteNoQuery()
             ' strSql2 is sent only after strSql1 has completed without an exception. An
             ' exception from the first statement skips the second entirely.
+            command.Dispose()
+            command = Nothing
             command = dAccess.CreatePreparedQuery(strSql2.ToString)
             command.ExecuteNoQuery()
         Catch ex As System.Exception
