@@ -94,13 +94,15 @@ Partial Public Class EntT070DTplpcPlnTrxHer
                 ' already executed are not undone in this method.
                 prepQuery = dAccess.CreatePreparedQuery(Strquery.ToString())
                 prepQuery.ExecuteNoQuery()
+                prepQuery.Dispose()
+                prepQuery = Nothing
             Next
         Catch ex As System.Exception
             ' Any failure goes back to the caller, and the Finally block still runs first.
             Throw ex
         Finally
-            ' prepQuery is still Nothing when the list is empty or CreatePreparedQuery failed
-            ' on the first row.
+            ' prepQuery is Nothing when the list is empty, every row has run, or
+            ' CreatePreparedQuery failed.
             If prepQuery IsNot Nothing Then
                 prepQuery.Dispose()
             End If
