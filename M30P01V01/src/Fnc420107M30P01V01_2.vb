@@ -56,12 +56,10 @@ Public Class Fnc420107M30P01V01_2
     ''' </summary>
     ''' <param name="ProductRow">商品行</param>
     Public Sub SetTemplateViewFont(ByVal ProductRow As LabelPrintClient.Z01I01V01.Entity.T070DTplpcPlnTrxHer.HeadRow)
-        Dim FontR As Font
-        Dim FontB As Font
-        ' Each call creates two new fonts that every button below shares. FontR marks a field with
-        ' no preset value; FontB, bold italic at the same size, marks one that has a preset.
-        FontR = New System.Drawing.Font("MS UI Gothic", 9.0!)
-        FontB = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic)
+        ' The two fonts are created on the first call and shared by every button below. FontR marks
+        ' a field with no preset value; FontB, bold italic at the same size, marks one that has a preset.
+        Static FontR As New System.Drawing.Font("MS UI Gothic", 9.0!)
+        Static FontB As New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic)
 
         With m_form.Ucl420107M30P01V01_Keep_011
             ' In Visual Basic a string compared with = or <> treats Nothing as equal to
@@ -76,7 +74,7 @@ Public Class Fnc420107M30P01V01_2
 
         With m_form.Ucl420107M30P01V01_Keep_02_011
             '郵便種別
-            If ProductRow.yubin_sbt <> String.Empty And ProductRow.daibiki_sbt <> String.Empty Then
+            If ProductRow.yubin_sbt <> String.Empty Then
                 .btnYubin_sbt.Font = FontB
             Else
                 .btnYubin_sbt.Font = FontR
@@ -235,15 +233,16 @@ Public Class Fnc420107M30P01V01_2
         'EMS標準情報
         '===================================================================================
         With m_form.Ucl420107M30P01V01_Keep_07_011
-            ' With no detail rows, the product name button keeps whatever font it already had,
-            ' which may come from a template loaded earlier. Only the first detail row is checked,
-            ' and DirectCast throws if that item is not a T070TplDpcPlnTrxBDw.
+            ' With no detail rows, the product name button gets the regular font. Only the first detail
+            ' row is checked, and DirectCast throws if that item is not a T070TplDpcPlnTrxBDw.
             If ProductRow.Detail.Count > 0 Then
                 If DirectCast(ProductRow.Detail.Item(0), LabelPrintClient.Z01I01V01.Entity.T070TplDpcPlnTrxBDw).m_Detail.shohin_nm <> String.Empty Then
                     .btnShohin_nm.Font = FontB
                 Else
                     .btnShohin_nm.Font = FontR
                 End If
+            Else
+                .btnShohin_nm.Font = FontR
             End If
 
             If ProductRow.jyuchu_no <> String.Empty Then
