@@ -231,7 +231,7 @@ Public Class Fnc420107M30P01V01_3
             If ProductRow.todoke_kyokudome_kbn <> String.Empty Then .btnTodoke_kyokudome_kbn.Font = argFontBoldItalic _
             Else .btnTodoke_kyokudome_kbn.Font = argFontBold
             '局留郵便番号
-            If ProductRow.todoke_kyokudome_shiten_nm <> String.Empty Then .btnTodoke_kyokudome_zip.Font = argFontBoldItalic _
+            If ProductRow.todoke_kyokudome_zip <> String.Empty Then .btnTodoke_kyokudome_zip.Font = argFontBoldItalic _
             Else .btnTodoke_kyokudome_zip.Font = argFontBold
             '配達完了メール送信区分
             If ProductRow.todoke_haitatsumail_kbn <> String.Empty Then .btnTodoke_haitatsumail_kbn.Font = argFontBoldItalic _
