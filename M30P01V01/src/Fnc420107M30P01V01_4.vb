@@ -118,10 +118,8 @@ Public Class Fnc420107M30P01V01_4
       'Keep_02_03
       With m_form.Ucl420107M30P01V01_Keep_02_031
          '郵便種別
-         If ProductRow.yubin_sbt <> String.Empty _
-         And ProductRow.daibiki_sbt <> String.Empty Then
-            ' This button goes bold only when both yubin_sbt and daibiki_sbt hold data. If
-            ' yubin_sbt is "1" and daibiki_sbt is empty, it stays plain.
+         If ProductRow.yubin_sbt <> String.Empty Then
+            ' This button goes bold when yubin_sbt holds data, whatever daibiki_sbt holds.
             .btnYubin_sbt.Font = objDataFont
          Else
             .btnYubin_sbt.Font = objTemplateFont
