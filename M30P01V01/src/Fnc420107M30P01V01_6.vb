@@ -234,10 +234,10 @@ Public Class Fnc420107M30P01V01_6
             'ヘッダー 商品毎情報（中）一行目
 
             '郵便種別
-            If ProductRow.yubin_sbt <> String.Empty And ProductRow.daibiki_sbt <> String.Empty Then
-                ' This button turns bold italic only when yubin_sbt and daibiki_sbt are both
-                ' non-empty. A template that fills yubin_sbt alone leaves it in the regular
-                ' font. Every other button in this method needs just one of its fields filled.
+            If ProductRow.yubin_sbt <> String.Empty Then
+                ' This button turns bold italic when yubin_sbt is non-empty, whatever
+                ' daibiki_sbt holds. Like every other button in this method, it needs just
+                ' one of its fields filled.
                 .btnYubin_sbt.Font = shohinFontInput
             Else
                 .btnYubin_sbt.Font = shohinFont
@@ -252,7 +252,7 @@ Public Class Fnc420107M30P01V01_6
 
             '代引種別
             If ProductRow.daibiki_sbt <> String.Empty Then
-                ' daibiki_sbt also feeds the condition on btnYubin_sbt above. A filled
+                ' daibiki_sbt does not feed the condition on btnYubin_sbt above. A filled
                 ' daibiki_sbt on its own therefore marks this button but not btnYubin_sbt.
                 .btnDaibiki_sbt.Font = shohinFontInput
             Else
