@@ -257,6 +257,7 @@ Partial Public Class Frm420107M30P01V01_4
                     Ucl420107M30P01V01_Value_07_031.txtShohin_jyuryo_amn.Text = ""
                 End If
                 Ucl420107M30P01V01_Value_07_031.txtShohin_jyuryo_amn.Enabled = True
+                Ucl420107M30P01V01_Value_09_011.btn.Enabled = True
                 Ucl420107M30P01V01_Value_07_031.lblAtsusa_kbn.Enabled = False
                 Ucl420107M30P01V01_Value_07_031.cmbAtsusa_kbn.SelectedIndex = -1
                 Ucl420107M30P01V01_Value_07_031.cmbAtsusa_kbn.Enabled = False
