@@ -93,6 +93,7 @@ Public Class Frm420107M30P01V01_6
         m_Controls.AddRange(Ucl420107M30P01V01_Value_061.m_Controls)
         m_Controls.AddRange(Ucl420107M30P01V01_Value_151.m_Controls)
         m_Controls.AddRange(Ucl420107M30P01V01_Value_07_031.m_Controls)
+        m_Controls.AddRange(Ucl420107M30P01V01_Value_08_021.m_Controls)
         m_Controls.AddRange(Ucl420107M30P01V01_Value_09_011.m_Controls)
         m_Controls.AddRange(Ucl420107M30P01V01_Value_161.m_Controls)
 
