@@ -377,6 +377,9 @@ Partial Public Class Frm420107M30P01V01_7 : Inherits BaseTempForm
                 .lblSongaiyosyo_amn.Enabled = True
                 .txtSongaiyosyo_amn.Enabled = True
                 Me.Ucl420107M30P01V01_Value_07_021.rdoHorei_sbt2.Enabled = False
+                If Me.Ucl420107M30P01V01_Value_07_021.rdoHorei_sbt2.Checked Then
+                    Me.Ucl420107M30P01V01_Value_07_021.rdoHorei_sbt0.Checked = True
+                End If
             End If
         End With
     End Sub
