@@ -1162,11 +1162,10 @@ Partial Public Class Frm420107M30P01V01_7
                             End With
                         End If
                         '出荷予定日-処理日付（システム日付）＞登録した日付の場合、エラー終了
-                        Dim dayInterval As TimeSpan = chusyutsuHaisoyoteidd_ymd - DateTime.Now
-                        ' TimeSpan.Days drops the fraction toward zero, and Now carries the time
-                        ' of day, so the window is one day lopsided. With 30 days set and the
-                        ' clock at 10:00, an entry 31 days ahead gives 30 days 14 hours and
-                        ' passes, while an entry 31 days back gives minus 31 days and fails.
+                        Dim dayInterval As TimeSpan = chusyutsuHaisoyoteidd_ymd.Date - DateTime.Today
+                        ' Both sides are whole dates, so TimeSpan.Days is the exact distance in
+                        ' days and the window is the same size ahead and back. With 30 days set,
+                        ' an entry 31 days ahead or 31 days back fails.
                         If Math.Abs(dayInterval.Days) > daysSub Then
                             MessageBox.Show(MessageManger.GetMessage("E0742019046", daysSub.ToString(), daysSub.ToString()), _
                             "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
