@@ -69,6 +69,7 @@ Public Class MainForm
         ' A new input form is created on every click, so nothing carries over between openings.
         ' ShowDialog blocks here until the child form closes.
         frmChild.ShowDialog()
+        frmChild.Dispose()
     End Sub
 
     ''' <summary>
@@ -78,6 +79,7 @@ Public Class MainForm
         '発送案内入力画面（かんたん入力・郵便）を開く
         Dim frmChild As New Frm420107M30P01V01_2()
         frmChild.ShowDialog()
+        frmChild.Dispose()
     End Sub
 
     ''' <summary>
@@ -87,6 +89,7 @@ Public Class MainForm
         '発送案内入力画面（詳細入力・ゆうパック）を開く
         Dim frmChild As New Frm420107M30P01V01_3()
         frmChild.ShowDialog()
+        frmChild.Dispose()
     End Sub
 
     ''' <summary>
@@ -96,6 +99,7 @@ Public Class MainForm
         '発送案内入力画面（詳細入力・郵便）を開く
         Dim frmChild As New Frm420107M30P01V01_4()
         frmChild.ShowDialog()
+        frmChild.Dispose()
     End Sub
 
     ''' <summary>
@@ -105,6 +109,7 @@ Public Class MainForm
         '発送案内入力画面（出荷先発行・ゆうパック）を開く
         Dim frmChild As New Frm420107M30P01V01_5()
         frmChild.ShowDialog()
+        frmChild.Dispose()
     End Sub
 
     ''' <summary>
@@ -114,6 +119,7 @@ Public Class MainForm
         '発送案内入力画面（出荷先発行・郵便）を開く
         Dim frmChild As New Frm420107M30P01V01_6()
         frmChild.ShowDialog()
+        frmChild.Dispose()
     End Sub
 
     ''' <summary>
@@ -123,6 +129,7 @@ Public Class MainForm
         '発送案内入力画面（R-PS連携用）を開く
         Dim frmChild As New Frm420107M30P01V01_7()
         frmChild.ShowDialog()
+        frmChild.Dispose()
     End Sub
 
     ''' <summary>
