@@ -1022,7 +1022,7 @@ Public Class ServiceBase
             Dim templateNoValue As Long
             ' A non-numeric template number returns False without any query. Only the parsed
             ' Long is written into the SQL, so leading zeros are dropped: "007" queries
-            ' template_no = 7. Any exception also yields False.
+            ' template_no = 7. Any exception is passed on to the caller.
             If Not Long.TryParse(templateNo, templateNoValue) Then
                 Return rtnFlg
             End If
@@ -1041,7 +1041,7 @@ Public Class ServiceBase
                 rtnFlg = True
             End If
         Catch ex As Exception
-
+            Throw
         End Try
         Return rtnFlg
 
