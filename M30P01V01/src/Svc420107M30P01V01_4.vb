@@ -183,17 +183,21 @@ Public Class Svc420107M30P01V01_4 '※変更
 
         Dim ucl420107M30P01V01_Value_07_03 As ucl420107M30P01V01_Value_07_03 = m_form.Ucl420107M30P01V01_Value_07_031  '※変更
         ' These properties carry the first detail row so that GetData can rebuild the single
-        ' detail of a template without a set product. dtDetail must hold at least one row, and
-        ' later rows are not read here.
-        ucl420107M30P01V01_Value_07_03.shohin_cd = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_cd"))
-        ucl420107M30P01V01_Value_07_03.shohin_nm = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_nm"))
-        ucl420107M30P01V01_Value_07_03.shohin_suryo = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_suryo"))
-        ucl420107M30P01V01_Value_07_03.shohin_jyuryo = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_jyuryo"))
-        ucl420107M30P01V01_Value_07_03.shohin_tanka = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_tanka"))
-        ucl420107M30P01V01_Value_07_03.shohin_kingaku = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_kingaku"))
+        ' detail of a template without a set product. They are set only when dtDetail holds a
+        ' row, and later rows are not read here.
+        If dtDetail.Rows.Count > 0 Then
+            ucl420107M30P01V01_Value_07_03.shohin_cd = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_cd"))
+            ucl420107M30P01V01_Value_07_03.shohin_nm = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_nm"))
+            ucl420107M30P01V01_Value_07_03.shohin_suryo = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_suryo"))
+            ucl420107M30P01V01_Value_07_03.shohin_jyuryo = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_jyuryo"))
+            ucl420107M30P01V01_Value_07_03.shohin_tanka = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_tanka"))
+            ucl420107M30P01V01_Value_07_03.shohin_kingaku = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_kingaku"))
+        End If
 
         With ucl420107M30P01V01_Value_07_03
-            .txtShohin_nm.Text = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_nm"))                 '商品名
+            If dtDetail.Rows.Count > 0 Then
+                .txtShohin_nm.Text = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_nm"))                 '商品名
+            End If
             .txtShohin_jyuryo_amn.Text = DBHelper.GetString(dr("shohin_jyuryo_amn"))                    '商品重量
             .cmbAtsusa_kbn.SelectedValue = DBHelper.GetString(dr("size_kbn"))
             'Add Start 2014/05/09 標準企画外
