@@ -42,8 +42,8 @@ Public Class Svc420107M30P01V01_6
     ''' <remarks></remarks>
     Private Sub SetFormData(ByVal dtHead As DataTable, ByVal dtDetail As DataTable)
 
-        ' Precondition: dtHead and dtDetail each have at least one row. Only the first row of each
-        ' is used. Values are pushed into the controls so that GetData can read them back in the
+        ' Precondition: dtHead has at least one row; dtDetail may be empty. Only the first row of
+        ' each is used. Values are pushed into the controls so that GetData can read them back in the
         ' same shapes.
         Dim drHead As DataRow = dtHead.Rows(0)
 
@@ -301,16 +301,18 @@ Public Class Svc420107M30P01V01_6
         With m_form.Ucl420107M30P01V01_Value_07_031
 
             ' リストUCで表示しているのを　ユーザーコントロール(Ucl420107M30P01V01_Value_07_03)に入れる 
-            .shohin_cd = DBHelper.GetString(dtDetail.Rows(0)("shohin_cd"))
-            ' Only the first detail row is loaded. Its values go into hidden properties so that
-            ' GetData can rebuild the single detail when no set product is entered.
-            .shohin_nm = DBHelper.GetString(dtDetail.Rows(0)("shohin_nm"))
-            .shohin_suryo = DBHelper.GetString(dtDetail.Rows(0)("shohin_suryo"))
-            .shohin_jyuryo = DBHelper.GetString(dtDetail.Rows(0)("shohin_jyuryo"))
-            .shohin_tanka = DBHelper.GetString(dtDetail.Rows(0)("shohin_tanka"))
-            .shohin_kingaku = DBHelper.GetString(dtDetail.Rows(0)("shohin_kingaku"))
+            If dtDetail.Rows.Count > 0 Then
+                .shohin_cd = DBHelper.GetString(dtDetail.Rows(0)("shohin_cd"))
+                ' Only the first detail row is loaded. Its values go into hidden properties so that
+                ' GetData can rebuild the single detail when no set product is entered.
+                .shohin_nm = DBHelper.GetString(dtDetail.Rows(0)("shohin_nm"))
+                .shohin_suryo = DBHelper.GetString(dtDetail.Rows(0)("shohin_suryo"))
+                .shohin_jyuryo = DBHelper.GetString(dtDetail.Rows(0)("shohin_jyuryo"))
+                .shohin_tanka = DBHelper.GetString(dtDetail.Rows(0)("shohin_tanka"))
+                .shohin_kingaku = DBHelper.GetString(dtDetail.Rows(0)("shohin_kingaku"))
 
-            .txtShohin_nm.Text = DBHelper.GetString(dtDetail.Rows(0)("shohin_nm"))
+                .txtShohin_nm.Text = DBHelper.GetString(dtDetail.Rows(0)("shohin_nm"))
+            End If
             .txtShohin_jyuryo_amn.Text = DBHelper.GetString(drHead("shohin_jyuryo_amn"))
             ' The header column field_yobi07 fills txtOrderYmd. GetData writes it back with the
             ' slashes removed.
@@ -483,8 +485,8 @@ Public Class Svc420107M30P01V01_6
 
         ' ヘッダデータが取得できる場合フォームへの値セットを行う
         If dtHead.Rows.Count > 0 Then
-            ' SetFormData reads Rows(0) of both tables, but only the header count is checked here.
-            ' The detail table must also hold at least one row. When there is no header row, the
+            ' SetFormData reads Rows(0) of the header table, and of the detail table only when it
+            ' has rows. When there is no header row, the
             ' form and both button parameters are left as they were.
             SetFormData(dtHead, dtDetail)
             ' Templates whose input_kbn is "B" are shown read-only on both tabs. Every other
