@@ -249,7 +249,7 @@ Partial Class ucl420107M30P01V01_Keep_05_02
         Me.btnGoirai_kokyaku_tel.Parameter = ""
         Me.btnGoirai_kokyaku_tel.Size = New System.Drawing.Size(104, 22)
         Me.btnGoirai_kokyaku_tel.TabIndex = 144
-        Me.btnGoirai_kokyaku_tel.Tag = "goirai_kokyaku_key_cd"
+        Me.btnGoirai_kokyaku_tel.Tag = "goirai_kokyaku_tel"
         Me.btnGoirai_kokyaku_tel.Text = "■保持する"
         Me.btnGoirai_kokyaku_tel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnGoirai_kokyaku_tel.ToggledOffText = "■保持する"
@@ -483,7 +483,7 @@ Partial Class ucl420107M30P01V01_Keep_05_02
         Me.btnGoirai_syuka_doitsu_kbn.Parameter = ""
         Me.btnGoirai_syuka_doitsu_kbn.Size = New System.Drawing.Size(79, 22)
         Me.btnGoirai_syuka_doitsu_kbn.TabIndex = 156
-        Me.btnGoirai_syuka_doitsu_kbn.Tag = "goirai_kokyaku_key_cd"
+        Me.btnGoirai_syuka_doitsu_kbn.Tag = "goirai_syuka_doitsu_kbn"
         Me.btnGoirai_syuka_doitsu_kbn.Text = "■保持する"
         Me.btnGoirai_syuka_doitsu_kbn.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnGoirai_syuka_doitsu_kbn.ToggledOffText = "■保持する"
