@@ -26,7 +26,7 @@ Public Class ucl420107M30P01V01_Value_01
 
     Private Sub btnHaisoyoteidd_ymd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHaisoyoteidd_ymd.Click
 
-        Dim jikanShowForm As New Z01I01V01.SubDateForm
+        Using jikanShowForm As New Z01I01V01.SubDateForm
 
         ' Cancelling the dialog leaves the typed date unchanged.
         If jikanShowForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -35,5 +35,6 @@ Public Class ucl420107M30P01V01_Value_01
             IsTextChange = True
             Me.txtHaisoyoteidd_ymd.Value = jikanShowForm.SelectDate()
         End If
+        End Using
     End Sub
 End Class
