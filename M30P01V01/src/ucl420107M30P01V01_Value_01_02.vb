@@ -44,7 +44,7 @@ Public Class ucl420107M30P01V01_Value_01_02
 
     Private Sub btnHaisoyoteidd_ymd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHaisoyoteidd_ymd.Click
 
-        Dim subFrm As New SubDateForm
+        Using subFrm As New SubDateForm
 
         If subFrm.ShowDialog() = DialogResult.OK Then
             ' Both are set only when a date is picked; a cancelled dialog leaves the field
@@ -52,6 +52,7 @@ Public Class ucl420107M30P01V01_Value_01_02
             IsTextChange = True
             Me.txtHaisoyoteidd_ymd.Value = subFrm.SelectDate
         End If
+        End Using
 
     End Sub
 
