@@ -403,8 +403,8 @@ Partial Public Class ucl420107M30P01V01_Value_04
         ' search term and the row's name.
         officeRow.OBsNme = Me.txtTodoke_kyokudome_zip.Text
         officeRow.OBsAdr = Me.todoke_kyokudome_adr
-        ' officeRow starts out holding the currently stored postal number and address. If the
-        ' dialog leaves them unchanged, a cancelled search stores the previous post office again.
+        ' officeRow starts out holding the currently stored postal number and address. A
+        ' cancelled search clears both below before they are stored.
         officeRow.OBsPslNum = Me.todoke_kyokudome_zip
 
 
@@ -432,6 +432,8 @@ Partial Public Class ucl420107M30P01V01_Value_04
 
             Me.txtTodoke_kyokudome_zip.Text = String.Empty
             Me.lblTodoke_kyokudome.Text = String.Empty
+            officeRow.OBsPslNum = String.Empty
+            officeRow.OBsAdr = String.Empty
 
 
         End If
