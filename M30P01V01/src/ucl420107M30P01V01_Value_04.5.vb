@@ -65,6 +65,9 @@ Partial Public Class ucl420107M30P01V01_Value_04
     ''' Same rule as the delivery handler, so selecting either notice locks the hold-notice choices.
     ''' </summary>
     Private Sub rdoTodoke_saihaitatsumail_kbn1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoTodoke_saihaitatsumail_kbn1.CheckedChanged
+        If YuMailMatomeMode = True Then
+            Return
+        End If
         If Not Me.DesignMode Then
             Dim drT070UsrLinMst As DataRow = Entity.T070UsrLinMst.FindByPrimaryKey()
             If drT070UsrLinMst IsNot Nothing Then
