@@ -298,6 +298,7 @@ Public Class ucl420107M30P01V01_Value_04_01
                 End If
             End If
         End If
+        Subjyusyo.Dispose()
     End Sub
 
     Private Sub btnTodoke_kokyaku_tel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -382,10 +383,11 @@ Public Class ucl420107M30P01V01_Value_04_01
         Else
             Me.txtTodoke_kyokudome_zip.Text = String.Empty
             Me.lblTodoke_kyokudome.Text = String.Empty
+            office_data.OBsPslNum = String.Empty
+            office_data.OBsAdr = String.Empty
         End If
         ' The stored office zip and address are taken from office_data whether the dialog returned
-        ' OK or not. On cancel they hold whatever the dialog left in office_data, which need not
-        ' be empty, even though the name box and address label are cleared.
+        ' OK or not. On cancel they are emptied, matching the cleared name box and address label.
         SetkyokudomeData(office_data)
         Return result
     End Function
@@ -476,6 +478,7 @@ Public Class ucl420107M30P01V01_Value_04_01
                 Me.txtTodoke_kyokudome_zip.Text = Rec.todoke_kyokudome_shiten_nm
             End If
         End If
+        F.Dispose()
     End Sub
 
 
