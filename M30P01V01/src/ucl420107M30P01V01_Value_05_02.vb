@@ -297,7 +297,9 @@ Public Class ucl420107M30P01V01_Value_05_02
         Else
             '郵便番号が住所検索サービスから取得できなかった場合
 
-            Me.txtGoirai_kokyaku_zip.Text = String.Empty
+            If Me.txtGoirai_kokyaku_zip.Enabled Then
+                Me.txtGoirai_kokyaku_zip.Text = String.Empty
+            End If
 
             ' 住所（漢字）→郵便番号・郵便局コード
             ZipData = JISUtility.ConvertJisToZip(Me.txtGoirai_kokyaku_adr1.Text.Trim(), Me.txtGoirai_kokyaku_adr2.Text.Trim(), Me.txtGoirai_kokyaku_adr3.Text.Trim())
