@@ -264,8 +264,8 @@ Public Class ucl420107M30P01V01_Value_05_03
         End If
 
         ''<<<<<<<<<<<<<<<<　住所検索チェック　>>>>>>>>>>>>>>>>
-        Me.txtGoirai_kokyaku_zip.Text = String.Empty
-        ' The postal code was cleared just above, so it stays empty when this lookup finds
+        If Me.txtGoirai_kokyaku_zip.Enabled = True Then Me.txtGoirai_kokyaku_zip.Text = String.Empty
+        ' An enabled postal code was cleared just above, so it stays empty when this lookup finds
         ' nothing.
         PostTable = JISUtility.ConvertJisToZip(Me.txtGoirai_kokyaku_adr1.Text.Trim, Me.txtGoirai_kokyaku_adr2.Text.Trim, Me.txtGoirai_kokyaku_adr3.Text.Trim)
 
