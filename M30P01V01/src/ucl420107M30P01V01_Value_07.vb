@@ -204,5 +204,6 @@ Public Class ucl420107M30P01V01_Value_07
             '戻り値セット
             txtOrderYmd.Value = frm.SelectDate
         End If
+        frm.Dispose()
     End Sub
 End Class
