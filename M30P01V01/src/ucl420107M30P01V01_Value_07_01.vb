@@ -101,10 +101,11 @@ Public Class ucl420107M30P01V01_Value_07_01
     End Sub
 
     Private Sub btnOrderYmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOrderYmd.Click
-        Dim SubForm = New jp.pelrora.LabelPrintClient.Z01I01V01.SubDateForm()
-        If SubForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' The order date changes only on OK. Cancelling leaves it as it was.
-            Me.txtOrderYmd.Value = SubForm.SelectDate
-        End If
+        Using SubForm As New jp.pelrora.LabelPrintClient.Z01I01V01.SubDateForm()
+            If SubForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' The order date changes only on OK. Cancelling leaves it as it was.
+                Me.txtOrderYmd.Value = SubForm.SelectDate
+            End If
+        End Using
     End Sub
 End Class
