@@ -278,7 +278,7 @@ Public Class ucl420107M30P01V01_Value_07_02
     Private Sub btnOrderYmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOrderYmd.Click
 
         '受け付け日付をカレンダーから取得する。
-        Dim SubDateForm As New SubDateForm
+        Using SubDateForm As New SubDateForm
 
         'サブフォームを開き、戻り値を待つ
 
@@ -288,5 +288,6 @@ Public Class ucl420107M30P01V01_Value_07_02
             '戻り値が０ＫならラベルにSelectDateを渡す
             txtOrderYmd.Value = SubDateForm.SelectDate
         End If
+        End Using
     End Sub
 End Class
