@@ -59,6 +59,7 @@ Public Class ucl420107M30P01V01_Value_07_03
         Me.shohin_kingaku = "0"
 
         Me.txtShohin_nm.Text = ""
+        Me.txtShohin_jyuryo_amn.Text = ""
         Me.cmbAtsusa_kbn.SelectedIndex = -1
 
     End Sub
@@ -123,6 +124,7 @@ Public Class ucl420107M30P01V01_Value_07_03
         If dtf.ShowDialog = Windows.Forms.DialogResult.OK Then
             Me.txtOrderYmd.Value = dtf.SelectDate
         End If
+        dtf.Dispose()
 
     End Sub
 End Class
