@@ -83,11 +83,12 @@ Public Class ucl420107M30P01V01_Value_08
     End Sub
 
     Private Sub btnHaitatsushitei_ymd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHaitatsushitei_ymd.Click
-        Dim control As New Z01I01V01.SubDateForm
-        ' Only OK copies the picked date; cancelling keeps whatever the date box already held.
-        If control.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Me.txtHaitatsushitei_ymd.Value = control.SelectDate
-        End If
+        Using control As New Z01I01V01.SubDateForm
+            ' Only OK copies the picked date; cancelling keeps whatever the date box already held.
+            If control.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                Me.txtHaitatsushitei_ymd.Value = control.SelectDate
+            End If
+        End Using
     End Sub
 
 End Class
