@@ -157,10 +157,11 @@ Public Class ucl420107M30P01V01_Value_08_01
 
         ' The date is written only on OK, so cancelling the calendar leaves any existing date in
         ' place.
-        Dim oDate As New SubDateForm
-        If oDate.ShowDialog = Windows.Forms.DialogResult.OK Then
-            txtHaitatsushitei_ymd.Value = oDate.SelectDate
-        End If
+        Using oDate As New SubDateForm
+            If oDate.ShowDialog = Windows.Forms.DialogResult.OK Then
+                txtHaitatsushitei_ymd.Value = oDate.SelectDate
+            End If
+        End Using
 
     End Sub
 
