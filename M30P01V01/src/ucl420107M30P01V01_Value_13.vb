@@ -98,6 +98,7 @@ Partial Public Class ucl420107M30P01V01_Value_13
             ' On cancel, the existing date is left unchanged.
             txtPlay_ymd.Value = frm.SelectDate
         End If
+        frm.Dispose()
     End Sub
     ''' <summary>
     ''' 復路集荷日を選択するボタンを押下するイベント
@@ -116,6 +117,7 @@ Partial Public Class ucl420107M30P01V01_Value_13
             Application.DoEvents()
             btnFukurosyuka_ymd.SetFocus()
         End If
+        frm.Dispose()
     End Sub
 
 End Class
