@@ -59,24 +59,26 @@ Partial Public Class EntT070GrpDlivryPlcMst
             sql.AppendLine(" AND login_group_id = " & SqlHelper.GetSqlCharForString(SystemContext.LoginGroupID))
         End If
         '   条件が設定されている時はSQL文を追加
+        If row IsNot Nothing Then
             '届け先グループCode
-        If String.IsNullOrEmpty(row.Item("todoke_group_cd").ToString) = False Then
-            ' The code must match exactly, while the name below matches anywhere in the value. An
-            ' empty field adds no condition.
-            sql.Append(" AND T070GrpDlivryPlcMst.todoke_group_cd = " & SqlHelper.GetSqlCharForString(row.Item("todoke_group_cd")))
-        End If
+            If String.IsNullOrEmpty(row.Item("todoke_group_cd").ToString) = False Then
+                ' The code must match exactly, while the name below matches anywhere in the value. An
+                ' empty field adds no condition.
+                sql.Append(" AND T070GrpDlivryPlcMst.todoke_group_cd = " & SqlHelper.GetSqlCharForString(row.Item("todoke_group_cd")))
+            End If
 
-        '届け先グループName
-        If String.IsNullOrEmpty(row.Item("todoke_group_nm").ToString) = False Then
-            ' Single quotes in the typed name go through SqlHelper.ConvertSingleQuot before the
-            ' name is placed inside the quoted LIKE pattern.
-            sql.Append(" AND   T070GrpDlivryPlcMst.todoke_group_nm LIKE '%" & SqlHelper.ConvertSingleQuot(row.Item("todoke_group_nm").ToString) & "%'")
-        End If
-        '削除区分
-        If String.IsNullOrEmpty(row.Item("del_kbn").ToString) = False Then
-            ' del_kbn is '1' for logically deleted groups and '0' for live ones, as LogicDelete
-            ' and Recover set it.
-            sql.Append(" AND T070GrpDlivryPlcMst.del_kbn = " & SqlHelper.GetSqlCharForString(row.Item("del_kbn")))
+            '届け先グループName
+            If String.IsNullOrEmpty(row.Item("todoke_group_nm").ToString) = False Then
+                ' Single quotes in the typed name go through SqlHelper.ConvertSingleQuot before the
+                ' name is placed inside the quoted LIKE pattern.
+                sql.Append(" AND   T070GrpDlivryPlcMst.todoke_group_nm LIKE '%" & SqlHelper.ConvertSingleQuot(row.Item("todoke_group_nm").ToString) & "%'")
+            End If
+            '削除区分
+            If String.IsNullOrEmpty(row.Item("del_kbn").ToString) = False Then
+                ' del_kbn is '1' for logically deleted groups and '0' for live ones, as LogicDelete
+                ' and Recover set it.
+                sql.Append(" AND T070GrpDlivryPlcMst.del_kbn = " & SqlHelper.GetSqlCharForString(row.Item("del_kbn")))
+            End If
         End If
         ' Ordering is by scope columns only, so rows within one scope come back in no order set by
         ' this query.
