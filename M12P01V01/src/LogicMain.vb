@@ -13,15 +13,14 @@ Public Class LogicMain
     Inherits ClsComV02
     Public auto_hold_kbn As Integer
     Public Sub SelectMstData(condition As DataTable)
-        ' Any failure is swallowed. ResultTable keeps its earlier contents and the caller gets no
-        ' signal.
+        ' Any failure is passed on to the caller.
         Try
             '   データを取得
             Dim EntTGrp As New EntT070GrpDlivryPlcMst()
             Dim tbl As DataTable = EntTGrp.GetTodokeGroupData(condition)
             Me.ResultTable = tbl
         Catch
-
+            Throw
 
         End Try
     End Sub
