@@ -147,7 +147,7 @@ Public Class Frm420107M06P01V01
         '送り状イメージマスタより設定されている場所を取得してブラウザを起動する
         Dim dr As DataRow
         dr = Entity.T070SigStgMst.FindByPrimaryKey("35", "0")
-        If Not dr.Item("CONSTANT01") Is Nothing Then
+        If Not dr Is Nothing AndAlso Not IsDBNull(dr.Item("CONSTANT01")) Then
             Dim url As String
             url = Priralor.Connection.DBHelper.GetString(dr.Item("CONSTANT01"))
             ' Process.Start passes the string to the shell, so a URL opens in the default
