@@ -33,6 +33,11 @@ Public Class ucl420107H02P01V01_Value_17
     Private Data As T070DpcPlnTrxHer.T070DpcPlnTrxData
 
     ''' <summary>
+    ''' 金額再計算中フラグ
+    ''' </summary>
+    Private m_Recalculating As Boolean = False
+
+    ''' <summary>
     ''' フォームロード
     ''' </summary>
     Private Sub goirai_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -307,10 +312,16 @@ Public Class ucl420107H02P01V01_Value_17
     ''' 商品の数量と金額を入力時と商品名選択時の計算
     ''' </summary>
     Private Sub frgGrid_CellChanged(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.RowColEventArgs) Handles frgGrid.CellChanged
+        If m_Recalculating Then Return
         If e.Col = 4 Or e.Col = 6 Or e.Col = 7 Or e.Col = 8 Then
-            SetlblNum()
-            SetlblSeikyu()
-            SetlblSeikyuAmn()
+            m_Recalculating = True
+            Try
+                SetlblNum()
+                SetlblSeikyu()
+                SetlblSeikyuAmn()
+            Finally
+                m_Recalculating = False
+            End Try
         End If
     End Sub
 
