@@ -25,7 +25,7 @@ Public Class EntT070AtcMst
         Dim pQuery As PreparedQuery = Nothing
         Dim strSQL As New StringBuilder()
 
-        ' With no rows, dataCondition1 stays Nothing and the filter lookups below cannot be read.
+        ' With no rows, dataCondition1 stays Nothing and the filters below are left out.
         If condition.Rows.Count > 0 Then
             dataCondition1 = condition.Rows(0)
         End If
@@ -72,18 +72,18 @@ Public Class EntT070AtcMst
             strSQL.AppendLine(" AND T070AtcMst.login_group_id = " + SqlHelper.GetSqlCharForString(SystemContext.LoginGroupID))
         End If
 
-        If Not String.IsNullOrEmpty(dataCondition1("kiji_cd").ToString) Then
+        If dataCondition1 IsNot Nothing AndAlso Not String.IsNullOrEmpty(dataCondition1("kiji_cd").ToString) Then
             strSQL.AppendLine(" AND T070AtcMst.kiji_cd = " + SqlHelper.GetSqlCharForString(dataCondition1("kiji_cd")))
         End If
-        If Not String.IsNullOrEmpty(dataCondition1("kiji_nm").ToString) Then
+        If dataCondition1 IsNot Nothing AndAlso Not String.IsNullOrEmpty(dataCondition1("kiji_nm").ToString) Then
             ' The name filter is a partial match. Quotes are doubled before the value is wrapped
             ' in %...%, but % or _ typed by the user still act as LIKE wildcards.
             strSQL.AppendLine(" AND T070AtcMst.kiji_nm LIKE '%" & SqlHelper.ConvertSingleQuot(dataCondition1("kiji_nm").ToString) & "%'")
         End If
-        If Not String.IsNullOrEmpty(dataCondition1("bunrui_kbn").ToString) Then
+        If dataCondition1 IsNot Nothing AndAlso Not String.IsNullOrEmpty(dataCondition1("bunrui_kbn").ToString) Then
             strSQL.AppendLine(" AND T070AtcMst.bunrui_kbn = " + SqlHelper.GetSqlCharForString(dataCondition1("bunrui_kbn")))
         End If
-        If Not String.IsNullOrEmpty(dataCondition1("del_kbn").ToString) Then
+        If dataCondition1 IsNot Nothing AndAlso Not String.IsNullOrEmpty(dataCondition1("del_kbn").ToString) Then
             strSQL.AppendLine(" AND T070AtcMst.del_kbn = " + SqlHelper.GetSqlCharForString(dataCondition1("del_kbn")))
         End If
         ' Oldest registrations come first, and kiji_cd breaks ties between rows with the same
@@ -155,15 +155,15 @@ Public Class EntT070AtcMst
             strSQL.AppendLine(" AND T070AtcMst.login_group_id = " + SqlHelper.GetSqlCharForString(SystemContext.LoginGroupID))
         End If
 
-        If Not String.IsNullOrEmpty(dataCondition1("kiji_cd").ToString) Then
+        If dataCondition1 IsNot Nothing AndAlso Not String.IsNullOrEmpty(dataCondition1("kiji_cd").ToString) Then
             strSQL.AppendLine(" AND T070AtcMst.kiji_cd = " + SqlHelper.GetSqlCharForString(dataCondition1("kiji_cd")))
         End If
-        If Not String.IsNullOrEmpty(dataCondition1("kiji_nm").ToString) Then
+        If dataCondition1 IsNot Nothing AndAlso Not String.IsNullOrEmpty(dataCondition1("kiji_nm").ToString) Then
             ' Here the name must match exactly. There is no del_kbn filter, so deleted rows are
             ' listed too.
             strSQL.AppendLine(" AND T070AtcMst.kiji_nm = " + SqlHelper.GetSqlCharForString(dataCondition1("kiji_nm")))
         End If
-        If Not String.IsNullOrEmpty(dataCondition1("bunrui_kbn").ToString) Then
+        If dataCondition1 IsNot Nothing AndAlso Not String.IsNullOrEmpty(dataCondition1("bunrui_kbn").ToString) Then
             strSQL.AppendLine(" AND T070AtcMst.bunrui_kbn = " + SqlHelper.GetSqlCharForString(dataCondition1("bunrui_kbn")))
         End If
         strSQL.AppendLine(" ORDER BY  T070AtcMst.kiji_cd  ")
