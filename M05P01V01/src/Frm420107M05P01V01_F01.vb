@@ -527,9 +527,13 @@ Public Class Frm420107M05P01V01_F01
         End If
 
         Me.SaveFileDialog.InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
-        ' The suggested save name is CONSTANT01 of key ("11","1") up to its last dot. The same
-        ' value is also passed to ZipFile as its third argument.
-        Me.SaveFileDialog.FileName = pass.Substring(0, pass.LastIndexOf("."))
+        ' The suggested save name is CONSTANT01 of key ("11","1") up to its last dot, or the whole
+        ' value when it has no dot. The same value is also passed to ZipFile as its third argument.
+        If pass.LastIndexOf(".") >= 0 Then
+            Me.SaveFileDialog.FileName = pass.Substring(0, pass.LastIndexOf("."))
+        Else
+            Me.SaveFileDialog.FileName = pass
+        End If
         Me.SaveFileDialog.Filter = "ZIP形式(*.zip)|*.zip"
         '保存
         If Me.SaveFileDialog.ShowDialog() = DialogResult.OK Then
