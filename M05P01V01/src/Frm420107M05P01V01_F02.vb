@@ -649,10 +649,11 @@ Public Class Frm420107M05P01V01_F02
     ''' <remarks></remarks>
     Private Sub btnSelectFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectFilter.Click
         Dim result As DialogResult = DialogResult.None
-        ' With On Error Resume Next in force, any statement that fails is skipped and the handler
-        ' carries on with the next one. This covers opening the file and starting Excel, so no
-        ' error from this handler reaches the caller.
-        On Error Resume Next
+        Dim xlApp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
+        ' With On Error GoTo in force, any statement that fails stops the handler and shows the
+        ' error message. This covers opening the file and starting Excel, so no error from this
+        ' handler reaches the caller.
+        On Error GoTo ErrHandler
         If Me.IsExcelInstall = False Then
             If Me.rdoExcel.Checked = True Then
                 MsgBox("Excelがインストールされていません。", MsgBoxStyle.Critical, "警告")
@@ -710,7 +711,7 @@ Public Class Frm420107M05P01V01_F02
                     Next
                     sr.Close()
                 Else
-                    Dim xlApp As Microsoft.Office.Interop.Excel.ApplicationClass = New Microsoft.Office.Interop.Excel.ApplicationClass()
+                    xlApp = New Microsoft.Office.Interop.Excel.ApplicationClass()
                     Dim xlWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
                     ' Excelを起動する。
                     xlApp.Visible = False
@@ -742,6 +743,11 @@ Public Class Frm420107M05P01V01_F02
                 End If
         End Select
 
+        Exit Sub
+ErrHandler:
+        ' Excel is quit here too, so a failed read leaves no Excel process running.
+        If xlApp IsNot Nothing Then xlApp.Quit()
+        MessageBox.Show(Err.Description, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     Private Sub btnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
