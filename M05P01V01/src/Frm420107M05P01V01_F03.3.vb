@@ -461,6 +461,8 @@ Partial Public Class Frm420107M05P01V01_F03
                 Me.cboSheetNm.Items.Add(sh.Name)
             Next sh
         Catch ex1 As Exception
+            Me.cboSheetNm.Items.Clear()
+            MessageBox.Show(ex1.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The workbook is closed without saving and released (when a COM object) before the application quits.
             ' Quitting first would leave this workbook reference pointing at a closed server.
