@@ -521,7 +521,7 @@ Partial Public Class Frm420107M05P01V01_F03
                     dimDownExist = False
                 End If
 
-                If DBHelper.GetString(dir.Rows(lint).Item("field_nm")).Trim.Equals("tsuiseki_no") Then
+                If dimDownExist AndAlso DBHelper.GetString(dir.Rows(lint).Item("field_nm")).Trim.Equals("tsuiseki_no") Then
                     dir.Rows.RemoveAt(lint)
                     ' The removed tsuiseki_no row keeps its settings in m_dtTsuisekiNo, with
                     ' check_not_null and check_repeat forced to "1".
@@ -600,6 +600,7 @@ Partial Public Class Frm420107M05P01V01_F03
 
         Dim msgCode As String = "I0742010009"
         If MessageBox.Show(MessageManger.GetMessage(msgCode, New String() {Me.txtDataNm.Text}), "情報", MessageBoxButtons.OKCancel, MessageBoxIcon.Information) <> Windows.Forms.DialogResult.OK Then
+            Me.updateFlag = False
             Exit Sub
         End If
 
