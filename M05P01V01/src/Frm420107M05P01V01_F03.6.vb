@@ -345,11 +345,11 @@ Partial Public Class Frm420107M05P01V01_F03
                     ' rows stay in the old unit.
                     delImp1 = DBHelper.GetString(drArr(0)("haiso_sbt")).Split(",")(0)
                     delKgt1 = DBHelper.GetString(drArr(0)("haiso_sbt")).Split(",")(1)
-                    ' The part after the comma is scaled by rate and rounded. Math.Round rounds
-                    ' halves to even, so 1500 g becomes 2 kg but 2500 g also becomes 2 kg. If the
-                    ' value has no comma or is not an integer, the exception is swallowed and the
+                    ' The part after the comma is scaled by rate and rounded to three decimal
+                    ' places, so 1500 g becomes 1.5 kg and converts back to 1500 g. If the
+                    ' value has no comma or is not a number, the exception is swallowed and the
                     ' row keeps its old value.
-                    drArr(0)("haiso_sbt") = delImp1 & "," & DBHelper.GetString(Math.Round(CInt(delKgt1) * rate))
+                    drArr(0)("haiso_sbt") = delImp1 & "," & DBHelper.GetString(Math.Round(CDbl(delKgt1) * rate, 3))
                 Catch ex As Exception
                 End Try
             End If
@@ -357,7 +357,7 @@ Partial Public Class Frm420107M05P01V01_F03
                 Try
                     delImp1 = DBHelper.GetString(drArr(1)("haiso_sbt")).Split(",")(0)
                     delKgt1 = DBHelper.GetString(drArr(1)("haiso_sbt")).Split(",")(1)
-                    drArr(1)("haiso_sbt") = delImp1 & "," & DBHelper.GetString(Math.Round(CInt(delKgt1) * rate))
+                    drArr(1)("haiso_sbt") = delImp1 & "," & DBHelper.GetString(Math.Round(CDbl(delKgt1) * rate, 3))
                 Catch ex As Exception
                 End Try
             End If
@@ -365,7 +365,7 @@ Partial Public Class Frm420107M05P01V01_F03
                 Try
                     delImp1 = DBHelper.GetString(drArr(2)("haiso_sbt")).Split(",")(0)
                     delKgt1 = DBHelper.GetString(drArr(2)("haiso_sbt")).Split(",")(1)
-                    drArr(2)("haiso_sbt") = delImp1 & "," & DBHelper.GetString(Math.Round(CInt(delKgt1) * rate))
+                    drArr(2)("haiso_sbt") = delImp1 & "," & DBHelper.GetString(Math.Round(CDbl(delKgt1) * rate, 3))
                 Catch ex As Exception
                 End Try
             End If
@@ -378,7 +378,7 @@ Partial Public Class Frm420107M05P01V01_F03
                 '重量閾値	    
                 w1 = DBHelper.GetString(dt3.Rows(0)("weight_limit"))
                 Try
-                    dt3.Rows(0)("weight_limit") = DBHelper.GetString(Math.Round(CInt(w1) * rate))
+                    dt3.Rows(0)("weight_limit") = DBHelper.GetString(Math.Round(CDbl(w1) * rate, 3))
                 Catch ex As Exception
                 End Try
             End If
@@ -386,7 +386,7 @@ Partial Public Class Frm420107M05P01V01_F03
                 '重量閾値	    
                 w2 = DBHelper.GetString(dt3.Rows(1)("weight_limit"))
                 Try
-                    dt3.Rows(1)("weight_limit") = DBHelper.GetString(Math.Round(CInt(w2) * rate))
+                    dt3.Rows(1)("weight_limit") = DBHelper.GetString(Math.Round(CDbl(w2) * rate, 3))
                 Catch ex As Exception
                 End Try
             End If
@@ -394,7 +394,7 @@ Partial Public Class Frm420107M05P01V01_F03
                 '重量閾値	    
                 w3 = DBHelper.GetString(dt3.Rows(2)("weight_limit"))
                 Try
-                    dt3.Rows(2)("weight_limit") = DBHelper.GetString(Math.Round(CInt(w3) * rate))
+                    dt3.Rows(2)("weight_limit") = DBHelper.GetString(Math.Round(CDbl(w3) * rate, 3))
                 Catch ex As Exception
                 End Try
             End If
