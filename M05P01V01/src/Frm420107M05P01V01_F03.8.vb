@@ -27,8 +27,8 @@ Partial Public Class Frm420107M05P01V01_F03
         Dim dtConvrnCodData As DataTable = New DataTable
         Dim dtCndCapturData As DataTable = New DataTable
 
-        ' Any exception is caught and discarded. Steps after the failing one do not run, so later
-        ' controls, m_AuxData and conditionData can keep values from an earlier load.
+        ' Any exception is caught and its message shown. Steps after the failing one do not run,
+        ' so later controls, m_AuxData and conditionData can keep values from an earlier load.
         Try
             'assign folder 
             Dim subfolder = Path.Combine(My.Application.Info.DirectoryPath, "filterformat")
@@ -287,8 +287,8 @@ Partial Public Class Frm420107M05P01V01_F03
                 ' Applies the same column groups and defaults to m_dtTsuisekiNo as to the grid
                 ' above.
                 If m_dtTsuisekiNo.Rows.Count > 0 Then
-                    For i As Integer = 1 To m_dtTsuisekiNo.Rows.Count - 1
-                        field_nm = ReplaceNullValueAsString(m_dtTsuisekiNo.Rows(i - 1)("field_nm"), String.Empty)
+                    For i As Integer = 0 To m_dtTsuisekiNo.Rows.Count - 1
+                        field_nm = ReplaceNullValueAsString(m_dtTsuisekiNo.Rows(i)("field_nm"), String.Empty)
                         dtselect = dtMstData.Select("field_nm = '" & field_nm & "'")
                         isHave = False
                         If dtselect.Length > 0 Then isHave = True
@@ -461,9 +461,9 @@ Partial Public Class Frm420107M05P01V01_F03
             conditionData.Add("UpdateSet", updateSetData)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            ' Runs on the early return and after a swallowed exception too. The tables kept in
+            ' Runs on the early return and after a caught exception too. The tables kept in
             ' m_AuxData and conditionData stay referenced after the DataSet is disposed.
             ds.Dispose()
         End Try
