@@ -20,7 +20,7 @@ Partial Public Class Frm420107M05P01V01_F03
             strFileDir = IO.Path.Combine(My.Application.Info.DirectoryPath, "filterformat")
             ' The preset is looked up next to the executable. If CodeToFormatSbt returns 3, the
             ' path is <app dir>\filterformat\FORMAT_3.xml. A Nothing combo value throws here, and
-            ' the error is swallowed below.
+            ' the error is shown below.
             filePath = IO.Path.Combine(strFileDir, _
                            "FORMAT_" & CodeToFormatSbt(cboFormatSbt.Value.ToString).ToString & ".xml")
 
@@ -140,7 +140,7 @@ Partial Public Class Frm420107M05P01V01_F03
                 ' and order.
                 updateSetData = New List(Of String)
                 ' Only the first row is used. If the file has the table but no rows, this line
-                ' throws. The empty Catch swallows it, updateSetData is left as a new empty list,
+                ' throws. The Catch shows its message, updateSetData is left as a new empty list,
                 ' and no control is changed.
                 updateSetData.Add(DBHelper.GetString(dt0.Rows(0).Item("todokesaki_upd_kbn")))                               '届先情報
                 updateSetData.Add(DBHelper.GetString(dt0.Rows(0).Item("goirainushi_upd_kbn")))                             '依頼主情報
@@ -181,6 +181,7 @@ Partial Public Class Frm420107M05P01V01_F03
                 txtRecbKbn.Value = DBHelper.GetString(drDefault("recb_kbn"))                                                '(RECB)区分
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' dt0 belongs to this DataSet, so it must not be kept past this point.
             dsDefault.Dispose()
@@ -435,6 +436,7 @@ Partial Public Class Frm420107M05P01V01_F03
             conditionData.Add("CndCaptur", CndCapturDef)
             conditionData.Add("UpdateSet", updateSetData)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 #Region "列挙体"
