@@ -426,10 +426,10 @@ Public Class Frm420107M05P01V01_F04
                         recHKbn = Core.ReplaceNullValueAsString(_form.txtRechKbn.Text, String.Empty)
                         recBKbn = Core.ReplaceNullValueAsString(_form.txtRecbKbn.Text, String.Empty)
                         DataArrayList.Add(fields)
-                        If fields(recHPos - 1) = recHKbn Then
+                        If recHPos <= fields.Length AndAlso fields(recHPos - 1) = recHKbn Then
                             DataArrayList_H.Add(fields)
                             ColumnCnt_H = fields.GetLength(0)
-                        ElseIf fields(recHPos - 1) = recBKbn Then
+                        ElseIf recHPos <= fields.Length AndAlso fields(recHPos - 1) = recBKbn Then
                             DataArrayList_B.Add(fields)
                             ColumnCnt_B = fields.GetLength(0)
                         End If
@@ -647,6 +647,7 @@ Public Class Frm420107M05P01V01_F04
             Dim rows As ArrayList
             Dim scaleText As String
             Dim prefix As String
+            Dim scaleRow As String() = Nothing
 
             ' The preview never shows more columns than the first row has. Text forms give
             ' String() rows and the workbook form gives ArrayList rows.
@@ -684,7 +685,10 @@ Public Class Frm420107M05P01V01_F04
                         Next
                         ' The ruler becomes row 0 of DataArrayList, ahead of the file's lines, and
                         ' only on a build made while InitFlg is True.
-                        DataArrayList.Insert(0, New String() {scaleText})
+                        If scaleRow Is Nothing Then
+                            scaleRow = New String(m_ColumnCnt - 1) {}
+                        End If
+                        scaleRow(i) = scaleText
                     End If
                     frgGrid.Cols.DefaultSize = Core.LpcLengthB(CType(DataArrayList(0), String())(i)) * 7
                     frgGrid.Cols(0).Width = 20
@@ -719,6 +723,9 @@ Public Class Frm420107M05P01V01_F04
                     End If
                 End If
             Next
+            If scaleRow IsNot Nothing Then
+                DataArrayList.Insert(0, scaleRow)
+            End If
 
             If m_HeaderUMU = "0" Or _form.cboDataType.Value.ToString.Trim.Equals("3") Then
                 startRow = 0
@@ -840,43 +847,46 @@ Public Class Frm420107M05P01V01_F04
         End If
         ' Reads at most 12 lines and counts fields in the first 11. The result is the count of the
         ' last counted line, not the largest.
-        Do While reader.Peek() > -1
-            If Priralor.Connection.DBHelper.GetString(_form.cboDataForm.Value).Trim.Equals("1") Then
-                ' For data form "1", all double quotes are removed before splitting.
-                line = reader.ReadLine().Replace("""", "")
-            Else
-                line = reader.ReadLine()
-            End If
-            ' Only the first character of the separator is used here.
-            fields = line.Split(CChar(m_strSpliter))
-            If readCnt > 10 Then
-                Exit Do
-            End If
-            readCnt += 1
-            ' For data type "3", a line counts only when its key field at txtRechPos (1-based)
-            ' matches the header key, if the current row is a header item, or the detail key
-            ' otherwise.
-            If Priralor.Connection.DBHelper.GetString(_form.cboDataType.Value).Trim.Equals("3") Then
-                recHPos = Core.ReplaceNullValueAsLong(_form.txtRechPos.Text, 0)
-                recHKbn = Core.ReplaceNullValueAsString(_form.txtRechKbn.Text, String.Empty)
-                recBKbn = Core.ReplaceNullValueAsString(_form.txtRecbKbn.Text, String.Empty)
-                dataSource = CType(_form.frgGrid.DataSource, DataTable).Copy
-                GetListData()
-                selDataRow = GetSelectedRow()
-                If Core.ReplaceNullValueAsString(selDataRow("hd_kbn"), String.Empty) = "H" _
-                    Or Core.ReplaceNullValueAsString(selDataRow("hd_kbn"), String.Empty).Trim = "ヘッダー" _
-                    Or Core.ReplaceNullValueAsString(selDataRow("hd_kbn"), String.Empty) = "" Then
-                    If fields(CInt(recHPos - 1)) = recHKbn Then
+        Try
+            Do While reader.Peek() > -1
+                If Priralor.Connection.DBHelper.GetString(_form.cboDataForm.Value).Trim.Equals("1") Then
+                    ' For data form "1", all double quotes are removed before splitting.
+                    line = reader.ReadLine().Replace("""", "")
+                Else
+                    line = reader.ReadLine()
+                End If
+                ' Only the first character of the separator is used here.
+                fields = line.Split(CChar(m_strSpliter))
+                If readCnt > 10 Then
+                    Exit Do
+                End If
+                readCnt += 1
+                ' For data type "3", a line counts only when its key field at txtRechPos (1-based)
+                ' matches the header key, if the current row is a header item, or the detail key
+                ' otherwise.
+                If Priralor.Connection.DBHelper.GetString(_form.cboDataType.Value).Trim.Equals("3") Then
+                    recHPos = Core.ReplaceNullValueAsLong(_form.txtRechPos.Text, 1)
+                    recHKbn = Core.ReplaceNullValueAsString(_form.txtRechKbn.Text, String.Empty)
+                    recBKbn = Core.ReplaceNullValueAsString(_form.txtRecbKbn.Text, String.Empty)
+                    dataSource = CType(_form.frgGrid.DataSource, DataTable).Copy
+                    GetListData()
+                    selDataRow = GetSelectedRow()
+                    If Core.ReplaceNullValueAsString(selDataRow("hd_kbn"), String.Empty) = "H" _
+                        Or Core.ReplaceNullValueAsString(selDataRow("hd_kbn"), String.Empty).Trim = "ヘッダー" _
+                        Or Core.ReplaceNullValueAsString(selDataRow("hd_kbn"), String.Empty) = "" Then
+                        If fields(CInt(recHPos - 1)) = recHKbn Then
+                            fieldCnt = fields.GetLength(0)
+                        End If
+                    ElseIf fields(CInt(recHPos - 1)) = recBKbn Then
                         fieldCnt = fields.GetLength(0)
                     End If
-                ElseIf fields(CInt(recHPos - 1)) = recBKbn Then
+                Else
                     fieldCnt = fields.GetLength(0)
                 End If
-            Else
-                fieldCnt = fields.GetLength(0)
-            End If
-        Loop
-        reader.Close()
+            Loop
+        Finally
+            reader.Close()
+        End Try
         Return fieldCnt
     End Function
 
