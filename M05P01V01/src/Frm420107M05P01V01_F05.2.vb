@@ -121,7 +121,7 @@ Partial Public Class Frm420107M05P01V01_F05
         m_Controls.Add(txtCndWeightLimit_2)
         m_Controls.Add(optImpExceptionSbt_D_2)
         m_Controls.Add(optImpExceptionSbt_U_2)
-        m_Controls.Add(txtErrFileFullPath_3)
+        m_Controls.Add(txtErrFileFullPath_2)
         m_Controls.Add(txtCndCntLimit_3)
         m_Controls.Add(txtCndWeightLimit_3)
         m_Controls.Add(optImpExceptionSbt_D_3)
