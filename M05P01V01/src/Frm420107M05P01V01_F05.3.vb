@@ -85,6 +85,8 @@ Partial Public Class Frm420107M05P01V01_F05
             Finally
                 Me.updateFlag = False
             End Try
+        Else
+            Me.updateFlag = False
         End If
 
     End Sub
@@ -150,7 +152,7 @@ Partial Public Class Frm420107M05P01V01_F05
                                     ' 組み合わせ不可な項目が行の何列目にあるかチェック
                                     For i As Int32 = 0 To (setBit.Length - 1)
                                         Dim bitNum = setBit(i)
-                                        If (bitNum And forCount) = 0 Then
+                                        If (bitNum And forCount) = 0 AndAlso bitNum <> 1 AndAlso bitNum <> 16 Then
                                             ' 合致しない
                                             ' エラーのあった列を設定
                                             Me.frgGrid_1n.Row = rowIndex
