@@ -578,7 +578,7 @@ Public Class Frm420107M05P01V01_F06
     Private Sub CheckFormatKbn()
 
         Dim seq_haitatsushitei_zoun_kbn As Boolean = False
-        Dim seqData As New Hashtable()
+        Dim seqData As New System.Collections.Specialized.OrderedDictionary()
 
         ' The extra format choices apply only when the set value is a single line holding one
         ' field with no byte range.
@@ -626,10 +626,10 @@ Public Class Frm420107M05P01V01_F06
 
         If seq_haitatsushitei_zoun_kbn Then
 
-            For i As Integer = 0 To seqData.Count - 1 Step 1
-                Dim key As String = Utility.Core.ReplaceNullValueAsString(seqData.Keys(i), String.Empty)
+            For Each entry As DictionaryEntry In seqData
+                Dim key As String = Utility.Core.ReplaceNullValueAsString(entry.Key, String.Empty)
 
-                Dim value As String = Utility.Core.ReplaceNullValueAsString(seqData.Values(i), String.Empty)
+                Dim value As String = Utility.Core.ReplaceNullValueAsString(entry.Value, String.Empty)
                 If Not key.Equals(String.Empty) Then
                     wkComboList.Add(key, value)
                 End If
