@@ -267,7 +267,7 @@ Partial Public Class UC420107M05P01V01_Base
                     If strPos <> String.Empty Then
                         If Not filterList Is Nothing Then
                             '---- Backward-compatibility for create preview ---------
-                            If CInt(strPos) - 1 < filterList.Count Then
+                            If CInt(strPos) >= 1 AndAlso CInt(strPos) - 1 < filterList.Count Then
                                 strPos = filterList(CInt(strPos) - 1)
                             Else
                                 strPos = "フィールド" & strPos
