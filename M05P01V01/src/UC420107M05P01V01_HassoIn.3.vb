@@ -388,7 +388,7 @@ Partial Public Class UC420107M05P01V01_HassoIn
         iMaxLen = strText.Trim.IndexOf(" ")
 
         If iMaxLen < 0 Then
-            iMaxLen = (strText.Trim.Length - 1)
+            iMaxLen = strText.Trim.Length
         End If
 
         ' The dropped value replaces whatever the box held rather than being appended. With the
