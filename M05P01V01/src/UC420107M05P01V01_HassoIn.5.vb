@@ -8,11 +8,12 @@ Partial Public Class UC420107M05P01V01_HassoIn
     ''' All the date buttons share this picker, and each one passes the box it fills.
     ''' </summary>
     Private Sub SetYmdData(ByVal ymdControl As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.IControlEx)
-        Dim frm As New SubDateForm
-        ' The date changes only when the picker closes with OK, so Cancel keeps the current value.
-        If frm.ShowDialog = DialogResult.OK Then
-            ymdControl.Value = frm.SelectDate
-        End If
+        Using frm As New SubDateForm
+            ' The date changes only when the picker closes with OK, so Cancel keeps the current value.
+            If frm.ShowDialog = DialogResult.OK Then
+                ymdControl.Value = frm.SelectDate
+            End If
+        End Using
     End Sub
 
     ''' <summary>
@@ -47,10 +48,6 @@ Partial Public Class UC420107M05P01V01_HassoIn
                     Call MyBase.SetExceptionFormData(filterName, ioKubun, key, detailInsertTime, hojoInsertTime, detailtable, hojotable, value)
                     key = "moto_login_user_nm"
                     value = Configuration.SystemContext.LoginUserNM
-                    Call MyBase.SetExceptionFormData(filterName, ioKubun, key, detailInsertTime, hojoInsertTime, detailtable, hojotable, value)
-
-                    key = "moto_login_user_nm"
-                    value = Me.drpSakiTorokuNm.SelectedText
                     Call MyBase.SetExceptionFormData(filterName, ioKubun, key, detailInsertTime, hojoInsertTime, detailtable, hojotable, value)
 
                     key = "saki_com_member_id"
@@ -315,9 +312,10 @@ Partial Public Class UC420107M05P01V01_HassoIn
         End Select
         ' conditionData goes into the lookup form and is replaced by the form's htData afterwards,
         ' whatever the dialog result.
-        Dim frm As New Frm420107M05P01V01_S05(Me.m_FilterNm, codeCategory, codeName, conditionData)
-        frm.ShowDialog()
-        conditionData = frm.htData
+        Using frm As New Frm420107M05P01V01_S05(Me.m_FilterNm, codeCategory, codeName, conditionData)
+            frm.ShowDialog()
+            conditionData = frm.htData
+        End Using
     End Sub
 
 End Class
