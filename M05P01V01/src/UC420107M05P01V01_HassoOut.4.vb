@@ -379,7 +379,7 @@ Partial Public Class UC420107M05P01V01_HassoOut
                , txtLinShopCopCd.DragDrop _
                , txtGoiraiKokyakuKeyCd.DragDrop _
                , txtNimotsuAmn.DragDrop _
-               , txtTeikeigaiKikakugaiFlg.DragEnter _
+               , txtTeikeigaiKikakugaiFlg.DragDrop _
                , TxtTaxRateKbn.DragDrop _
                , TxtOrderYMD.DragDrop
         ' The cast requires every control in the Handles list to be a TextBox or derive from it.
@@ -406,7 +406,7 @@ Partial Public Class UC420107M05P01V01_HassoOut
         idx = itemValue.Trim.IndexOf(" ")
 
         If idx < 0 Then
-            idx = itemValue.Trim.Length - 1
+            idx = itemValue.Trim.Length
         End If
         ' The dropped value replaces the whole content of the field rather than being inserted at
         ' the caret. Trim is applied again here, so the index found on the trimmed text lines up
