@@ -14,13 +14,14 @@ Partial Public Class UC420107M05P01V01_HassoOut
     Private Sub SetYmdData(ByVal ymdControl As jp.pelrora.LabelPrintClient.Z01I01V01.Controls.IControlEx)
         ' A new modal calendar dialog opens on every call. Only an OK result writes the date, so
         ' cancelling or closing leaves the field's current value unchanged.
-        Dim frm As New jp.pelrora.LabelPrintClient.Z01I01V01.SubDateForm
+        Using frm As New jp.pelrora.LabelPrintClient.Z01I01V01.SubDateForm
 
-        If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' The target is typed as IControlEx, so any control implementing it can receive the
-            ' date, not just EditDate.
-            ymdControl.Value = frm.SelectDate
-        End If
+            If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' The target is typed as IControlEx, so any control implementing it can receive the
+                ' date, not just EditDate.
+                ymdControl.Value = frm.SelectDate
+            End If
+        End Using
     End Sub
 
 #Region "日付ボタン押下時処理"
