@@ -107,10 +107,10 @@ Public Class Svc420107M07P01V01
             '登録処理
             Entity.T070MstPrintrStg.InsertData(objDA, dt)
 
+            objDA.Commit()
+
             'メッセージ出し
             MessageBox.Show(MessageManger.GetMessage("I0742010013", "プリンター設定"), "情報", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-
-            objDA.Commit()
 
         Catch ex As Exception
             ' The exception is not rethrown, so the caller returns normally whether or not the
