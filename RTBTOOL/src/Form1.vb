@@ -548,6 +548,7 @@ Public Class Form1
             timer2_cnt = 0
             Call Sub_Form2_Show()
             '何秒ごとにタイマーイベントを発生させるか指定
+            RemoveHandler timer2.Tick, AddressOf Sub_Form2_Dsp
             AddHandler timer2.Tick, AddressOf Sub_Form2_Dsp
 
             ' The first tick comes after 10 ms. Sub_Form2_Dsp then sets the interval to 300 ms.
