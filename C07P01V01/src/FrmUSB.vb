@@ -397,8 +397,9 @@ Public Class FrmUSB
 
                 Next dr
             Catch ex As Exception
-                ' An exception rolls back and returns -1 without setting ErrMessage, so no error
-                ' dialog follows.
+                ' An exception rolls back and returns -1 after copying its message into ErrMessage
+                ' for btnOK to show.
+                ErrMessage = ex.Message
                 db.Rollback()
                 Return -1
             End Try
