@@ -193,7 +193,13 @@ Partial Public Class MainForm
         Dim iCnt As Integer = 0
         ' KeyPress and MaxLength 3 limit typed input to at most three digits, so the value is 0 to
         ' 999.
-        Dim iDays As Integer = Integer.Parse(txtDays.Text)
+        Dim iDays As Integer
+        If Not Integer.TryParse(txtDays.Text, iDays) Then
+            FrmWaiting.Close()
+            MessageBox.Show("保持日数を入力してください。", STR_MSG_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            txtDays.Focus()
+            Exit Sub
+        End If
         Dim dtWork As Date
         Dim iCntWork As Integer
         Dim strsql As String
@@ -623,7 +629,11 @@ Partial Public Class MainForm
 
         ' This uses the same cutoff calculation as the delete, so the label shows the date the
         ' delete will use. The delete recomputes the date when the button is clicked.
-        Dim iDays As Integer = Integer.Parse(txtDays.Text)
+        Dim iDays As Integer
+        If Not Integer.TryParse(txtDays.Text, iDays) Then
+            lblHelp.Text = ""
+            Exit Sub
+        End If
         Dim dtWork As Date
         dtWork = Now.AddDays(0 - iDays).Date
         lblHelp.Text = "（ " & CStr(dtWork) & " 以前のデータを削除 ）"
