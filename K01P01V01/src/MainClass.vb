@@ -249,7 +249,7 @@ Public Class MainClass
                 Else
                     ' 0.0.0 means no usable version folder was found, so the settings file is left
                     ' unchanged.
-                    If Not SetVersionString(_ReqVersion) = "0.0.0" Then
+                    If Not SetVersionString(_ReqVersion) = "0.0.0" AndAlso clientXMLNodes.Count > 0 Then
                         clientXMLNodes.Item(0).InnerText = SetVersionString(_ReqVersion)
                         xmlClientDoc.Save(settingFilePath)
                     End If
@@ -317,7 +317,7 @@ Public Class MainClass
             errData.Clear()
             errData.Add(RETURN_CD, iErrStatus)
             errData.Add(ERROR_MSG, sErrMsg)
-            Return bAppUp
+            Return True
         End If
 
         '古いバージョンの場合は、失敗
@@ -558,9 +558,9 @@ Public Class MainClass
                             Next
 
                             If ErrFlg Then
-                                Conn.Close()
+                                CloseAdoObject(Conn)
                                 Conn = Nothing
-                                Rs.Close()
+                                CloseAdoObject(Rs)
                                 Rs = Nothing
                             End If
 
@@ -809,15 +809,27 @@ Public Class MainClass
 
         Catch ex As Exception
             'エラー
-            Conn.Close()
+            CloseAdoObject(Conn)
             Conn = Nothing
-            Rs.Close()
+            CloseAdoObject(Rs)
             Rs = Nothing
         End Try
 
         Return res
 
     End Function
+
+    ''' <summary>
+    ''' ADOオブジェクトが開いていれば閉じる
+    ''' </summary>
+    Private Shared Sub CloseAdoObject(ByVal adoObj As Object)
+        If adoObj Is Nothing Then Exit Sub
+        Try
+            adoObj.Close()
+        Catch ex As Exception
+            ' An ADO object that was never opened raises on Close.
+        End Try
+    End Sub
 
     ''' <summary>
     ''' DB更新
@@ -918,7 +930,7 @@ Public Class MainClass
             'エラー
             Conn.Close()
             Conn = Nothing
-            Rs.Close()
+            CloseAdoObject(Rs)
             Rs = Nothing
         End Try
 
@@ -1293,14 +1305,14 @@ Public Class MainClass
 
             '1M超えたら退避して空にします
             If fileStream.Length >= MAXFILESIZE Then
+                sw.Close()
+                fileStream.Close()
+
                 If File.Exists(NewLogFileName) Then
                     File.Delete(NewLogFileName)
                 End If
 
                 File.Copy(LogFileName, NewLogFileName)
-
-                sw.Close()
-                fileStream.Close()
 
                 If File.Exists(LogFileName) Then
                     File.Delete(LogFileName)
@@ -1326,6 +1338,9 @@ Public Class MainClass
 
         Catch ex As Exception
             ' Logging errors are rethrown, so a failure to write the log aborts the caller's step.
+            If fileStream IsNot Nothing Then
+                fileStream.Close()
+            End If
             Throw ex
         End Try
 
@@ -1364,14 +1379,14 @@ Public Class MainClass
 
             '1M超えたら退避して空にします
             If fileStream.Length >= MAXFILESIZE Then
+                sw.Close()
+                fileStream.Close()
+
                 If File.Exists(NewLogFileName) Then
                     File.Delete(NewLogFileName)
                 End If
 
                 File.Copy(LogFileName, NewLogFileName)
-
-                sw.Close()
-                fileStream.Close()
 
                 If File.Exists(LogFileName) Then
                     File.Delete(LogFileName)
