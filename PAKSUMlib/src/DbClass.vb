@@ -63,8 +63,13 @@ Public Class DbClass
         Dim i_L_ret As Integer = -1
         i_L_ret = -1
 
-        ' CreatePreparedQuery sits outside the Try. Its exceptions, including the one raised when
-        ' accessor is Nothing, reach the caller instead of a message box.
+        ' When construction left accessor as Nothing, the result is -1.
+        If accessor Is Nothing Then
+            Return i_L_ret
+        End If
+
+        ' CreatePreparedQuery sits outside the Try. Its exceptions reach the caller instead of a
+        ' message box.
         Using query As Priralor.Connection.PreparedQuery = accessor.CreatePreparedQuery(s_P_SQL)
             Try
                 Dim data As New DataTable
