@@ -1,5 +1,6 @@
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Configuration
 Imports jp.pelrora.LabelPrintClient.Z01I01V01.Utility
+Imports System.Globalization
 ''' <summary>
 ''' レコード挿入用のデータベースヘルパークラス
 ''' </summary>
@@ -90,8 +91,12 @@ Public Class DbHelper
                 Return strResult
             End If
 
-            ' The value is written unquoted.
-            strResult = Core.ReplaceNullValueAsString(objData, String.Empty)
+            ' The value is written unquoted, in invariant-culture number form.
+            If (TypeOf objData Is String) Then
+                strResult = CDec(objData).ToString(CultureInfo.InvariantCulture)
+            Else
+                strResult = Convert.ToString(objData, CultureInfo.InvariantCulture)
+            End If
 
         Catch autoex As Exception
             Throw autoex
@@ -130,11 +135,10 @@ Public Class DbHelper
 
             Dim strDate As String = String.Empty
             If (withTime) Then
-                ' In a custom format "/" and ":" are replaced by the current culture's separators,
-                ' so the literal depends on the machine's culture.
-                strDate = CDate(objData).ToString("yyyy/MM/dd HH:mm:ss")
+                ' The invariant culture keeps "/" and ":" as the separators on every machine.
+                strDate = CDate(objData).ToString("yyyy/MM/dd HH:mm:ss", CultureInfo.InvariantCulture)
             Else
-                strDate = CDate(objData).ToString("yyyy/MM/dd")
+                strDate = CDate(objData).ToString("yyyy/MM/dd", CultureInfo.InvariantCulture)
             End If
 
             ' Any other connection type leaves the result as an empty string.
