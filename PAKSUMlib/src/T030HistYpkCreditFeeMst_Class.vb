@@ -129,9 +129,8 @@ Public Class T030HistYpkCreditFeeMst_Class
             ' Duplicate keys with overlapping periods therefore resolve to whichever row was
             ' loaded first.
             rows_T030HistYpkCreditFeeMst = dt_T030HistYpkCreditFeeMst.Select(s_Read_where)
-            ' rows_cut overwrites every public field, the date bounds included. Reset both dates
-            ' before the next lookup. Otherwise they hold the matched row's own period, and only
-            ' rows spanning that whole period will match.
+            ' rows_cut overwrites every public field but the date bounds, so the next lookup
+            ' filters on the same span.
             i_RetCod = rows_cut(1)
             Exit Try
         Catch ex As Exception
@@ -208,8 +207,6 @@ Public Class T030HistYpkCreditFeeMst_Class
             s_SpcialHdlCmsPtnNum = dbc.rows_Cut_String(rows_T030HistYpkCreditFeeMst, i_Rows_pot, 0)
             s_SpcialHdlCmsDiv = dbc.rows_Cut_String(rows_T030HistYpkCreditFeeMst, i_Rows_pot, 1)
             s_CmsCndDiv = dbc.rows_Cut_String(rows_T030HistYpkCreditFeeMst, i_Rows_pot, 2)
-            s_RcdAplSttYmd = dbc.rows_Cut_String(rows_T030HistYpkCreditFeeMst, i_Rows_pot, 3)
-            s_RcdAplTmtYmd = dbc.rows_Cut_String(rows_T030HistYpkCreditFeeMst, i_Rows_pot, 4)
             i_SpcialHdlCms = dbc.rows_Cut_Integer(rows_T030HistYpkCreditFeeMst, i_Rows_pot, 5)
             i_RetCod = 0
         Catch ex As Exception
