@@ -24,7 +24,7 @@ Public Class cZIPSUM
     '初期処理
     Public Function INIT() As Integer
 
-        ' Failures are only shown in a message box. If this fails, dbc or cT999ZIPSUM stays
+        ' Failures are shown in a message box and INIT returns -1. If this fails, dbc or cT999ZIPSUM stays
         ' Nothing, and a later Sum lands in its exception handler and returns -1.
         Try
 
@@ -35,6 +35,7 @@ Public Class cZIPSUM
 
         Catch ex As Exception
             MsgBox(ex.Message, , "例外発生001")
+            Return -1
         End Try
 
         'キーリセット
