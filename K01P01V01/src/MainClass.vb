@@ -1413,6 +1413,9 @@ Public Class MainClass
             sw.Close()
 
         Catch ex As Exception
+            If fileStream IsNot Nothing Then
+                fileStream.Close()
+            End If
             Throw ex
         End Try
 
