@@ -113,6 +113,17 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub PastedDaysThatAreNoNumberAreRefused()
+        TestDb.Reset()
+        SeedSections()
+
+        Dim seen = RunDelete("30日")
+
+        Assert.Contains("保持日数を入力してください。", seen.Last())
+        Assert.Equal("H_NEW,H_OLD,H_TRASH,P_NEW,P_OLD,P_TRASH", Shipments())
+    End Sub
+
+    <Fact>
     Public Sub InAccessModeTheDeleteIsFollowedByRtbtoolCompactingTheDatabase()
         Dim db As String = Path.Combine(TestDb.Folder, "labelprint.accdb")
         TestDb.WithSqlType("0", Sub()
