@@ -120,6 +120,17 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
+    Public Sub FirstInstallGoesOnWhenADatabaseHasNoScript()
+        File.WriteAllText(_inst.InDir("Configuration/Settings.xml"), File.ReadAllText(_inst.InDir("Configuration/Settings.xml")).Replace("<SQLType>1</SQLType>", "<SQLType>0</SQLType>"))
+        Stage("1.0.0", "mscript.sql", "INSERT INTO T070MsgMst (message_id, message_nm, message_kbn) VALUES (N'I0742010301', N'初回のメッセージ', N'I')" & vbCrLf & "GO")
+
+        _inst.Run(UpdaterExe, "0,1,2,3,4,5,6,1.0.0,0.0.0")
+
+        Assert.Equal("初回のメッセージ", _inst.Query("labelprint.accdb", "SELECT message_nm FROM T070MsgMst WHERE message_id = 'I0742010301'").Rows(0)(0))
+        Assert.Equal("0,1,2,3,4,5,6,1.0.0,0000,", Started())
+    End Sub
+
+    <Fact>
     Public Sub MissingListedFileStopsTheUpdateAndRollsBackTheVersionInfo()
         _inst.Query("labelprint.db", "UPDATE T070VerInf SET download_ver = '1.0.1' WHERE ver_sbt = '06'")
         Stage("1.0.1", "readme.txt", "new", "bin/missing.dll", Nothing)
