@@ -147,6 +147,13 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
+    Public Sub WithoutVerappFolderTheClientIsStarted()
+        Assert.Null(_inst.Run(UpdaterExe, "0,1,2,3,4,5,6,1.0.1,1.0.0COPY"))
+
+        Assert.Equal("0,1,2,3,4,5,6,,0000,", Started())
+    End Sub
+
+    <Fact>
     Public Sub OlderRequestedVersionIsRefusedWithItsMessage()
         Stage("1.0.0", "readme.txt", "new")
         Dim version As String = ClientVersion()
