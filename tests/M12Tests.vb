@@ -235,6 +235,27 @@ Public Class M12Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TourokuThatFailsKeepsThePickedCustomerForTheNextTry()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
+            Find(Of FlexGridEx)(frm, "frgGrid")(2, "選択") = True
+            answerer.Add(
+                Sub(edit)
+                    PickCustomer(edit, 2)
+                    Find(Of FlexGridEx)(edit, "frgGrid")(2, "選択") = True
+                    ' The group name update, the last write before the commit, fails once.
+                    TestDb.Execute("CREATE TRIGGER no_update BEFORE UPDATE ON T070GrpDlivryPlcMst BEGIN SELECT RAISE(ABORT, 'no'); END")
+                    Find(Of FunctionButton)(edit, "btnExecute").PerformClick()
+                    TestDb.Execute("DROP TRIGGER no_update")
+                    Find(Of FunctionButton)(edit, "btnExecute").PerformClick()
+                    edit.Close()
+                End Sub, ChooseCustomer("C2"))
+            frm.Modify()
+            Assert.Contains("お届け先グループデータの登録に失敗しました。", answerer.Seen(3))
+            Assert.Equal({"G2:大阪の得意先:L2:0", "G2:大阪の得意先:L3:0"}, Groups("todoke_group_cd = 'G2'"))
+        End Using
+    End Sub
+
     ''' <summary>A mouse click on the control (a check box toggles, as the user's click does).</summary>
     Private Shared Sub Click(ctl As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
