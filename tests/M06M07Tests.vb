@@ -99,6 +99,17 @@ Public Class M06M07Tests
     End Sub
 
     <Fact>
+    Public Sub M06LabelImageButtonDoesNothingWithoutSetting35()
+        TestDb.Reset()
+        TestDb.Execute("DELETE FROM T070SigStgMst WHERE sys_code_id = '35'")
+        Using frm As New Frm420107M06P01V01()
+            frm.Show()
+            Find(Of FunctionButton)(frm, "btnOpenBrowser").PerformClick()
+            Assert.True(frm.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ColumnDisplayHidesTheUntickedColumnOnBothScreensFromTheClientStart()
         TestDb.Reset()
         For Each screen In {("420107M06P01V01", "帳票種類", "report_type_nm"), ("420107M07P01V01", "トレイ", "tray_nm")}
