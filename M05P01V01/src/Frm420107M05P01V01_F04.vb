@@ -874,10 +874,10 @@ Public Class Frm420107M05P01V01_F04
                     If Core.ReplaceNullValueAsString(selDataRow("hd_kbn"), String.Empty) = "H" _
                         Or Core.ReplaceNullValueAsString(selDataRow("hd_kbn"), String.Empty).Trim = "ヘッダー" _
                         Or Core.ReplaceNullValueAsString(selDataRow("hd_kbn"), String.Empty) = "" Then
-                        If fields(CInt(recHPos - 1)) = recHKbn Then
+                        If recHPos <= fields.Length AndAlso fields(CInt(recHPos - 1)) = recHKbn Then
                             fieldCnt = fields.GetLength(0)
                         End If
-                    ElseIf fields(CInt(recHPos - 1)) = recBKbn Then
+                    ElseIf recHPos <= fields.Length AndAlso fields(CInt(recHPos - 1)) = recBKbn Then
                         fieldCnt = fields.GetLength(0)
                     End If
                 Else
