@@ -362,6 +362,7 @@ Partial Public Class Frm420107M05P01V01_F03
                 txtRecbKbn.Value = DBHelper.GetString(drDefault("recb_kbn"))                                                '(RECB)区分
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             dsDefault.Dispose()
         End Try
