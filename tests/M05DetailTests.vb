@@ -309,6 +309,29 @@ Partial Public Class M05Tests
     End Sub
 
     <Fact>
+    Public Sub SwitchingTheWeightUnitToKgAndBackKeepsGramsThatAreNotWholeKilograms()
+        TestDb.Reset()
+        AddDetailFilter("グラム", "1", "", "0")
+        Dim user As Object() = UserKeys()
+        TestDb.Execute("INSERT INTO T070MstConvrnDlvCla (com_member_id, com_pc_id, login_group_id, login_user_id, filter_nm, exchange_sbt, haiso_sbt) VALUES (:p0, :p1, :p2, :p3, 'グラム', '2', '3,1500')", user)
+        TestDb.Execute("INSERT INTO T070MstCndCaptur (com_member_id, com_pc_id, login_group_id, login_user_id, filter_nm, seq_no, cnt_limit, weight_limit) VALUES (:p0, :p1, :p2, :p3, 'グラム', 1, 4, 2500)", user)
+        Dim shown As String = Nothing
+        Using frm = OpenDetail("modify", "1", "1", "グラム")
+            Using answerer As New DialogAnswerer(DialogResult.OK, DialogResult.OK,
+                Sub(f)
+                    Dim f05 = DirectCast(f, Frm420107M05P01V01_F05)
+                    shown = f05.lblWeightUnit_1.Text & ":" & f05.txtWeightLimit_1.Text & ":" & f05.txtCndWeightLimit_1.Text
+                    f05.Close()
+                End Sub)
+                frm.cboWeightUnit.SelectedValue = "1"
+                frm.cboWeightUnit.SelectedValue = "0"
+                Click(frm, "btnConditionSetting_Click")
+            End Using
+        End Using
+        Assert.Equal("g:1500:2500", shown)
+    End Sub
+
+    <Fact>
     Public Sub PreviewOfAPresetAsksTheColumnCountAndShowsEachFieldsColumnOrFixedValue()
         OfferAllFormats()
         Dim shown As DataTable = Nothing
