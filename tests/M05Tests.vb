@@ -369,4 +369,17 @@ Public Class M05Tests
         Assert.Equal("3", CStr(TestDb.Query("SELECT item_pos FROM T070MstStgInpOupBDw WHERE filter_nm = '出す_002'").Rows(0)(0)))
     End Sub
 
+    <Fact>
+    Public Sub ExportWritesTheZipWhenTheExportNameSettingHasNoDot()
+        TestDb.Reset()
+        AddFilter("出す", "1")
+        TestDb.Execute("UPDATE T070SigStgMst SET constant01 = 'フィルタ設定' WHERE sys_code_id = '11' AND code_no = '1'")
+        Dim zip As String = TempFile(".zip")
+        Using frm = OpenList(), answerer As New DialogAnswerer(DialogResult.OK, ChooseFile(zip))
+            SelectRow(frm.frgGridInput, "出す")
+            frm.OutputFile()
+        End Using
+        Assert.True(File.Exists(zip))
+    End Sub
+
 End Class
