@@ -82,6 +82,7 @@ Partial Public Class Frm420107M30P01V01_4
             ' This runs whether the dialog was confirmed or cancelled.
             .SetView()
         End With
+        form.Dispose()
     End Sub
 
 #End Region
@@ -97,6 +98,7 @@ Partial Public Class Frm420107M30P01V01_4
                 ' changes nothing.
                 Ucl420107M30P01V01_Value_041.SetControls(False)
             End If
+            form.Dispose()
         End With
     End Sub
 
