@@ -294,6 +294,7 @@ Public Class Frm420107M30P01V01_6
             ' Runs even when the dialog is cancelled.
             .SetView()
         End With
+        subForm.Dispose()
     End Sub
 
     'お届け先グループコード選択ボタン押下処理
@@ -315,6 +316,7 @@ Public Class Frm420107M30P01V01_6
             End If
 
         End With
+        subForm.Dispose()
     End Sub
 
     'お届け先顧客マスタ選択ボタン押下処理
