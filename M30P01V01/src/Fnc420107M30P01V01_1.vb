@@ -282,12 +282,14 @@ Public Class Fnc420107M30P01V01_1
 			'商品項目が複数あることはあり得ないため,1件目のみ処理対象
 			If ProductRow.Detail.Count > 0 Then
 				' DirectCast throws InvalidCastException if the first detail is not this type.
-				' When Detail is empty, this button keeps the font from the previous call.
+				' When Detail is empty, this button gets the regular font.
 				If DirectCast(ProductRow.Detail(0), Entity.T070TplDpcPlnTrxBDw).m_Detail.shohin_nm <> String.Empty Then
 					.btnShohin_nm.Font = vChangeFont
 				Else
 					.btnShohin_nm.Font = vBasicFont
 				End If
+			Else
+				.btnShohin_nm.Font = vBasicFont
 			End If
 			If ProductRow.jyuchu_no <> String.Empty Then
 				.btnJyuchu_no.Font = vChangeFont
