@@ -351,13 +351,15 @@ Public Class Fnc420107M30P01V01_4
          '商品名
          If ProductRow.Detail.Count > 0 Then
             ' Only the first detail row's product name decides the font. DirectCast throws if
-            ' that item is not a T070TplDpcPlnTrxBDw. When Detail is empty, the button keeps
-            ' whatever font it had from the last call.
+            ' that item is not a T070TplDpcPlnTrxBDw. When Detail is empty, the button gets
+            ' the template font.
             If DirectCast(ProductRow.Detail(0), T070TplDpcPlnTrxBDw).m_Detail.shohin_nm <> String.Empty Then
                .btnShohin_nm.Font = objDataFont
             Else
                .btnShohin_nm.Font = objTemplateFont
             End If
+         Else
+            .btnShohin_nm.Font = objTemplateFont
          End If
          '商品重量
          If ProductRow.Shohin_jyuryo_amn <> String.Empty Then
