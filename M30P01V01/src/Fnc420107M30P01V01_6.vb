@@ -149,8 +149,7 @@ Public Class Fnc420107M30P01V01_6
     Public Sub SetTemplateViewFont(ByVal ProductRow As jp.pelrora.LabelPrintClient.Z01I01V01.Entity.T070DTplpcPlnTrxHer.HeadRow)
 
         ' Every button below is set on each call to either this plain font or the bold italic
-        ' one, so the result reflects only this ProductRow. The only exception is
-        ' btnShohin_nm, which is left alone when Detail is empty. A field that is Nothing
+        ' one, so the result reflects only this ProductRow. A field that is Nothing
         ' counts as empty, because VB string comparison treats Nothing as an empty string. The
         ' same two Font objects are shared by every button, so they must stay undisposed while
         ' the buttons show them. Each call creates a new pair.
@@ -510,6 +509,8 @@ Public Class Fnc420107M30P01V01_6
                 Else
                     .btnShohin_nm.Font = shohinFont
                 End If
+            Else
+                .btnShohin_nm.Font = shohinFont
             End If
 
             '商品重量額
