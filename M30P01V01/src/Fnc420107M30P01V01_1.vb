@@ -74,9 +74,9 @@ Public Class Fnc420107M30P01V01_1
 	''' </summary>
 	Public Sub SetTemplateViewFont(ByVal ProductRow As Entity.T070DTplpcPlnTrxHer.HeadRow)
 		' Every button below is given one of these two fonts on each call. This way no bold
-		' italic is left over from the template shown before.
-		Dim vBasicFont As New System.Drawing.Font("MS UI Gothic", 9, System.Drawing.FontStyle.Regular)
-		Dim vChangeFont As New System.Drawing.Font("MS UI Gothic", 9, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic)
+		' italic is left over from the template shown before. They are created on the first call.
+		Static vBasicFont As New System.Drawing.Font("MS UI Gothic", 9, System.Drawing.FontStyle.Regular)
+		Static vChangeFont As New System.Drawing.Font("MS UI Gothic", 9, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic)
 		'Keep_01
 		With m_form.Ucl420107M30P01V01_Keep_011
 			' In VB a Nothing string compares equal to String.Empty, so a Nothing value shows
