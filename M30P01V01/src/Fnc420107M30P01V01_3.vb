@@ -102,12 +102,12 @@ Public Class Fnc420107M30P01V01_3
     ''' <param name="ProductRow">商品行</param>
     Public Overloads Sub SetTemplateViewFont(ByVal ProductRow As T070DTplpcPlnTrxHer.HeadRow)
         ' Despite its name, this font has no style flags and draws in regular type. It marks
-        ' fields that take no value from the template. Both fonts are created once per call and
+        ' fields that take no value from the template. Both fonts are created on the first call and
         ' shared by every button below.
-        Dim argFontBold As New Drawing.Font("MS UI Gothic", 9.0F)
+        Static argFontBold As New Drawing.Font("MS UI Gothic", 9.0F)
         ' Bold italic marks a field whose value comes from the template row. Each button gets
         ' exactly one of these two fonts, decided only by whether its source field is non-empty.
-        Dim argFontBoldItalic As New Drawing.Font("MS UI Gothic", 9.0F, FontStyle.Bold Or FontStyle.Italic)
+        Static argFontBoldItalic As New Drawing.Font("MS UI Gothic", 9.0F, FontStyle.Bold Or FontStyle.Italic)
         ' Each test compares with String.Empty using VB string comparison, which treats Nothing
         ' the same as an empty string. So a Nothing field shows in regular type.
         With m_form.Ucl420107M30P01V01_Keep_01_011
