@@ -83,9 +83,9 @@ Public Class Fnc420107M30P01V01_4
       ' and the bold italic one marks a field with data. Each check uses VB string comparison,
       ' where Nothing equals String.Empty, so a null field also shows plain. ProductRow must
       ' not be Nothing. The designated-place button further down is always set bold, whatever
-      ' the row holds.
-      Dim objTemplateFont As New Font("MS UI Gothic", 9)
-      Dim objDataFont As New Font("MS UI Gothic", 9, FontStyle.Bold Or FontStyle.Italic)
+      ' the row holds. Both fonts are created on the first call.
+      Static objTemplateFont As New Font("MS UI Gothic", 9)
+      Static objDataFont As New Font("MS UI Gothic", 9, FontStyle.Bold Or FontStyle.Italic)
 
       'Keep_01_02
       With m_form.Ucl420107M30P01V01_Keep_01_021
