@@ -83,9 +83,9 @@ Public Class Fnc420107M30P01V01_5
     Public Sub SetTemplateViewFont(ByVal ProductRow As jp.pelrora.LabelPrintClient.Z01I01V01.Entity.T070DTplpcPlnTrxHer.HeadRow)
 
         'ユーザー定義デフォルト
-        Dim UsFontMincho As Font = New Font("MS UI Gothic", 9)
+        Static UsFontMincho As Font = New Font("MS UI Gothic", 9)
         'ユーザー定義太字斜体（変更あり）
-        Dim UsFontBoldItaric As Font = New Font("MS UI Gothic", 9, FontStyle.Italic Or FontStyle.Bold)
+        Static UsFontBoldItaric As Font = New Font("MS UI Gothic", 9, FontStyle.Italic Or FontStyle.Bold)
 
         ' Every check below sets the font in both branches. A button marked for an earlier
         ' template goes back to the default font when the newly chosen template leaves its
