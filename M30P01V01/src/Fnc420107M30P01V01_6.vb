@@ -152,11 +152,11 @@ Public Class Fnc420107M30P01V01_6
         ' one, so the result reflects only this ProductRow. A field that is Nothing
         ' counts as empty, because VB string comparison treats Nothing as an empty string. The
         ' same two Font objects are shared by every button, so they must stay undisposed while
-        ' the buttons show them. Each call creates a new pair.
-        Dim shohinFont As New System.Drawing.Font("MS UI Gothic", 9)
+        ' the buttons show them. They are created on the first call.
+        Static shohinFont As New System.Drawing.Font("MS UI Gothic", 9)
         ' This font has the same family and size as shohinFont, so switching between the two
         ' changes only the style.
-        Dim shohinFontInput As New System.Drawing.Font("MS UI Gothic", 9, Drawing.FontStyle.Bold Or Drawing.FontStyle.Italic)   'テンプレートで固定の商品であり入力済みの場合
+        Static shohinFontInput As New System.Drawing.Font("MS UI Gothic", 9, Drawing.FontStyle.Bold Or Drawing.FontStyle.Italic)   'テンプレートで固定の商品であり入力済みの場合
 
         'ヘッダー
         With m_form.Ucl420107M30P01V01_Keep_101
