@@ -117,13 +117,13 @@ Public Class Fnc420107M30P01V01_7
 	''' <remarks></remarks>
 	Public Sub SetTemplateViewFont(ByVal ProductRow As T070DTplpcPlnTrxHer.HeadRow)
 
-		' Both fonts are created once per call, and the same two instances are assigned to
+		' Both fonts are created on the first call, and the same two instances are assigned to
 		' every button below. Each field button therefore ends in one of exactly these two
 		' styles.
-		Dim NormalFont As New Font("MS UI Gothic", 9)
+		Static NormalFont As New Font("MS UI Gothic", 9)
 		' Despite the name, this font is bold as well as italic. It marks a button whose field
 		' holds a value in ProductRow.
-		Dim NormalFontItalic As New Font("MS UI Gothic", 9, FontStyle.Italic Or FontStyle.Bold)
+		Static NormalFontItalic As New Font("MS UI Gothic", 9, FontStyle.Italic Or FontStyle.Bold)
 
 		'フォント設定（UserControl_01_01）
 
