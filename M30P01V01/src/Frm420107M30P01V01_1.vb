@@ -341,6 +341,9 @@ Public Class Frm420107M30P01V01_1
                 .lblSongaiyosyo_amn.Enabled = True
                 .txtSongaiyosyo_amn.Enabled = True
                 Ucl420107M30P01V01_Value_071.rdoHorei_sbt2.Enabled = False
+                If CType(Ucl420107M30P01V01_Value_071.rdoHorei_sbt2, System.Windows.Forms.RadioButton).Checked = True Then
+                    CType(Ucl420107M30P01V01_Value_071.rdoHorei_sbt0, System.Windows.Forms.RadioButton).Checked = True
+                End If
                 .rdo_Jyuryo_sbt0.Enabled = False
                 .rdo_Jyuryo_sbt1.Enabled = False
                 .lbl_Jyuryo_sbt.Enabled = False
