@@ -307,6 +307,9 @@ Partial Public Class Frm420107M30P01V01_3
                 ' Any security choice other than sbt0 disables rdoHorei_sbt2 and all weight
                 ' options.
                 Me.Ucl420107M30P01V01_Value_07_021.rdoHorei_sbt2.Enabled = False
+                If Me.Ucl420107M30P01V01_Value_07_021.rdoHorei_sbt2.Checked = True Then
+                    Me.Ucl420107M30P01V01_Value_07_021.rdoHorei_sbt0.Checked = True
+                End If
                 .rdo_Jyuryo_sbt0.Enabled = False
                 .rdo_Jyuryo_sbt1.Enabled = False
                 .lbl_Jyuryo_sbt.Enabled = False
