@@ -346,6 +346,9 @@ Partial Public Class Frm420107M30P01V01_5
                 Ucl420107M30P01V01_Value_02_021.lblSongaiyosyo_amn.Enabled = True
                 Ucl420107M30P01V01_Value_02_021.txtSongaiyosyo_amn.Enabled = True
                 Ucl420107M30P01V01_Value_07_021.rdoHorei_sbt2.Enabled = False
+                If Ucl420107M30P01V01_Value_07_021.rdoHorei_sbt2.Checked = True Then
+                    Ucl420107M30P01V01_Value_07_021.rdoHorei_sbt0.Checked = True
+                End If
 
                 Ucl420107M30P01V01_Value_02_021.rdo_Jyuryo_sbt0.Enabled = False
                 Ucl420107M30P01V01_Value_02_021.rdo_Jyuryo_sbt1.Enabled = False
