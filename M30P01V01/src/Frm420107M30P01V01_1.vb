@@ -1440,9 +1440,8 @@ Public Class Frm420107M30P01V01_1
                                 End If
                             End With
                         End If
-                        ' Date.Now includes the time of day, and TimeSpan.Days truncates toward
-                        ' zero, so 30 days and 23 hours counts as 30.
-                        Dim dtm As TimeSpan = haiso - Date.Now
+                        ' Both sides are whole dates, so TimeSpan.Days is the distance in days.
+                        Dim dtm As TimeSpan = haiso.Date - Date.Today
                         If Math.Abs(dtm.Days) > Value Then
                             MessageBox.Show(MessageManger.GetMessage("E0742019046", Value.ToString(), Value.ToString()), "エラー", MessageBoxButtons.OK, MessageBoxIcon.Hand)
                             Return False
