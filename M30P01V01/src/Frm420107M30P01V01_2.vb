@@ -1609,13 +1609,9 @@ Public Class Frm420107M30P01V01_2
                         End If
 
                         '↑発送予定日取得
-                        If Math.Abs((dtYohi - DateTime.Now).Days) > iNumY Then
-                            ' The range is measured in whole days in both directions. The date
-                            ' parses to midnight while DateTime.Now carries the time of day, and
-                            ' TimeSpan.Days truncates toward zero, so the future side allows one
-                            ' extra calendar day. With a limit of 3 at 10:00, a date 4 days ahead
-                            ' is 3 days 14 hours away, counts as 3 and is accepted. A date 4 days
-                            ' back is 4 days 10 hours away, counts as 4 and is rejected.
+                        If Math.Abs((dtYohi.Date - DateTime.Today).Days) > iNumY Then
+                            ' The range is measured in whole calendar days in both directions.
+                            ' With a limit of 3, a date 4 days ahead or 4 days back is rejected.
                             Dim msgId As String = "E0742019046"
                             Dim replacements(1) As String
                             replacements(0) = iNumY.ToString()
