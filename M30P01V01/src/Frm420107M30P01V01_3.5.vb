@@ -701,11 +701,9 @@ Partial Public Class Frm420107M30P01V01_3 : Inherits BaseTempForm
                                 End If
                             End With
                         End If
-                        ' The range is measured in whole days from the current time, not from
-                        ' midnight. With a maximum of 30 and the clock at 10:00, a date 31
-                        ' calendar days ahead gives a TimeSpan of 30 days 14 hours; Days is 30, so
-                        ' it passes. A date 31 days back gives -31, so it fails.
-                        Dim diff As TimeSpan = haisoyoteidd_ymd - Date.Now
+                        ' The range is measured in whole calendar days from today. With a
+                        ' maximum of 30, a date 31 days ahead or 31 days back fails.
+                        Dim diff As TimeSpan = haisoyoteidd_ymd.Date - Date.Today
                         If Math.Abs(diff.Days()) > maxDiffYMD Then
                             MessageBox.Show(MessageManger.GetMessage("E0742019046", {maxDiffYMD.ToString, maxDiffYMD.ToString}), "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             Return False
