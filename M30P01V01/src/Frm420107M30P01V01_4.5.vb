@@ -760,11 +760,9 @@ Partial Public Class Frm420107M30P01V01_4
                             End With
 
                         End If
-                        ' TimeSpan.Days truncates toward zero, and Now carries the time of
-                        ' day. With daysAdd 30, a date at midnight 31 days ahead seen at 15:00
-                        ' today is 30 days 9 hours away, so Days is 30 and it passes. Math.Abs
-                        ' applies the same limit to past and future dates.
-                        Dim daysDiff As Integer = Math.Abs((y1 - DateTime.Now).Days)
+                        ' Both sides are whole dates, so with daysAdd 30 a date 31 days ahead
+                        ' fails. Math.Abs applies the same limit to past and future dates.
+                        Dim daysDiff As Integer = Math.Abs((y1.Date - DateTime.Today).Days)
                         If daysDiff > daysAdd Then
                             Dim strMsg As String = MessageManger.GetMessage("E0742019046", daysAdd.ToString, daysAdd.ToString)
                             MessageBox.Show(strMsg, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
