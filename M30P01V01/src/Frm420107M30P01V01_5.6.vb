@@ -776,10 +776,9 @@ Partial Public Class Frm420107M30P01V01_5
                                     End If
                                 End With
                             End If
-                            ' TimeSpan.Days drops the fraction and Date.Now carries the time of
-                            ' day. With a limit of 30, a date 45 days ahead or 45 days back fails,
-                            ' while a date whose gap is under one full day counts as 0.
-                            Dim dt As TimeSpan = hatsu_date - Date.Now
+                            ' Both sides are whole dates. With a limit of 30, a date 31 days ahead
+                            ' or 31 days back fails.
+                            Dim dt As TimeSpan = hatsu_date.Date - Date.Today
                             If Math.Abs(dt.Days) > int_Ymd Then
                                 MessageBox.Show(MessageManger.GetMessage("E0742019046", int_Ymd.ToString, int_Ymd.ToString), "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 Return False
