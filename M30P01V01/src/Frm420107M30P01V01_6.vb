@@ -1588,12 +1588,9 @@ Public Class Frm420107M30P01V01_6
                             End With
                         End If
 
-                        ' TimeSpan.Days truncates toward zero and Now carries the time of day, so
-                        ' the range is not measured in whole calendar days. With a limit of 10
-                        ' checked at 15:00, a date 11 days ahead gives 10.375 days, Days is 10,
-                        ' and it passes. A date 11 days back gives -11.625, Days is -11, and it
-                        ' fails.
-                        If Math.Abs((sendDate - Now).Days) > sendDays Then
+                        ' Both sides are whole dates, so with a limit of 10 a date 11 days ahead
+                        ' or 11 days back fails.
+                        If Math.Abs((sendDate.Date - Today).Days) > sendDays Then
                             MessageBox.Show(MessageManger.GetMessage("E0742019046", New String() {sendDays.ToString, sendDays.ToString}), "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             Return False
                         End If
