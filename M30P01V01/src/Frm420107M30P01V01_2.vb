@@ -470,6 +470,7 @@ Public Class Frm420107M30P01V01_2
                 ' with a fixed or empty value. A value the user typed is kept.
                 If Ucl420107M30P01V01_Value_07_011.txtShohin_jyuryo_amn.Enabled = False Then Ucl420107M30P01V01_Value_07_011.txtShohin_jyuryo_amn.Text = ""
                 Ucl420107M30P01V01_Value_07_011.txtShohin_jyuryo_amn.Enabled = True
+                Ucl420107M30P01V01_Value_09_011.btn.Enabled = True
 
                 Ucl420107M30P01V01_Value_07_011.lblAtsusa_kbn.Enabled = False
                 Ucl420107M30P01V01_Value_07_011.cmbAtsusa_kbn.SelectedIndex = -1
