@@ -466,6 +466,7 @@ Public Class Frm420107M30P01V01_6
                 Ucl420107M30P01V01_Value_08_021.btnHaitatsushitei_ymd.Enabled = True
                 Ucl420107M30P01V01_Value_08_021.cmbHaitatsushitei_zon_kbn.Enabled = True
                 Ucl420107M30P01V01_Value_07_031.txtShohin_jyuryo_amn.Enabled = True
+                Ucl420107M30P01V01_Value_09_011.btn.Enabled = True
             Else
                 .lblKakitome_security_sbt.Enabled = True
                 .rdoKakitome_security_sbt0.Enabled = True
