@@ -278,4 +278,20 @@ Partial Public Class M30Tests
         Assert.Equal("06", TemplateRows("T070DTplpcPlnTrxHer_1", "出荷先").Rows(0)("entry_type"))
     End Sub
 
+    <Fact>
+    Public Sub Editor4And6OpenATemplateWithoutDetailRows()
+        TestDb.Reset()
+        TestDb.Execute("DELETE FROM T070TplDpcPlnTrxBDw")
+        Using frm As New Frm420107M30P01V01_4()
+            frm.Show()
+            Choose(frm, STANDARD_4)
+            Assert.False(Find(Of DropDown)(frm, "cmbTemplate").Enabled)
+        End Using
+        Using frm As New Frm420107M30P01V01_6()
+            frm.Show()
+            Choose(frm, STANDARD_6)
+            Assert.False(Find(Of DropDown)(frm, "cmbTemplate").Enabled)
+        End Using
+    End Sub
+
 End Class
