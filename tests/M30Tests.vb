@@ -294,4 +294,16 @@ Partial Public Class M30Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Editor6RefusesADeliveryDateBeforeTheShipDate()
+        TestDb.Reset()
+        Using frm = Open(Of Frm420107M30P01V01_6)("配達日")
+            Find(Of RadioButton)(frm, "Ucl420107M30P01V01_Value_02_031", "rdoYubin_sbt7").Checked = True
+            Find(Of Control)(frm, "Ucl420107M30P01V01_Value_01_021", "txtHaisoyoteidd_ymd").Text = Date.Today.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture)
+            Find(Of Control)(frm, "Ucl420107M30P01V01_Value_08_021", "txtHaitatsushitei_ymd").Text = Date.Today.AddDays(-1).ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture)
+            Assert.StartsWith("エラー:", Answered(Sub() Click(frm, "btnSubmit")).First())
+        End Using
+        Assert.Equal(0, TestDb.Query("SELECT * FROM T070DTplpcPlnTrxHer_1 WHERE tpl_nm = :p0", "配達日").Rows.Count)
+    End Sub
+
 End Class
