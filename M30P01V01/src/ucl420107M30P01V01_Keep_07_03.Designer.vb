@@ -153,7 +153,7 @@ Partial Class ucl420107M30P01V01_Keep_07_03
         Me.btnAtsusa_kbn.Parameter = ""
         Me.btnAtsusa_kbn.Size = New System.Drawing.Size(93, 22)
         Me.btnAtsusa_kbn.TabIndex = 4
-        Me.btnAtsusa_kbn.Tag = "shohin_jyuryo_amn"
+        Me.btnAtsusa_kbn.Tag = "size_kbn"
         Me.btnAtsusa_kbn.Text = "■保持する"
         Me.btnAtsusa_kbn.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAtsusa_kbn.ToggledOffText = "■保持する"
