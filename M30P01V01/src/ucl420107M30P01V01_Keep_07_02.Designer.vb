@@ -456,7 +456,7 @@ Partial Class ucl420107M30P01V01_Keep_07_02
         Me.btnHikikaekin_syuyaku_kbn.Parameter = ""
         Me.btnHikikaekin_syuyaku_kbn.Size = New System.Drawing.Size(104, 22)
         Me.btnHikikaekin_syuyaku_kbn.TabIndex = 97
-        Me.btnHikikaekin_syuyaku_kbn.Tag = "daibiki_matome_kbn"
+        Me.btnHikikaekin_syuyaku_kbn.Tag = "hikikaekin_syuyaku_kbn"
         Me.btnHikikaekin_syuyaku_kbn.Text = "■保持する"
         Me.btnHikikaekin_syuyaku_kbn.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnHikikaekin_syuyaku_kbn.ToggledOffText = "■保持する"
