@@ -57,7 +57,8 @@ Public Class ucl420107M30P01V01_Value_07_01
 
         '画面クリア
         txtShohin_nm.Text = ""
-        ' Only the name and thickness are reset on screen. Order number, weight, flag and date
+        txtShohin_jyuryo_amn.Text = ""
+        ' Only the name, weight and thickness are reset on screen. Order number, flag and date
         ' keep their values.
         cmbAtsusa_kbn.SelectedIndex = -1
     End Sub
