@@ -292,6 +292,7 @@ Partial Public Class ucl420107M30P01V01_Value_04
                 End If
             End If
         End If
+        frmJyusyo.Dispose()
     End Sub
 
     ''' <summary>
@@ -372,6 +373,7 @@ Partial Public Class ucl420107M30P01V01_Value_04
                 End If
             End If
         End If
+        frmRireki.Dispose()
     End Sub
 
     ''' <summary>
