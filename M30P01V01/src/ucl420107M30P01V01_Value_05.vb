@@ -347,6 +347,7 @@ Public Class ucl420107M30P01V01_Value_05
             End If
         End If
 
+        Form.Dispose()
     End Sub
 
     ''' <summary>
