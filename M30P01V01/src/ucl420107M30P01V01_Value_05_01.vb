@@ -365,6 +365,7 @@ Public Class ucl420107M30P01V01_Value_05_01
             End If
 
         End If
+        form.Dispose()
     End Sub
 
     ''' <summary>
