@@ -396,6 +396,7 @@ Public Class ucl420107M30P01V01_Value_05_02
                 End If
             End If
         End If
+        frmJyusyo.Dispose()
     End Sub
 
 #End Region
