@@ -355,6 +355,7 @@ Public Class ucl420107M30P01V01_Value_05_03
             End If
         End If
 
+        kyaku_frm.Dispose()
     End Sub
 
 #End Region
