@@ -523,6 +523,7 @@ Public Class ucl420107M30P01V01_Value_12
             ' The date changes only when the dialog returns OK.
             txtSyuka_ymd.Value = formDate.SelectDate
         End If
+        formDate.Dispose()
     End Sub
 
 End Class
