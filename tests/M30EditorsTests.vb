@@ -243,6 +243,40 @@ Partial Public Class M30Tests
         AssertDetailSaved("R-PS")
     End Sub
 
+    ''' <summary>
+    ''' Registers a template with the first keep button of the group off and the others kept, and
+    ''' chooses it in a new editor: each button shows its own field's flag.
+    ''' </summary>
+    Private Shared Sub AssertKeepFlagsReload(Of F As {Form, New})(group As String, offButton As String, ParamArray onButtons As String())
+        Dim name As String = "保持" & GetType(F).Name
+        Using frm As New F()
+            frm.Show()
+            RegisterAndChoose(frm, name,
+                Sub()
+                    Find(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
+                    SetKeep(Find(Of ToggleButton)(frm, group, offButton), ToggleState.Off)
+                    For Each button In onButtons
+                        SetKeep(Find(Of ToggleButton)(frm, group, button), ToggleState.On)
+                    Next
+                    Find(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 0
+                End Sub)
+        End Using
+        Using frm = Open(Of F)(name)
+            Assert.Equal(ToggleState.Off, Find(Of ToggleButton)(frm, group, offButton).ToggleState)
+            Assert.All(onButtons, Sub(button) Assert.Equal(ToggleState.On, Find(Of ToggleButton)(frm, group, button).ToggleState))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KeepButtonsOfPhoneSameAsPickupAndThicknessReloadTheirOwnFlags()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T070MemberBchShpLnkageDic (com_member_id, com_pc_id, login_user_id, lin_shop_cop_cd, lin_shop_cd, lin_shop_nm)" &
+                       " VALUES ('0000000001', '001', 'user01', '01', '001', '本店')")
+        AssertKeepFlagsReload(Of Frm420107M30P01V01_7)("Ucl420107M30P01V01_Keep_05_021", "btnGoirai_kokyaku_key_cd", "btnGoirai_kokyaku_tel", "btnGoirai_syuka_doitsu_kbn")
+        AssertKeepFlagsReload(Of Frm420107M30P01V01_2)("Ucl420107M30P01V01_Keep_07_011", "btnShohin_jyuryo_amn", "btnAtsusa_kbn")
+        AssertKeepFlagsReload(Of Frm420107M30P01V01_4)("Ucl420107M30P01V01_Keep_07_031", "btnShohin_jyuryo_amn", "btnAtsusa_kbn")
+    End Sub
+
     <Fact>
     Public Sub KeepTabOpensOnlyOnceATemplateIsAcceptedAndAltASelectsAllProductRows()
         TestDb.Reset()
