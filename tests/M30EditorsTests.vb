@@ -278,6 +278,25 @@ Partial Public Class M30Tests
     End Sub
 
     <Fact>
+    Public Sub Editor6CancelledPostOfficeSearchDropsTheOfficeChosenBefore()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T021Office (OBsCod, OBsNme, OBsAdr, OBsPslNum) VALUES ('001', '丸の内郵便局', '東京都千代田区丸の内2-7-2', '1000005')")
+        TestDb.Execute("INSERT INTO T021SortNo (PslNum, JISCD, DlvOBsCod, OfficeName, SrtNumTmnNum, SrtNumDlvStoNum, SrtNumDlvStoSrt)" &
+                       " VALUES ('1000005', '13101', '001', '丸の内郵便局', '12', '34', '56')")
+        Using frm = Open(Of Frm420107M30P01V01_6)(STANDARD_6)
+            Find(Of CheckBox)(frm, TODOKE, "chkTodoke_kyokudome_kbn").Checked = True
+            Find(Of Control)(frm, TODOKE, "txtTodoke_kyokudome_zip").Text = "丸の内"
+            Pick(frm, TODOKE, "btnSearch")
+            Assert.Equal("12-34-56", Text(frm, TODOKE, "lblShiwake_no_barcode"))
+            Using answerer As New DialogAnswerer(DialogResult.Cancel)
+                Find(Of Button)(frm, TODOKE, "btnSearch").PerformClick()
+            End Using
+            Dim recipient = Find(Of ucl420107M30P01V01_Value_04)(frm, TODOKE)
+            Assert.Equal({"", "", "", ""}, {Text(frm, TODOKE, "txtTodoke_kyokudome_zip"), recipient.todoke_kyokudome_zip, recipient.todoke_kyokudome_adr, Text(frm, TODOKE, "lblShiwake_no_barcode")})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub KeepTabOpensOnlyOnceATemplateIsAcceptedAndAltASelectsAllProductRows()
         TestDb.Reset()
         Using frm As New Frm420107M30P01V01_3()
