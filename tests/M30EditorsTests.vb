@@ -297,6 +297,24 @@ Partial Public Class M30Tests
     End Sub
 
     <Fact>
+    Public Sub Editor7AddressToZipKeepsTheRequesterZipCopiedFromThePickup()
+        TestDb.Reset()
+        TestDb.Execute("INSERT INTO T070MemberBchShpLnkageDic (com_member_id, com_pc_id, login_user_id, lin_shop_cop_cd, lin_shop_cd, lin_shop_nm)" &
+                       " VALUES ('0000000001', '001', 'user01', '01', '001', '本店')")
+        Const GOIRAI As String = "Ucl420107M30P01V01_Value_05_021"
+        Using frm = Open(Of Frm420107M30P01V01_7)("依頼主")
+            Find(Of Control)(frm, "Ucl420107M30P01V01_Value_121", "txtSyuka_kokyaku_zip").Text = "100-0005"
+            Find(Of Control)(frm, "Ucl420107M30P01V01_Value_121", "txtSyuka_kokyaku_adr1").Text = "北海道どこか"
+            ' 集荷先と同一 copies the pickup into the requester and locks its fields.
+            Find(Of CheckBox)(frm, GOIRAI, "chkGoirai_syuka_doitsu_kbn1").Checked = True
+            Dim zip As String = Text(frm, GOIRAI, "txtGoirai_kokyaku_zip")
+            Assert.Contains("100", zip)
+            Pick(frm, GOIRAI, "btnAdrToZip")
+            Assert.Equal(zip, Text(frm, GOIRAI, "txtGoirai_kokyaku_zip"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub KeepTabOpensOnlyOnceATemplateIsAcceptedAndAltASelectsAllProductRows()
         TestDb.Reset()
         Using frm As New Frm420107M30P01V01_3()
