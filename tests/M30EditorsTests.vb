@@ -315,6 +315,23 @@ Partial Public Class M30Tests
     End Sub
 
     <Fact>
+    Public Sub ClearingTheProductOfEditors2And4ClearsItsWeight()
+        TestDb.Reset()
+        AddProduct("P01", "りんご")
+        For Each frm As Form In {Open(Of Frm420107M30P01V01_2)("重さ"), Open(Of Frm420107M30P01V01_4)(STANDARD_4)}
+            Using frm
+                Dim product As Control = Find(Of Control)(frm, If(TypeOf frm Is Frm420107M30P01V01_2, "Ucl420107M30P01V01_Value_07_011", "Ucl420107M30P01V01_Value_07_031"))
+                Pick(frm, product.Name, "btnShohin_nm")
+                Assert.Equal("りんご", Text(frm, product.Name, "txtShohin_nm"))
+                Assert.NotEqual("", Text(frm, product.Name, "txtShohin_jyuryo_amn"))
+                ' A click on the name label clears the product.
+                FormActions.Invoke(product, "lblShohin_nm_Click", product, EventArgs.Empty)
+                Assert.Equal({"", ""}, {Text(frm, product.Name, "txtShohin_nm"), Text(frm, product.Name, "txtShohin_jyuryo_amn")})
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub KeepTabOpensOnlyOnceATemplateIsAcceptedAndAltASelectsAllProductRows()
         TestDb.Reset()
         Using frm As New Frm420107M30P01V01_3()
