@@ -28,13 +28,13 @@ Public Class ucl420107M30P01V01_Value_01
 
         Using jikanShowForm As New Z01I01V01.SubDateForm
 
-        ' Cancelling the dialog leaves the typed date unchanged.
-        If jikanShowForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' Set before Value is assigned, so any handler run by the assignment already sees
-            ' True.
-            IsTextChange = True
-            Me.txtHaisoyoteidd_ymd.Value = jikanShowForm.SelectDate()
-        End If
+            ' Cancelling the dialog leaves the typed date unchanged.
+            If jikanShowForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' Set before Value is assigned, so any handler run by the assignment already sees
+                ' True.
+                IsTextChange = True
+                Me.txtHaisoyoteidd_ymd.Value = jikanShowForm.SelectDate()
+            End If
         End Using
     End Sub
 End Class

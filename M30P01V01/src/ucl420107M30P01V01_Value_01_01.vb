@@ -48,31 +48,31 @@ Public Class ucl420107M30P01V01_Value_01_01
 
     Private Sub btnHaisoyoteidd_ymd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHaisoyoteidd_ymd.Click
         Using f As New jp.pelrora.LabelPrintClient.Z01I01V01.SubDateForm
-        ' A cancelled dialog leaves the current date unchanged.
-        If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            '2013/10/10 発送日変更 add start
-            IsTextChange = True
-            ' IsTextChange is set before the value is assigned, so code reacting to the new value
-            ' already sees True. Only this picker sets it, and nothing here resets it.
-            txtHaisoyoteidd_ymd.Value = f.SelectDate
-            '2013/10/10 発送日変更 add end
-        End If
+            ' A cancelled dialog leaves the current date unchanged.
+            If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                '2013/10/10 発送日変更 add start
+                IsTextChange = True
+                ' IsTextChange is set before the value is assigned, so code reacting to the new value
+                ' already sees True. Only this picker sets it, and nothing here resets it.
+                txtHaisoyoteidd_ymd.Value = f.SelectDate
+                '2013/10/10 発送日変更 add end
+            End If
         End Using
     End Sub
 
     Private Sub btnSyukka_kigen_ymd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyukka_kigen_ymd.Click
         Using f As New jp.pelrora.LabelPrintClient.Z01I01V01.SubDateForm
-        If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            txtSyukka_kigen_ymd.Value = f.SelectDate
-        End If
+            If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                txtSyukka_kigen_ymd.Value = f.SelectDate
+            End If
         End Using
     End Sub
 
     Private Sub btnTochaku_kigen_ymd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTochaku_kigen_ymd.Click
         Using f As New jp.pelrora.LabelPrintClient.Z01I01V01.SubDateForm
-        If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            txtTochaku_kigen_ymd.Value = f.SelectDate
-        End If
+            If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                txtTochaku_kigen_ymd.Value = f.SelectDate
+            End If
         End Using
     End Sub
 

@@ -46,12 +46,12 @@ Public Class ucl420107M30P01V01_Value_01_02
 
         Using subFrm As New SubDateForm
 
-        If subFrm.ShowDialog() = DialogResult.OK Then
-            ' Both are set only when a date is picked; a cancelled dialog leaves the field
-            ' unchanged.
-            IsTextChange = True
-            Me.txtHaisoyoteidd_ymd.Value = subFrm.SelectDate
-        End If
+            If subFrm.ShowDialog() = DialogResult.OK Then
+                ' Both are set only when a date is picked; a cancelled dialog leaves the field
+                ' unchanged.
+                IsTextChange = True
+                Me.txtHaisoyoteidd_ymd.Value = subFrm.SelectDate
+            End If
         End Using
 
     End Sub

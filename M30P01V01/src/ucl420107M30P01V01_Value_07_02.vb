@@ -280,14 +280,14 @@ Public Class ucl420107M30P01V01_Value_07_02
         '受け付け日付をカレンダーから取得する。
         Using SubDateForm As New SubDateForm
 
-        'サブフォームを開き、戻り値を待つ
+            'サブフォームを開き、戻り値を待つ
 
-        Dim rd As DialogResult = SubDateForm.ShowDialog()
-        ' Only OK copies the chosen date; cancelling leaves the field as it was.
-        If rd = DialogResult.OK Then
-            '戻り値が０ＫならラベルにSelectDateを渡す
-            txtOrderYmd.Value = SubDateForm.SelectDate
-        End If
+            Dim rd As DialogResult = SubDateForm.ShowDialog()
+            ' Only OK copies the chosen date; cancelling leaves the field as it was.
+            If rd = DialogResult.OK Then
+                '戻り値が０ＫならラベルにSelectDateを渡す
+                txtOrderYmd.Value = SubDateForm.SelectDate
+            End If
         End Using
     End Sub
 End Class

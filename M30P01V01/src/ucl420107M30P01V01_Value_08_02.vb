@@ -72,10 +72,10 @@ Public Class ucl420107M30P01V01_Value_08_02
 
     Private Sub btnHaitatsushitei_ymd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHaitatsushitei_ymd.Click
         Using dialog As New SubDateForm()
-        ' The date is written only on OK, so cancelling keeps the current value.
-        If dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            txtHaitatsushitei_ymd.Value = dialog.SelectDate
-        End If
+            ' The date is written only on OK, so cancelling keeps the current value.
+            If dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                txtHaitatsushitei_ymd.Value = dialog.SelectDate
+            End If
         End Using
     End Sub
 

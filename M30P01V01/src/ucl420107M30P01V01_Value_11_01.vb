@@ -39,10 +39,10 @@ Public Class ucl420107M30P01V01_Value_11_01
 
     Private Sub btnSyuka_ymd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyuka_ymd.Click
         Using frm As New jp.pelrora.LabelPrintClient.Z01I01V01.SubDateForm
-        ' On Cancel or close the existing date in txtSyuka_ymd is left unchanged.
-        If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            txtSyuka_ymd.Value = frm.SelectDate
-        End If
+            ' On Cancel or close the existing date in txtSyuka_ymd is left unchanged.
+            If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                txtSyuka_ymd.Value = frm.SelectDate
+            End If
         End Using
     End Sub
 End Class
