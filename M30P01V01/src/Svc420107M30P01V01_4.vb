@@ -192,12 +192,10 @@ Public Class Svc420107M30P01V01_4 '※変更
             ucl420107M30P01V01_Value_07_03.shohin_jyuryo = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_jyuryo"))
             ucl420107M30P01V01_Value_07_03.shohin_tanka = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_tanka"))
             ucl420107M30P01V01_Value_07_03.shohin_kingaku = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_kingaku"))
+            ucl420107M30P01V01_Value_07_03.txtShohin_nm.Text = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_nm"))                 '商品名
         End If
 
         With ucl420107M30P01V01_Value_07_03
-            If dtDetail.Rows.Count > 0 Then
-                .txtShohin_nm.Text = DBHelper.GetString(dtDetail.Rows(0).Item("shohin_nm"))                 '商品名
-            End If
             .txtShohin_jyuryo_amn.Text = DBHelper.GetString(dr("shohin_jyuryo_amn"))                    '商品重量
             .cmbAtsusa_kbn.SelectedValue = DBHelper.GetString(dr("size_kbn"))
             'Add Start 2014/05/09 標準企画外
