@@ -100,6 +100,8 @@ Partial Public Class M30Tests
             Assert.Contains("入力テンプレートデータを登録しました。", answerer.Seen.Last())
 
             Choose(frm, name)
+            ' The template presets no designated place, so its keep button is not marked.
+            Assert.All(frm.Controls.Find("btnShiteibasyo_flg", True), Sub(b) Assert.False(b.Font.Bold, b.Parent.Name))
             If hasKiji Then AssertKijiReloaded(frm)
             If hasDetail Then AssertDetailReloaded(frm)
         End Using

@@ -164,6 +164,8 @@ Partial Public Class M30Tests
                 Assert.Equal("メモ1", memo.Text)
                 Assert.Equal("K-001", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_01_021", "txtOkyakusama_kanri_no").Text)
                 Assert.False(Find(Of DropDown)(frm, "cmbTemplate").Enabled)
+                Find(Of TabControl)(frm, "TabControlEx1").SelectedIndex = 1
+                Assert.False(Find(Of ToggleButton)(frm, "Ucl420107M30P01V01_Keep_08_021", "btnShiteibasyo_flg").Font.Bold)
                 memo.Text = "メモ2"
                 Click(frm, "btnSubmit")
                 Assert.Contains("入力テンプレートデータを更新します。よろしいですか？", answerer.Seen(0))

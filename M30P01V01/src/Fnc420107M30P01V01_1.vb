@@ -349,7 +349,11 @@ Public Class Fnc420107M30P01V01_1
 			Else
 				.btnTomeoki_kikan.Font = vBasicFont
 			End If
-			.btnShiteibasyo_flg.Font = vChangeFont
+			If ProductRow.cvs_hanbetsu_cd <> String.Empty Then
+				.btnShiteibasyo_flg.Font = vChangeFont
+			Else
+				.btnShiteibasyo_flg.Font = vBasicFont
+			End If
 		End With
 
 		'Keep_09

@@ -297,8 +297,11 @@ Public Class Fnc420107M30P01V01_2
                 .btnHaitatsushitei_zon_kbn.Font = FontR
             End If
 
-            ' The delivery place button is always bold, whatever the row holds.
-            .btnShiteibasyo_flg.Font = FontB
+            If ProductRow.cvs_hanbetsu_cd <> String.Empty Then
+                .btnShiteibasyo_flg.Font = FontB
+            Else
+                .btnShiteibasyo_flg.Font = FontR
+            End If
 
         End With
 

@@ -356,8 +356,7 @@ Public Class Fnc420107M30P01V01_3
             If ProductRow.Detail.Count > 0 Then .btnSetshohin_cd.Font = argFontBoldItalic _
             Else .btnSetshohin_cd.Font = argFontBold
         End With
-        ' The three date and period buttons follow their own fields. The designated-place flag
-        ' button is always bold italic, whatever the row holds.
+        ' The date, period and designated-place flag buttons follow their own fields.
         With m_form.Ucl420107M30P01V01_Keep_081
             '配達指定日
             If ProductRow.haitatsushitei_ymd <> String.Empty Then .btnHaitatsushitei_ymd.Font = argFontBoldItalic _
@@ -369,7 +368,8 @@ Public Class Fnc420107M30P01V01_3
             If ProductRow.tomeoki_kikan <> String.Empty Then .btnTomeoki_kikan.Font = argFontBoldItalic _
             Else .btnTomeoki_kikan.Font = argFontBold
             '指定場所フラグ
-            .btnShiteibasyo_flg.Font = argFontBoldItalic
+            If ProductRow.cvs_hanbetsu_cd <> String.Empty Then .btnShiteibasyo_flg.Font = argFontBoldItalic _
+            Else .btnShiteibasyo_flg.Font = argFontBold
         End With
         ' The ratio button reflects two fields and is bold italic when either the same-address or
         ' the multiple-item ratio field is set.

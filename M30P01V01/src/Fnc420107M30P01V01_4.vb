@@ -411,7 +411,11 @@ Public Class Fnc420107M30P01V01_4
             .btnHaitatsushitei_zon_kbn.Font = objTemplateFont
          End If
          '指定場所有
-         .btnShiteibasyo_flg.Font = objDataFont
+         If ProductRow.cvs_hanbetsu_cd <> String.Empty Then
+            .btnShiteibasyo_flg.Font = objDataFont
+         Else
+            .btnShiteibasyo_flg.Font = objTemplateFont
+         End If
       End With
 
       'Keep_09_01

@@ -583,7 +583,11 @@ Public Class Fnc420107M30P01V01_5
                 .btnTomeoki_kikan.Font = UsFontMincho
             End If
 
-            .btnShiteibasyo_flg.Font = UsFontBoldItaric
+            If (ProductRow.cvs_hanbetsu_cd <> String.Empty) Then
+                .btnShiteibasyo_flg.Font = UsFontBoldItaric
+            Else
+                .btnShiteibasyo_flg.Font = UsFontMincho
+            End If
 
         End With
 
