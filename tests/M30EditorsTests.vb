@@ -240,6 +240,9 @@ Partial Public Class M30Tests
             frm.Show()
             RegisterAndChoose(frm, "R-PS", Sub() Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text = "メモ7")
             Assert.Equal("メモ7", Find(Of EditText)(frm, "Ucl420107M30P01V01_Value_161", "txtFree_biko01").Text)
+            ' 本店 makes the pickup a branch choice: setting the enabled state again keeps its fields locked.
+            Find(Of ucl420107M30P01V01_Value_12)(frm, "Ucl420107M30P01V01_Value_121").SetControlEnabled()
+            Assert.False(Find(Of Control)(frm, "Ucl420107M30P01V01_Value_121", "txtSyuka_kokyaku_tel").Enabled)
         End Using
         SavedHead("R-PS", "07")
         AssertDetailSaved("R-PS")

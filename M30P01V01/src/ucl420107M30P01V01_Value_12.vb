@@ -447,12 +447,12 @@ Public Class ucl420107M30P01V01_Value_12
     Public Sub SetControlEnabled()
         Dim rec_memberbranch As New T070MemberBchShpLnkageDic()
         Dim dtMember As DataTable = rec_memberbranch.GetT070MemberBchShpLnkageDicData()
-        ' Zero rows leaves the enabled state unchanged. One row enables the fields and more than
-        ' one disables them, matching the two modes of SetView.
-        If dtMember.Rows.Count = 1 Then
+        ' Zero rows leaves the enabled state unchanged. As in SetView, an empty lin_shop_nm in the
+        ' first row enables the fields and a branch name there disables them.
+        If dtMember.Rows.Count >= 1 AndAlso DBHelper.GetString(dtMember.Rows(0)("lin_shop_nm")) = String.Empty Then
             SetControlEnabled(True)
         End If
-        If dtMember.Rows.Count > 1 Then
+        If dtMember.Rows.Count >= 1 AndAlso DBHelper.GetString(dtMember.Rows(0)("lin_shop_nm")) <> String.Empty Then
             SetControlEnabled(False)
         End If
     End Sub
