@@ -142,6 +142,13 @@ Public Class M04Tests
             EditCell(grid, 4, "kiji_nm", "お中元")
             Assert.Contains("同じデータが既に登録されています。", PressAnswered(frm, "UpdateDB").Single())
             Assert.Equal(4, TestDb.Query("SELECT * FROM T070AtcMst").Rows.Count)
+
+            ' Only the code of K01 ワレモノ注意 changed, to that of K06 ワレモノ注意 in the trash.
+            TestDb.Execute(INSERT_ARTICLE, jp.pelrora.LabelPrintClient.Z01I01V01.Configuration.SystemContext.LoginUserID, "K06", "ワレモノ注意", "02", "1", New Date(2024, 1, 13, 9, 0, 0))
+            EditCell(grid, 4, "kiji_cd", "K04")
+            EditCell(grid, 1, "kiji_cd", "K06")
+            Assert.Contains("同じデータが既に登録されています。記事コードと名称データ", PressAnswered(frm, "UpdateDB").Single())
+            Assert.Equal("0", DelKbn("K01"))
             Assert.Equal("1", DelKbn("K03"))
         End Using
     End Sub

@@ -167,15 +167,15 @@ Public Class ArticleService
 
                 ' Only rows with update_kbn "1" are checked and written.
                 If CStr(frm.frgGrid.Item(intIndex, "update_kbn")) = "1" Then
-                    ' The database lookup runs only when both code and name differ from
-                    ' gen_kiji_cd and gen_kiji_nm; if either is unchanged, the pair is not
-                    ' looked up here. The code is padded to 15 characters before comparing, so
+                    ' The database lookup runs when the code or the name differs from
+                    ' gen_kiji_cd and gen_kiji_nm; a pair left as it was is not looked up
+                    ' here. The code is padded to 15 characters before comparing, so
                     ' "A1" becomes "A1" followed by 13 spaces. Single quotes are doubled to
                     ' fit the Select filter syntax.
                     Dim kijiCd As String = CStr(frm.frgGrid.Item(intIndex, "kiji_cd"))
                     Dim kijiNm As String = CStr(frm.frgGrid.Item(intIndex, "kiji_nm"))
                     'Gen,Newは使わない
-                    If kijiCd <> CStr(frm.frgGrid.Item(intIndex, "gen_kiji_cd")) And _
+                    If kijiCd <> CStr(frm.frgGrid.Item(intIndex, "gen_kiji_cd")) Or _
                         kijiNm <> CStr(frm.frgGrid.Item(intIndex, "gen_kiji_nm")) Then
                         'DBをチェック
                         If dtAllKijiMst.Select("kiji_cd ='" & kijiCd.PadRight(15).Replace("'", "''") & "' AND kiji_nm ='" & kijiNm.Replace("'", "''") & "'").Count > 0 Then
