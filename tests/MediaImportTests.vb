@@ -7,13 +7,14 @@ Public Class MediaImportTests
 
     Private Const TAB As String = vbTab
 
-    ''' <summary>A medium (folder) with the center's responses for two shipments, one frame and one remittance.</summary>
+    ''' <summary>A medium (folder) with the center's responses for three shipments, one frame and one remittance.</summary>
     Private Shared Function FullMedium() As String
         Return Medium(
             "PCHanbetsuCDNewReq", "",
             "MasterReq", "20240601000000",
             "TsuisekiInfoStatusNewReq", "20240601100000" & vbLf & String.Join(TAB, "TsuisekiNo", "ShukkaStatusKbn", "JikoKbn", "HikiukeSagyoYmd") & vbLf &
-                String.Join(TAB, "123456789012", "1", "0", "2024-06-01 10:00:00") & vbLf & String.Join(TAB, "223456789012", "2", "1", "2024-06-01 11:00:00"),
+                String.Join(TAB, "123456789012", "1", "0", "2024-06-01 10:00:00") & vbLf & String.Join(TAB, "223456789012", "2", "0", "2024-06-01 11:00:00") & vbLf &
+                String.Join(TAB, "323456789012", "2", "1", "2024-06-01 11:00:00"),
             "TsuisekiNoNewReq", "20240601110000" & vbLf &
                 String.Join(TAB, "TsuisekiNoShikibetsuCD", "KamotsuShohinCD", "TsuisekiNoSbt", "TsuisekiNoFrom", "TsuisekiNoTo", "LoopKbn", "ConpYmd") & vbLf &
                 String.Join(TAB, "A001", "105", "1", "30000000000", "30000000999", "0", "20240601"),
@@ -32,10 +33,10 @@ Public Class MediaImportTests
         Return dir
     End Function
 
-    ''' <summary>Two shipments with the tracking numbers of the medium, and a prepaid fare row.</summary>
+    ''' <summary>Three shipments with the tracking numbers of the medium, and a prepaid fare row.</summary>
     Private Shared Sub SeedShipments()
         TestDb.Reset()
-        For Each s In {({"K0001", "123456789012"}), ({"K0002", "223456789012"})}
+        For Each s In {({"K0001", "123456789012"}), ({"K0002", "223456789012"}), ({"K0003", "323456789012"})}
             TestDb.Execute("INSERT INTO T070DpcPlnTrxHer_1 (com_member_id, com_pc_id, kanri_no, tsuiseki_no) VALUES ('0000000001', '001', :p0, :p1)", s(0), s(1))
             TestDb.Execute("INSERT INTO T070DpcPlnTrxHer_3 (com_member_id, com_pc_id, kanri_no, del_kbn) VALUES ('0000000001', '001', :p0, '0')", s(0))
         Next
@@ -63,8 +64,9 @@ Public Class MediaImportTests
         Dim rows = TestDb.Query("SELECT h1.kanri_no, h1.tsuiseki_no, h3.khikiuke_sagyo_ymd FROM T070DpcPlnTrxHer_1 h1" &
                                 " JOIN T070DpcPlnTrxHer_3 h3 ON h3.kanri_no = h1.kanri_no ORDER BY h1.kanri_no")
         Assert.Equal("2024-06-01 10:00:00", Convert.ToDateTime(rows.Rows(0)("khikiuke_sagyo_ymd")).ToString("yyyy-MM-dd HH:mm:ss"))
-        ' The cancelled one keeps its number: the member's accident status linkage is "0".
+        ' Of the cancelled ones, only the one with JikoKbn "1" loses its number.
         Assert.Equal("223456789012", rows.Rows(1)("tsuiseki_no"))
+        Assert.True(IsDBNull(rows.Rows(2)("tsuiseki_no")))
         Assert.True(IsDBNull(rows.Rows(1)("khikiuke_sagyo_ymd")))
         Assert.Equal("20240601100000", TestDb.Query("SELECT update_ver FROM T070VerInf WHERE ver_sbt = 'AA'").Rows(0)(0))
     End Sub

@@ -317,7 +317,7 @@ Public Class FrmUSB
 
                         ElseIf ShukkaStatusKbn = "2" Then '取消データの場合
 
-                            If AcdStatusLbkXst = "1" And Priralor.Connection.DBHelper.GetString(dr("JikoKbn")) = "1" Then
+                            If AcdStatusLbkXst = "0" And Priralor.Connection.DBHelper.GetString(dr("JikoKbn")) = "1" Then
 
                                 '確認中、または取消済みの場合
                                 Entity.T070DpcPlnTrxHer.ClearTsuisekiNo(db, kanNo, dr)
