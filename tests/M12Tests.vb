@@ -137,6 +137,17 @@ Public Class M12Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnEditScreenThatFailsToOpenShowsTheListAgainWithTheError()
+        Using answerer As New DialogAnswerer(), frm As Frm420107M12P01V01 = OpenList()
+            ' Without a login user the edit screen's context fails and its load throws.
+            TestDb.Execute("DELETE FROM T070UsrLinMst")
+            frm.Insert()
+            Assert.True(frm.Visible)
+            Assert.StartsWith("エラー:", answerer.Seen.Single())
+        End Using
+    End Sub
+
     Private Shared Function Customers(edit As Form) As String
         Dim grid = Find(Of FlexGridEx)(edit, "frgGrid")
         Return Find(Of EditText)(edit, "txtCode").Text & ":" & String.Join(",", Enumerable.Range(1, grid.Rows.Count - 1).Select(Function(r) CStr(grid(r, "kokyaku_nm"))))

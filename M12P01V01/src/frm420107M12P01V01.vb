@@ -810,6 +810,8 @@ Public Class Frm420107M12P01V01
 
             RefreshData()
         Catch ex As Exception
+            Me.Show()
+            MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
