@@ -132,6 +132,16 @@ Public Class M05Tests
         Dim csv As String = TempFile(".csv")
         File.WriteAllText(csv, "code,name,tel" & vbCrLf & "1,佐藤,03" & vbCrLf, Text.Encoding.Default)
 
+        Dim tsv As String = TempFile(".txt")
+        File.WriteAllText(tsv, "code" & vbTab & "name" & vbCrLf, Text.Encoding.Default)
+
+        ' The columns are read with the separator chosen.
+        Using frm = OpenEditor("new", "1", "1"), answerer As New DialogAnswerer(ChooseFile(tsv))
+            frm.cmbSeparate.Value = "2"
+            Click(frm, "btnSelectFilter_Click")
+            Assert.Equal({"1  ｶﾗﾑ目 code", "2  ｶﾗﾑ目 name"}, frm.lstColumn.Items.Cast(Of String)().ToArray())
+        End Using
+
         Using frm = OpenEditor("new", "1", "1"), answerer As New DialogAnswerer(ChooseFile(csv), DialogResult.OK, DialogResult.OK)
             Click(frm, "btnSelectFilter_Click")
             Assert.Equal("2  ｶﾗﾑ目 name", frm.lstColumn.Items(1))

@@ -697,10 +697,17 @@ Public Class Frm420107M05P01V01_F02
                     ' ファイルの1行目を読み込む
                     Dim ary() As String
                     ss = sr.ReadLine
-                    ' The first line is always split on a comma, whatever separator or quote
-                    ' character is selected, and any quotes stay part of each name. For an empty
-                    ' file ReadLine gives Nothing, which Split turns into a single empty column.
-                    ary = Split(ss, ",")
+                    ' The first line is split on the selected separator (1 comma, 2 tab, 3
+                    ' semicolon, 9 the user's own text), and any quotes stay part of each name. For
+                    ' an empty file ReadLine gives Nothing, which Split turns into a single empty
+                    ' column.
+                    Dim separator As String = ","
+                    Select Case DBHelper.GetString(Me.cmbSeparate.Value).Trim
+                        Case "2" : separator = vbTab
+                        Case "3" : separator = ";"
+                        Case "9" : separator = Me.txtSeparate.Text
+                    End Select
+                    ary = Split(ss, separator)
 
                     For i As Integer = 0 To UBound(ary)
                         ' Entries read as the number padded to 3, then ｶﾗﾑ目, then the name. Column
