@@ -449,11 +449,8 @@ Public Class ucl420107M30P01V01_Value_12
         Dim dtMember As DataTable = rec_memberbranch.GetT070MemberBchShpLnkageDicData()
         ' Zero rows leaves the enabled state unchanged. As in SetView, an empty lin_shop_nm in the
         ' first row enables the fields and a branch name there disables them.
-        If dtMember.Rows.Count >= 1 AndAlso DBHelper.GetString(dtMember.Rows(0)("lin_shop_nm")) = String.Empty Then
-            SetControlEnabled(True)
-        End If
-        If dtMember.Rows.Count >= 1 AndAlso DBHelper.GetString(dtMember.Rows(0)("lin_shop_nm")) <> String.Empty Then
-            SetControlEnabled(False)
+        If dtMember.Rows.Count >= 1 Then
+            SetControlEnabled(DBHelper.GetString(dtMember.Rows(0)("lin_shop_nm")) = String.Empty)
         End If
     End Sub
 
